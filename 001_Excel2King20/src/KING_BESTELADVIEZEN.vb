@@ -1,0 +1,2 @@
+Partial Class KING_BESTELADVIEZEN
+End Class

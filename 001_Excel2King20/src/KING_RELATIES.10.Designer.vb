@@ -1,0 +1,429 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class KING_RELATIES
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class NAW_VERZENDADRESSENDataTable
+        Inherits Global.System.Data.TypedTableBase(Of NAW_VERZENDADRESSENRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.NAW_VERZENDADRESSENRowChangedEvent) Is Nothing) Then
+                RaiseEvent NAW_VERZENDADRESSENRowChanged(Me, New NAW_VERZENDADRESSENRowChangeEvent(CType(e.Row,NAW_VERZENDADRESSENRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.NAW_VERZENDADRESSENRowChangingEvent) Is Nothing) Then
+                RaiseEvent NAW_VERZENDADRESSENRowChanging(Me, New NAW_VERZENDADRESSENRowChangeEvent(CType(e.Row,NAW_VERZENDADRESSENRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.NAW_VERZENDADRESSENRowDeletedEvent) Is Nothing) Then
+                RaiseEvent NAW_VERZENDADRESSENRowDeleted(Me, New NAW_VERZENDADRESSENRowChangeEvent(CType(e.Row,NAW_VERZENDADRESSENRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.NAW_VERZENDADRESSENRowDeletingEvent) Is Nothing) Then
+                RaiseEvent NAW_VERZENDADRESSENRowDeleting(Me, New NAW_VERZENDADRESSENRowChangeEvent(CType(e.Row,NAW_VERZENDADRESSENRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveNAW_VERZENDADRESSENRow(ByVal row As NAW_VERZENDADRESSENRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As KING_RELATIES = New KING_RELATIES()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "NAW_VERZENDADRESSENDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class NAW_VERZENDADRESDataTable
+        Inherits Global.System.Data.TypedTableBase(Of NAW_VERZENDADRESRow)
+        
+        Private columnADR_NAAM1 As Global.System.Data.DataColumn
+        
+        Private columnADR_NAAM2 As Global.System.Data.DataColumn
+        
+        Private columnADR_STRAAT As Global.System.Data.DataColumn
+        
+        Private columnADR_HUISNUMMER As Global.System.Data.DataColumn
+        
+        Private columnADR_POSTCODE As Global.System.Data.DataColumn
+        
+        Private columnADR_WOONPLAATS As Global.System.Data.DataColumn
+        
+        Private columnADR_LAND As Global.System.Data.DataColumn
+        
+        Private columnADR_EMAIL As Global.System.Data.DataColumn
+        
+        Private columnADR_TELEFOON As Global.System.Data.DataColumn
+        
+        Private columnADR_TELEFOON2 As Global.System.Data.DataColumn
+        
+        Private columnADR_TELEFAX As Global.System.Data.DataColumn
+        
+        Private columnADR_EAN As Global.System.Data.DataColumn
+        
+        Private columnADR_NUMMER As Global.System.Data.DataColumn
+        
+        Private columnADR_OMSCHRIJVING As Global.System.Data.DataColumn
+        
+        Private columnADR_CONTACTPERSOON As Global.System.Data.DataColumn
+        
+        Private columnADR_OPMERKING As Global.System.Data.DataColumn
+        
+        Private columnNAW_VERZENDADRES_Id As Global.System.Data.DataColumn
+        
+        Private columnNAW_VERZENDADRESSEN_Id As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "NAW_VERZENDADRES"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_NAAM1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_NAAM1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_NAAM2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_NAAM2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_STRAATColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_STRAAT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_HUISNUMMERColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_HUISNUMMER
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_POSTCODEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_POSTCODE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_WOONPLAATSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_WOONPLAATS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_LANDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_LAND
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_EMAILColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_EMAIL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_TELEFOONColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_TELEFOON
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_TELEFOON2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_TELEFOON2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_TELEFAXColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_TELEFAX
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_EANColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_EAN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_NUMMERColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_NUMMER
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_OMSCHRIJVINGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_OMSCHRIJVING
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_CONTACTPERSOONColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_CONTACTPERSOON
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ADR_OPMERKINGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADR_OPMERKING
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NAW_VERZENDADRES_IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNAW_VERZENDADRES_Id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NAW_VERZENDADRESSEN_IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNAW_VERZENDADRESSEN_Id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As NAW_VERZENDADRESRow
+            Get
+                Return CType(Me.Rows(index),NAW_VERZENDADRESRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NAW_VERZENDADRESRowChanging As NAW_VERZENDADRESRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NAW_VERZENDADRESRowChanged As NAW_VERZENDADRESRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NAW_VERZENDADRESRowDeleting As NAW_VERZENDADRESRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event NAW_VERZENDADRESRowDeleted As NAW_VERZENDADRESRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddNAW_VERZENDADRESRow(ByVal row As NAW_VERZENDADRESRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddNAW_VERZENDADRESRow(ByVal ADR_NAAM1 As String, ByVal ADR_NAAM2 As String, ByVal ADR_STRAAT As String, ByVal ADR_HUISNUMMER As String, ByVal ADR_POSTCODE As String, ByVal ADR_WOONPLAATS As String, ByVal ADR_LAND As String, ByVal ADR_EMAIL As String, ByVal ADR_TELEFOON As String, ByVal ADR_TELEFOON2 As String, ByVal ADR_TELEFAX As String, ByVal ADR_EAN As String, ByVal ADR_NUMMER As Long, ByVal ADR_OMSCHRIJVING As String, ByVal ADR_CONTACTPERSOON As Long, ByVal ADR_OPMERKING As String, ByVal parentNAW_VERZENDADRESSENRowByNAW_VERZENDADRESSEN_NAW_VERZENDADRES As NAW_VERZENDADRESSENRow) As NAW_VERZENDADRESRow
+            Dim rowNAW_VERZENDADRESRow As NAW_VERZENDADRESRow = CType(Me.NewRow,NAW_VERZENDADRESRow)
+            Dim columnValuesArray() As Object = New Object() {ADR_NAAM1, ADR_NAAM2, ADR_STRAAT, ADR_HUISNUMMER, ADR_POSTCODE, ADR_WOONPLAATS, ADR_LAND, ADR_EMAIL, ADR_TELEFOON, ADR_TELEFOON2, ADR_TELEFAX, ADR_EAN, ADR_NUMMER, ADR_OMSCHRIJVING, ADR_CONTACTPERSOON, ADR_OPMERKING, Nothing, Nothing}
+            If (Not (parentNAW_VERZENDADRESSENRowByNAW_VERZENDADRESSEN_NAW_VERZENDADRES) Is Nothing) Then
+                columnValuesArray(17) = parentNAW_VERZENDADRESSENRowByNAW_VERZENDADRESSEN_NAW_VERZENDADRES(0)
+            End If
+            rowNAW_VERZENDADRESRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowNAW_VERZENDADRESRow)
+            Return rowNAW_VERZENDADRESRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As NAW_VERZENDADRESDataTable = CType(MyBase.Clone,NAW_VERZENDADRESDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New NAW_VERZENDADRESDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnADR_NAAM1 = MyBase.Columns("ADR_NAAM1")
+            Me.columnADR_NAAM2 = MyBase.Columns("ADR_NAAM2")
+            Me.columnADR_STRAAT = MyBase.Columns("ADR_STRAAT")
+            Me.columnADR_HUISNUMMER = MyBase.Columns("ADR_HUISNUMMER")
+            Me.columnADR_POSTCODE = MyBase.Columns("ADR_POSTCODE")
+            Me.columnADR_WOONPLAATS = MyBase.Columns("ADR_WOONPLAATS")
+            Me.columnADR_LAND = MyBase.Columns("ADR_LAND")
+            Me.columnADR_EMAIL = MyBase.Columns("ADR_EMAIL")
+            Me.columnADR_TELEFOON = MyBase.Columns("ADR_TELEFOON")
+            Me.columnADR_TELEFOON2 = MyBase.Columns("ADR_TELEFOON2")
+            Me.columnADR_TELEFAX = MyBase.Columns("ADR_TELEFAX")
+            Me.columnADR_EAN = MyBase.Columns("ADR_EAN")
+            Me.columnADR_NUMMER = MyBase.Columns("ADR_NUMMER")
+            Me.columnADR_OMSCHRIJVING = MyBase.Columns("ADR_OMSCHRIJVING")
+            Me.columnADR_CONTACTPERSOON = MyBase.Columns("ADR_CONTACTPERSOON")
+            Me.columnADR_OPMERKING = MyBase.Columns("ADR_OPMERKING")
+            Me.columnNAW_VERZENDADRES_Id = MyBase.Columns("NAW_VERZENDADRES_Id")
+            Me.columnNAW_VERZENDADRESSEN_Id = MyBase.Columns("NAW_VERZENDADRESSEN_Id")
+        End Sub
+        
+    End Class
+    
+End Class

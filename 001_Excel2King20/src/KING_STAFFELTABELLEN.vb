@@ -1,0 +1,7 @@
+Partial Class KING_STAFFELTABELLEN
+
+    Partial Class STAFFELTABELDataTable
+
+    End Class
+
+End Class
