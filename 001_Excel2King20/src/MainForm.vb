@@ -1,0 +1,318 @@
+''' <summary>
+''' Het hoofdscherm: kies een bestandstype, open een Excel-blad, koppel de kolommen aan de velden en converteer.
+''' De King*.vb-bestanden lezen alles via de standaardinstantie (MainForm.x).
+''' Een bestandstype toevoegen:
+''' 1. tabDefinities: {"BESTANDSTYPE", {...}} met per tabblad een regel:
+'''    "Tab=TABEL"             één LabelDropDown per element-kolom van TABEL (Name = LabelText = kolomnaam)
+'''    "Tab=TABEL/PREFIX"      idem, Name = PREFIX &amp; kolomnaam
+'''    "Tab=TABEL:KOLOMPREFIX" alleen de kolommen die met KOLOMPREFIX beginnen; de tabbladen van dezelfde
+'''                            tabel zonder filter delen de overige kolommen, op volgorde
+'''    "Tab="                  geen velden, alleen de speciale controls van dat tabblad
+'''    "sleutelwoord>Tab"      een soort extra tabblad: kopie van Tab, Name = sleutelwoord &amp; n
+''' 2. speciale controls: een veld in MainForm.Designer.vb en een Case in PlaatsSpecialeControls.
+''' 3. het veld dsKING_... en een Case in NieuweDataset; 4. een Case in MatchVelden.
+''' </summary>
+Public Class MainForm
+
+    Public excelDataSet As New DataSet
+    Public importCancelled As Boolean
+    Public defaultDir As String
+    Public SaveFileLocation As String
+    Public SaveConfigLocation As String
+    Public isDemo As Boolean
+    Public demoexpired As Boolean
+    Public licenseexpired As Boolean
+
+    Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
+    Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
+    Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
+    Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
+    Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
+    Public dsKING_TAKEN As KING_TAKEN
+
+    Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
+        {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
+        {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
+        {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
+        {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
+        {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
+        {"Taken", {"Taken=TAAK"}}
+    }
+
+    ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
+    Private ReadOnly extraSoorten As New Dictionary(Of String, String)
+    Private excelBestand As String
+
+    Public Sub New()
+        InitializeComponent()
+        If My.Settings.upgraderequired Then
+            My.Settings.Upgrade()
+            My.Settings.upgraderequired = False
+            My.Settings.Save()
+        End If
+        ' Zonder exportlocatie wordt in de map van het programma opgeslagen (zie Configuratie).
+        defaultDir = My.Settings.exportlocatie
+        If defaultDir = "" Then defaultDir = Application.StartupPath & "\"
+        SaveFileLocation = defaultDir
+        SaveConfigLocation = Application.StartupPath
+        cmbBestandstype.Items.AddRange(tabDefinities.Keys.ToArray())
+    End Sub
+
+    Private Function NieuweDataset(ByVal bestandstype As String) As DataSet
+        Select Case bestandstype
+            Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
+            Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
+            Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
+            Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
+            Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
+            Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
+        End Select
+        Return Nothing
+    End Function
+
+    Private Sub MatchVelden(ByVal bestandstype As String)
+        Select Case bestandstype
+            Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
+            Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
+            Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
+            Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
+            Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
+            Case "Taken" : KingTaken.matchTAKENFields()
+        End Select
+    End Sub
+
+    ' Zet de speciale controls (velden uit MainForm.Designer.vb) op het tabblad waar de King*.vb ze leest.
+    Private Sub PlaatsSpecialeControls(ByVal tab As TabPage)
+        Select Case tab.Name
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Bouwt de tabbladen van het bestandstype en vult het menu met de soorten extra tabbladen.
+    ''' </summary>
+    Private Sub cmbBestandstype_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBestandstype.SelectedIndexChanged
+        Dim bestandstype As String = CStr(cmbBestandstype.SelectedItem)
+        Dim ds As DataSet = NieuweDataset(bestandstype)
+        comboboxTabControl.TabPages.Clear()
+        extraSoorten.Clear()
+        mnuExtraTab.DropDownItems.Clear()
+
+        Dim tabs As New List(Of String())   ' {naam, tabel, prefix, filter}
+        For Each definitie As String In tabDefinities(bestandstype)
+            If definitie.Contains(">") Then
+                Dim delen = definitie.Split(">"c)
+                extraSoorten(delen(0)) = delen(1)
+                mnuExtraTab.DropDownItems.Add(delen(1)).Tag = delen(0)
+            Else
+                Dim naam = definitie.Split("="c)(0), rest = definitie.Split("="c)(1)
+                Dim filter = If(rest.Contains(":"), rest.Split(":"c)(1), "")
+                rest = rest.Split(":"c)(0)
+                tabs.Add({naam, rest.Split("/"c)(0), If(rest.Contains("/"), rest.Split("/"c)(1), ""), filter})
+            End If
+        Next
+
+        For Each t In tabs
+            Dim kolommen As New List(Of String)
+            If t(1) <> "" Then
+                For Each kolom As DataColumn In ds.Tables(t(1)).Columns
+                    If kolom.ColumnMapping = MappingType.Element Then kolommen.Add(kolom.ColumnName)
+                Next
+            End If
+            If t(3) <> "" Then
+                kolommen = kolommen.Where(Function(k) k.StartsWith(t(3))).ToList()
+            ElseIf t(1) <> "" Then
+                ' Tabbladen van dezelfde tabel zonder filter delen de kolommen die geen filter opeist.
+                Dim tabel = t(1)
+                Dim opgeeist = tabs.Where(Function(a) a(1) = tabel AndAlso a(3) <> "").Select(Function(a) a(3)).ToList()
+                kolommen = kolommen.Where(Function(k) Not opgeeist.Any(Function(f) k.StartsWith(f))).ToList()
+                Dim delers = tabs.Where(Function(a) a(1) = tabel AndAlso a(3) = "").ToList()
+                Dim per As Integer = CInt(Math.Ceiling(kolommen.Count / delers.Count))
+                kolommen = kolommen.Skip(delers.IndexOf(t) * per).Take(per).ToList()
+            End If
+
+            Dim tab As New TabPage(t(0)) With {.Name = t(0), .AutoScroll = True}
+            PlaatsSpecialeControls(tab)
+            Dim y As Integer = 3
+            For Each c As Control In tab.Controls
+                y = Math.Max(y, c.Bottom + 3)
+            Next
+            For Each kolom In kolommen
+                tab.Controls.Add(New LabelDropDown.LabelDropDown With {.Name = t(2) & kolom, .LabelText = kolom, .Location = New Point(3, y)})
+                y += 30
+            Next
+            comboboxTabControl.TabPages.Add(tab)
+        Next
+        VulKeuzelijsten()
+    End Sub
+
+    Private Sub mnuExtraTab_DropDownItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles mnuExtraTab.DropDownItemClicked
+        comboboxTabControl.SelectedTab = VoegExtraTabToe(CStr(e.ClickedItem.Tag))
+    End Sub
+
+    ''' <summary>
+    ''' Voegt een kopie toe van het tabblad dat het sleutelwoord herhaalt: Name = sleutelwoord &amp; n, elke
+    ''' control gekloond met Name = oorspronkelijke Name &amp; n.
+    ''' </summary>
+    Public Function VoegExtraTabToe(ByVal sleutelwoord As String) As TabPage
+        Dim basis As TabPage = comboboxTabControl.TabPages(extraSoorten(sleutelwoord))
+        Dim n As Integer = 1
+        While comboboxTabControl.TabPages.ContainsKey(sleutelwoord & n)
+            n += 1
+        End While
+        Dim tab As New TabPage(basis.Text & " " & n) With {.Name = sleutelwoord & n, .AutoScroll = True}
+        For Each c As Control In basis.Controls
+            Dim kopie As Control = CloneControl(c)
+            kopie.Name = c.Name & n
+            If TypeOf c Is CheckBox Then kopie.Text = c.Text
+            tab.Controls.Add(kopie)
+            If TypeOf kopie Is LabelDropDown.LabelDropDown Then KoppelKolommen(CType(kopie, LabelDropDown.LabelDropDown))
+        Next
+        comboboxTabControl.TabPages.Add(tab)
+        Return tab
+    End Function
+
+    Private Sub mnuExcelOpenen_Click(sender As Object, e As EventArgs) Handles mnuExcelOpenen.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then OpenExcel(OpenFileDialog1.FileName)
+    End Sub
+
+    Private Sub cmbWerkblad_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cmbWerkblad.SelectionChangeCommitted
+        OpenExcel(excelBestand, cmbWerkblad.SelectedIndex)
+    End Sub
+
+    ''' <summary>
+    ''' Leest een werkblad van een .xls- of .xlsx-bestand in excelDataSet.Tables(0); de eerste rij bevat de
+    ''' kolomnamen. Daarna toont elke LabelDropDown die kolomnamen.
+    ''' </summary>
+    Public Sub OpenExcel(ByVal bestand As String, Optional ByVal werkblad As Integer = 0)
+        Dim tabel As New DataTable
+        cmbWerkblad.Items.Clear()
+        Using stream = IO.File.Open(bestand, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+            Using reader = ExcelDataReader.ExcelReaderFactory.CreateReader(stream)
+                Dim blad As Integer = 0
+                Do
+                    cmbWerkblad.Items.Add(reader.Name)
+                    If blad = werkblad AndAlso reader.Read() Then
+                        For k As Integer = 0 To reader.FieldCount - 1
+                            Dim naam As String = Convert.ToString(reader.GetValue(k)).Trim()
+                            If naam = "" OrElse tabel.Columns.Contains(naam) Then naam = "Kolom" & (k + 1)
+                            tabel.Columns.Add(naam)
+                        Next
+                        While reader.Read()
+                            Dim waarden(tabel.Columns.Count - 1) As Object
+                            For k As Integer = 0 To waarden.Length - 1
+                                waarden(k) = reader.GetValue(k)
+                            Next
+                            tabel.Rows.Add(waarden)
+                        End While
+                    End If
+                    blad += 1
+                Loop While reader.NextResult()
+            End Using
+        End Using
+        excelBestand = bestand
+        cmbWerkblad.SelectedIndex = werkblad
+        excelDataSet = New DataSet
+        excelDataSet.Tables.Add(tabel)
+        VulKeuzelijsten()
+    End Sub
+
+    Private Sub VulKeuzelijsten()
+        For Each tab As TabPage In comboboxTabControl.TabPages
+            For Each c As Control In tab.Controls
+                If TypeOf c Is LabelDropDown.LabelDropDown Then KoppelKolommen(CType(c, LabelDropDown.LabelDropDown))
+            Next
+        Next
+    End Sub
+
+    ' Elke LabelDropDown krijgt een eigen lijst: het lege eerste item betekent "niet gekoppeld".
+    Private Sub KoppelKolommen(ByVal veld As LabelDropDown.LabelDropDown)
+        Dim kolommen As New List(Of excelHeader) From {New excelHeader("")}
+        If excelDataSet.Tables.Count > 0 Then
+            For Each kolom As DataColumn In excelDataSet.Tables(0).Columns
+                kolommen.Add(New excelHeader(kolom.ColumnName))
+            Next
+        End If
+        veld.DisplayMember = "ColumnName"
+        veld.ValueMember = "ColumnName"
+        veld.DataSource = kolommen
+    End Sub
+
+    ''' <summary>
+    ''' Zet een cel om naar het type van de kolom (typeNaam, bv. "System.String") en kort tekst in tot
+    ''' maxLengte (-1: geen grens). Foute invoer geeft InvalidCastException of ArgumentException.
+    ''' </summary>
+    Public Function cleanUpData(ByVal waarde As Object, ByVal kolomnaam As String, ByVal typeNaam As String, ByVal maxLengte As Integer) As Object
+        Dim doeltype As Type = Type.GetType(typeNaam)
+        If doeltype Is Nothing Then Throw New ArgumentException(String.Format("Onbekend gegevenstype '{0}' voor kolom '{1}'", typeNaam, kolomnaam))
+        If doeltype Is GetType(String) Then
+            Dim tekst As String = CStr(waarde).Trim()
+            If maxLengte > -1 AndAlso tekst.Length > maxLengte Then tekst = tekst.Substring(0, maxLengte)
+            Return tekst
+        End If
+        Try
+            Return CTypeDynamic(waarde, doeltype)
+        Catch ex As OverflowException
+            Throw New InvalidCastException(String.Format("Waarde '{0}' past niet in kolom '{1}'", waarde, kolomnaam), ex)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Toont een fout bij een regel (en veld) en vraagt of de conversie door moet gaan: Ja geeft True.
+    ''' </summary>
+    Public Function displayDutcherror(ByVal regel As Integer, ByVal melding As String, Optional ByVal veld As String = "") As Boolean
+        Dim tekst As String = "Er is een fout opgetreden op regel " & regel
+        If veld <> "" Then tekst &= " in veld '" & veld & "'"
+        tekst &= ":" & vbCrLf & melding & vbCrLf & vbCrLf & "Wilt u doorgaan met converteren?"
+        Return MessageBox.Show(tekst, "Fout bij converteren", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes
+    End Function
+
+    ''' <summary>
+    ''' Converteert het Excel-blad naar het gekozen bestandstype en schrijft de XML. Geeft het pad van het
+    ''' bestand, of Nothing als de conversie is geannuleerd.
+    ''' </summary>
+    Public Function Exporteer() As String
+        Dim bestandstype As String = CStr(cmbBestandstype.SelectedItem)
+        Dim ds As DataSet = NieuweDataset(bestandstype)
+        importCancelled = False
+        ProgressBar1.Minimum = 0
+        ProgressBar1.Value = 0
+        ProgressBar1.Maximum = Math.Max(excelDataSet.Tables(0).Rows.Count, 1)
+        MatchVelden(bestandstype)
+        If importCancelled Then Return Nothing
+        Dim bestand As String = SaveFileLocation & bestandstype & ".xml"
+        ds.WriteXml(bestand)
+        Return bestand
+    End Function
+
+    Private Sub btnConverteer_Click(sender As Object, e As EventArgs) Handles btnConverteer.Click
+        If cmbBestandstype.SelectedItem Is Nothing OrElse excelDataSet.Tables.Count = 0 Then
+            MessageBox.Show("Kies eerst een bestandstype en open een Excel-bestand.", "Converteren", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return
+        End If
+        CheckIfLicenseIsDemo()
+        CheckIfLicenseExpired()
+        If Not validatie.ValidateLicense(My.Settings.txtKeyToValidate, My.Settings.txtVKClientName) OrElse demoexpired OrElse licenseexpired Then
+            MessageBox.Show("Geen geldige licentie: voer onder Instellingen een geldige gebruikersnaam en licentiecode in.", "Fout met licentie", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
+        Dim bestand As String = Exporteer()
+        If bestand IsNot Nothing Then
+            MessageBox.Show("De conversie is voltooid. Het bestand is opgeslagen als " & bestand, "Conversie voltooid", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    ' Een demolicentie herkent men aan "DEMO" in de code; verlopen is wat de licentiecontrole niet aanvaardt.
+    Public Sub CheckIfLicenseIsDemo()
+        isDemo = My.Settings.txtKeyToValidate.Contains("DEMO")
+        demoexpired = isDemo AndAlso Not validatie.ValidateLicense(My.Settings.txtKeyToValidate, My.Settings.txtVKClientName)
+    End Sub
+
+    Public Sub CheckIfLicenseExpired()
+        licenseexpired = Not isDemo AndAlso Not validatie.ValidateLicense(My.Settings.txtKeyToValidate, My.Settings.txtVKClientName)
+    End Sub
+
+    Private Sub mnuAfsluiten_Click(sender As Object, e As EventArgs) Handles mnuAfsluiten.Click
+        Me.Close()
+    End Sub
+
+End Class
