@@ -15,7 +15,7 @@ Public Class KingPrijsafspraken
             ' Every control on this page is cast to LabelDropDown, and its name must equal a
             ' PRIJSAFSPRAAK column name.
             For Each wControl As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("PRIJS_Afspraken").Controls
-                If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value And wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
+                If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value AndAlso wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
                     Try
                         fvartrow4.Item(wControl.Name) = MainForm.cleanUpData(wDatarow.Item(wControl.ComboSelected), wControl.Name, MainForm.dsKING_PRIJSAFSPRAKEN.PRIJSAFSPRAAK.Columns(wControl.Name).DataType.ToString, MainForm.dsKING_PRIJSAFSPRAKEN.PRIJSAFSPRAAK.Columns(wControl.Name).MaxLength)
                         wwritevalue = False

@@ -169,12 +169,12 @@ Public Class KingStaffeltabellen
 
 
                     ' When the rule tab gave nothing, the rule set is added here so the extra rule
-                    ' row still has a parent.
+                    ' row still has a parent; clearing tekst1 keeps later extra tabs from adding it again.
                     If tekst1 = True And tekst2 = False Then
                         newSTAFFELTABELREGELSRow.STAFFELTABEL_Id = newSTAFFELTABELRow.STAFFELTABEL_Id
 
                         MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGELS.AddSTAFFELTABELREGELSRow(newSTAFFELTABELREGELSRow)
-                        tekst2 = False
+                        tekst1 = False
                     End If
 
 

@@ -16,7 +16,7 @@ Public Class KingTaken
             Dim alleFieldsLeeg As Boolean = True
             'Per label-combobox kijken of er een selectie gemaakt is
             For Each labelCombo As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("Taken").Controls
-                If labelCombo.ComboSelected <> "" AndAlso excelRij(labelCombo.ComboSelected) IsNot DBNull.Value And excelRij(labelCombo.ComboSelected).ToString() <> "" Then
+                If labelCombo.ComboSelected <> "" AndAlso excelRij(labelCombo.ComboSelected) IsNot DBNull.Value AndAlso excelRij(labelCombo.ComboSelected).ToString() <> "" Then
                     Try
                         ' Each combobox Name must match a TAAK column name, which supplies the
                         ' column's type and maximum length.

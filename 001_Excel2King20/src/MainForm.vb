@@ -295,10 +295,15 @@ Public Class MainForm
             MessageBox.Show("Geen geldige licentie: voer onder Instellingen een geldige gebruikersnaam en licentiecode in.", "Fout met licentie", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
-        Dim bestand As String = Exporteer()
-        If bestand IsNot Nothing Then
-            MessageBox.Show("De conversie is voltooid. Het bestand is opgeslagen als " & bestand, "Conversie voltooid", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End If
+        Try
+            Dim bestand As String = Exporteer()
+            If bestand IsNot Nothing Then
+                MessageBox.Show("De conversie is voltooid. Het bestand is opgeslagen als " & bestand, "Conversie voltooid", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        Catch ex As Exception
+            ' Bv. een verplicht veld dat niet is gekoppeld.
+            MessageBox.Show("De conversie is mislukt: " & ex.Message, "Fout bij converteren", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     ' Een demolicentie herkent men aan "DEMO" in de code; verlopen is wat de licentiecontrole niet aanvaardt.
@@ -309,6 +314,12 @@ Public Class MainForm
 
     Public Sub CheckIfLicenseExpired()
         licenseexpired = Not isDemo AndAlso Not validatie.ValidateLicense(My.Settings.txtKeyToValidate, My.Settings.txtVKClientName)
+    End Sub
+
+    Private Sub mnuInstellingen_Click(sender As Object, e As EventArgs) Handles mnuInstellingen.Click
+        Using instellingen As New Configuratie
+            instellingen.ShowDialog()
+        End Using
     End Sub
 
     Private Sub mnuAfsluiten_Click(sender As Object, e As EventArgs) Handles mnuAfsluiten.Click
