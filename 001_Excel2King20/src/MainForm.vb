@@ -19,6 +19,8 @@ Public Class MainForm
     Public defaultDir As String
     Public SaveFileLocation As String
     Public SaveConfigLocation As String
+    Public dsEXCEL_CONFIG As New EXCEL_CONFIG
+    Public xmlFileSettings As New Xml.XmlWriterSettings With {.Indent = True}
     Public isDemo As Boolean
     Public demoexpired As Boolean
     Public licenseexpired As Boolean
@@ -315,6 +317,78 @@ Public Class MainForm
     Public Sub CheckIfLicenseExpired()
         licenseexpired = Not isDemo AndAlso Not validatie.ValidateLicense(My.Settings.txtKeyToValidate, My.Settings.txtVKClientName)
     End Sub
+
+    Private Sub mnuConfiguratieOpslaan_Click(sender As Object, e As EventArgs) Handles mnuConfiguratieOpslaan.Click
+        If cmbBestandstype.SelectedItem Is Nothing Then Return
+        Dim naam As String = InputBox("Geef een naam voor deze configuratie:", "Configuratie opslaan").Trim()
+        If naam <> "" Then SaveConfig(naam)
+    End Sub
+
+    ''' <summary>
+    ''' Voegt de huidige koppeling toe aan configuraties.xml in SaveConfigLocation: het bestandstype, de
+    ''' extra tabbladen en elk gekoppeld veld en aangevinkt vakje.
+    ''' </summary>
+    Public Sub SaveConfig(ByVal naam As String)
+        dsEXCEL_CONFIG = New EXCEL_CONFIG
+        Dim bestand As String = SaveConfigLocation + "\configuraties.xml"
+        If IO.File.Exists(bestand) Then dsEXCEL_CONFIG.ReadXml(bestand)
+        If dsEXCEL_CONFIG.CONFIGURATIES.Count = 0 Then dsEXCEL_CONFIG.CONFIGURATIES.AddCONFIGURATIESRow()
+        Dim configuratie = dsEXCEL_CONFIG.CONFIGURATIE.AddCONFIGURATIERow(naam, CStr(cmbBestandstype.SelectedItem), Now.ToString("dd-MM-yyyy HH:mm"), dsEXCEL_CONFIG.CONFIGURATIES(0))
+        Dim tabs = dsEXCEL_CONFIG.TABS.AddTABSRow(configuratie)
+        Dim velden = dsEXCEL_CONFIG.VELDEN.AddVELDENRow(configuratie)
+        For Each tab As TabPage In comboboxTabControl.TabPages
+            If extraSoorten.Keys.Any(Function(k) tab.Name.StartsWith(k)) Then dsEXCEL_CONFIG.TAB.AddTABRow(tab.Name, tabs)
+            For Each c As Control In tab.Controls
+                If TypeOf c Is LabelDropDown.LabelDropDown AndAlso CType(c, LabelDropDown.LabelDropDown).ComboSelected <> "" Then
+                    dsEXCEL_CONFIG.VELD.AddVELDRow(c.Name, CType(c, LabelDropDown.LabelDropDown).ComboSelected, velden)
+                ElseIf TypeOf c Is CheckBox AndAlso CType(c, CheckBox).Checked Then
+                    dsEXCEL_CONFIG.VELD.AddVELDRow(c.Name, "True", velden)
+                End If
+            Next
+        Next
+        Using writer As Xml.XmlWriter = Xml.XmlWriter.Create(bestand, xmlFileSettings)
+            writer.WriteComment("Configuraties voor Excel2King, dit bestand niet verwijderen of verplaatsen!")
+            dsEXCEL_CONFIG.WriteXml(writer)
+        End Using
+    End Sub
+
+    Private Sub mnuConfiguratieLaden_Click(sender As Object, e As EventArgs) Handles mnuConfiguratieLaden.Click
+        Using laden As New frmLoadConfig
+            laden.ShowDialog()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Zet de configuratie met dit CONFIGURATIE_Id (uit dsEXCEL_CONFIG) terug: het bestandstype, de extra
+    ''' tabbladen en de koppelingen. False als dat niet (helemaal) lukt, bv. als een opgeslagen kolom niet
+    ''' in het Excel-blad staat; die koppeling blijft dan leeg.
+    ''' </summary>
+    Public Function LoadConfig(ByVal id As Integer) As Boolean
+        Dim configuratie = CType(dsEXCEL_CONFIG.CONFIGURATIE.Rows.Find(id), EXCEL_CONFIG.CONFIGURATIERow)
+        If configuratie Is Nothing OrElse Not cmbBestandstype.Items.Contains(configuratie.BESTANDSTYPE) Then Return False
+        cmbBestandstype.SelectedItem = configuratie.BESTANDSTYPE
+        For Each tabs In configuratie.GetTABSRows()
+            For Each extraTab In tabs.GetTABRows()
+                VoegExtraTabToe(extraSoorten.Keys.First(Function(k) extraTab.TABNAAM.StartsWith(k)))
+            Next
+        Next
+        Dim gelukt As Boolean = True
+        For Each velden In configuratie.GetVELDENRows()
+            For Each veld In velden.GetVELDRows()
+                Dim gevonden = comboboxTabControl.Controls.Find(veld.VELDNAAM, True)
+                If gevonden.Length = 0 Then
+                    gelukt = False
+                ElseIf TypeOf gevonden(0) Is CheckBox Then
+                    CType(gevonden(0), CheckBox).Checked = CBool(veld.VELDWAARDE)
+                ElseIf excelDataSet.Tables.Count > 0 AndAlso excelDataSet.Tables(0).Columns.Contains(veld.VELDWAARDE) Then
+                    CType(gevonden(0), LabelDropDown.LabelDropDown).ComboSelected = veld.VELDWAARDE
+                Else
+                    gelukt = False
+                End If
+            Next
+        Next
+        Return gelukt
+    End Function
 
     Private Sub mnuInstellingen_Click(sender As Object, e As EventArgs) Handles mnuInstellingen.Click
         Using instellingen As New Configuratie

@@ -111,7 +111,6 @@ Partial Class frmLoadConfig
         '
         'CONFIGURATIESRowDataGridViewTextBoxColumn
         '
-        Me.CONFIGURATIESRowDataGridViewTextBoxColumn.DataPropertyName = "CONFIGURATIESRow"
         Me.CONFIGURATIESRowDataGridViewTextBoxColumn.HeaderText = "CONFIGURATIESRow"
         Me.CONFIGURATIESRowDataGridViewTextBoxColumn.Name = "CONFIGURATIESRowDataGridViewTextBoxColumn"
         Me.CONFIGURATIESRowDataGridViewTextBoxColumn.ReadOnly = True
@@ -119,7 +118,6 @@ Partial Class frmLoadConfig
         '
         'RowErrorDataGridViewTextBoxColumn
         '
-        Me.RowErrorDataGridViewTextBoxColumn.DataPropertyName = "RowError"
         Me.RowErrorDataGridViewTextBoxColumn.HeaderText = "RowError"
         Me.RowErrorDataGridViewTextBoxColumn.Name = "RowErrorDataGridViewTextBoxColumn"
         Me.RowErrorDataGridViewTextBoxColumn.ReadOnly = True
@@ -127,7 +125,6 @@ Partial Class frmLoadConfig
         '
         'RowStateDataGridViewTextBoxColumn
         '
-        Me.RowStateDataGridViewTextBoxColumn.DataPropertyName = "RowState"
         Me.RowStateDataGridViewTextBoxColumn.HeaderText = "RowState"
         Me.RowStateDataGridViewTextBoxColumn.Name = "RowStateDataGridViewTextBoxColumn"
         Me.RowStateDataGridViewTextBoxColumn.ReadOnly = True
@@ -135,7 +132,6 @@ Partial Class frmLoadConfig
         '
         'HasErrorsDataGridViewCheckBoxColumn
         '
-        Me.HasErrorsDataGridViewCheckBoxColumn.DataPropertyName = "HasErrors"
         Me.HasErrorsDataGridViewCheckBoxColumn.HeaderText = "HasErrors"
         Me.HasErrorsDataGridViewCheckBoxColumn.Name = "HasErrorsDataGridViewCheckBoxColumn"
         Me.HasErrorsDataGridViewCheckBoxColumn.ReadOnly = True

@@ -94,9 +94,8 @@ Public Class frmLoadConfig
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         'verwijder de row uit de dataset
         Try
-            ' Cells(3) is the hidden CONFIGURATIE_Id column; its value is used here as the row
-            ' position in Tables(1).
-            MainForm.dsEXCEL_CONFIG.Tables(1).Rows(CInt(DataGridView1.CurrentRow.Cells(3).Value)).Delete()
+            ' Cells(3) is the hidden CONFIGURATIE_Id column, the key of the row in Tables(1).
+            MainForm.dsEXCEL_CONFIG.Tables(1).Rows.Find(CInt(DataGridView1.CurrentRow.Cells(3).Value)).Delete()
             ' AcceptChanges drops the deleted row from the table, so the grid and the rewritten
             ' file no longer contain it.
             MainForm.dsEXCEL_CONFIG.AcceptChanges()

@@ -24,10 +24,12 @@ Public Module TestHulp
     End Function
 
     ''' <summary>
-    ''' Kiest het bestandstype, schrijft een blad (rijen(0) = kolomnamen, Nothing = lege cel) en opent het.
+    ''' Kiest op een nieuw hoofdscherm het bestandstype, schrijft een blad (rijen(0) = kolomnamen, Nothing = lege cel) en opent het.
     ''' De export gaat naar een nieuwe map.
     ''' </summary>
     Public Function Begin(ByVal bestandstype As String, ByVal ParamArray rijen As Object()()) As MainForm
+        ' Elke test begint met een nieuw hoofdscherm, zonder extra tabbladen of vinkjes van een vorige.
+        Excel2King20.My.MyProject.Forms.MainForm = Nothing
         Dim scherm = Hoofdscherm
         scherm.cmbBestandstype.SelectedItem = bestandstype
         Dim map = NieuweMap()

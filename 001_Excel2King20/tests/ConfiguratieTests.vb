@@ -1,0 +1,91 @@
+Imports System.IO
+
+''' <summary>Configuraties opslaan, laden en verwijderen, en de licentiecontrole voor het converteren.</summary>
+Public Class ConfiguratieTests
+
+    Private Function MaakConfiguraties(ByVal ParamArray namen As String()) As MainForm
+        Dim scherm = Begin("Besteladviezen", {"Advies", "Artikel", "Artikel2"}, {"A", "ART1", "ART2"})
+        scherm.SaveConfigLocation = NieuweMap().TrimEnd(Path.DirectorySeparatorChar)
+        scherm.VoegExtraTabToe("adv_regelextra")
+        Koppel(scherm, "BAK_OMSCHRIJVING", "Advies")
+        Koppel(scherm, "BAR_ARTIKELNUMMER1", "Artikel2")
+        For Each naam In namen
+            scherm.SaveConfig(naam)
+        Next
+        Return scherm
+    End Function
+
+    ' Opent frmLoadConfig zoals het menu, kiest de regel met deze naam en drukt op de knop.
+    Private Sub KiesInLijst(ByVal naam As String, ByVal knop As Func(Of frmLoadConfig, Button))
+        Dim laden As New frmLoadConfig
+        laden.Show()
+        laden.DataGridView1.CurrentCell = laden.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = naam).Cells(0)
+        knop(laden).PerformClick()
+        laden.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Opslaan_en_na_herstart_laden_zet_tabbladen_en_koppelingen_terug()
+        Dim scherm = MaakConfiguraties("Mijn koppeling")
+        Dim configMap = scherm.SaveConfigLocation, blad = scherm.SaveFileLocation & "blad.xlsx"
+        scherm.Dispose()
+        Excel2King20.My.MyProject.Forms.MainForm = Nothing
+
+        scherm = Hoofdscherm
+        scherm.SaveConfigLocation = configMap
+        scherm.OpenExcel(blad)
+        KiesInLijst("Mijn koppeling", Function(laden) laden.Button1)
+
+        Assert.Equal("Besteladviezen", scherm.cmbBestandstype.SelectedItem)
+        Assert.True(scherm.comboboxTabControl.TabPages.ContainsKey("adv_regelextra1"))
+        Dim veld = Function(naam As String) CType(scherm.comboboxTabControl.Controls.Find(naam, True)(0), LabelDropDown.LabelDropDown).ComboSelected
+        Assert.Equal("Advies", veld("BAK_OMSCHRIJVING"))
+        Assert.Equal("Artikel2", veld("BAR_ARTIKELNUMMER1"))
+        Assert.Equal("", veld("BAR_ARTIKELNUMMER"))
+    End Sub
+
+    <Fact>
+    Public Sub Laden_geeft_False_bij_onbekend_id_of_ontbrekende_kolom()
+        Dim scherm = MaakConfiguraties("Eerste")
+        Assert.False(scherm.LoadConfig(99))
+
+        SchrijfXlsx(scherm.SaveFileLocation & "ander.xlsx", {New Object() {"Advies"}, New Object() {"B"}})
+        scherm.OpenExcel(scherm.SaveFileLocation & "ander.xlsx")
+        Assert.False(scherm.LoadConfig(0))
+        Assert.Equal("Advies", CType(scherm.comboboxTabControl.Controls.Find("BAK_OMSCHRIJVING", True)(0), LabelDropDown.LabelDropDown).ComboSelected)
+        Assert.Equal("", CType(scherm.comboboxTabControl.Controls.Find("BAR_ARTIKELNUMMER1", True)(0), LabelDropDown.LabelDropDown).ComboSelected)
+    End Sub
+
+    <Fact>
+    Public Sub Verwijderen_schrijft_het_bestand_zonder_de_gekozen_regels()
+        Dim scherm = MaakConfiguraties("A", "B", "C")
+        Dim laden As New frmLoadConfig
+        laden.Show()
+        For Each naam In {"B", "C"}
+            laden.DataGridView1.CurrentCell = laden.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = naam).Cells(0)
+            laden.Button3.PerformClick()
+        Next
+        laden.Dispose()
+
+        Dim namen = XDocument.Load(scherm.SaveConfigLocation & Path.DirectorySeparatorChar & "configuraties.xml").Descendants("CONFIGNAAM").Select(Function(n) n.Value)
+        Assert.Equal({"A"}, namen)
+    End Sub
+
+    <Fact>
+    Public Sub Converteren_weigert_zonder_geldige_licentie()
+        Dim scherm = Begin("Kostenplaatsen", {"Nummer"}, {1})
+        Koppel(scherm, "KP_NUMMER", "Nummer")
+        Excel2King20.My.Settings.txtVKClientName = "Klant"
+        scherm.Show()
+        For Each code In {"", "ABCD-1234", "ABCD-DEMO-1234"}
+            Excel2King20.My.Settings.txtKeyToValidate = code
+            Using beantwoorder = BeantwoordVensters(Sub(venster) venster.Close())
+                scherm.btnConverteer.PerformClick()
+                Assert.Equal({"Fout met licentie"}, beantwoorder.Titels)
+            End Using
+        Next
+        scherm.Hide()
+        Assert.False(File.Exists(scherm.SaveFileLocation & "Kostenplaatsen.xml"))
+    End Sub
+
+End Class
