@@ -167,6 +167,11 @@ Partial Class MainForm
         ' Speciale controls: op geen container; MainForm.PlaatsSpecialeControls zet ze op hun tabblad.
         ' Elk: New, Name, Location (en Size/Text/LabelText), hier en in de lijst van velden onderaan.
         '
+        Me.ART_VRIJERUBRIEK = New LabelDropDown.LabelDropDown() With {.Name = "ART_VRIJERUBRIEK", .LabelText = "ART_VRIJERUBRIEK", .Location = New System.Drawing.Point(3, 3)}
+        Me.ART_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox() With {.Name = "ART_CHCK_VRIJERUBRIEK_GETAL", .Text = "Getal", .AutoSize = True, .Location = New System.Drawing.Point(3, 33)}
+        Me.ART_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox() With {.Name = "ART_CHCK_VRIJERUBRIEK_DATUM", .Text = "Datum", .AutoSize = True, .Location = New System.Drawing.Point(83, 33)}
+        Me.ART_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox() With {.Name = "ART_CHCK_VRIJERUBRIEK_TIJD", .Text = "Tijd", .AutoSize = True, .Location = New System.Drawing.Point(163, 33)}
+        Me.VERWIJDERARTWEBWINKEL = New LabelDropDown.LabelDropDown() With {.Name = "VERWIJDERARTWEBWINKEL", .LabelText = "VERWIJDERARTWEBWINKEL", .Location = New System.Drawing.Point(3, 3)}
         '
         'MainForm
         '
@@ -208,5 +213,8 @@ Partial Class MainForm
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
     ' Speciale controls (zie PlaatsSpecialeControls in MainForm.vb):
+    Friend ART_VRIJERUBRIEK As LabelDropDown.LabelDropDown
+    Friend ART_CHCK_VRIJERUBRIEK_GETAL, ART_CHCK_VRIJERUBRIEK_DATUM, ART_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
+    Friend VERWIJDERARTWEBWINKEL As LabelDropDown.LabelDropDown
 
 End Class

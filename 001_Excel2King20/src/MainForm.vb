@@ -23,6 +23,7 @@ Public Class MainForm
     Public demoexpired As Boolean
     Public licenseexpired As Boolean
 
+    Public dsKING_ARTIKELEN As KING_ARTIKELEN
     Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
@@ -31,6 +32,13 @@ Public Class MainForm
     Public dsKING_TAKEN As KING_TAKEN
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
+        {"Artikelen", {"Art_Artikelen1=ARTIKEL", "Art_Artikelen2=ARTIKEL", "Art_Artikelen3=ARTIKEL", "Art_Serienummers=ARTIKEL:ART_SERIENR_",
+            "Art_Partijenregistratie=ARTIKEL:ART_PARTIJ_", "Art_EanCode=ART_EANCODE", "Art_Verkoopeenheid=ART_VERKOOPEENHEID",
+            "Art_inkoopgegevens=ART_INKOOPGEGEVEN", "Art_inkoopeenheid=ART_INKOOPEENHEID", "Art_Magazijngegevens=ART_MAGAZIJN",
+            "Art_Taalomschrijvingen=ART_TAALOMSCHRIJVING", "Art_Volgartikelen=ART_VOLGARTIKEL", "Art_VrijeRubrieken=", "Art_Webwinkel=ART_WEBWINKEL",
+            "art_vrextra>Art_VrijeRubrieken", "art_taalomschrijvingextra>Art_Taalomschrijvingen", "art_eanextra>Art_EanCode",
+            "art_verkoopeenheidextra>Art_Verkoopeenheid", "art_inkoopgegevenextra>Art_inkoopgegevens", "art_inkoopeenheidextra>Art_inkoopeenheid",
+            "art_volgartikelextra>Art_Volgartikelen", "art_magazijnextra>Art_Magazijngegevens", "art_webwinkelextra>Art_Webwinkel"}},
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
@@ -60,6 +68,7 @@ Public Class MainForm
 
     Private Function NieuweDataset(ByVal bestandstype As String) As DataSet
         Select Case bestandstype
+            Case "Artikelen" : dsKING_ARTIKELEN = New KING_ARTIKELEN : Return dsKING_ARTIKELEN
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
@@ -72,6 +81,7 @@ Public Class MainForm
 
     Private Sub MatchVelden(ByVal bestandstype As String)
         Select Case bestandstype
+            Case "Artikelen" : KingArtikelen.MatchARTIKELFields()
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
@@ -84,6 +94,8 @@ Public Class MainForm
     ' Zet de speciale controls (velden uit MainForm.Designer.vb) op het tabblad waar de King*.vb ze leest.
     Private Sub PlaatsSpecialeControls(ByVal tab As TabPage)
         Select Case tab.Name
+            Case "Art_VrijeRubrieken" : tab.Controls.AddRange({ART_VRIJERUBRIEK, ART_CHCK_VRIJERUBRIEK_GETAL, ART_CHCK_VRIJERUBRIEK_DATUM, ART_CHCK_VRIJERUBRIEK_TIJD})
+            Case "Art_Webwinkel" : tab.Controls.Add(VERWIJDERARTWEBWINKEL)
         End Select
     End Sub
 
