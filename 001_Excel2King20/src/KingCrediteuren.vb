@@ -978,6 +978,7 @@ Public Class KingCrediteuren
                         newADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = newNAW_VERZENDADRES.NAW_VERZENDADRES_Id
                         MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(newADR_VRIJERUBRIEKEN)
                         isADR_VRIJERUBRIEKEmpty = False
+                        besteladrteller = False
                     End If
                     If iscustomnaw_emty = False Then
                         ' This consumes besteladrteller, set by a preceding naw_besteladrextra
@@ -1064,6 +1065,7 @@ Public Class KingCrediteuren
                         newCP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(newCP_VRIJERUBRIEKEN)
                         isCP_RECORDVREmpty = False
+                        cptteller = False
                     End If
                     If iscustomnaw_emty = False Then
                         ' This consumes cptteller, set by a preceding naw_cpextra tab. It opens a
@@ -1184,6 +1186,7 @@ Public Class KingCrediteuren
                         newCP_FUNCTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(newCP_FUNCTIES)
                         isCP_FUNCTIEEmpty = False
+                        cpfunctieteller = False
                     End If
                     If iscustomnaw_cpf_emty = False Then
                         ' This consumes cpfunctieteller, set by a preceding naw_cpextra tab. A new
@@ -1235,6 +1238,7 @@ Public Class KingCrediteuren
                         newCP_SELECTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(newCP_SELECTIES)
                         isCP_RECORDEmpty = False
+                        selectieteller = False
                     End If
                     If iscustomnaw_cpf_emty = False Then
                         ' This consumes selectieteller in the same way. It opens a CP_SELECTIES
@@ -1476,6 +1480,7 @@ Public Class KingCrediteuren
                         newDOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = newNAW_DOCUMENT_INSTELLING.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dskING_CREDITEUREN.DOC_REGELS.AddDOC_REGELSRow(newDOC_REGELS)
                         isDOC_REGELSEmpty = False
+                        documentteller = False
                     End If
                     If iscustomnaw_cpf_emty = False Then
                         ' This consumes documentteller, set by a preceding naw_documentextra tab.

@@ -944,6 +944,7 @@ Public Class KingRelaties
                         adr_rubrieken.NAW_VERZENDADRES_Id = verzadres.NAW_VERZENDADRES_Id
                         MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(adr_rubrieken)
                         emptyVerzAdresExtraRecord = False
+                        emptyVerzendadresvrijerubriekRecord = False
                     End If
                     Dim foundExtra As Boolean = True
                     adr_rubriek = MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.NewADR_VRIJERUBRIEKRow
@@ -986,12 +987,12 @@ Public Class KingRelaties
                                             Try
                                                 adr_rubriek.ADR_VRIJERUBRIEK_NAAM = MainForm.cleanUpData(Replace(clb.ComboSelected, clb.Name + "_", ""), clb.Name, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_NAAM").DataType.ToString, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_NAAM").MaxLength)
                                                 If maakGetal Then
-                                                    adr_rubriek.ADR_VRIJERUBRIEK_WAARDE = Replace(CStr(MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)).ToString, ",", ".")
+                                                    adr_rubriek.ADR_VRIJERUBRIEK_WAARDE = Replace(CStr(MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)).ToString, ",", ".")
                                                 ElseIf maakDatum Then
-                                                    Dim datumstring As Date = Date.Parse(CStr(MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)).ToString())
+                                                    Dim datumstring As Date = Date.Parse(CStr(MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)).ToString())
                                                     adr_rubriek.ADR_VRIJERUBRIEK_WAARDE = datumstring.ToString("yyyy-MM-dd")
                                                 ElseIf maakTijd Then
-                                                    Dim tijdstring As DateTime = DateTime.Parse(CStr(MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)).ToString)
+                                                    Dim tijdstring As DateTime = DateTime.Parse(CStr(MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)).ToString)
                                                     adr_rubriek.ADR_VRIJERUBRIEK_WAARDE = tijdstring.ToString("HH:mm")
                                                 Else
                                                     adr_rubriek.ADR_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)
@@ -1037,6 +1038,7 @@ Public Class KingRelaties
                         cp_vr_rubrieken.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(cp_vr_rubrieken)
                         emptyCPVRextraRecord = False
+                        emptyCPVrijerubriekRecord = False
                     End If
 
                     Dim foundExtra As Boolean = True
@@ -1195,6 +1197,7 @@ Public Class KingRelaties
                         cpFuncties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_FUNCTIES.AddCP_FUNCTIESRow(cpFuncties)
                         emptyCPFunctieExtraRecord = False
+                        emptyCPFunctieRecord = False
                     End If
                     Dim foundExtra As Boolean = True
                     cpFunctie = MainForm.dsKING_RELATIES.CP_FUNCTIE.NewCP_FUNCTIERow
@@ -1226,7 +1229,7 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container for the current contact is added only when the main functions
-                    ' tab found nothing on this line.
+                    ' tab found nothing on this line and no container was added above.
                     If emptyCPFunctieRecord And Not foundExtra Then '07042016
                         cpFuncties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_FUNCTIES.AddCP_FUNCTIESRow(cpFuncties)
@@ -1250,6 +1253,7 @@ Public Class KingRelaties
                         cpSelecties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_SELECTIES.AddCP_SELECTIESRow(cpSelecties)
                         emptyCPSelExtraRecord = False
+                        emptyCPSelectieRecord = False
                     End If
                     Dim foundExtra As Boolean = True
                     cpSelectie = MainForm.dsKING_RELATIES.CP_SELECTIE.NewCP_SELECTIERow
@@ -1281,7 +1285,7 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container for the current contact is added only when the main
-                    ' selection-code tab found nothing on this line.
+                    ' selection-code tab found nothing on this line and none was added above.
                     If emptyCPSelectieRecord And Not foundExtra Then '07042016
                         cpSelecties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_SELECTIES.AddCP_SELECTIESRow(cpSelecties)
@@ -1495,6 +1499,7 @@ Public Class KingRelaties
                         doc_regels.NAW_DOCUMENT_INSTELLING_Id = naw_doc_inst.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dsKING_RELATIES.DOC_REGELS.AddDOC_REGELSRow(doc_regels)
                         emptyDocRegelsExtraRecord = False
+                        emptydocRegelRecord = False
                     End If
                     Dim foundExtra As Boolean = True
                     doc_regel = MainForm.dsKING_RELATIES.DOC_REGEL.NewDOC_REGELRow
@@ -1526,7 +1531,7 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container linked to the current setting is added only when the main
-                    ' document-lines tab found nothing on this line.
+                    ' document-lines tab found nothing on this line and none was added above.
                     If emptydocRegelRecord And Not foundExtra Then '07042016
                         doc_regels.NAW_DOCUMENT_INSTELLING_Id = naw_doc_inst.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dsKING_RELATIES.DOC_REGELS.AddDOC_REGELSRow(doc_regels)

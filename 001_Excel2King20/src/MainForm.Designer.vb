@@ -167,6 +167,71 @@ Partial Class MainForm
         ' Speciale controls: op geen container; MainForm.PlaatsSpecialeControls zet ze op hun tabblad.
         ' Elk: New, Name, Location (en Size/Text/LabelText), hier en in de lijst van velden onderaan.
         '
+        Me.VERWIJDERSELECTIECODE = New LabelDropDown.LabelDropDown()
+        Me.VERWIJDERSELECTIECODE.Name = "VERWIJDERSELECTIECODE"
+        Me.VERWIJDERSELECTIECODE.LabelText = "VERWIJDERSELECTIECODE"
+        Me.VERWIJDERSELECTIECODE.Location = New System.Drawing.Point(3, 3)
+        Me.VERWIJDERCPSELECTIECODE = New LabelDropDown.LabelDropDown()
+        Me.VERWIJDERCPSELECTIECODE.Name = "VERWIJDERCPSELECTIECODE"
+        Me.VERWIJDERCPSELECTIECODE.LabelText = "VERWIJDERCPSELECTIECODE"
+        Me.VERWIJDERCPSELECTIECODE.Location = New System.Drawing.Point(3, 3)
+        Me.NAW_VRIJERUBRIEK = New LabelDropDown.LabelDropDown()
+        Me.NAW_VRIJERUBRIEK.Name = "NAW_VRIJERUBRIEK"
+        Me.NAW_VRIJERUBRIEK.LabelText = "NAW_VRIJERUBRIEK"
+        Me.NAW_VRIJERUBRIEK.Location = New System.Drawing.Point(3, 3)
+        Me.CP_VRIJERUBRIEK = New LabelDropDown.LabelDropDown()
+        Me.CP_VRIJERUBRIEK.Name = "CP_VRIJERUBRIEK"
+        Me.CP_VRIJERUBRIEK.LabelText = "CP_VRIJERUBRIEK"
+        Me.CP_VRIJERUBRIEK.Location = New System.Drawing.Point(3, 3)
+        Me.ADR_VRIJERUBRIEK = New LabelDropDown.LabelDropDown()
+        Me.ADR_VRIJERUBRIEK.Name = "ADR_VRIJERUBRIEK"
+        Me.ADR_VRIJERUBRIEK.LabelText = "ADR_VRIJERUBRIEK"
+        Me.ADR_VRIJERUBRIEK.Location = New System.Drawing.Point(3, 3)
+        Me.NAW_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox()
+        Me.NAW_CHCK_VRIJERUBRIEK_GETAL.Name = "NAW_CHCK_VRIJERUBRIEK_GETAL"
+        Me.NAW_CHCK_VRIJERUBRIEK_GETAL.Text = "Getal"
+        Me.NAW_CHCK_VRIJERUBRIEK_GETAL.Location = New System.Drawing.Point(3, 34)
+        Me.NAW_CHCK_VRIJERUBRIEK_GETAL.Size = New System.Drawing.Size(74, 17)
+        Me.NAW_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox()
+        Me.NAW_CHCK_VRIJERUBRIEK_DATUM.Name = "NAW_CHCK_VRIJERUBRIEK_DATUM"
+        Me.NAW_CHCK_VRIJERUBRIEK_DATUM.Text = "Datum"
+        Me.NAW_CHCK_VRIJERUBRIEK_DATUM.Location = New System.Drawing.Point(83, 34)
+        Me.NAW_CHCK_VRIJERUBRIEK_DATUM.Size = New System.Drawing.Size(74, 17)
+        Me.NAW_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox()
+        Me.NAW_CHCK_VRIJERUBRIEK_TIJD.Name = "NAW_CHCK_VRIJERUBRIEK_TIJD"
+        Me.NAW_CHCK_VRIJERUBRIEK_TIJD.Text = "Tijd"
+        Me.NAW_CHCK_VRIJERUBRIEK_TIJD.Location = New System.Drawing.Point(163, 34)
+        Me.NAW_CHCK_VRIJERUBRIEK_TIJD.Size = New System.Drawing.Size(74, 17)
+        Me.CP_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox()
+        Me.CP_CHCK_VRIJERUBRIEK_GETAL.Name = "CP_CHCK_VRIJERUBRIEK_GETAL"
+        Me.CP_CHCK_VRIJERUBRIEK_GETAL.Text = "Getal"
+        Me.CP_CHCK_VRIJERUBRIEK_GETAL.Location = New System.Drawing.Point(3, 34)
+        Me.CP_CHCK_VRIJERUBRIEK_GETAL.Size = New System.Drawing.Size(74, 17)
+        Me.CP_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox()
+        Me.CP_CHCK_VRIJERUBRIEK_DATUM.Name = "CP_CHCK_VRIJERUBRIEK_DATUM"
+        Me.CP_CHCK_VRIJERUBRIEK_DATUM.Text = "Datum"
+        Me.CP_CHCK_VRIJERUBRIEK_DATUM.Location = New System.Drawing.Point(83, 34)
+        Me.CP_CHCK_VRIJERUBRIEK_DATUM.Size = New System.Drawing.Size(74, 17)
+        Me.CP_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox()
+        Me.CP_CHCK_VRIJERUBRIEK_TIJD.Name = "CP_CHCK_VRIJERUBRIEK_TIJD"
+        Me.CP_CHCK_VRIJERUBRIEK_TIJD.Text = "Tijd"
+        Me.CP_CHCK_VRIJERUBRIEK_TIJD.Location = New System.Drawing.Point(163, 34)
+        Me.CP_CHCK_VRIJERUBRIEK_TIJD.Size = New System.Drawing.Size(74, 17)
+        Me.ADR_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox()
+        Me.ADR_CHCK_VRIJERUBRIEK_GETAL.Name = "ADR_CHCK_VRIJERUBRIEK_GETAL"
+        Me.ADR_CHCK_VRIJERUBRIEK_GETAL.Text = "Getal"
+        Me.ADR_CHCK_VRIJERUBRIEK_GETAL.Location = New System.Drawing.Point(3, 34)
+        Me.ADR_CHCK_VRIJERUBRIEK_GETAL.Size = New System.Drawing.Size(74, 17)
+        Me.ADR_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox()
+        Me.ADR_CHCK_VRIJERUBRIEK_DATUM.Name = "ADR_CHCK_VRIJERUBRIEK_DATUM"
+        Me.ADR_CHCK_VRIJERUBRIEK_DATUM.Text = "Datum"
+        Me.ADR_CHCK_VRIJERUBRIEK_DATUM.Location = New System.Drawing.Point(83, 34)
+        Me.ADR_CHCK_VRIJERUBRIEK_DATUM.Size = New System.Drawing.Size(74, 17)
+        Me.ADR_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox()
+        Me.ADR_CHCK_VRIJERUBRIEK_TIJD.Name = "ADR_CHCK_VRIJERUBRIEK_TIJD"
+        Me.ADR_CHCK_VRIJERUBRIEK_TIJD.Text = "Tijd"
+        Me.ADR_CHCK_VRIJERUBRIEK_TIJD.Location = New System.Drawing.Point(163, 34)
+        Me.ADR_CHCK_VRIJERUBRIEK_TIJD.Size = New System.Drawing.Size(74, 17)
         '
         'MainForm
         '
@@ -208,5 +273,19 @@ Partial Class MainForm
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
     ' Speciale controls (zie PlaatsSpecialeControls in MainForm.vb):
+    Friend WithEvents VERWIJDERSELECTIECODE As LabelDropDown.LabelDropDown
+    Friend WithEvents VERWIJDERCPSELECTIECODE As LabelDropDown.LabelDropDown
+    Friend WithEvents NAW_VRIJERUBRIEK As LabelDropDown.LabelDropDown
+    Friend WithEvents CP_VRIJERUBRIEK As LabelDropDown.LabelDropDown
+    Friend WithEvents ADR_VRIJERUBRIEK As LabelDropDown.LabelDropDown
+    Friend WithEvents NAW_CHCK_VRIJERUBRIEK_GETAL As System.Windows.Forms.CheckBox
+    Friend WithEvents NAW_CHCK_VRIJERUBRIEK_DATUM As System.Windows.Forms.CheckBox
+    Friend WithEvents NAW_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
+    Friend WithEvents CP_CHCK_VRIJERUBRIEK_GETAL As System.Windows.Forms.CheckBox
+    Friend WithEvents CP_CHCK_VRIJERUBRIEK_DATUM As System.Windows.Forms.CheckBox
+    Friend WithEvents CP_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
+    Friend WithEvents ADR_CHCK_VRIJERUBRIEK_GETAL As System.Windows.Forms.CheckBox
+    Friend WithEvents ADR_CHCK_VRIJERUBRIEK_DATUM As System.Windows.Forms.CheckBox
+    Friend WithEvents ADR_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
 
 End Class

@@ -1,0 +1,129 @@
+Imports System.IO
+
+Public Class CrediteurenRelatiesTests
+
+    <Fact>
+    Public Sub NAWCrediteuren_export_nest_crediteuren_met_adres_contact_en_extra_bank()
+        Dim scherm = Begin("NAWCrediteuren", {"Nr", "Zoek", "Straat", "CpNr", "Naam", "Iban"},
+                           {1001, "ALFA", "Dorpsstraat 1", 1, "Jansen", "NL01"}, {1002, "BETA", Nothing, 2, "Pietersen", "NL02"})
+        Koppel(scherm, "CRED_NAW_NUMMER", "Nr")
+        Koppel(scherm, "CRED_NAW_ZOEKCODE", "Zoek")
+        Koppel(scherm, "VEST_ADR_STRAAT", "Straat")
+        Koppel(scherm, "CP_NUMMER", "CpNr")
+        Koppel(scherm, "CP_ACHTERNAAM", "Naam")
+        scherm.VoegExtraTabToe("naw_bankextra")
+        Koppel(scherm, "BANK_REKENINGNUMMER1", "Iban")
+
+        Dim crediteuren = ExporteerXml(scherm).Root.Element("CREDITEUREN").Elements("CREDITEUR").ToList()
+
+        Assert.Equal(2, crediteuren.Count)
+        Assert.Equal("1001", crediteuren(0).Element("NAW_NUMMER").Value)
+        Assert.Equal("BETA", crediteuren(1).Element("NAW_ZOEKCODE").Value)
+        Assert.Equal("Dorpsstraat 1", crediteuren(0).Element("NAW_VESTIGINGADRES").Element("ADR_STRAAT").Value)
+        Assert.Null(crediteuren(1).Element("NAW_VESTIGINGADRES"))
+        Assert.Equal("Pietersen", crediteuren(1).Element("NAW_CONTACTPERSONEN").Element("NAW_CONTACTPERSOON").Element("CP_ACHTERNAAM").Value)
+        Assert.Equal({"NL01", "NL02"}, crediteuren.Select(Function(c) c.Element("NAW_BANKREKENINGEN").Element("NAW_BANKREKENING").Element("BANK_REKENINGNUMMER").Value))
+    End Sub
+
+    <Fact>
+    Public Sub NAWRelaties_export_vraagt_het_relatiebestandnummer_en_nest_relaties()
+        Dim scherm = Begin("NAWRelaties", {"Nr", "Zoek", "Plaats", "CpNr", "Naam", "Selectie"},
+                           {5, "GAMMA", "Delft", 1, "de Vries", "A"}, {6, "DELTA", "Gouda", 2, "Bakker", "B"})
+        Koppel(scherm, "REL_NAW_NUMMER", "Nr")
+        Koppel(scherm, "REL_NAW_ZOEKCODE", "Zoek")
+        Koppel(scherm, "CORR_ADR_WOONPLAATS", "Plaats")
+        Koppel(scherm, "CP_NUMMER", "CpNr")
+        Koppel(scherm, "CP_ACHTERNAAM", "Naam")
+        scherm.VoegExtraTabToe("naw_selectieextra")
+        Koppel(scherm, "NAW_SELECTIECODE1", "Selectie")
+
+        Dim relaties = ExporteerRelaties(scherm, "42").Root.Element("RELATIES")
+        Assert.Equal("42", relaties.Element("RELATIEBESTANDNUMMER").Value)
+        Dim relatie = relaties.Elements("RELATIE").ToList()
+        Assert.Equal({"GAMMA", "DELTA"}, relatie.Select(Function(r) r.Element("NAW_ZOEKCODE").Value))
+        Assert.Equal("Gouda", relatie(1).Element("NAW_CORRESPONDENTIEADRES").Element("ADR_WOONPLAATS").Value)
+        Assert.Equal("de Vries", relatie(0).Element("NAW_CONTACTPERSONEN").Element("NAW_CONTACTPERSOON").Element("CP_ACHTERNAAM").Value)
+        Assert.Equal({"A", "B"}, relatie.Select(Function(r) r.Element("NAW_SELECTIES").Element("NAW_SELECTIE").Element("NAW_SELECTIECODE").Value))
+    End Sub
+
+    <Fact>
+    Public Sub Annuleren_van_het_relatiebestandnummer_schrijft_geen_bestand()
+        Dim scherm = Begin("NAWRelaties", {"Nr"}, {5})
+        Koppel(scherm, "REL_NAW_NUMMER", "Nr")
+
+        Using vensters = BeantwoordVensters(Sub(f)
+                                                If TypeOf f Is UserQuestion Then CType(f, UserQuestion).btnCancel.PerformClick() Else f.Close()
+                                            End Sub)
+            Assert.Null(scherm.Exporteer())
+            Assert.Equal({"Relatiebestandnummer", ""}, vensters.Titels)
+        End Using
+
+        Assert.True(scherm.importCancelled)
+        Assert.Empty(Directory.GetFiles(scherm.SaveFileLocation, "*.xml"))
+    End Sub
+
+    <Fact>
+    Public Sub Verwijdermarkering_1_zet_action_delete_op_de_selectiecodes()
+        Dim scherm = Begin("NAWCrediteuren", {"Nr", "Sel", "CpNr", "Weg"}, {1, "KLA", 1, "1"}, {2, "LEV", 2, "0"})
+        Koppel(scherm, "CRED_NAW_NUMMER", "Nr")
+        Koppel(scherm, "NAW_SELECTIECODE", "Sel")
+        Koppel(scherm, "VERWIJDERSELECTIECODE", "Weg")
+        Koppel(scherm, "CP_NUMMER", "CpNr")
+        Koppel(scherm, "CP_SELECTIECODE", "Sel")
+        Koppel(scherm, "VERWIJDERCPSELECTIECODE", "Weg")
+
+        Dim crediteuren = ExporteerXml(scherm).Root.Element("CREDITEUREN").Elements("CREDITEUR").ToList()
+
+        Assert.Equal("delete", crediteuren(0).Element("NAW_SELECTIES").Attribute("action").Value)
+        Assert.Equal("KLA", crediteuren(0).Element("NAW_SELECTIES").Element("NAW_SELECTIE").Element("NAW_SELECTIECODE").Value)
+        Assert.Equal("delete", crediteuren(0).Descendants("CP_SELECTIES").Single().Attribute("action").Value)
+        Assert.Null(crediteuren(1).Element("NAW_SELECTIES").Attribute("action"))
+        Assert.Null(crediteuren(1).Descendants("CP_SELECTIES").Single().Attribute("action"))
+    End Sub
+
+    <Fact>
+    Public Sub Regel_zonder_relatie_hangt_zijn_onderdelen_onder_de_vorige_relatie()
+        Dim scherm = Begin("NAWRelaties", {"Nr", "CpNr", "Iban"}, {5, 1, "NL01"}, {Nothing, 2, "NL02"})
+        Koppel(scherm, "REL_NAW_NUMMER", "Nr")
+        Koppel(scherm, "CP_NUMMER", "CpNr")
+        Koppel(scherm, "BANK_REKENINGNUMMER", "Iban")
+
+        Dim relatie = ExporteerRelaties(scherm, "1").Root.Element("RELATIES").Elements("RELATIE").Single()
+
+        Assert.Equal({"1", "2"}, relatie.Element("NAW_CONTACTPERSONEN").Elements("NAW_CONTACTPERSOON").Select(Function(c) c.Element("CP_NUMMER").Value))
+        Assert.Equal({"NL01", "NL02"}, relatie.Element("NAW_BANKREKENINGEN").Elements("NAW_BANKREKENING").Select(Function(b) b.Element("BANK_REKENINGNUMMER").Value))
+    End Sub
+
+    ' An extra free-field tab after an extra address: its container is added once, under that address
+    ' (Relaties added the same row twice, Crediteuren left an empty container), and a Relaties GETAL
+    ' box takes the column type from its own dataset.
+    <Theory>
+    <InlineData("NAWCrediteuren", "CRED_", "BEST_")>
+    <InlineData("NAWRelaties", "REL_", "VERZ_")>
+    Public Sub Extra_vrije_rubriek_bij_extra_adres_krijgt_een_container(type As String, hoofd As String, adres As String)
+        Dim scherm = Begin(type, {"Nr", "AdrNr", "AdrNr2", "Vr"}, {5, 1, 2, "12,5"})
+        Koppel(scherm, hoofd & "NAW_NUMMER", "Nr")
+        Koppel(scherm, adres & "ADR_NUMMER", "AdrNr")
+        scherm.VoegExtraTabToe(If(type = "NAWRelaties", "naw_verzendadrextra", "naw_besteladrextra"))
+        Koppel(scherm, adres & "ADR_NUMMER1", "AdrNr2")
+        scherm.VoegExtraTabToe("naw_verzvrextra")
+        Koppel(scherm, "ADR_VRIJERUBRIEK1", "Vr")
+        Vink(scherm, "ADR_CHCK_VRIJERUBRIEK_GETAL1")
+        scherm.dsKING_CREDITEUREN = Nothing
+
+        Dim adressen = If(type = "NAWRelaties", ExporteerRelaties(scherm, "1"), ExporteerXml(scherm)).Descendants("NAW_VERZENDADRES").ToList()
+
+        Assert.Null(adressen(0).Element("ADR_VRIJERUBRIEKEN"))
+        Assert.Equal("12.5", adressen(1).Elements("ADR_VRIJERUBRIEKEN").Single().Element("ADR_VRIJERUBRIEK").Element("ADR_VRIJERUBRIEK_WAARDE").Value)
+    End Sub
+
+    Private Shared Function ExporteerRelaties(scherm As MainForm, nummer As String) As XDocument
+        Using BeantwoordVensters(Sub(f)
+                                     CType(f, UserQuestion).Answer.Text = nummer
+                                     CType(f, UserQuestion).btnOK.PerformClick()
+                                 End Sub)
+            Return ExporteerXml(scherm)
+        End Using
+    End Function
+
+End Class
