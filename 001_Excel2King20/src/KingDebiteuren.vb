@@ -1012,6 +1012,7 @@ Public Class KingDebiteuren
                             CP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(CP_VRIJERUBRIEKEN)
                             DDContactpersoonvrijerubriekFound = False
+                            DD_NEW_cpVrijerubriekFound = False
                         End If
 
                         ' This runs only after an extra contact was added. A new container is
@@ -1136,6 +1137,7 @@ Public Class KingDebiteuren
                             CP_FUNCTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(CP_FUNCTIES)
                             DDcontactpersoonfunctiesFound = False
+                            DD_NEW_cpFunctieFound = False
                         End If
 
                         ' This runs only after an extra contact tab added a contact. A new
@@ -1193,6 +1195,7 @@ Public Class KingDebiteuren
                             CP_SELECTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(CP_SELECTIES)
                             DDContactpersoonselectieFound = False
+                            DD_NEW_cpSelectieFound = False
                         End If
 
                         If DD_NEW_cpSelectieFound = True Then
@@ -1298,7 +1301,7 @@ Public Class KingDebiteuren
                         ' When the base mandate tab had no data, the container is added here once
                         ' per spreadsheet row.
                         If DDIncassomachtigingenFound = True Then
-                            BANK_INCASSOMACHTIGINGEN.BANK_INCASSOMACHTIGINGEN_Id = BANK_INCASSOMACHTIGINGEN.BANK_INCASSOMACHTIGINGEN_Id
+                            BANK_INCASSOMACHTIGINGEN.NAW_BANKREKENING_Id = dsKING_Bankrekening.NAW_BANKREKENING_Id
                             MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGINGEN.AddBANK_INCASSOMACHTIGINGENRow(BANK_INCASSOMACHTIGINGEN)
                             DDIncassomachtigingenFound = False
                         End If
@@ -1349,6 +1352,7 @@ Public Class KingDebiteuren
                             INCASSOMACHTIGINGEN_GEBRUIKT.BANK_INCASSOMACHTIGING_Id = dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id
                             MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.AddINCASSOMACHTIGINGEN_GEBRUIKTRow(INCASSOMACHTIGINGEN_GEBRUIKT)
                             DDMachtiginggebruiktFound = False
+                            DD_NEW_incassomachtiginggebruiktFound = False
                         End If
 
                         ' This runs only after an extra mandate was added. The new usage container
@@ -1435,6 +1439,7 @@ Public Class KingDebiteuren
                             ADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = dsKING_Verzendadressen.NAW_VERZENDADRES_Id
                             MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(ADR_VRIJERUBRIEKEN)
                             DDVerzendadresvrijerubriekFound = False
+                            DD_new_Vestigingsegevens = False
                         End If
 
                         ' DD_new_Vestigingsegevens is raised only after an extra shipping address
@@ -1639,6 +1644,7 @@ Public Class KingDebiteuren
                             DOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = dsKING_Documentinstelling.NAW_DOCUMENT_INSTELLING_Id
                             MainForm.dsKING_DEBITEUREN.DOC_REGELS.AddDOC_REGELSRow(DOC_REGELS)
                             DDDocumentregelsFound = False
+                            DD_NEW_documentregelsFound = False
                         End If
 
                         ' This runs only after an extra document setting was added. The new

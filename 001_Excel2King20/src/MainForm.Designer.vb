@@ -167,6 +167,21 @@ Partial Class MainForm
         ' Speciale controls: op geen container; MainForm.PlaatsSpecialeControls zet ze op hun tabblad.
         ' Elk: New, Name, Location (en Size/Text/LabelText), hier en in de lijst van velden onderaan.
         '
+        Me.VERWIJDERSELECTIECODE = New LabelDropDown.LabelDropDown() With {.Name = "VERWIJDERSELECTIECODE", .LabelText = "VERWIJDERSELECTIECODE", .Location = New System.Drawing.Point(3, 3)}
+        Me.VERWIJDERCPSELECTIECODE = New LabelDropDown.LabelDropDown() With {.Name = "VERWIJDERCPSELECTIECODE", .LabelText = "VERWIJDERCPSELECTIECODE", .Location = New System.Drawing.Point(3, 3)}
+        Me.VERWIJDERNAWWEBWINKEL = New LabelDropDown.LabelDropDown() With {.Name = "VERWIJDERNAWWEBWINKEL", .LabelText = "VERWIJDERNAWWEBWINKEL", .Location = New System.Drawing.Point(3, 3)}
+        Me.NAW_VRIJERUBRIEK = New LabelDropDown.LabelDropDown() With {.Name = "NAW_VRIJERUBRIEK", .LabelText = "NAW_VRIJERUBRIEK", .Location = New System.Drawing.Point(3, 3)}
+        Me.CP_VRIJERUBRIEK = New LabelDropDown.LabelDropDown() With {.Name = "CP_VRIJERUBRIEK", .LabelText = "CP_VRIJERUBRIEK", .Location = New System.Drawing.Point(3, 3)}
+        Me.ADR_VRIJERUBRIEK = New LabelDropDown.LabelDropDown() With {.Name = "ADR_VRIJERUBRIEK", .LabelText = "ADR_VRIJERUBRIEK", .Location = New System.Drawing.Point(3, 3)}
+        Me.NAW_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox() With {.Name = "NAW_CHCK_VRIJERUBRIEK_GETAL", .Text = "Getal", .AutoSize = True, .Location = New System.Drawing.Point(3, 33)}
+        Me.NAW_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox() With {.Name = "NAW_CHCK_VRIJERUBRIEK_DATUM", .Text = "Datum", .AutoSize = True, .Location = New System.Drawing.Point(103, 33)}
+        Me.NAW_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox() With {.Name = "NAW_CHCK_VRIJERUBRIEK_TIJD", .Text = "Tijd", .AutoSize = True, .Location = New System.Drawing.Point(203, 33)}
+        Me.CP_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox() With {.Name = "CP_CHCK_VRIJERUBRIEK_GETAL", .Text = "Getal", .AutoSize = True, .Location = New System.Drawing.Point(3, 33)}
+        Me.CP_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox() With {.Name = "CP_CHCK_VRIJERUBRIEK_DATUM", .Text = "Datum", .AutoSize = True, .Location = New System.Drawing.Point(103, 33)}
+        Me.CP_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox() With {.Name = "CP_CHCK_VRIJERUBRIEK_TIJD", .Text = "Tijd", .AutoSize = True, .Location = New System.Drawing.Point(203, 33)}
+        Me.ADR_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox() With {.Name = "ADR_CHCK_VRIJERUBRIEK_GETAL", .Text = "Getal", .AutoSize = True, .Location = New System.Drawing.Point(3, 33)}
+        Me.ADR_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox() With {.Name = "ADR_CHCK_VRIJERUBRIEK_DATUM", .Text = "Datum", .AutoSize = True, .Location = New System.Drawing.Point(103, 33)}
+        Me.ADR_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox() With {.Name = "ADR_CHCK_VRIJERUBRIEK_TIJD", .Text = "Tijd", .AutoSize = True, .Location = New System.Drawing.Point(203, 33)}
         '
         'MainForm
         '
@@ -208,5 +223,20 @@ Partial Class MainForm
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
     ' Speciale controls (zie PlaatsSpecialeControls in MainForm.vb):
+    Friend WithEvents VERWIJDERSELECTIECODE As LabelDropDown.LabelDropDown
+    Friend WithEvents VERWIJDERCPSELECTIECODE As LabelDropDown.LabelDropDown
+    Friend WithEvents VERWIJDERNAWWEBWINKEL As LabelDropDown.LabelDropDown
+    Friend WithEvents NAW_VRIJERUBRIEK As LabelDropDown.LabelDropDown
+    Friend WithEvents CP_VRIJERUBRIEK As LabelDropDown.LabelDropDown
+    Friend WithEvents ADR_VRIJERUBRIEK As LabelDropDown.LabelDropDown
+    Friend WithEvents NAW_CHCK_VRIJERUBRIEK_GETAL As System.Windows.Forms.CheckBox
+    Friend WithEvents NAW_CHCK_VRIJERUBRIEK_DATUM As System.Windows.Forms.CheckBox
+    Friend WithEvents NAW_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
+    Friend WithEvents CP_CHCK_VRIJERUBRIEK_GETAL As System.Windows.Forms.CheckBox
+    Friend WithEvents CP_CHCK_VRIJERUBRIEK_DATUM As System.Windows.Forms.CheckBox
+    Friend WithEvents CP_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
+    Friend WithEvents ADR_CHCK_VRIJERUBRIEK_GETAL As System.Windows.Forms.CheckBox
+    Friend WithEvents ADR_CHCK_VRIJERUBRIEK_DATUM As System.Windows.Forms.CheckBox
+    Friend WithEvents ADR_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
 
 End Class
