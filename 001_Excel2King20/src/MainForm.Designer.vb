@@ -172,71 +172,21 @@ Partial Class MainForm
         Me.ART_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox() With {.Name = "ART_CHCK_VRIJERUBRIEK_DATUM", .Text = "Datum", .AutoSize = True, .Location = New System.Drawing.Point(83, 33)}
         Me.ART_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox() With {.Name = "ART_CHCK_VRIJERUBRIEK_TIJD", .Text = "Tijd", .AutoSize = True, .Location = New System.Drawing.Point(163, 33)}
         Me.VERWIJDERARTWEBWINKEL = New LabelDropDown.LabelDropDown() With {.Name = "VERWIJDERARTWEBWINKEL", .LabelText = "VERWIJDERARTWEBWINKEL", .Location = New System.Drawing.Point(3, 3)}
-        Me.VERWIJDERSELECTIECODE = New LabelDropDown.LabelDropDown()
-        Me.VERWIJDERSELECTIECODE.Name = "VERWIJDERSELECTIECODE"
-        Me.VERWIJDERSELECTIECODE.LabelText = "VERWIJDERSELECTIECODE"
-        Me.VERWIJDERSELECTIECODE.Location = New System.Drawing.Point(3, 3)
-        Me.VERWIJDERCPSELECTIECODE = New LabelDropDown.LabelDropDown()
-        Me.VERWIJDERCPSELECTIECODE.Name = "VERWIJDERCPSELECTIECODE"
-        Me.VERWIJDERCPSELECTIECODE.LabelText = "VERWIJDERCPSELECTIECODE"
-        Me.VERWIJDERCPSELECTIECODE.Location = New System.Drawing.Point(3, 3)
-        Me.NAW_VRIJERUBRIEK = New LabelDropDown.LabelDropDown()
-        Me.NAW_VRIJERUBRIEK.Name = "NAW_VRIJERUBRIEK"
-        Me.NAW_VRIJERUBRIEK.LabelText = "NAW_VRIJERUBRIEK"
-        Me.NAW_VRIJERUBRIEK.Location = New System.Drawing.Point(3, 3)
-        Me.CP_VRIJERUBRIEK = New LabelDropDown.LabelDropDown()
-        Me.CP_VRIJERUBRIEK.Name = "CP_VRIJERUBRIEK"
-        Me.CP_VRIJERUBRIEK.LabelText = "CP_VRIJERUBRIEK"
-        Me.CP_VRIJERUBRIEK.Location = New System.Drawing.Point(3, 3)
-        Me.ADR_VRIJERUBRIEK = New LabelDropDown.LabelDropDown()
-        Me.ADR_VRIJERUBRIEK.Name = "ADR_VRIJERUBRIEK"
-        Me.ADR_VRIJERUBRIEK.LabelText = "ADR_VRIJERUBRIEK"
-        Me.ADR_VRIJERUBRIEK.Location = New System.Drawing.Point(3, 3)
-        Me.NAW_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox()
-        Me.NAW_CHCK_VRIJERUBRIEK_GETAL.Name = "NAW_CHCK_VRIJERUBRIEK_GETAL"
-        Me.NAW_CHCK_VRIJERUBRIEK_GETAL.Text = "Getal"
-        Me.NAW_CHCK_VRIJERUBRIEK_GETAL.Location = New System.Drawing.Point(3, 34)
-        Me.NAW_CHCK_VRIJERUBRIEK_GETAL.Size = New System.Drawing.Size(74, 17)
-        Me.NAW_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox()
-        Me.NAW_CHCK_VRIJERUBRIEK_DATUM.Name = "NAW_CHCK_VRIJERUBRIEK_DATUM"
-        Me.NAW_CHCK_VRIJERUBRIEK_DATUM.Text = "Datum"
-        Me.NAW_CHCK_VRIJERUBRIEK_DATUM.Location = New System.Drawing.Point(83, 34)
-        Me.NAW_CHCK_VRIJERUBRIEK_DATUM.Size = New System.Drawing.Size(74, 17)
-        Me.NAW_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox()
-        Me.NAW_CHCK_VRIJERUBRIEK_TIJD.Name = "NAW_CHCK_VRIJERUBRIEK_TIJD"
-        Me.NAW_CHCK_VRIJERUBRIEK_TIJD.Text = "Tijd"
-        Me.NAW_CHCK_VRIJERUBRIEK_TIJD.Location = New System.Drawing.Point(163, 34)
-        Me.NAW_CHCK_VRIJERUBRIEK_TIJD.Size = New System.Drawing.Size(74, 17)
-        Me.CP_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox()
-        Me.CP_CHCK_VRIJERUBRIEK_GETAL.Name = "CP_CHCK_VRIJERUBRIEK_GETAL"
-        Me.CP_CHCK_VRIJERUBRIEK_GETAL.Text = "Getal"
-        Me.CP_CHCK_VRIJERUBRIEK_GETAL.Location = New System.Drawing.Point(3, 34)
-        Me.CP_CHCK_VRIJERUBRIEK_GETAL.Size = New System.Drawing.Size(74, 17)
-        Me.CP_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox()
-        Me.CP_CHCK_VRIJERUBRIEK_DATUM.Name = "CP_CHCK_VRIJERUBRIEK_DATUM"
-        Me.CP_CHCK_VRIJERUBRIEK_DATUM.Text = "Datum"
-        Me.CP_CHCK_VRIJERUBRIEK_DATUM.Location = New System.Drawing.Point(83, 34)
-        Me.CP_CHCK_VRIJERUBRIEK_DATUM.Size = New System.Drawing.Size(74, 17)
-        Me.CP_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox()
-        Me.CP_CHCK_VRIJERUBRIEK_TIJD.Name = "CP_CHCK_VRIJERUBRIEK_TIJD"
-        Me.CP_CHCK_VRIJERUBRIEK_TIJD.Text = "Tijd"
-        Me.CP_CHCK_VRIJERUBRIEK_TIJD.Location = New System.Drawing.Point(163, 34)
-        Me.CP_CHCK_VRIJERUBRIEK_TIJD.Size = New System.Drawing.Size(74, 17)
-        Me.ADR_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox()
-        Me.ADR_CHCK_VRIJERUBRIEK_GETAL.Name = "ADR_CHCK_VRIJERUBRIEK_GETAL"
-        Me.ADR_CHCK_VRIJERUBRIEK_GETAL.Text = "Getal"
-        Me.ADR_CHCK_VRIJERUBRIEK_GETAL.Location = New System.Drawing.Point(3, 34)
-        Me.ADR_CHCK_VRIJERUBRIEK_GETAL.Size = New System.Drawing.Size(74, 17)
-        Me.ADR_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox()
-        Me.ADR_CHCK_VRIJERUBRIEK_DATUM.Name = "ADR_CHCK_VRIJERUBRIEK_DATUM"
-        Me.ADR_CHCK_VRIJERUBRIEK_DATUM.Text = "Datum"
-        Me.ADR_CHCK_VRIJERUBRIEK_DATUM.Location = New System.Drawing.Point(83, 34)
-        Me.ADR_CHCK_VRIJERUBRIEK_DATUM.Size = New System.Drawing.Size(74, 17)
-        Me.ADR_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox()
-        Me.ADR_CHCK_VRIJERUBRIEK_TIJD.Name = "ADR_CHCK_VRIJERUBRIEK_TIJD"
-        Me.ADR_CHCK_VRIJERUBRIEK_TIJD.Text = "Tijd"
-        Me.ADR_CHCK_VRIJERUBRIEK_TIJD.Location = New System.Drawing.Point(163, 34)
-        Me.ADR_CHCK_VRIJERUBRIEK_TIJD.Size = New System.Drawing.Size(74, 17)
+        Me.VERWIJDERSELECTIECODE = New LabelDropDown.LabelDropDown() With {.Name = "VERWIJDERSELECTIECODE", .LabelText = "VERWIJDERSELECTIECODE", .Location = New System.Drawing.Point(3, 3)}
+        Me.VERWIJDERCPSELECTIECODE = New LabelDropDown.LabelDropDown() With {.Name = "VERWIJDERCPSELECTIECODE", .LabelText = "VERWIJDERCPSELECTIECODE", .Location = New System.Drawing.Point(3, 3)}
+        Me.VERWIJDERNAWWEBWINKEL = New LabelDropDown.LabelDropDown() With {.Name = "VERWIJDERNAWWEBWINKEL", .LabelText = "VERWIJDERNAWWEBWINKEL", .Location = New System.Drawing.Point(3, 3)}
+        Me.NAW_VRIJERUBRIEK = New LabelDropDown.LabelDropDown() With {.Name = "NAW_VRIJERUBRIEK", .LabelText = "NAW_VRIJERUBRIEK", .Location = New System.Drawing.Point(3, 3)}
+        Me.CP_VRIJERUBRIEK = New LabelDropDown.LabelDropDown() With {.Name = "CP_VRIJERUBRIEK", .LabelText = "CP_VRIJERUBRIEK", .Location = New System.Drawing.Point(3, 3)}
+        Me.ADR_VRIJERUBRIEK = New LabelDropDown.LabelDropDown() With {.Name = "ADR_VRIJERUBRIEK", .LabelText = "ADR_VRIJERUBRIEK", .Location = New System.Drawing.Point(3, 3)}
+        Me.NAW_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox() With {.Name = "NAW_CHCK_VRIJERUBRIEK_GETAL", .Text = "Getal", .AutoSize = True, .Location = New System.Drawing.Point(3, 33)}
+        Me.NAW_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox() With {.Name = "NAW_CHCK_VRIJERUBRIEK_DATUM", .Text = "Datum", .AutoSize = True, .Location = New System.Drawing.Point(103, 33)}
+        Me.NAW_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox() With {.Name = "NAW_CHCK_VRIJERUBRIEK_TIJD", .Text = "Tijd", .AutoSize = True, .Location = New System.Drawing.Point(203, 33)}
+        Me.CP_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox() With {.Name = "CP_CHCK_VRIJERUBRIEK_GETAL", .Text = "Getal", .AutoSize = True, .Location = New System.Drawing.Point(3, 33)}
+        Me.CP_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox() With {.Name = "CP_CHCK_VRIJERUBRIEK_DATUM", .Text = "Datum", .AutoSize = True, .Location = New System.Drawing.Point(103, 33)}
+        Me.CP_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox() With {.Name = "CP_CHCK_VRIJERUBRIEK_TIJD", .Text = "Tijd", .AutoSize = True, .Location = New System.Drawing.Point(203, 33)}
+        Me.ADR_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox() With {.Name = "ADR_CHCK_VRIJERUBRIEK_GETAL", .Text = "Getal", .AutoSize = True, .Location = New System.Drawing.Point(3, 33)}
+        Me.ADR_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox() With {.Name = "ADR_CHCK_VRIJERUBRIEK_DATUM", .Text = "Datum", .AutoSize = True, .Location = New System.Drawing.Point(103, 33)}
+        Me.ADR_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox() With {.Name = "ADR_CHCK_VRIJERUBRIEK_TIJD", .Text = "Tijd", .AutoSize = True, .Location = New System.Drawing.Point(203, 33)}
         '
         'MainForm
         '
@@ -283,6 +233,7 @@ Partial Class MainForm
     Friend VERWIJDERARTWEBWINKEL As LabelDropDown.LabelDropDown
     Friend WithEvents VERWIJDERSELECTIECODE As LabelDropDown.LabelDropDown
     Friend WithEvents VERWIJDERCPSELECTIECODE As LabelDropDown.LabelDropDown
+    Friend WithEvents VERWIJDERNAWWEBWINKEL As LabelDropDown.LabelDropDown
     Friend WithEvents NAW_VRIJERUBRIEK As LabelDropDown.LabelDropDown
     Friend WithEvents CP_VRIJERUBRIEK As LabelDropDown.LabelDropDown
     Friend WithEvents ADR_VRIJERUBRIEK As LabelDropDown.LabelDropDown

@@ -28,6 +28,7 @@ Public Class MainForm
     Public dsKING_ARTIKELEN As KING_ARTIKELEN
     Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
     Public dsKING_CREDITEUREN As KING_CREDITEUREN
+    Public dsKING_DEBITEUREN As KING_DEBITEUREN
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
@@ -62,6 +63,18 @@ Public Class MainForm
             "naw_cpextra>NAW_Contactpersonen", "naw_cpfunctieextra>NAW_Contactpersoonfuncties", "naw_cpselectieextra>NAW_Contactpersoonselectiecodes",
             "naw_verzendadrextra>NAW_Verzendadressen", "naw_selectieextra>NAW_Selectiecodes", "naw_bankextra>NAW_Bankrekeningen",
             "naw_documentextra>NAW_Documentinstelling", "naw_documentregelsextra>NAW_Documentregels"}},
+        {"NAWDebiteuren", {"NAW_Debiteuren=DEBITEUR/DEB_", "NAW_Debiteuren2=DEBITEUR/DEB_", "NAW_Vestigingsadressen=NAW_VESTIGINGADRES/VEST_",
+            "NAW_Correspondentieadressen=NAW_CORRESPONDENTIEADRES/CORR_", "NAW_Contactpersonen=NAW_CONTACTPERSOON", "NAW_Contactpersoonfuncties=CP_FUNCTIE",
+            "NAW_Contactpersoonselectiecodes=CP_SELECTIE", "NAW_Contactpersoonvrijerubrieken=", "NAW_Verzendadressen=NAW_VERZENDADRES/VERZ_",
+            "NAW_Verzendadresvrijerubriek=", "NAW_Selectiecodes=NAW_SELECTIE", "NAW_Bankrekeningen=NAW_BANKREKENING",
+            "NAW_Incassomachtigingen=BANK_INCASSOMACHTIGING", "NAW_Machtiginggebruikt=INCASSOMACHTIGING_GEBRUIKT",
+            "NAW_Documentinstelling=NAW_DOCUMENT_INSTELLING", "NAW_Documentregels=DOC_REGEL", "NAW_Vrijerubrieken=", "NAW_Webwinkel=NAW_WEBWINKEL",
+            "naw_vrextra>NAW_Vrijerubrieken", "naw_cpvrextra>NAW_Contactpersoonvrijerubrieken", "naw_cpextra>NAW_Contactpersonen",
+            "naw_cpfunctieextra>NAW_Contactpersoonfuncties", "naw_cpselectieextra>NAW_Contactpersoonselectiecodes",
+            "naw_verzendadrextra>NAW_Verzendadressen", "incassomachtigingenextra>NAW_Incassomachtigingen",
+            "incassomachtiginggebruiktextra>NAW_Machtiginggebruikt", "naw_verzvrextra>NAW_Verzendadresvrijerubriek",
+            "naw_selectieextra>NAW_Selectiecodes", "naw_bankextra>NAW_Bankrekeningen", "naw_documentextra>NAW_Documentinstelling",
+            "naw_documentregelsextra>NAW_Documentregels", "naw_webwinkelextra>NAW_Webwinkel"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
@@ -94,6 +107,7 @@ Public Class MainForm
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "NAWCrediteuren" : dsKING_CREDITEUREN = New KING_CREDITEUREN : Return dsKING_CREDITEUREN
             Case "NAWRelaties" : dsKING_RELATIES = New KING_RELATIES : Return dsKING_RELATIES
+            Case "NAWDebiteuren" : dsKING_DEBITEUREN = New KING_DEBITEUREN : Return dsKING_DEBITEUREN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
@@ -109,6 +123,7 @@ Public Class MainForm
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "NAWCrediteuren" : KingCrediteuren.matchCREDITEURENFields()
             Case "NAWRelaties" : KingRelaties.matchRELATIESFields()
+            Case "NAWDebiteuren" : KingDebiteuren.matchDEBITEURENFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
@@ -126,6 +141,7 @@ Public Class MainForm
             Case "NAW_Vrijerubrieken" : tab.Controls.AddRange(New Control() {NAW_VRIJERUBRIEK, NAW_CHCK_VRIJERUBRIEK_GETAL, NAW_CHCK_VRIJERUBRIEK_DATUM, NAW_CHCK_VRIJERUBRIEK_TIJD})
             Case "NAW_Contactpersoonvrijerubrieken" : tab.Controls.AddRange(New Control() {CP_VRIJERUBRIEK, CP_CHCK_VRIJERUBRIEK_GETAL, CP_CHCK_VRIJERUBRIEK_DATUM, CP_CHCK_VRIJERUBRIEK_TIJD})
             Case "NAW_Verzendadresvrijerubriek" : tab.Controls.AddRange(New Control() {ADR_VRIJERUBRIEK, ADR_CHCK_VRIJERUBRIEK_GETAL, ADR_CHCK_VRIJERUBRIEK_DATUM, ADR_CHCK_VRIJERUBRIEK_TIJD})
+            Case "NAW_Webwinkel" : tab.Controls.Add(VERWIJDERNAWWEBWINKEL)
         End Select
     End Sub
 
