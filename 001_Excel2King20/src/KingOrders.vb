@@ -30,6 +30,7 @@ Public Class KingOrders
             Dim ork_eindbestemmingadres As KING_ORDERS.ORK_EINDBESTEMMINGADRESRow = MainForm.dsKING_ORDERS.ORK_EINDBESTEMMINGADRES.NewORK_EINDBESTEMMINGADRESRow
 
             'create the Parent_Child relation
+            order.ORDERS_Id = ord.ORDERS_Id
             orderkop.ORDER_Id = order.ORDER_Id
             collis.ORDER_Id = order.ORDER_Id
             collos.ORDERCOLLI_Id = collis.ORDERCOLLI_Id
@@ -462,9 +463,9 @@ Public Class KingOrders
 
             'obsolate stuff: this way we wont overwrite the vrijerubriek value from the first rubriek)
             Dim overrideOrderRegelWithExtra As Boolean = False
-            ' Declared outside the tab loop, so once any extra orderregel page of this spreadsheet
-            ' row maps a value it stays False for the later extra orderregel pages of the same
-            ' row.
+            ' Declared outside the tab loop, so an order_orderregelsextra page and the
+            ' order_orderregels2extra page after it share it; it is set back to True once their
+            ' ORDERREGEL is added.
             Dim AllOrderregelsEmpty As Boolean = True
             'here are the leftover user controlStuff (no more used, the replacements have a convention to be detected)
             For Each t As TabPage In MainForm.comboboxTabControl.TabPages
@@ -718,6 +719,7 @@ Public Class KingOrders
                             orderregel.ORDERREGELS_Id = MainForm.dsKING_ORDERS.ORDERREGELS.Rows(lastcount).Item("ORDERREGELS_Id")
                         End If
                         MainForm.dsKING_ORDERS.ORDERREGEL.AddORDERREGELRow(orderregel)
+                        AllOrderregelsEmpty = True
                         ' Tells the next order_orderregeldetailsextra page to open a fresh
                         ' ORDERREGELDETAILS row under this newly added ORDERREGEL instead of
                         ' reusing the newest one.

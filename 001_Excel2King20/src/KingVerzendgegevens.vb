@@ -38,8 +38,8 @@ Public Class KingVerzendgegevens
 
                         ' DBNull and empty cells are skipped. They leave the column at its default
                         ' and do not count as data.
-                        If Not (currentRow.Item(LabelDropDown.ComboSelected) Is DBNull.Value) _
-                            And currentRow.Item(LabelDropDown.ComboSelected).ToString <> "" Then
+                        If LabelDropDown.ComboSelected <> "" AndAlso (Not (currentRow.Item(LabelDropDown.ComboSelected) Is DBNull.Value) _
+                            And currentRow.Item(LabelDropDown.ComboSelected).ToString <> "") Then
                             Try
                                 ' The control's Name must equal a PAKBON column name, and
                                 ' ComboSelected names the Excel column. Type and MaxLength come
@@ -81,7 +81,7 @@ Public Class KingVerzendgegevens
 
                     If ctl.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                         Dim LabelDropDown As LabelDropDown.LabelDropDown = CType(ctl, LabelDropDown.LabelDropDown)
-                        If Not (currentRow.Item(LabelDropDown.ComboSelected) Is DBNull.Value) And currentRow.Item(LabelDropDown.ComboSelected).ToString <> "" Then
+                        If LabelDropDown.ComboSelected <> "" AndAlso (Not (currentRow.Item(LabelDropDown.ComboSelected) Is DBNull.Value) And currentRow.Item(LabelDropDown.ComboSelected).ToString <> "") Then
                             Try
 
                                 verzendOrderOrderInfoRij.Item(LabelDropDown.Name) = MainForm.cleanUpData(currentRow.Item(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_VERZENDGEGEVENS.ORDER.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_VERZENDGEGEVENS.ORDER.Columns(LabelDropDown.Name).MaxLength)
@@ -130,7 +130,7 @@ Public Class KingVerzendgegevens
                     If ctl.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                         Try
                             Dim LabelDropDown As LabelDropDown.LabelDropDown = CType(ctl, LabelDropDown.LabelDropDown)
-                            If Not (currentRow.Item(LabelDropDown.ComboSelected) Is DBNull.Value) And currentRow.Item(LabelDropDown.ComboSelected).ToString <> "" Then
+                            If LabelDropDown.ComboSelected <> "" AndAlso (Not (currentRow.Item(LabelDropDown.ComboSelected) Is DBNull.Value) And currentRow.Item(LabelDropDown.ComboSelected).ToString <> "") Then
                                 Try
 
                                     verzendOrdercolloOrderColloRij.Item(LabelDropDown.Name) = MainForm.cleanUpData(currentRow.Item(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLO.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLO.Columns(LabelDropDown.Name).MaxLength)
@@ -226,10 +226,10 @@ Public Class KingVerzendgegevens
                         End If
                     End Try
 
-                    If OrderTabAanwezig = True And OrderrecordEmpty = False Then
+                    If OrderTabAanwezig = True And OrderrecordEmpty = False And recordEmpty = False Then
                         verzendOrderOrderInfoRij.ORDERS_Id = verzendOrderOrderInfoRij.ORDERS_Id
-                        MainForm.dsKING_VERZENDGEGEVENS.ORDER.AddORDERRow(verzendOrderOrderInfoRij)
-                        OrderrecordEmpty = False
+                        MainForm.dsKING_VERZENDGEGEVENS.ORDERS.AddORDERSRow(verzendOrderVerzendgegevensrij)
+                        OrderTabAanwezig = False
                     End If
                     ' The extra order hangs under the last ORDERS row added, the same as the main
                     ' order.
@@ -251,6 +251,7 @@ Public Class KingVerzendgegevens
                         verzendOrdercolliOrderColliRij.ORDER_Id = verzendOrderOrderInfoRij.ORDER_Id
                         MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.AddORDERCOLLIRow(verzendOrdercolliOrderColliRij)
                         OrdercolliExtratabraad = False
+                        OrdercolliTabAanwezig = False
                     End If
 
                     Dim OrdercolloRecordEmpty As Boolean

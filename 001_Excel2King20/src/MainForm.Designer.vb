@@ -167,6 +167,30 @@ Partial Class MainForm
         ' Speciale controls: op geen container; MainForm.PlaatsSpecialeControls zet ze op hun tabblad.
         ' Elk: New, Name, Location (en Size/Text/LabelText), hier en in de lijst van velden onderaan.
         '
+        Me.VERWIJDERORDER = New LabelDropDown.LabelDropDown()
+        Me.VERWIJDERORDER.Name = "VERWIJDERORDER"
+        Me.VERWIJDERORDER.LabelText = "VERWIJDERORDER"
+        Me.VERWIJDERORDER.Location = New System.Drawing.Point(3, 3)
+        Me.VERWIJDERORDERREGEL = New LabelDropDown.LabelDropDown()
+        Me.VERWIJDERORDERREGEL.Name = "VERWIJDERORDERREGEL"
+        Me.VERWIJDERORDERREGEL.LabelText = "VERWIJDERORDERREGEL"
+        Me.VERWIJDERORDERREGEL.Location = New System.Drawing.Point(3, 3)
+        Me.ORK_VRIJERUBRIEK = New LabelDropDown.LabelDropDown()
+        Me.ORK_VRIJERUBRIEK.Name = "ORK_VRIJERUBRIEK"
+        Me.ORK_VRIJERUBRIEK.LabelText = "ORK_VRIJERUBRIEK"
+        Me.ORK_VRIJERUBRIEK.Location = New System.Drawing.Point(3, 3)
+        Me.ORK_CHCK_VRIJERUBRIEK_GETAL = New System.Windows.Forms.CheckBox()
+        Me.ORK_CHCK_VRIJERUBRIEK_GETAL.Name = "ORK_CHCK_VRIJERUBRIEK_GETAL"
+        Me.ORK_CHCK_VRIJERUBRIEK_GETAL.Text = "Getal"
+        Me.ORK_CHCK_VRIJERUBRIEK_GETAL.Location = New System.Drawing.Point(3, 34)
+        Me.ORK_CHCK_VRIJERUBRIEK_DATUM = New System.Windows.Forms.CheckBox()
+        Me.ORK_CHCK_VRIJERUBRIEK_DATUM.Name = "ORK_CHCK_VRIJERUBRIEK_DATUM"
+        Me.ORK_CHCK_VRIJERUBRIEK_DATUM.Text = "Datum"
+        Me.ORK_CHCK_VRIJERUBRIEK_DATUM.Location = New System.Drawing.Point(113, 34)
+        Me.ORK_CHCK_VRIJERUBRIEK_TIJD = New System.Windows.Forms.CheckBox()
+        Me.ORK_CHCK_VRIJERUBRIEK_TIJD.Name = "ORK_CHCK_VRIJERUBRIEK_TIJD"
+        Me.ORK_CHCK_VRIJERUBRIEK_TIJD.Text = "Tijd"
+        Me.ORK_CHCK_VRIJERUBRIEK_TIJD.Location = New System.Drawing.Point(223, 34)
         '
         'MainForm
         '
@@ -208,5 +232,11 @@ Partial Class MainForm
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
     ' Speciale controls (zie PlaatsSpecialeControls in MainForm.vb):
+    Friend WithEvents VERWIJDERORDER As LabelDropDown.LabelDropDown
+    Friend WithEvents VERWIJDERORDERREGEL As LabelDropDown.LabelDropDown
+    Friend WithEvents ORK_VRIJERUBRIEK As LabelDropDown.LabelDropDown
+    Friend WithEvents ORK_CHCK_VRIJERUBRIEK_GETAL As System.Windows.Forms.CheckBox
+    Friend WithEvents ORK_CHCK_VRIJERUBRIEK_DATUM As System.Windows.Forms.CheckBox
+    Friend WithEvents ORK_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
 
 End Class

@@ -26,17 +26,25 @@ Public Class MainForm
     Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
+    Public dsKING_ORDERS As KING_ORDERS
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
     Public dsKING_TAKEN As KING_TAKEN
+    Public dsKING_VERZENDGEGEVENS As KING_UITLEVERHISTORIE
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
+        {"Orders", {"ORD_Orderkop1=ORDERKOP", "ORD_Orderkop2=ORDERKOP", "ORD_Orderkop3=ORDERKOP", "ORD_KopVrijeRubrieken=", "ORD_Ordercolli=ORDERCOLLO",
+            "ORD_Verzendadres=ORK_VERZENDADRES/ORK_VERZ_", "ORD_Eindbestemmingadres=ORK_EINDBESTEMMINGADRES/ORK_EIN_", "ORD_Orderregels=ORDERREGEL",
+            "ORD_Orderregels2=ORDERREGEL", "ORD_Orderregeldetails=ORDERREGELDETAIL", "order_vrijerubriekenextra>ORD_KopVrijeRubrieken",
+            "order_ordercolliextra>ORD_Ordercolli", "order_orderregelsextra>ORD_Orderregels", "order_orderregels2extra>ORD_Orderregels2",
+            "order_orderregeldetailsextra>ORD_Orderregeldetails"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
-        {"Taken", {"Taken=TAAK"}}
+        {"Taken", {"Taken=TAAK"}},
+        {"Verzendgegevens", {"VERZ_Verzendgegevens=PAKBON", "VERZ_Order=ORDER", "VERZ_Ordercollo=ORDERCOLLO", "verz_orderextra>VERZ_Order", "verz_ordercolloextra>VERZ_Ordercollo"}}
     }
 
     ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
@@ -63,9 +71,11 @@ Public Class MainForm
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
+            Case "Orders" : dsKING_ORDERS = New KING_ORDERS : Return dsKING_ORDERS
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
+            Case "Verzendgegevens" : dsKING_VERZENDGEGEVENS = New KING_UITLEVERHISTORIE : Return dsKING_VERZENDGEGEVENS
         End Select
         Return Nothing
     End Function
@@ -75,15 +85,20 @@ Public Class MainForm
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
+            Case "Orders" : KingOrders.matchORDERSFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
+            Case "Verzendgegevens" : KingVerzendgegevens.matchVERZENDGEGEVENSFields()
         End Select
     End Sub
 
     ' Zet de speciale controls (velden uit MainForm.Designer.vb) op het tabblad waar de King*.vb ze leest.
     Private Sub PlaatsSpecialeControls(ByVal tab As TabPage)
         Select Case tab.Name
+            Case "ORD_Orderkop3" : tab.Controls.Add(VERWIJDERORDER)
+            Case "ORD_KopVrijeRubrieken" : tab.Controls.AddRange(New Control() {ORK_VRIJERUBRIEK, ORK_CHCK_VRIJERUBRIEK_GETAL, ORK_CHCK_VRIJERUBRIEK_DATUM, ORK_CHCK_VRIJERUBRIEK_TIJD})
+            Case "ORD_Orderregels2" : tab.Controls.Add(VERWIJDERORDERREGEL)
         End Select
     End Sub
 
