@@ -31,10 +31,12 @@ Public Class MainForm
     Public dsKING_DEBITEUREN As KING_DEBITEUREN
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
+    Public dsKING_ORDERS As KING_ORDERS
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
     Public dsKING_RELATIES As KING_RELATIES
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
     Public dsKING_TAKEN As KING_TAKEN
+    Public dsKING_VERZENDGEGEVENS As KING_UITLEVERHISTORIE
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Artikelen", {"Art_Artikelen1=ARTIKEL", "Art_Artikelen2=ARTIKEL", "Art_Artikelen3=ARTIKEL", "Art_Serienummers=ARTIKEL:ART_SERIENR_",
@@ -76,9 +78,15 @@ Public Class MainForm
             "naw_selectieextra>NAW_Selectiecodes", "naw_bankextra>NAW_Bankrekeningen", "naw_documentextra>NAW_Documentinstelling",
             "naw_documentregelsextra>NAW_Documentregels", "naw_webwinkelextra>NAW_Webwinkel"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
+        {"Orders", {"ORD_Orderkop1=ORDERKOP", "ORD_Orderkop2=ORDERKOP", "ORD_Orderkop3=ORDERKOP", "ORD_KopVrijeRubrieken=", "ORD_Ordercolli=ORDERCOLLO",
+            "ORD_Verzendadres=ORK_VERZENDADRES/ORK_VERZ_", "ORD_Eindbestemmingadres=ORK_EINDBESTEMMINGADRES/ORK_EIN_", "ORD_Orderregels=ORDERREGEL",
+            "ORD_Orderregels2=ORDERREGEL", "ORD_Orderregeldetails=ORDERREGELDETAIL", "order_vrijerubriekenextra>ORD_KopVrijeRubrieken",
+            "order_ordercolliextra>ORD_Ordercolli", "order_orderregelsextra>ORD_Orderregels", "order_orderregels2extra>ORD_Orderregels2",
+            "order_orderregeldetailsextra>ORD_Orderregeldetails"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
-        {"Taken", {"Taken=TAAK"}}
+        {"Taken", {"Taken=TAAK"}},
+        {"Verzendgegevens", {"VERZ_Verzendgegevens=PAKBON", "VERZ_Order=ORDER", "VERZ_Ordercollo=ORDERCOLLO", "verz_orderextra>VERZ_Order", "verz_ordercolloextra>VERZ_Ordercollo"}}
     }
 
     ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
@@ -109,9 +117,11 @@ Public Class MainForm
             Case "NAWRelaties" : dsKING_RELATIES = New KING_RELATIES : Return dsKING_RELATIES
             Case "NAWDebiteuren" : dsKING_DEBITEUREN = New KING_DEBITEUREN : Return dsKING_DEBITEUREN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
+            Case "Orders" : dsKING_ORDERS = New KING_ORDERS : Return dsKING_ORDERS
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
+            Case "Verzendgegevens" : dsKING_VERZENDGEGEVENS = New KING_UITLEVERHISTORIE : Return dsKING_VERZENDGEGEVENS
         End Select
         Return Nothing
     End Function
@@ -125,9 +135,11 @@ Public Class MainForm
             Case "NAWRelaties" : KingRelaties.matchRELATIESFields()
             Case "NAWDebiteuren" : KingDebiteuren.matchDEBITEURENFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
+            Case "Orders" : KingOrders.matchORDERSFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
+            Case "Verzendgegevens" : KingVerzendgegevens.matchVERZENDGEGEVENSFields()
         End Select
     End Sub
 
@@ -142,6 +154,9 @@ Public Class MainForm
             Case "NAW_Contactpersoonvrijerubrieken" : tab.Controls.AddRange(New Control() {CP_VRIJERUBRIEK, CP_CHCK_VRIJERUBRIEK_GETAL, CP_CHCK_VRIJERUBRIEK_DATUM, CP_CHCK_VRIJERUBRIEK_TIJD})
             Case "NAW_Verzendadresvrijerubriek" : tab.Controls.AddRange(New Control() {ADR_VRIJERUBRIEK, ADR_CHCK_VRIJERUBRIEK_GETAL, ADR_CHCK_VRIJERUBRIEK_DATUM, ADR_CHCK_VRIJERUBRIEK_TIJD})
             Case "NAW_Webwinkel" : tab.Controls.Add(VERWIJDERNAWWEBWINKEL)
+            Case "ORD_Orderkop3" : tab.Controls.Add(VERWIJDERORDER)
+            Case "ORD_KopVrijeRubrieken" : tab.Controls.AddRange(New Control() {ORK_VRIJERUBRIEK, ORK_CHCK_VRIJERUBRIEK_GETAL, ORK_CHCK_VRIJERUBRIEK_DATUM, ORK_CHCK_VRIJERUBRIEK_TIJD})
+            Case "ORD_Orderregels2" : tab.Controls.Add(VERWIJDERORDERREGEL)
         End Select
     End Sub
 
