@@ -302,7 +302,7 @@ Public Class KingDirecteLeveringen
                     If regelsLeeg And Not blnRegelLeeg Then
                         _drgDirecteLeveringRegels.DIRECTELEVERING_Id = _drgDirecteLevering.DIRECTELEVERING_Id
                         MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.AddDIRECTELEVERINGREGELSRow(_drgDirecteLeveringRegels)
-                        kopLeeg = False
+                        regelsLeeg = False
                     End If
 
                     If Not blnRegelLeeg Then

@@ -24,7 +24,9 @@ Public Class MainForm
     Public licenseexpired As Boolean
 
     Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
+    Public dsKING_DIRECTELEVERINGEN As KING_DIRECTELEVERINGEN
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
+    Public dsKING_MAGAZIJNONTVANGSTEN As KING_MAGAZIJNONTVANGSTEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
@@ -32,7 +34,9 @@ Public Class MainForm
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
+        {"DirecteLeveringen", {"DRL_Kop=DIRECTELEVERINGKOP", "DRL_Regel=DIRECTELEVERINGREGEL", "DRL_Regeldetail=DIRECTELEVERINGREGELDETAIL", "drl_leveringsregelextra>DRL_Regel", "drl_leveringsregeldetailextra>DRL_Regeldetail"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
+        {"Magazijnontvangsten", {"MGZ_kop=MAGAZIJNONTVANGSTKOP", "MGZ_regel=MAGAZIJNONTVANGSTREGEL", "MGZ_spec=MAGAZIJNONTVANGSTREGELDETAIL", "mgz_ontvangstregelextra>MGZ_regel", "mgz_ontvangstspecificatieregelextra>MGZ_spec"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
@@ -61,7 +65,9 @@ Public Class MainForm
     Private Function NieuweDataset(ByVal bestandstype As String) As DataSet
         Select Case bestandstype
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
+            Case "DirecteLeveringen" : dsKING_DIRECTELEVERINGEN = New KING_DIRECTELEVERINGEN : Return dsKING_DIRECTELEVERINGEN
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
+            Case "Magazijnontvangsten" : dsKING_MAGAZIJNONTVANGSTEN = New KING_MAGAZIJNONTVANGSTEN : Return dsKING_MAGAZIJNONTVANGSTEN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
@@ -73,7 +79,9 @@ Public Class MainForm
     Private Sub MatchVelden(ByVal bestandstype As String)
         Select Case bestandstype
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
+            Case "DirecteLeveringen" : KingDirecteLeveringen.matchDIRECTELEVERINGFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
+            Case "Magazijnontvangsten" : KingMagazijnontvangsten.matchMAGAZIJNONTVANGSTENFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
