@@ -29,7 +29,9 @@ Public Class MainForm
     Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
     Public dsKING_CREDITEUREN As KING_CREDITEUREN
     Public dsKING_DEBITEUREN As KING_DEBITEUREN
+    Public dsKING_DIRECTELEVERINGEN As KING_DIRECTELEVERINGEN
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
+    Public dsKING_MAGAZIJNONTVANGSTEN As KING_MAGAZIJNONTVANGSTEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
     Public dsKING_ORDERS As KING_ORDERS
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
@@ -47,6 +49,7 @@ Public Class MainForm
             "art_verkoopeenheidextra>Art_Verkoopeenheid", "art_inkoopgegevenextra>Art_inkoopgegevens", "art_inkoopeenheidextra>Art_inkoopeenheid",
             "art_volgartikelextra>Art_Volgartikelen", "art_magazijnextra>Art_Magazijngegevens", "art_webwinkelextra>Art_Webwinkel"}},
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
+        {"DirecteLeveringen", {"DRL_Kop=DIRECTELEVERINGKOP", "DRL_Regel=DIRECTELEVERINGREGEL", "DRL_Regeldetail=DIRECTELEVERINGREGELDETAIL", "drl_leveringsregelextra>DRL_Regel", "drl_leveringsregeldetailextra>DRL_Regeldetail"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
         {"NAWCrediteuren", {"NAW_Crediteuren=CREDITEUR/CRED_", "NAW_Crediteuren2=CREDITEUR/CRED_", "NAW_Vestigingsadressen=NAW_VESTIGINGADRES/VEST_",
             "NAW_Correspondentieadressen=NAW_CORRESPONDENTIEADRES/CORR_", "NAW_Contactpersonen=NAW_CONTACTPERSOON", "NAW_Contactpersoonfuncties=CP_FUNCTIE",
@@ -77,6 +80,7 @@ Public Class MainForm
             "incassomachtiginggebruiktextra>NAW_Machtiginggebruikt", "naw_verzvrextra>NAW_Verzendadresvrijerubriek",
             "naw_selectieextra>NAW_Selectiecodes", "naw_bankextra>NAW_Bankrekeningen", "naw_documentextra>NAW_Documentinstelling",
             "naw_documentregelsextra>NAW_Documentregels", "naw_webwinkelextra>NAW_Webwinkel"}},
+        {"Magazijnontvangsten", {"MGZ_kop=MAGAZIJNONTVANGSTKOP", "MGZ_regel=MAGAZIJNONTVANGSTREGEL", "MGZ_spec=MAGAZIJNONTVANGSTREGELDETAIL", "mgz_ontvangstregelextra>MGZ_regel", "mgz_ontvangstspecificatieregelextra>MGZ_spec"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
         {"Orders", {"ORD_Orderkop1=ORDERKOP", "ORD_Orderkop2=ORDERKOP", "ORD_Orderkop3=ORDERKOP", "ORD_KopVrijeRubrieken=", "ORD_Ordercolli=ORDERCOLLO",
             "ORD_Verzendadres=ORK_VERZENDADRES/ORK_VERZ_", "ORD_Eindbestemmingadres=ORK_EINDBESTEMMINGADRES/ORK_EIN_", "ORD_Orderregels=ORDERREGEL",
@@ -112,10 +116,12 @@ Public Class MainForm
         Select Case bestandstype
             Case "Artikelen" : dsKING_ARTIKELEN = New KING_ARTIKELEN : Return dsKING_ARTIKELEN
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
+            Case "DirecteLeveringen" : dsKING_DIRECTELEVERINGEN = New KING_DIRECTELEVERINGEN : Return dsKING_DIRECTELEVERINGEN
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "NAWCrediteuren" : dsKING_CREDITEUREN = New KING_CREDITEUREN : Return dsKING_CREDITEUREN
             Case "NAWRelaties" : dsKING_RELATIES = New KING_RELATIES : Return dsKING_RELATIES
             Case "NAWDebiteuren" : dsKING_DEBITEUREN = New KING_DEBITEUREN : Return dsKING_DEBITEUREN
+            Case "Magazijnontvangsten" : dsKING_MAGAZIJNONTVANGSTEN = New KING_MAGAZIJNONTVANGSTEN : Return dsKING_MAGAZIJNONTVANGSTEN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
             Case "Orders" : dsKING_ORDERS = New KING_ORDERS : Return dsKING_ORDERS
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
@@ -130,10 +136,12 @@ Public Class MainForm
         Select Case bestandstype
             Case "Artikelen" : KingArtikelen.MatchARTIKELFields()
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
+            Case "DirecteLeveringen" : KingDirecteLeveringen.matchDIRECTELEVERINGFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "NAWCrediteuren" : KingCrediteuren.matchCREDITEURENFields()
             Case "NAWRelaties" : KingRelaties.matchRELATIESFields()
             Case "NAWDebiteuren" : KingDebiteuren.matchDEBITEURENFields()
+            Case "Magazijnontvangsten" : KingMagazijnontvangsten.matchMAGAZIJNONTVANGSTENFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
             Case "Orders" : KingOrders.matchORDERSFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
