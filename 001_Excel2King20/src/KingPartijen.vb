@@ -33,7 +33,7 @@ Public Class KingPartijen
             For Each wControl As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("PAR_Artikel").Controls
                 ' Unmapped controls and empty or DBNull cells are skipped, so a blank cell never
                 ' overwrites a value and never counts as data.
-                If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value And wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
+                If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value AndAlso wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
                     Try
                         ' A control named PARTIJ_X fills ARTIKEL column X.
                         Dim fieldName As String = wControl.Name.Replace("PARTIJ_", "")
@@ -66,7 +66,7 @@ Public Class KingPartijen
                 For Each wControlx As Control In MainForm.comboboxTabControl.TabPages("PAR_Partij").Controls
                     If wControlx.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                         Dim wControl As LabelDropDown.LabelDropDown = DirectCast(wControlx, LabelDropDown.LabelDropDown)
-                        If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value And wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
+                        If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value AndAlso wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
                             Try
 
                                 fvartrow4.Item(wControl.Name) = MainForm.cleanUpData((wDatarow.Item(wControl.ComboSelected)), wControl.Name, MainForm.dsKING_PARTIJEN.PARTIJ.Columns(wControl.Name).DataType.ToString, MainForm.dsKING_PARTIJEN.PARTIJ.Columns(wControl.Name).MaxLength)
@@ -114,7 +114,7 @@ Public Class KingPartijen
                 For Each wControlx As Control In MainForm.comboboxTabControl.TabPages("PAR_Factuurtekst").Controls
                     If wControlx.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                         Dim wControl As LabelDropDown.LabelDropDown = DirectCast(wControlx, LabelDropDown.LabelDropDown)
-                        If wControl.ComboSelected <> "" AndAlso wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value And wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
+                        If wControl.ComboSelected <> "" AndAlso wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value AndAlso wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
                             Try
                                 fvartrow6.Item(wControl.Name) = MainForm.cleanUpData((wDatarow.Item(wControl.ComboSelected)), wControl.Name, MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKST.Columns(wControl.Name).DataType.ToString, MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKST.Columns(wControl.Name).MaxLength)
                                 writeRowFactuurtekst = False
@@ -172,7 +172,7 @@ Public Class KingPartijen
                             Try
                                 If wControlx.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                                     Dim wControl As LabelDropDown.LabelDropDown = DirectCast(wControlx, LabelDropDown.LabelDropDown)
-                                    If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value And wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
+                                    If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value AndAlso wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
 
                                         Try
                                             ' The page name without "par_partijextra" is a suffix
@@ -206,7 +206,7 @@ Public Class KingPartijen
                     If writeRowPartij = True And writeRowPAR = False Then
                         fvartrow3.ARTIKEL_Id = fvartrow2.ARTIKEL_Id
                         MainForm.dsKING_PARTIJEN.PARTIJEN.AddPARTIJENRow(fvartrow3)
-                        writeRowPAR = False
+                        writeRowPartij = False
                     End If
 
                     If writeRowPAR = False = True Then
@@ -223,12 +223,13 @@ Public Class KingPartijen
                 ElseIf wTabPage.Name.Contains("par_factuurtekstextra") Then
 
                     ' One text container is made per lot extra that got data, linked to that lot.
-                    ' The flag is then cleared, so later text pages share it.
+                    ' The flags are then cleared, so later text pages share it and it is not added again.
                     If addPartijFactuurtekstEXTRAS = True Then
                         fvartrow5 = MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.NewPARTIJ_FACTUURTEKSTENRow
                         fvartrow5.PARTIJ_Id = fvartrow4.PARTIJ_Id
                         MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.AddPARTIJ_FACTUURTEKSTENRow(fvartrow5)
                         addPartijFactuurtekstEXTRAS = False
+                        writeRowFactuurtekst = False
                     End If
 
                     Dim writefactuurtekst As Boolean = True
@@ -239,7 +240,7 @@ Public Class KingPartijen
                             Try
                                 If wControlx.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                                     Dim wControl As LabelDropDown.LabelDropDown = DirectCast(wControlx, LabelDropDown.LabelDropDown)
-                                    If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value And wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
+                                    If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value AndAlso wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
 
                                         Try
                                             ' The same suffix rule as for lot extras applies here,
@@ -274,7 +275,7 @@ Public Class KingPartijen
                     If writefactuurtekst = False = True Then
                         Dim parentrow As Integer = MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.Rows.Count - 1
                         If parentrow <> -1 Then
-                            fvartrow5.PARTIJ_FACTUURTEKSTEN_Id = CInt(MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.Rows(parentrow).Item("PARTIJ_FACTUURTEKSTEN_Id"))
+                            fvartrow6.PARTIJ_FACTUURTEKSTEN_Id = CInt(MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.Rows(parentrow).Item("PARTIJ_FACTUURTEKSTEN_Id"))
                         End If
                         MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKST.AddPARTIJ_FACTUURTEKSTRow(fvartrow6)
                     End If

@@ -249,7 +249,7 @@ Public Class KingVoorraadcorrecties
                     If _tabRegelError And Not _tabExtraRegelError Then
                         VOORRAADCORRECTIE_REGELSrow.VOORRAADCORRECTIE_Id = VOORRAADCORRECTIErow.VOORRAADCORRECTIE_Id
                         MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_REGELS.AddVOORRAADCORRECTIE_REGELSRow(VOORRAADCORRECTIE_REGELSrow)
-                        _tabExtraRegelError = False
+                        _tabRegelError = False
                     End If
 
                     If Not _tabExtraRegelError Then
@@ -277,9 +277,10 @@ Public Class KingVoorraadcorrecties
                         VOORRAADCORRECTIESERIENUMMERSrow.VOORRAADCORRECTIEREGEL_Id = VOORRAADCORRECTIEREGELrow.VOORRAADCORRECTIEREGEL_Id
                         MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMERS.AddVOORRAADCORRECTIESERIENUMMERSRow(VOORRAADCORRECTIESERIENUMMERSrow)
 
-                        ' The flag is cleared so that later serial tabs for the same extra line
-                        ' reuse this container.
+                        ' The flags are cleared so that later serial tabs for the same extra line
+                        ' reuse this container and it is not added again below.
                         moet_schaduw_sernum = False
+                        _tabSerieError = False
                     End If
 
 

@@ -26,17 +26,21 @@ Public Class MainForm
     Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
+    Public dsKING_PARTIJEN As KING_PARTIJEN
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
     Public dsKING_TAKEN As KING_TAKEN
+    Public dsKING_VOORRAADCORRECTIES As KING_VOORRAADCORRECTIES
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
+        {"Partijen", {"PAR_Artikel=ARTIKEL/PARTIJ_", "PAR_Partij=PARTIJ", "PAR_Factuurtekst=PARTIJ_FACTUURTEKST", "par_partijextra>PAR_Partij", "par_factuurtekstextra>PAR_Factuurtekst"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
-        {"Taken", {"Taken=TAAK"}}
+        {"Taken", {"Taken=TAAK"}},
+        {"Voorraadcorrecties", {"VRD_Kop=VOORRAADCORRECTIE_KOP", "VRD_Regel=VOORRAADCORRECTIEREGEL", "VRD_serie=VOORRAADCORRECTIESERIENUMMER", "vrdcorrectieregelextra>VRD_Regel", "vrdserienummerextra>VRD_serie"}}
     }
 
     ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
@@ -63,9 +67,11 @@ Public Class MainForm
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
+            Case "Partijen" : dsKING_PARTIJEN = New KING_PARTIJEN : Return dsKING_PARTIJEN
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
+            Case "Voorraadcorrecties" : dsKING_VOORRAADCORRECTIES = New KING_VOORRAADCORRECTIES : Return dsKING_VOORRAADCORRECTIES
         End Select
         Return Nothing
     End Function
@@ -75,9 +81,11 @@ Public Class MainForm
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
+            Case "Partijen" : KingPartijen.MatchPARTIJENFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
+            Case "Voorraadcorrecties" : KingVoorraadcorrecties.matchVOORRAADCORRECTIESFields()
         End Select
     End Sub
 
