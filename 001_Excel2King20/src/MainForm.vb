@@ -34,11 +34,13 @@ Public Class MainForm
     Public dsKING_MAGAZIJNONTVANGSTEN As KING_MAGAZIJNONTVANGSTEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
     Public dsKING_ORDERS As KING_ORDERS
+    Public dsKING_PARTIJEN As KING_PARTIJEN
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
     Public dsKING_RELATIES As KING_RELATIES
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
     Public dsKING_TAKEN As KING_TAKEN
     Public dsKING_VERZENDGEGEVENS As KING_UITLEVERHISTORIE
+    Public dsKING_VOORRAADCORRECTIES As KING_VOORRAADCORRECTIES
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Artikelen", {"Art_Artikelen1=ARTIKEL", "Art_Artikelen2=ARTIKEL", "Art_Artikelen3=ARTIKEL", "Art_Serienummers=ARTIKEL:ART_SERIENR_",
@@ -87,10 +89,12 @@ Public Class MainForm
             "ORD_Orderregels2=ORDERREGEL", "ORD_Orderregeldetails=ORDERREGELDETAIL", "order_vrijerubriekenextra>ORD_KopVrijeRubrieken",
             "order_ordercolliextra>ORD_Ordercolli", "order_orderregelsextra>ORD_Orderregels", "order_orderregels2extra>ORD_Orderregels2",
             "order_orderregeldetailsextra>ORD_Orderregeldetails"}},
+        {"Partijen", {"PAR_Artikel=ARTIKEL/PARTIJ_", "PAR_Partij=PARTIJ", "PAR_Factuurtekst=PARTIJ_FACTUURTEKST", "par_partijextra>PAR_Partij", "par_factuurtekstextra>PAR_Factuurtekst"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
         {"Taken", {"Taken=TAAK"}},
-        {"Verzendgegevens", {"VERZ_Verzendgegevens=PAKBON", "VERZ_Order=ORDER", "VERZ_Ordercollo=ORDERCOLLO", "verz_orderextra>VERZ_Order", "verz_ordercolloextra>VERZ_Ordercollo"}}
+        {"Verzendgegevens", {"VERZ_Verzendgegevens=PAKBON", "VERZ_Order=ORDER", "VERZ_Ordercollo=ORDERCOLLO", "verz_orderextra>VERZ_Order", "verz_ordercolloextra>VERZ_Ordercollo"}},
+        {"Voorraadcorrecties", {"VRD_Kop=VOORRAADCORRECTIE_KOP", "VRD_Regel=VOORRAADCORRECTIEREGEL", "VRD_serie=VOORRAADCORRECTIESERIENUMMER", "vrdcorrectieregelextra>VRD_Regel", "vrdserienummerextra>VRD_serie"}}
     }
 
     ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
@@ -128,6 +132,11 @@ Public Class MainForm
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
             Case "Verzendgegevens" : dsKING_VERZENDGEGEVENS = New KING_UITLEVERHISTORIE : Return dsKING_VERZENDGEGEVENS
+            Case "Partijen" : dsKING_PARTIJEN = New KING_PARTIJEN : Return dsKING_PARTIJEN
+            Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
+            Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
+            Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
+            Case "Voorraadcorrecties" : dsKING_VOORRAADCORRECTIES = New KING_VOORRAADCORRECTIES : Return dsKING_VOORRAADCORRECTIES
         End Select
         Return Nothing
     End Function
@@ -148,6 +157,11 @@ Public Class MainForm
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
             Case "Verzendgegevens" : KingVerzendgegevens.matchVERZENDGEGEVENSFields()
+            Case "Partijen" : KingPartijen.MatchPARTIJENFields()
+            Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
+            Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
+            Case "Taken" : KingTaken.matchTAKENFields()
+            Case "Voorraadcorrecties" : KingVoorraadcorrecties.matchVOORRAADCORRECTIESFields()
         End Select
     End Sub
 
