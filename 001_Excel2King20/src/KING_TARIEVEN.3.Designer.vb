@@ -4,8 +4,10 @@ Option Explicit On
 ' Written for issue 8: the parts of the KING_TARIEVEN typed DataSet that the first commit lacks
 ' (KING_TARIEVEN.Designer.vb, KING_TARIEVEN.2.Designer.vb and KING_TARIEVEN.vb hold the rest), in
 ' the style of the generated code. The columns of TAR_TAALOMSCHRIJVING and TAR_WEBWINKEL are
-' inferred from the table names (no piece of them, nor of ART_TAALOMSCHRIJVING/ART_WEBWINKEL, is in
-' the sources); the other columns follow the DataSet's InitClass and KingTarieven.vb.
+' inferred as for ART_TAALOMSCHRIJVING/ART_WEBWINKEL of KING_ARTIKELEN (no piece of either is in the
+' sources): fields named after their table (TAR_TAALOMSCHRIJVING_TAAL/_OMSCHRIJVING, the latter 40 long as
+' TAR_OMSCHRIJVING, and TAR_WEBWINKEL_WEBWINKEL) and the action attribute of TAR_WEBWINKELS. The other
+' columns follow the DataSet's InitClass and KingTarieven.vb.
 Partial Public Class KING_TARIEVEN
 
     Public Delegate Sub TARIEVENRowChangeEventHandler(ByVal sender As Object, ByVal e As TARIEVENRowChangeEvent)
@@ -389,7 +391,7 @@ Partial Public Class KING_TARIEVEN
     Public Class TAR_WEBWINKELDataTable
         Inherits Global.System.Data.TypedTableBase(Of TAR_WEBWINKELRow)
 
-        Private columnTAR_WEBWINKEL_ID As Global.System.Data.DataColumn
+        Private columnTAR_WEBWINKEL_WEBWINKEL As Global.System.Data.DataColumn
 
         Private columnTAR_WEBWINKELS_Id As Global.System.Data.DataColumn
 
@@ -417,9 +419,9 @@ Partial Public Class KING_TARIEVEN
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Public ReadOnly Property TAR_WEBWINKEL_IDColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property TAR_WEBWINKEL_WEBWINKELColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnTAR_WEBWINKEL_ID
+                Return Me.columnTAR_WEBWINKEL_WEBWINKEL
             End Get
         End Property
 
@@ -452,13 +454,13 @@ Partial Public Class KING_TARIEVEN
         End Function
 
         Friend Sub InitVars()
-            Me.columnTAR_WEBWINKEL_ID = MyBase.Columns("TAR_WEBWINKEL_ID")
+            Me.columnTAR_WEBWINKEL_WEBWINKEL = MyBase.Columns("TAR_WEBWINKEL_WEBWINKEL")
             Me.columnTAR_WEBWINKELS_Id = MyBase.Columns("TAR_WEBWINKELS_Id")
         End Sub
 
         Private Sub InitClass()
-            Me.columnTAR_WEBWINKEL_ID = New Global.System.Data.DataColumn("TAR_WEBWINKEL_ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTAR_WEBWINKEL_ID)
+            Me.columnTAR_WEBWINKEL_WEBWINKEL = New Global.System.Data.DataColumn("TAR_WEBWINKEL_WEBWINKEL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTAR_WEBWINKEL_WEBWINKEL)
             Me.columnTAR_WEBWINKELS_Id = New Global.System.Data.DataColumn("TAR_WEBWINKELS_Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Hidden)
             MyBase.Columns.Add(Me.columnTAR_WEBWINKELS_Id)
         End Sub
@@ -645,7 +647,7 @@ Partial Public Class KING_TARIEVEN
     Public Class TAR_TAALOMSCHRIJVINGDataTable
         Inherits Global.System.Data.TypedTableBase(Of TAR_TAALOMSCHRIJVINGRow)
 
-        Private columnTAR_TAALOMSCHRIJVING_TAALCODE As Global.System.Data.DataColumn
+        Private columnTAR_TAALOMSCHRIJVING_TAAL As Global.System.Data.DataColumn
 
         Private columnTAR_TAALOMSCHRIJVING_OMSCHRIJVING As Global.System.Data.DataColumn
 
@@ -675,9 +677,9 @@ Partial Public Class KING_TARIEVEN
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Public ReadOnly Property TAR_TAALOMSCHRIJVING_TAALCODEColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property TAR_TAALOMSCHRIJVING_TAALColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnTAR_TAALOMSCHRIJVING_TAALCODE
+                Return Me.columnTAR_TAALOMSCHRIJVING_TAAL
             End Get
         End Property
 
@@ -716,18 +718,19 @@ Partial Public Class KING_TARIEVEN
         End Function
 
         Friend Sub InitVars()
-            Me.columnTAR_TAALOMSCHRIJVING_TAALCODE = MyBase.Columns("TAR_TAALOMSCHRIJVING_TAALCODE")
+            Me.columnTAR_TAALOMSCHRIJVING_TAAL = MyBase.Columns("TAR_TAALOMSCHRIJVING_TAAL")
             Me.columnTAR_TAALOMSCHRIJVING_OMSCHRIJVING = MyBase.Columns("TAR_TAALOMSCHRIJVING_OMSCHRIJVING")
             Me.columnTAR_TAALOMSCHRIJVINGEN_Id = MyBase.Columns("TAR_TAALOMSCHRIJVINGEN_Id")
         End Sub
 
         Private Sub InitClass()
-            Me.columnTAR_TAALOMSCHRIJVING_TAALCODE = New Global.System.Data.DataColumn("TAR_TAALOMSCHRIJVING_TAALCODE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTAR_TAALOMSCHRIJVING_TAALCODE)
+            Me.columnTAR_TAALOMSCHRIJVING_TAAL = New Global.System.Data.DataColumn("TAR_TAALOMSCHRIJVING_TAAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTAR_TAALOMSCHRIJVING_TAAL)
             Me.columnTAR_TAALOMSCHRIJVING_OMSCHRIJVING = New Global.System.Data.DataColumn("TAR_TAALOMSCHRIJVING_OMSCHRIJVING", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTAR_TAALOMSCHRIJVING_OMSCHRIJVING)
             Me.columnTAR_TAALOMSCHRIJVINGEN_Id = New Global.System.Data.DataColumn("TAR_TAALOMSCHRIJVINGEN_Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Hidden)
             MyBase.Columns.Add(Me.columnTAR_TAALOMSCHRIJVINGEN_Id)
+            Me.columnTAR_TAALOMSCHRIJVING_OMSCHRIJVING.MaxLength = 40
         End Sub
 
         Public Function NewTAR_TAALOMSCHRIJVINGRow() As TAR_TAALOMSCHRIJVINGRow

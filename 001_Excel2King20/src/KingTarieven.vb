@@ -314,7 +314,7 @@ Public Class KingTarieven
                         ' Link ID tussen tabel King_tarieven en kingtarievenomschrijving
                         newTAR_TAALOMSCHRIJVINGEN.TARIEF_Id = newTARIEF.TARIEF_Id
                         MainForm.dsKING_TARIEVEN.TAR_TAALOMSCHRIJVINGEN.AddTAR_TAALOMSCHRIJVINGENRow(newTAR_TAALOMSCHRIJVINGEN)
-                        EmptyTaalExtra = False
+                        EmptyTaal = False
                     End If
 
                     If Not EmptyTaalExtra Then
@@ -381,7 +381,7 @@ Public Class KingTarieven
                             End If
                         End If
                         MainForm.dsKING_TARIEVEN.TAR_WEBWINKELS.AddTAR_WEBWINKELSRow(newTAR_WEBWINKELS)
-                        EmptyWebwinkelExtra = False
+                        EmptyWebwinkel = False
                     End If
 
                     If Not EmptyWebwinkelExtra Then

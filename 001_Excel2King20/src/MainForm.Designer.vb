@@ -167,6 +167,10 @@ Partial Class MainForm
         ' Speciale controls: op geen container; MainForm.PlaatsSpecialeControls zet ze op hun tabblad.
         ' Elk: New, Name, Location (en Size/Text/LabelText), hier en in de lijst van velden onderaan.
         '
+        Me.VERWIJDERTARWEBWINKEL = New LabelDropDown.LabelDropDown()
+        Me.VERWIJDERTARWEBWINKEL.Name = "VERWIJDERTARWEBWINKEL"
+        Me.VERWIJDERTARWEBWINKEL.Location = New System.Drawing.Point(3, 3)
+        Me.VERWIJDERTARWEBWINKEL.LabelText = "VERWIJDERTARWEBWINKEL"
         '
         'MainForm
         '
@@ -208,5 +212,6 @@ Partial Class MainForm
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
     ' Speciale controls (zie PlaatsSpecialeControls in MainForm.vb):
+    Friend WithEvents VERWIJDERTARWEBWINKEL As LabelDropDown.LabelDropDown
 
 End Class

@@ -24,19 +24,23 @@ Public Class MainForm
     Public licenseexpired As Boolean
 
     Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
+    Public dsKING_JOURNAAL As KING_JOURNAAL
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
     Public dsKING_TAKEN As KING_TAKEN
+    Public dsKING_TARIEVEN As KING_TARIEVEN
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
+        {"Journaalposten", {"JP_Boekingsgang=BOEKINGSGANG", "JP_Journaalpost=JOURNAALPOST", "JP_Journaalregel=JOURNAALREGEL", "JP_Hulprekening=HULPREKENING", "journaal_postextra>JP_Journaalpost", "journaal_regelextra>JP_Journaalregel", "journaal_hulprekeningextra>JP_Hulprekening"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
-        {"Taken", {"Taken=TAAK"}}
+        {"Taken", {"Taken=TAAK"}},
+        {"Tarieven", {"TAR_Tarieven=TARIEF", "TAR_Taal=TAR_TAALOMSCHRIJVING", "TAR_Project=TAR_PROJECT_GEGEVENS", "TAR_Webwinkel=TAR_WEBWINKEL", "tarieventaalextra>TAR_Taal", "tarievenwebwinkelextra>TAR_Webwinkel"}}
     }
 
     ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
@@ -61,11 +65,13 @@ Public Class MainForm
     Private Function NieuweDataset(ByVal bestandstype As String) As DataSet
         Select Case bestandstype
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
+            Case "Journaalposten" : dsKING_JOURNAAL = New KING_JOURNAAL : Return dsKING_JOURNAAL
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
+            Case "Tarieven" : dsKING_TARIEVEN = New KING_TARIEVEN : Return dsKING_TARIEVEN
         End Select
         Return Nothing
     End Function
@@ -73,17 +79,20 @@ Public Class MainForm
     Private Sub MatchVelden(ByVal bestandstype As String)
         Select Case bestandstype
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
+            Case "Journaalposten" : KingJournaal.matchJOURNAALFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
+            Case "Tarieven" : KingTarieven.matchTARIEVENFields()
         End Select
     End Sub
 
     ' Zet de speciale controls (velden uit MainForm.Designer.vb) op het tabblad waar de King*.vb ze leest.
     Private Sub PlaatsSpecialeControls(ByVal tab As TabPage)
         Select Case tab.Name
+            Case "TAR_Webwinkel" : tab.Controls.Add(VERWIJDERTARWEBWINKEL)
         End Select
     End Sub
 
