@@ -211,6 +211,10 @@ Partial Class MainForm
         Me.ORK_CHCK_VRIJERUBRIEK_TIJD.Name = "ORK_CHCK_VRIJERUBRIEK_TIJD"
         Me.ORK_CHCK_VRIJERUBRIEK_TIJD.Text = "Tijd"
         Me.ORK_CHCK_VRIJERUBRIEK_TIJD.Location = New System.Drawing.Point(223, 34)
+        Me.VERWIJDERTARWEBWINKEL = New LabelDropDown.LabelDropDown()
+        Me.VERWIJDERTARWEBWINKEL.Name = "VERWIJDERTARWEBWINKEL"
+        Me.VERWIJDERTARWEBWINKEL.Location = New System.Drawing.Point(3, 3)
+        Me.VERWIJDERTARWEBWINKEL.LabelText = "VERWIJDERTARWEBWINKEL"
         '
         'MainForm
         '
@@ -276,5 +280,6 @@ Partial Class MainForm
     Friend WithEvents ORK_CHCK_VRIJERUBRIEK_GETAL As System.Windows.Forms.CheckBox
     Friend WithEvents ORK_CHCK_VRIJERUBRIEK_DATUM As System.Windows.Forms.CheckBox
     Friend WithEvents ORK_CHCK_VRIJERUBRIEK_TIJD As System.Windows.Forms.CheckBox
+    Friend WithEvents VERWIJDERTARWEBWINKEL As LabelDropDown.LabelDropDown
 
 End Class

@@ -30,6 +30,7 @@ Public Class MainForm
     Public dsKING_CREDITEUREN As KING_CREDITEUREN
     Public dsKING_DEBITEUREN As KING_DEBITEUREN
     Public dsKING_DIRECTELEVERINGEN As KING_DIRECTELEVERINGEN
+    Public dsKING_JOURNAAL As KING_JOURNAAL
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_MAGAZIJNONTVANGSTEN As KING_MAGAZIJNONTVANGSTEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
@@ -41,6 +42,7 @@ Public Class MainForm
     Public dsKING_TAKEN As KING_TAKEN
     Public dsKING_VERZENDGEGEVENS As KING_UITLEVERHISTORIE
     Public dsKING_VOORRAADCORRECTIES As KING_VOORRAADCORRECTIES
+    Public dsKING_TARIEVEN As KING_TARIEVEN
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Artikelen", {"Art_Artikelen1=ARTIKEL", "Art_Artikelen2=ARTIKEL", "Art_Artikelen3=ARTIKEL", "Art_Serienummers=ARTIKEL:ART_SERIENR_",
@@ -52,6 +54,7 @@ Public Class MainForm
             "art_volgartikelextra>Art_Volgartikelen", "art_magazijnextra>Art_Magazijngegevens", "art_webwinkelextra>Art_Webwinkel"}},
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
         {"DirecteLeveringen", {"DRL_Kop=DIRECTELEVERINGKOP", "DRL_Regel=DIRECTELEVERINGREGEL", "DRL_Regeldetail=DIRECTELEVERINGREGELDETAIL", "drl_leveringsregelextra>DRL_Regel", "drl_leveringsregeldetailextra>DRL_Regeldetail"}},
+        {"Journaalposten", {"JP_Boekingsgang=BOEKINGSGANG", "JP_Journaalpost=JOURNAALPOST", "JP_Journaalregel=JOURNAALREGEL", "JP_Hulprekening=HULPREKENING", "journaal_postextra>JP_Journaalpost", "journaal_regelextra>JP_Journaalregel", "journaal_hulprekeningextra>JP_Hulprekening"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
         {"NAWCrediteuren", {"NAW_Crediteuren=CREDITEUR/CRED_", "NAW_Crediteuren2=CREDITEUR/CRED_", "NAW_Vestigingsadressen=NAW_VESTIGINGADRES/VEST_",
             "NAW_Correspondentieadressen=NAW_CORRESPONDENTIEADRES/CORR_", "NAW_Contactpersonen=NAW_CONTACTPERSOON", "NAW_Contactpersoonfuncties=CP_FUNCTIE",
@@ -95,6 +98,7 @@ Public Class MainForm
         {"Taken", {"Taken=TAAK"}},
         {"Verzendgegevens", {"VERZ_Verzendgegevens=PAKBON", "VERZ_Order=ORDER", "VERZ_Ordercollo=ORDERCOLLO", "verz_orderextra>VERZ_Order", "verz_ordercolloextra>VERZ_Ordercollo"}},
         {"Voorraadcorrecties", {"VRD_Kop=VOORRAADCORRECTIE_KOP", "VRD_Regel=VOORRAADCORRECTIEREGEL", "VRD_serie=VOORRAADCORRECTIESERIENUMMER", "vrdcorrectieregelextra>VRD_Regel", "vrdserienummerextra>VRD_serie"}}
+        {"Tarieven", {"TAR_Tarieven=TARIEF", "TAR_Taal=TAR_TAALOMSCHRIJVING", "TAR_Project=TAR_PROJECT_GEGEVENS", "TAR_Webwinkel=TAR_WEBWINKEL", "tarieventaalextra>TAR_Taal", "tarievenwebwinkelextra>TAR_Webwinkel"}}
     }
 
     ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
@@ -121,6 +125,7 @@ Public Class MainForm
             Case "Artikelen" : dsKING_ARTIKELEN = New KING_ARTIKELEN : Return dsKING_ARTIKELEN
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
             Case "DirecteLeveringen" : dsKING_DIRECTELEVERINGEN = New KING_DIRECTELEVERINGEN : Return dsKING_DIRECTELEVERINGEN
+            Case "Journaalposten" : dsKING_JOURNAAL = New KING_JOURNAAL : Return dsKING_JOURNAAL
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "NAWCrediteuren" : dsKING_CREDITEUREN = New KING_CREDITEUREN : Return dsKING_CREDITEUREN
             Case "NAWRelaties" : dsKING_RELATIES = New KING_RELATIES : Return dsKING_RELATIES
@@ -137,6 +142,7 @@ Public Class MainForm
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
             Case "Voorraadcorrecties" : dsKING_VOORRAADCORRECTIES = New KING_VOORRAADCORRECTIES : Return dsKING_VOORRAADCORRECTIES
+            Case "Tarieven" : dsKING_TARIEVEN = New KING_TARIEVEN : Return dsKING_TARIEVEN
         End Select
         Return Nothing
     End Function
@@ -146,6 +152,7 @@ Public Class MainForm
             Case "Artikelen" : KingArtikelen.MatchARTIKELFields()
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
             Case "DirecteLeveringen" : KingDirecteLeveringen.matchDIRECTELEVERINGFields()
+            Case "Journaalposten" : KingJournaal.matchJOURNAALFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "NAWCrediteuren" : KingCrediteuren.matchCREDITEURENFields()
             Case "NAWRelaties" : KingRelaties.matchRELATIESFields()
@@ -162,6 +169,7 @@ Public Class MainForm
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
             Case "Voorraadcorrecties" : KingVoorraadcorrecties.matchVOORRAADCORRECTIESFields()
+            Case "Tarieven" : KingTarieven.matchTARIEVENFields()
         End Select
     End Sub
 
@@ -179,6 +187,7 @@ Public Class MainForm
             Case "ORD_Orderkop3" : tab.Controls.Add(VERWIJDERORDER)
             Case "ORD_KopVrijeRubrieken" : tab.Controls.AddRange(New Control() {ORK_VRIJERUBRIEK, ORK_CHCK_VRIJERUBRIEK_GETAL, ORK_CHCK_VRIJERUBRIEK_DATUM, ORK_CHCK_VRIJERUBRIEK_TIJD})
             Case "ORD_Orderregels2" : tab.Controls.Add(VERWIJDERORDERREGEL)
+            Case "TAR_Webwinkel" : tab.Controls.Add(VERWIJDERTARWEBWINKEL)
         End Select
     End Sub
 
