@@ -14,7 +14,7 @@ Public Class KingGrootboekrekeningen
             Dim noErrors As Boolean = True
             For Each lbddCombo As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("Grootboekrekeningen").Controls
 
-                If Not lbddCombo.ComboSelected = "" AndAlso Not row(lbddCombo.ComboSelected) Is DBNull.Value And Not row(lbddCombo.ComboSelected).ToString = "" Then
+                If Not lbddCombo.ComboSelected = "" AndAlso (Not row(lbddCombo.ComboSelected) Is DBNull.Value And Not row(lbddCombo.ComboSelected).ToString = "") Then
                     Try
                         'fill the target field with the cleaned value from the selected column
                         subrecord(lbddCombo.Name) = MainForm.cleanUpData(row(lbddCombo.ComboSelected), lbddCombo.Name, MainForm.dsKING_GROOTBOEKREKENINGEN.REKENING.Columns(lbddCombo.Name).DataType.ToString, MainForm.dsKING_GROOTBOEKREKENINGEN.REKENING.Columns(lbddCombo.Name).MaxLength)

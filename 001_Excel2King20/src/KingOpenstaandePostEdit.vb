@@ -21,7 +21,7 @@ Public Class KingOpenstaandePostEdit
             Dim add As Boolean = True
 
             For Each pnl As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("OSP_Post").Controls()
-                If pnl.ComboSelected <> "" AndAlso rw(pnl.ComboSelected) IsNot DBNull.Value And rw(pnl.ComboSelected).ToString <> "" Then
+                If pnl.ComboSelected <> "" AndAlso (rw(pnl.ComboSelected) IsNot DBNull.Value And rw(pnl.ComboSelected).ToString <> "") Then
 
                     Try
                         ' Each dropdown's Name must equal an OPENSTAANDE_POST column name.

@@ -201,7 +201,7 @@ Public Class KingProjectMutaties
           If bprojectmutatieIsEmpty And isEmptyMutatieextaBool = False Then
             drprojectmutatieregels.PROJECTMUTATIE_Id = drprojectmutatie.PROJECTMUTATIE_Id
             MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.AddPROJECTMUTATIEREGELSRow(drprojectmutatieregels)
-            isEmptyMutatieextaBool = False
+            bprojectmutatieIsEmpty = False
           End If
 
           If Not isEmptyMutatieextaBool Then
@@ -222,6 +222,7 @@ Public Class KingProjectMutaties
             drprojectmutatieseriennr.PROJECTMUTATIEREGEL_Id = drprojectmutatieregel.PROJECTMUTATIEREGEL_Id
             MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMERS.AddPMR_SERIENUMMERSRow(drprojectmutatieseriennr)
             bIsEmptyMutatieextaBool = False
+            bprojectmutatieserieIsEmpty = False ' the header is added now, so the check below must not add it a second time
           End If
 
 

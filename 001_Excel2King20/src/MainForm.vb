@@ -24,17 +24,25 @@ Public Class MainForm
     Public licenseexpired As Boolean
 
     Public dsKING_BESTELADVIEZEN As KING_BESTELADVIEZEN
+    Public dsKING_GROOTBOEKREKENINGEN As KING_GROOTBOEKREKENINGEN
+    Public dsKING_KOSTENDRAGERS As KING_KOSTENDRAGERS
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
+    Public dsKING_OPENSTAANDE_POSTEN_EDIT As KING_OPENSTAANDE_POSTEN_EDIT
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
+    Public dsKING_PROJECTMUTATIES As KING_PROJECTMUTATIES
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
     Public dsKING_TAKEN As KING_TAKEN
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
+        {"Grootboekrekeningen", {"Grootboekrekeningen=REKENING"}},
+        {"Kostendragers", {"Kostendragers=KOSTENDRAGER"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
+        {"OpenstaandePostenEdit", {"OSP_Post=OPENSTAANDE_POST"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
+        {"Projectmutaties", {"projectmut_kop=PROJECTMUTATIEKOP", "projectmut_mutatie=PROJECTMUTATIEREGEL", "projectmut_serie=PMR_SERIENUMMER", "projectmut_mutatieextra>projectmut_mutatie", "projectmut_serieextra>projectmut_serie"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
         {"Taken", {"Taken=TAAK"}}
     }
@@ -61,9 +69,13 @@ Public Class MainForm
     Private Function NieuweDataset(ByVal bestandstype As String) As DataSet
         Select Case bestandstype
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
+            Case "Grootboekrekeningen" : dsKING_GROOTBOEKREKENINGEN = New KING_GROOTBOEKREKENINGEN : Return dsKING_GROOTBOEKREKENINGEN
+            Case "Kostendragers" : dsKING_KOSTENDRAGERS = New KING_KOSTENDRAGERS : Return dsKING_KOSTENDRAGERS
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
+            Case "OpenstaandePostenEdit" : dsKING_OPENSTAANDE_POSTEN_EDIT = New KING_OPENSTAANDE_POSTEN_EDIT : Return dsKING_OPENSTAANDE_POSTEN_EDIT
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
+            Case "Projectmutaties" : dsKING_PROJECTMUTATIES = New KING_PROJECTMUTATIES : Return dsKING_PROJECTMUTATIES
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
         End Select
@@ -73,9 +85,13 @@ Public Class MainForm
     Private Sub MatchVelden(ByVal bestandstype As String)
         Select Case bestandstype
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
+            Case "Grootboekrekeningen" : KingGrootboekrekeningen.matchGROOTBOEKREKENINGFields()
+            Case "Kostendragers" : KingKostendragers.matchKOSTENDRAGERFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
+            Case "OpenstaandePostenEdit" : KingOpenstaandePostEdit.matchOPENSTAANDEPOSTEDITFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
+            Case "Projectmutaties" : KingProjectMutaties.matchPROJECTMUTATIESFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
         End Select
