@@ -31,6 +31,8 @@ Public Class MainForm
     Public dsKING_DEBITEUREN As KING_DEBITEUREN
     Public dsKING_DIRECTELEVERINGEN As KING_DIRECTELEVERINGEN
     Public dsKING_JOURNAAL As KING_JOURNAAL
+    Public dsKING_GROOTBOEKREKENINGEN As KING_GROOTBOEKREKENINGEN
+    Public dsKING_KOSTENDRAGERS As KING_KOSTENDRAGERS
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_MAGAZIJNONTVANGSTEN As KING_MAGAZIJNONTVANGSTEN
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
@@ -38,6 +40,9 @@ Public Class MainForm
     Public dsKING_PARTIJEN As KING_PARTIJEN
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
     Public dsKING_RELATIES As KING_RELATIES
+    Public dsKING_OPENSTAANDE_POSTEN_EDIT As KING_OPENSTAANDE_POSTEN_EDIT
+    Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
+    Public dsKING_PROJECTMUTATIES As KING_PROJECTMUTATIES
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
     Public dsKING_TAKEN As KING_TAKEN
     Public dsKING_VERZENDGEGEVENS As KING_UITLEVERHISTORIE
@@ -55,6 +60,8 @@ Public Class MainForm
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
         {"DirecteLeveringen", {"DRL_Kop=DIRECTELEVERINGKOP", "DRL_Regel=DIRECTELEVERINGREGEL", "DRL_Regeldetail=DIRECTELEVERINGREGELDETAIL", "drl_leveringsregelextra>DRL_Regel", "drl_leveringsregeldetailextra>DRL_Regeldetail"}},
         {"Journaalposten", {"JP_Boekingsgang=BOEKINGSGANG", "JP_Journaalpost=JOURNAALPOST", "JP_Journaalregel=JOURNAALREGEL", "JP_Hulprekening=HULPREKENING", "journaal_postextra>JP_Journaalpost", "journaal_regelextra>JP_Journaalregel", "journaal_hulprekeningextra>JP_Hulprekening"}},
+        {"Grootboekrekeningen", {"Grootboekrekeningen=REKENING"}},
+        {"Kostendragers", {"Kostendragers=KOSTENDRAGER"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
         {"NAWCrediteuren", {"NAW_Crediteuren=CREDITEUR/CRED_", "NAW_Crediteuren2=CREDITEUR/CRED_", "NAW_Vestigingsadressen=NAW_VESTIGINGADRES/VEST_",
             "NAW_Correspondentieadressen=NAW_CORRESPONDENTIEADRES/CORR_", "NAW_Contactpersonen=NAW_CONTACTPERSOON", "NAW_Contactpersoonfuncties=CP_FUNCTIE",
@@ -93,7 +100,9 @@ Public Class MainForm
             "order_ordercolliextra>ORD_Ordercolli", "order_orderregelsextra>ORD_Orderregels", "order_orderregels2extra>ORD_Orderregels2",
             "order_orderregeldetailsextra>ORD_Orderregeldetails"}},
         {"Partijen", {"PAR_Artikel=ARTIKEL/PARTIJ_", "PAR_Partij=PARTIJ", "PAR_Factuurtekst=PARTIJ_FACTUURTEKST", "par_partijextra>PAR_Partij", "par_factuurtekstextra>PAR_Factuurtekst"}},
+        {"OpenstaandePostenEdit", {"OSP_Post=OPENSTAANDE_POST"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
+        {"Projectmutaties", {"projectmut_kop=PROJECTMUTATIEKOP", "projectmut_mutatie=PROJECTMUTATIEREGEL", "projectmut_serie=PMR_SERIENUMMER", "projectmut_mutatieextra>projectmut_mutatie", "projectmut_serieextra>projectmut_serie"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
         {"Taken", {"Taken=TAAK"}},
         {"Verzendgegevens", {"VERZ_Verzendgegevens=PAKBON", "VERZ_Order=ORDER", "VERZ_Ordercollo=ORDERCOLLO", "verz_orderextra>VERZ_Order", "verz_ordercolloextra>VERZ_Ordercollo"}},
@@ -126,6 +135,8 @@ Public Class MainForm
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
             Case "DirecteLeveringen" : dsKING_DIRECTELEVERINGEN = New KING_DIRECTELEVERINGEN : Return dsKING_DIRECTELEVERINGEN
             Case "Journaalposten" : dsKING_JOURNAAL = New KING_JOURNAAL : Return dsKING_JOURNAAL
+            Case "Grootboekrekeningen" : dsKING_GROOTBOEKREKENINGEN = New KING_GROOTBOEKREKENINGEN : Return dsKING_GROOTBOEKREKENINGEN
+            Case "Kostendragers" : dsKING_KOSTENDRAGERS = New KING_KOSTENDRAGERS : Return dsKING_KOSTENDRAGERS
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
             Case "NAWCrediteuren" : dsKING_CREDITEUREN = New KING_CREDITEUREN : Return dsKING_CREDITEUREN
             Case "NAWRelaties" : dsKING_RELATIES = New KING_RELATIES : Return dsKING_RELATIES
@@ -133,7 +144,9 @@ Public Class MainForm
             Case "Magazijnontvangsten" : dsKING_MAGAZIJNONTVANGSTEN = New KING_MAGAZIJNONTVANGSTEN : Return dsKING_MAGAZIJNONTVANGSTEN
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
             Case "Orders" : dsKING_ORDERS = New KING_ORDERS : Return dsKING_ORDERS
+            Case "OpenstaandePostenEdit" : dsKING_OPENSTAANDE_POSTEN_EDIT = New KING_OPENSTAANDE_POSTEN_EDIT : Return dsKING_OPENSTAANDE_POSTEN_EDIT
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
+            Case "Projectmutaties" : dsKING_PROJECTMUTATIES = New KING_PROJECTMUTATIES : Return dsKING_PROJECTMUTATIES
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
             Case "Verzendgegevens" : dsKING_VERZENDGEGEVENS = New KING_UITLEVERHISTORIE : Return dsKING_VERZENDGEGEVENS
@@ -153,6 +166,8 @@ Public Class MainForm
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
             Case "DirecteLeveringen" : KingDirecteLeveringen.matchDIRECTELEVERINGFields()
             Case "Journaalposten" : KingJournaal.matchJOURNAALFields()
+            Case "Grootboekrekeningen" : KingGrootboekrekeningen.matchGROOTBOEKREKENINGFields()
+            Case "Kostendragers" : KingKostendragers.matchKOSTENDRAGERFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
             Case "NAWCrediteuren" : KingCrediteuren.matchCREDITEURENFields()
             Case "NAWRelaties" : KingRelaties.matchRELATIESFields()
@@ -160,7 +175,9 @@ Public Class MainForm
             Case "Magazijnontvangsten" : KingMagazijnontvangsten.matchMAGAZIJNONTVANGSTENFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
             Case "Orders" : KingOrders.matchORDERSFields()
+            Case "OpenstaandePostenEdit" : KingOpenstaandePostEdit.matchOPENSTAANDEPOSTEDITFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
+            Case "Projectmutaties" : KingProjectMutaties.matchPROJECTMUTATIESFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
             Case "Verzendgegevens" : KingVerzendgegevens.matchVERZENDGEGEVENSFields()
