@@ -30,24 +30,23 @@ Public Class MainForm
     Public dsKING_CREDITEUREN As KING_CREDITEUREN
     Public dsKING_DEBITEUREN As KING_DEBITEUREN
     Public dsKING_DIRECTELEVERINGEN As KING_DIRECTELEVERINGEN
-    Public dsKING_JOURNAAL As KING_JOURNAAL
     Public dsKING_GROOTBOEKREKENINGEN As KING_GROOTBOEKREKENINGEN
+    Public dsKING_JOURNAAL As KING_JOURNAAL
     Public dsKING_KOSTENDRAGERS As KING_KOSTENDRAGERS
     Public dsKING_KOSTENPLAATSEN As KING_KOSTENPLAATSEN
     Public dsKING_MAGAZIJNONTVANGSTEN As KING_MAGAZIJNONTVANGSTEN
+    Public dsKING_OPENSTAANDE_POSTEN_EDIT As KING_OPENSTAANDE_POSTEN_EDIT
     Public dsKING_OPENSTAANDEPOSBONNEN As KING_OPENSTAANDEPOSBONNEN
     Public dsKING_ORDERS As KING_ORDERS
     Public dsKING_PARTIJEN As KING_PARTIJEN
     Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
-    Public dsKING_RELATIES As KING_RELATIES
-    Public dsKING_OPENSTAANDE_POSTEN_EDIT As KING_OPENSTAANDE_POSTEN_EDIT
-    Public dsKING_PRIJSAFSPRAKEN As KING_PRIJSAFSPRAKEN
     Public dsKING_PROJECTMUTATIES As KING_PROJECTMUTATIES
+    Public dsKING_RELATIES As KING_RELATIES
     Public dsKING_STAFFELTABELLEN As KING_STAFFELTABELLEN
     Public dsKING_TAKEN As KING_TAKEN
+    Public dsKING_TARIEVEN As KING_TARIEVEN
     Public dsKING_VERZENDGEGEVENS As KING_UITLEVERHISTORIE
     Public dsKING_VOORRAADCORRECTIES As KING_VOORRAADCORRECTIES
-    Public dsKING_TARIEVEN As KING_TARIEVEN
 
     Private Shared ReadOnly tabDefinities As New Dictionary(Of String, String()) From {
         {"Artikelen", {"Art_Artikelen1=ARTIKEL", "Art_Artikelen2=ARTIKEL", "Art_Artikelen3=ARTIKEL", "Art_Serienummers=ARTIKEL:ART_SERIENR_",
@@ -59,10 +58,11 @@ Public Class MainForm
             "art_volgartikelextra>Art_Volgartikelen", "art_magazijnextra>Art_Magazijngegevens", "art_webwinkelextra>Art_Webwinkel"}},
         {"Besteladviezen", {"ADV_Kop=BESTELADVIESKOP", "ADV_Regel=BESTELADVIESREGEL", "adv_regelextra>ADV_Regel"}},
         {"DirecteLeveringen", {"DRL_Kop=DIRECTELEVERINGKOP", "DRL_Regel=DIRECTELEVERINGREGEL", "DRL_Regeldetail=DIRECTELEVERINGREGELDETAIL", "drl_leveringsregelextra>DRL_Regel", "drl_leveringsregeldetailextra>DRL_Regeldetail"}},
-        {"Journaalposten", {"JP_Boekingsgang=BOEKINGSGANG", "JP_Journaalpost=JOURNAALPOST", "JP_Journaalregel=JOURNAALREGEL", "JP_Hulprekening=HULPREKENING", "journaal_postextra>JP_Journaalpost", "journaal_regelextra>JP_Journaalregel", "journaal_hulprekeningextra>JP_Hulprekening"}},
         {"Grootboekrekeningen", {"Grootboekrekeningen=REKENING"}},
+        {"Journaalposten", {"JP_Boekingsgang=BOEKINGSGANG", "JP_Journaalpost=JOURNAALPOST", "JP_Journaalregel=JOURNAALREGEL", "JP_Hulprekening=HULPREKENING", "journaal_postextra>JP_Journaalpost", "journaal_regelextra>JP_Journaalregel", "journaal_hulprekeningextra>JP_Hulprekening"}},
         {"Kostendragers", {"Kostendragers=KOSTENDRAGER"}},
         {"Kostenplaatsen", {"Kostenplaatsen=KOSTENPLAATS"}},
+        {"Magazijnontvangsten", {"MGZ_kop=MAGAZIJNONTVANGSTKOP", "MGZ_regel=MAGAZIJNONTVANGSTREGEL", "MGZ_spec=MAGAZIJNONTVANGSTREGELDETAIL", "mgz_ontvangstregelextra>MGZ_regel", "mgz_ontvangstspecificatieregelextra>MGZ_spec"}},
         {"NAWCrediteuren", {"NAW_Crediteuren=CREDITEUR/CRED_", "NAW_Crediteuren2=CREDITEUR/CRED_", "NAW_Vestigingsadressen=NAW_VESTIGINGADRES/VEST_",
             "NAW_Correspondentieadressen=NAW_CORRESPONDENTIEADRES/CORR_", "NAW_Contactpersonen=NAW_CONTACTPERSOON", "NAW_Contactpersoonfuncties=CP_FUNCTIE",
             "NAW_Contactpersoonselectiecodes=CP_SELECTIE", "NAW_Contactpersoonvrijerubrieken=", "NAW_Besteladressen=NAW_VERZENDADRES/BEST_",
@@ -72,14 +72,6 @@ Public Class MainForm
             "naw_cpextra>NAW_Contactpersonen", "naw_cpfunctieextra>NAW_Contactpersoonfuncties", "naw_cpselectieextra>NAW_Contactpersoonselectiecodes",
             "naw_besteladrextra>NAW_Besteladressen", "naw_selectieextra>NAW_Selectiecodes", "naw_bankextra>NAW_Bankrekeningen",
             "naw_documentextra>NAW_Documentinstelling", "naw_documentregelsextra>NAW_Documentregels", "naw_afleverextra>NAW_Afleverdagen"}},
-        {"NAWRelaties", {"NAW_Relaties=RELATIE/REL_", "NAW_Vestigingsadressen=NAW_VESTIGINGADRES/VEST_", "NAW_Correspondentieadressen=NAW_CORRESPONDENTIEADRES/CORR_",
-            "NAW_Contactpersonen=NAW_CONTACTPERSOON", "NAW_Contactpersoonfuncties=CP_FUNCTIE", "NAW_Contactpersoonselectiecodes=CP_SELECTIE",
-            "NAW_Contactpersoonvrijerubrieken=", "NAW_Verzendadressen=NAW_VERZENDADRES/VERZ_", "NAW_Verzendadresvrijerubriek=", "NAW_Selectiecodes=NAW_SELECTIE",
-            "NAW_Bankrekeningen=NAW_BANKREKENING", "NAW_Documentinstelling=NAW_DOCUMENT_INSTELLING", "NAW_Documentregels=DOC_REGEL", "NAW_Vrijerubrieken=",
-            "naw_vrextra>NAW_Vrijerubrieken", "naw_verzvrextra>NAW_Verzendadresvrijerubriek", "naw_cpvrextra>NAW_Contactpersoonvrijerubrieken",
-            "naw_cpextra>NAW_Contactpersonen", "naw_cpfunctieextra>NAW_Contactpersoonfuncties", "naw_cpselectieextra>NAW_Contactpersoonselectiecodes",
-            "naw_verzendadrextra>NAW_Verzendadressen", "naw_selectieextra>NAW_Selectiecodes", "naw_bankextra>NAW_Bankrekeningen",
-            "naw_documentextra>NAW_Documentinstelling", "naw_documentregelsextra>NAW_Documentregels"}},
         {"NAWDebiteuren", {"NAW_Debiteuren=DEBITEUR/DEB_", "NAW_Debiteuren2=DEBITEUR/DEB_", "NAW_Vestigingsadressen=NAW_VESTIGINGADRES/VEST_",
             "NAW_Correspondentieadressen=NAW_CORRESPONDENTIEADRES/CORR_", "NAW_Contactpersonen=NAW_CONTACTPERSOON", "NAW_Contactpersoonfuncties=CP_FUNCTIE",
             "NAW_Contactpersoonselectiecodes=CP_SELECTIE", "NAW_Contactpersoonvrijerubrieken=", "NAW_Verzendadressen=NAW_VERZENDADRES/VERZ_",
@@ -92,22 +84,29 @@ Public Class MainForm
             "incassomachtiginggebruiktextra>NAW_Machtiginggebruikt", "naw_verzvrextra>NAW_Verzendadresvrijerubriek",
             "naw_selectieextra>NAW_Selectiecodes", "naw_bankextra>NAW_Bankrekeningen", "naw_documentextra>NAW_Documentinstelling",
             "naw_documentregelsextra>NAW_Documentregels", "naw_webwinkelextra>NAW_Webwinkel"}},
-        {"Magazijnontvangsten", {"MGZ_kop=MAGAZIJNONTVANGSTKOP", "MGZ_regel=MAGAZIJNONTVANGSTREGEL", "MGZ_spec=MAGAZIJNONTVANGSTREGELDETAIL", "mgz_ontvangstregelextra>MGZ_regel", "mgz_ontvangstspecificatieregelextra>MGZ_spec"}},
+        {"NAWRelaties", {"NAW_Relaties=RELATIE/REL_", "NAW_Vestigingsadressen=NAW_VESTIGINGADRES/VEST_", "NAW_Correspondentieadressen=NAW_CORRESPONDENTIEADRES/CORR_",
+            "NAW_Contactpersonen=NAW_CONTACTPERSOON", "NAW_Contactpersoonfuncties=CP_FUNCTIE", "NAW_Contactpersoonselectiecodes=CP_SELECTIE",
+            "NAW_Contactpersoonvrijerubrieken=", "NAW_Verzendadressen=NAW_VERZENDADRES/VERZ_", "NAW_Verzendadresvrijerubriek=", "NAW_Selectiecodes=NAW_SELECTIE",
+            "NAW_Bankrekeningen=NAW_BANKREKENING", "NAW_Documentinstelling=NAW_DOCUMENT_INSTELLING", "NAW_Documentregels=DOC_REGEL", "NAW_Vrijerubrieken=",
+            "naw_vrextra>NAW_Vrijerubrieken", "naw_verzvrextra>NAW_Verzendadresvrijerubriek", "naw_cpvrextra>NAW_Contactpersoonvrijerubrieken",
+            "naw_cpextra>NAW_Contactpersonen", "naw_cpfunctieextra>NAW_Contactpersoonfuncties", "naw_cpselectieextra>NAW_Contactpersoonselectiecodes",
+            "naw_verzendadrextra>NAW_Verzendadressen", "naw_selectieextra>NAW_Selectiecodes", "naw_bankextra>NAW_Bankrekeningen",
+            "naw_documentextra>NAW_Documentinstelling", "naw_documentregelsextra>NAW_Documentregels"}},
         {"OpenstaandePOSBonnen", {"POS_kop=POSKOP", "POS_regel=POSREGEL", "pos_bonregelextra>POS_regel"}},
+        {"OpenstaandePostenEdit", {"OSP_Post=OPENSTAANDE_POST"}},
         {"Orders", {"ORD_Orderkop1=ORDERKOP", "ORD_Orderkop2=ORDERKOP", "ORD_Orderkop3=ORDERKOP", "ORD_KopVrijeRubrieken=", "ORD_Ordercolli=ORDERCOLLO",
             "ORD_Verzendadres=ORK_VERZENDADRES/ORK_VERZ_", "ORD_Eindbestemmingadres=ORK_EINDBESTEMMINGADRES/ORK_EIN_", "ORD_Orderregels=ORDERREGEL",
             "ORD_Orderregels2=ORDERREGEL", "ORD_Orderregeldetails=ORDERREGELDETAIL", "order_vrijerubriekenextra>ORD_KopVrijeRubrieken",
             "order_ordercolliextra>ORD_Ordercolli", "order_orderregelsextra>ORD_Orderregels", "order_orderregels2extra>ORD_Orderregels2",
             "order_orderregeldetailsextra>ORD_Orderregeldetails"}},
         {"Partijen", {"PAR_Artikel=ARTIKEL/PARTIJ_", "PAR_Partij=PARTIJ", "PAR_Factuurtekst=PARTIJ_FACTUURTEKST", "par_partijextra>PAR_Partij", "par_factuurtekstextra>PAR_Factuurtekst"}},
-        {"OpenstaandePostenEdit", {"OSP_Post=OPENSTAANDE_POST"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
         {"Projectmutaties", {"projectmut_kop=PROJECTMUTATIEKOP", "projectmut_mutatie=PROJECTMUTATIEREGEL", "projectmut_serie=PMR_SERIENUMMER", "projectmut_mutatieextra>projectmut_mutatie", "projectmut_serieextra>projectmut_serie"}},
         {"Staffeltabellen", {"STAF_Tabelkop=STAFFELTABELKOP", "STAF_Tabelregel=STAFFELTABELREGEL", "staffeltabelregelextra>STAF_Tabelregel"}},
         {"Taken", {"Taken=TAAK"}},
+        {"Tarieven", {"TAR_Tarieven=TARIEF", "TAR_Taal=TAR_TAALOMSCHRIJVING", "TAR_Project=TAR_PROJECT_GEGEVENS", "TAR_Webwinkel=TAR_WEBWINKEL", "tarieventaalextra>TAR_Taal", "tarievenwebwinkelextra>TAR_Webwinkel"}},
         {"Verzendgegevens", {"VERZ_Verzendgegevens=PAKBON", "VERZ_Order=ORDER", "VERZ_Ordercollo=ORDERCOLLO", "verz_orderextra>VERZ_Order", "verz_ordercolloextra>VERZ_Ordercollo"}},
         {"Voorraadcorrecties", {"VRD_Kop=VOORRAADCORRECTIE_KOP", "VRD_Regel=VOORRAADCORRECTIEREGEL", "VRD_serie=VOORRAADCORRECTIESERIENUMMER", "vrdcorrectieregelextra>VRD_Regel", "vrdserienummerextra>VRD_serie"}}
-        {"Tarieven", {"TAR_Tarieven=TARIEF", "TAR_Taal=TAR_TAALOMSCHRIJVING", "TAR_Project=TAR_PROJECT_GEGEVENS", "TAR_Webwinkel=TAR_WEBWINKEL", "tarieventaalextra>TAR_Taal", "tarievenwebwinkelextra>TAR_Webwinkel"}}
     }
 
     ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
@@ -134,28 +133,25 @@ Public Class MainForm
             Case "Artikelen" : dsKING_ARTIKELEN = New KING_ARTIKELEN : Return dsKING_ARTIKELEN
             Case "Besteladviezen" : dsKING_BESTELADVIEZEN = New KING_BESTELADVIEZEN : Return dsKING_BESTELADVIEZEN
             Case "DirecteLeveringen" : dsKING_DIRECTELEVERINGEN = New KING_DIRECTELEVERINGEN : Return dsKING_DIRECTELEVERINGEN
-            Case "Journaalposten" : dsKING_JOURNAAL = New KING_JOURNAAL : Return dsKING_JOURNAAL
             Case "Grootboekrekeningen" : dsKING_GROOTBOEKREKENINGEN = New KING_GROOTBOEKREKENINGEN : Return dsKING_GROOTBOEKREKENINGEN
+            Case "Journaalposten" : dsKING_JOURNAAL = New KING_JOURNAAL : Return dsKING_JOURNAAL
             Case "Kostendragers" : dsKING_KOSTENDRAGERS = New KING_KOSTENDRAGERS : Return dsKING_KOSTENDRAGERS
             Case "Kostenplaatsen" : dsKING_KOSTENPLAATSEN = New KING_KOSTENPLAATSEN : Return dsKING_KOSTENPLAATSEN
-            Case "NAWCrediteuren" : dsKING_CREDITEUREN = New KING_CREDITEUREN : Return dsKING_CREDITEUREN
-            Case "NAWRelaties" : dsKING_RELATIES = New KING_RELATIES : Return dsKING_RELATIES
-            Case "NAWDebiteuren" : dsKING_DEBITEUREN = New KING_DEBITEUREN : Return dsKING_DEBITEUREN
             Case "Magazijnontvangsten" : dsKING_MAGAZIJNONTVANGSTEN = New KING_MAGAZIJNONTVANGSTEN : Return dsKING_MAGAZIJNONTVANGSTEN
+            Case "NAWCrediteuren" : dsKING_CREDITEUREN = New KING_CREDITEUREN : Return dsKING_CREDITEUREN
+            Case "NAWDebiteuren" : dsKING_DEBITEUREN = New KING_DEBITEUREN : Return dsKING_DEBITEUREN
+            Case "NAWRelaties" : dsKING_RELATIES = New KING_RELATIES : Return dsKING_RELATIES
             Case "OpenstaandePOSBonnen" : dsKING_OPENSTAANDEPOSBONNEN = New KING_OPENSTAANDEPOSBONNEN : Return dsKING_OPENSTAANDEPOSBONNEN
-            Case "Orders" : dsKING_ORDERS = New KING_ORDERS : Return dsKING_ORDERS
             Case "OpenstaandePostenEdit" : dsKING_OPENSTAANDE_POSTEN_EDIT = New KING_OPENSTAANDE_POSTEN_EDIT : Return dsKING_OPENSTAANDE_POSTEN_EDIT
+            Case "Orders" : dsKING_ORDERS = New KING_ORDERS : Return dsKING_ORDERS
+            Case "Partijen" : dsKING_PARTIJEN = New KING_PARTIJEN : Return dsKING_PARTIJEN
             Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
             Case "Projectmutaties" : dsKING_PROJECTMUTATIES = New KING_PROJECTMUTATIES : Return dsKING_PROJECTMUTATIES
             Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
             Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
-            Case "Verzendgegevens" : dsKING_VERZENDGEGEVENS = New KING_UITLEVERHISTORIE : Return dsKING_VERZENDGEGEVENS
-            Case "Partijen" : dsKING_PARTIJEN = New KING_PARTIJEN : Return dsKING_PARTIJEN
-            Case "Prijsafspraken" : dsKING_PRIJSAFSPRAKEN = New KING_PRIJSAFSPRAKEN : Return dsKING_PRIJSAFSPRAKEN
-            Case "Staffeltabellen" : dsKING_STAFFELTABELLEN = New KING_STAFFELTABELLEN : Return dsKING_STAFFELTABELLEN
-            Case "Taken" : dsKING_TAKEN = New KING_TAKEN : Return dsKING_TAKEN
-            Case "Voorraadcorrecties" : dsKING_VOORRAADCORRECTIES = New KING_VOORRAADCORRECTIES : Return dsKING_VOORRAADCORRECTIES
             Case "Tarieven" : dsKING_TARIEVEN = New KING_TARIEVEN : Return dsKING_TARIEVEN
+            Case "Verzendgegevens" : dsKING_VERZENDGEGEVENS = New KING_UITLEVERHISTORIE : Return dsKING_VERZENDGEGEVENS
+            Case "Voorraadcorrecties" : dsKING_VOORRAADCORRECTIES = New KING_VOORRAADCORRECTIES : Return dsKING_VOORRAADCORRECTIES
         End Select
         Return Nothing
     End Function
@@ -165,28 +161,25 @@ Public Class MainForm
             Case "Artikelen" : KingArtikelen.MatchARTIKELFields()
             Case "Besteladviezen" : KingBesteladviezen.MatchBESTELADVIEZENFields()
             Case "DirecteLeveringen" : KingDirecteLeveringen.matchDIRECTELEVERINGFields()
-            Case "Journaalposten" : KingJournaal.matchJOURNAALFields()
             Case "Grootboekrekeningen" : KingGrootboekrekeningen.matchGROOTBOEKREKENINGFields()
+            Case "Journaalposten" : KingJournaal.matchJOURNAALFields()
             Case "Kostendragers" : KingKostendragers.matchKOSTENDRAGERFields()
             Case "Kostenplaatsen" : KingKostenplaatsen.matchKOSTENPLAATSFields()
-            Case "NAWCrediteuren" : KingCrediteuren.matchCREDITEURENFields()
-            Case "NAWRelaties" : KingRelaties.matchRELATIESFields()
-            Case "NAWDebiteuren" : KingDebiteuren.matchDEBITEURENFields()
             Case "Magazijnontvangsten" : KingMagazijnontvangsten.matchMAGAZIJNONTVANGSTENFields()
+            Case "NAWCrediteuren" : KingCrediteuren.matchCREDITEURENFields()
+            Case "NAWDebiteuren" : KingDebiteuren.matchDEBITEURENFields()
+            Case "NAWRelaties" : KingRelaties.matchRELATIESFields()
             Case "OpenstaandePOSBonnen" : KingOpenstaandePosBonnen.matchOPENSTAANDEBONNENFields()
-            Case "Orders" : KingOrders.matchORDERSFields()
             Case "OpenstaandePostenEdit" : KingOpenstaandePostEdit.matchOPENSTAANDEPOSTEDITFields()
+            Case "Orders" : KingOrders.matchORDERSFields()
+            Case "Partijen" : KingPartijen.MatchPARTIJENFields()
             Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
             Case "Projectmutaties" : KingProjectMutaties.matchPROJECTMUTATIESFields()
             Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
             Case "Taken" : KingTaken.matchTAKENFields()
-            Case "Verzendgegevens" : KingVerzendgegevens.matchVERZENDGEGEVENSFields()
-            Case "Partijen" : KingPartijen.MatchPARTIJENFields()
-            Case "Prijsafspraken" : KingPrijsafspraken.matchPRIJSAFSPRAKENFields()
-            Case "Staffeltabellen" : KingStaffeltabellen.matchSTAFFELTABELLENFields()
-            Case "Taken" : KingTaken.matchTAKENFields()
-            Case "Voorraadcorrecties" : KingVoorraadcorrecties.matchVOORRAADCORRECTIESFields()
             Case "Tarieven" : KingTarieven.matchTARIEVENFields()
+            Case "Verzendgegevens" : KingVerzendgegevens.matchVERZENDGEGEVENSFields()
+            Case "Voorraadcorrecties" : KingVoorraadcorrecties.matchVOORRAADCORRECTIESFields()
         End Select
     End Sub
 
@@ -196,13 +189,13 @@ Public Class MainForm
             Case "Art_VrijeRubrieken" : tab.Controls.AddRange({ART_VRIJERUBRIEK, ART_CHCK_VRIJERUBRIEK_GETAL, ART_CHCK_VRIJERUBRIEK_DATUM, ART_CHCK_VRIJERUBRIEK_TIJD})
             Case "Art_Webwinkel" : tab.Controls.Add(VERWIJDERARTWEBWINKEL)
             Case "NAW_Contactpersoonselectiecodes" : tab.Controls.Add(VERWIJDERCPSELECTIECODE)
+            Case "NAW_Contactpersoonvrijerubrieken" : tab.Controls.AddRange({CP_VRIJERUBRIEK, CP_CHCK_VRIJERUBRIEK_GETAL, CP_CHCK_VRIJERUBRIEK_DATUM, CP_CHCK_VRIJERUBRIEK_TIJD})
             Case "NAW_Selectiecodes" : tab.Controls.Add(VERWIJDERSELECTIECODE)
-            Case "NAW_Vrijerubrieken" : tab.Controls.AddRange(New Control() {NAW_VRIJERUBRIEK, NAW_CHCK_VRIJERUBRIEK_GETAL, NAW_CHCK_VRIJERUBRIEK_DATUM, NAW_CHCK_VRIJERUBRIEK_TIJD})
-            Case "NAW_Contactpersoonvrijerubrieken" : tab.Controls.AddRange(New Control() {CP_VRIJERUBRIEK, CP_CHCK_VRIJERUBRIEK_GETAL, CP_CHCK_VRIJERUBRIEK_DATUM, CP_CHCK_VRIJERUBRIEK_TIJD})
-            Case "NAW_Verzendadresvrijerubriek" : tab.Controls.AddRange(New Control() {ADR_VRIJERUBRIEK, ADR_CHCK_VRIJERUBRIEK_GETAL, ADR_CHCK_VRIJERUBRIEK_DATUM, ADR_CHCK_VRIJERUBRIEK_TIJD})
+            Case "NAW_Verzendadresvrijerubriek" : tab.Controls.AddRange({ADR_VRIJERUBRIEK, ADR_CHCK_VRIJERUBRIEK_GETAL, ADR_CHCK_VRIJERUBRIEK_DATUM, ADR_CHCK_VRIJERUBRIEK_TIJD})
+            Case "NAW_Vrijerubrieken" : tab.Controls.AddRange({NAW_VRIJERUBRIEK, NAW_CHCK_VRIJERUBRIEK_GETAL, NAW_CHCK_VRIJERUBRIEK_DATUM, NAW_CHCK_VRIJERUBRIEK_TIJD})
             Case "NAW_Webwinkel" : tab.Controls.Add(VERWIJDERNAWWEBWINKEL)
+            Case "ORD_KopVrijeRubrieken" : tab.Controls.AddRange({ORK_VRIJERUBRIEK, ORK_CHCK_VRIJERUBRIEK_GETAL, ORK_CHCK_VRIJERUBRIEK_DATUM, ORK_CHCK_VRIJERUBRIEK_TIJD})
             Case "ORD_Orderkop3" : tab.Controls.Add(VERWIJDERORDER)
-            Case "ORD_KopVrijeRubrieken" : tab.Controls.AddRange(New Control() {ORK_VRIJERUBRIEK, ORK_CHCK_VRIJERUBRIEK_GETAL, ORK_CHCK_VRIJERUBRIEK_DATUM, ORK_CHCK_VRIJERUBRIEK_TIJD})
             Case "ORD_Orderregels2" : tab.Controls.Add(VERWIJDERORDERREGEL)
             Case "TAR_Webwinkel" : tab.Controls.Add(VERWIJDERTARWEBWINKEL)
         End Select
