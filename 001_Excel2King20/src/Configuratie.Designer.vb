@@ -36,7 +36,21 @@ Partial Class Configuratie
         Me.txtKeyToValidate = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtVKClientName = New System.Windows.Forms.TextBox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.chkUseKingJobs = New System.Windows.Forms.CheckBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.txtKingJobLocatie = New System.Windows.Forms.TextBox()
+        Me.btnBrowseKingJob = New System.Windows.Forms.Button()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.txtKingJobsAdminCode = New System.Windows.Forms.TextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.txtKingJobsLogLocatie = New System.Windows.Forms.TextBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.txtJobnr = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.txtJobfile = New System.Windows.Forms.TextBox()
         Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
         Me.SuspendLayout()
         '
         'txtSaveLocation
@@ -78,7 +92,7 @@ Partial Class Configuratie
         '
         'btnSaveConfig
         '
-        Me.btnSaveConfig.Location = New System.Drawing.Point(412, 326)
+        Me.btnSaveConfig.Location = New System.Drawing.Point(412, 516)
         Me.btnSaveConfig.Name = "btnSaveConfig"
         Me.btnSaveConfig.Size = New System.Drawing.Size(75, 23)
         Me.btnSaveConfig.TabIndex = 1
@@ -87,7 +101,7 @@ Partial Class Configuratie
         '
         'btnCancelChanges
         '
-        Me.btnCancelChanges.Location = New System.Drawing.Point(309, 326)
+        Me.btnCancelChanges.Location = New System.Drawing.Point(309, 516)
         Me.btnCancelChanges.Name = "btnCancelChanges"
         Me.btnCancelChanges.Size = New System.Drawing.Size(75, 23)
         Me.btnCancelChanges.TabIndex = 2
@@ -176,11 +190,121 @@ Partial Class Configuratie
         Me.txtVKClientName.Size = New System.Drawing.Size(330, 23)
         Me.txtVKClientName.TabIndex = 0
         '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.chkUseKingJobs)
+        Me.GroupBox2.Controls.Add(Me.Label6)
+        Me.GroupBox2.Controls.Add(Me.txtKingJobLocatie)
+        Me.GroupBox2.Controls.Add(Me.btnBrowseKingJob)
+        Me.GroupBox2.Controls.Add(Me.Label7)
+        Me.GroupBox2.Controls.Add(Me.txtKingJobsAdminCode)
+        Me.GroupBox2.Controls.Add(Me.Label8)
+        Me.GroupBox2.Controls.Add(Me.txtKingJobsLogLocatie)
+        Me.GroupBox2.Controls.Add(Me.Label9)
+        Me.GroupBox2.Controls.Add(Me.txtJobnr)
+        Me.GroupBox2.Controls.Add(Me.Label10)
+        Me.GroupBox2.Controls.Add(Me.txtJobfile)
+        Me.GroupBox2.Location = New System.Drawing.Point(16, 306)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(471, 200)
+        Me.GroupBox2.TabIndex = 10
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "King Jobs"
+        '
+        'chkUseKingJobs
+        '
+        Me.chkUseKingJobs.AutoSize = True
+        Me.chkUseKingJobs.Location = New System.Drawing.Point(9, 20)
+        Me.chkUseKingJobs.Name = "chkUseKingJobs"
+        Me.chkUseKingJobs.TabIndex = 0
+        Me.chkUseKingJobs.Text = "Na het converteren King Jobs starten"
+        Me.chkUseKingJobs.UseVisualStyleBackColor = True
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(6, 50)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Text = "Programma:"
+        '
+        'txtKingJobLocatie
+        '
+        Me.txtKingJobLocatie.Location = New System.Drawing.Point(136, 47)
+        Me.txtKingJobLocatie.Name = "txtKingJobLocatie"
+        Me.txtKingJobLocatie.Size = New System.Drawing.Size(249, 20)
+        Me.txtKingJobLocatie.TabIndex = 1
+        '
+        'btnBrowseKingJob
+        '
+        Me.btnBrowseKingJob.Location = New System.Drawing.Point(391, 45)
+        Me.btnBrowseKingJob.Name = "btnBrowseKingJob"
+        Me.btnBrowseKingJob.Size = New System.Drawing.Size(75, 23)
+        Me.btnBrowseKingJob.TabIndex = 2
+        Me.btnBrowseKingJob.Text = "Selecteer..."
+        Me.btnBrowseKingJob.UseVisualStyleBackColor = True
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(6, 80)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Text = "Administratiecode:"
+        '
+        'txtKingJobsAdminCode
+        '
+        Me.txtKingJobsAdminCode.Location = New System.Drawing.Point(136, 77)
+        Me.txtKingJobsAdminCode.Name = "txtKingJobsAdminCode"
+        Me.txtKingJobsAdminCode.Size = New System.Drawing.Size(330, 20)
+        Me.txtKingJobsAdminCode.TabIndex = 3
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(6, 110)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Text = "Logbestand:"
+        '
+        'txtKingJobsLogLocatie
+        '
+        Me.txtKingJobsLogLocatie.Location = New System.Drawing.Point(136, 107)
+        Me.txtKingJobsLogLocatie.Name = "txtKingJobsLogLocatie"
+        Me.txtKingJobsLogLocatie.Size = New System.Drawing.Size(330, 20)
+        Me.txtKingJobsLogLocatie.TabIndex = 4
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Location = New System.Drawing.Point(6, 140)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Text = "Jobnummer:"
+        '
+        'txtJobnr
+        '
+        Me.txtJobnr.Location = New System.Drawing.Point(136, 137)
+        Me.txtJobnr.Name = "txtJobnr"
+        Me.txtJobnr.Size = New System.Drawing.Size(330, 20)
+        Me.txtJobnr.TabIndex = 5
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(6, 170)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Text = "Jobbestand:"
+        '
+        'txtJobfile
+        '
+        Me.txtJobfile.Location = New System.Drawing.Point(136, 167)
+        Me.txtJobfile.Name = "txtJobfile"
+        Me.txtJobfile.Size = New System.Drawing.Size(330, 20)
+        Me.txtJobfile.TabIndex = 6
+        '
         'Configuratie
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(499, 365)
+        Me.ClientSize = New System.Drawing.Size(499, 555)
+        Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.btnCancelChanges)
@@ -193,6 +317,8 @@ Partial Class Configuratie
         Me.Text = "Excel2King Configuratie"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -211,4 +337,17 @@ Partial Class Configuratie
     Friend WithEvents txtVKClientName As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkUseKingJobs As System.Windows.Forms.CheckBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtKingJobLocatie As System.Windows.Forms.TextBox
+    Friend WithEvents btnBrowseKingJob As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtKingJobsAdminCode As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtKingJobsLogLocatie As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtJobnr As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtJobfile As System.Windows.Forms.TextBox
 End Class

@@ -28,6 +28,14 @@ Public Class Configuratie
         ' shown again on the next load.
         My.Settings.txtKeyToValidate = txtKeyToValidate.Text.Trim()
         My.Settings.txtVKClientName = txtVKClientName.Text.Trim()
+        My.Settings.usekingjobs = chkUseKingJobs.Checked
+        My.Settings.kingjoblocatie = txtKingJobLocatie.Text.Trim()
+        My.Settings.kingjobsadmincode = txtKingJobsAdminCode.Text.Trim()
+        My.Settings.kingJobsLogLocatie = txtKingJobsLogLocatie.Text.Trim()
+        If txtJobnr.Enabled Then
+            My.Settings("jobnr" & bestandstype) = txtJobnr.Text.Trim()
+            My.Settings("jobfile" & bestandstype) = txtJobfile.Text.Trim()
+        End If
         My.Settings.Save()
 
         MainForm.defaultDir = My.Settings.exportlocatie
@@ -58,6 +66,29 @@ Public Class Configuratie
 
         Me.txtKeyToValidate.Text = My.Settings.txtKeyToValidate
         Me.txtVKClientName.Text = My.Settings.txtVKClientName
+
+        chkUseKingJobs.Checked = My.Settings.usekingjobs
+        txtKingJobLocatie.Text = My.Settings.kingjoblocatie
+        txtKingJobsAdminCode.Text = My.Settings.kingjobsadmincode
+        txtKingJobsLogLocatie.Text = My.Settings.kingJobsLogLocatie
+        ' Het jobnummer en jobbestand horen bij het bestandstype dat in het hoofdscherm is gekozen.
+        GroupBox2.Text = "King Jobs " & bestandstype
+        txtJobnr.Enabled = My.Settings.Properties("jobnr" & bestandstype) IsNot Nothing
+        txtJobfile.Enabled = txtJobnr.Enabled
+        txtJobnr.Text = MainForm.KingJobsInstelling("jobnr" & bestandstype)
+        txtJobfile.Text = MainForm.KingJobsInstelling("jobfile" & bestandstype)
+    End Sub
+
+    Private ReadOnly Property bestandstype As String
+        Get
+            Return CStr(MainForm.cmbBestandstype.SelectedItem)
+        End Get
+    End Property
+
+    Private Sub btnBrowseKingJob_Click(sender As Object, e As EventArgs) Handles btnBrowseKingJob.Click
+        Using kies As New OpenFileDialog
+            If kies.ShowDialog() = DialogResult.OK Then txtKingJobLocatie.Text = kies.FileName
+        End Using
     End Sub
 
     Private Sub Button1_Click_2(sender As System.Object, e As System.EventArgs) Handles Button1.Click

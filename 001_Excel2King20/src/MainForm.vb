@@ -394,9 +394,39 @@ Public Class MainForm
         MatchVelden(bestandstype)
         If importCancelled Then Return Nothing
         Dim bestand As String = SaveFileLocation & bestandstype & ".xml"
+        If My.Settings.usekingjobs AndAlso KingJobsInstelling("jobfile" & bestandstype) <> "" Then bestand = KingJobsInstelling("jobfile" & bestandstype)
         ds.WriteXml(bestand)
+        If My.Settings.usekingjobs Then StartKingJobs(bestandstype, bestand)
         Return bestand
     End Function
+
+    ' Instellingen per bestandstype (jobnr..., jobfile...) worden bij naam gelezen; zonder instelling: "".
+    Friend Function KingJobsInstelling(ByVal naam As String) As String
+        Return If(My.Settings.Properties(naam) Is Nothing, "", CStr(My.Settings(naam)))
+    End Function
+
+    ''' <summary>
+    ''' Start King Jobs met de administratiecode, het jobnummer, het jobbestand en het logbestand, wacht
+    ''' tot het klaar is en toont het logbestand.
+    ''' </summary>
+    Private Sub StartKingJobs(ByVal bestandstype As String, ByVal bestand As String)
+        Dim job As New KINGJOB With {.AdminCode = My.Settings.kingjobsadmincode, .Jobnr = KingJobsInstelling("jobnr" & bestandstype),
+                                     .Bestandsnaam = bestand, .Logbestand = My.Settings.kingJobsLogLocatie}
+        If Not IO.File.Exists(My.Settings.kingjoblocatie) Then
+            MessageBox.Show("King Jobs is niet gevonden op '" & My.Settings.kingjoblocatie & "'. Het exportbestand is wel opgeslagen als " & bestand, "King Jobs", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return
+        End If
+        Dim gestart As Date = Now
+        Dim argumenten As String = String.Format("""{0}"" ""{1}"" ""{2}"" ""{3}""", job.AdminCode, job.Jobnr, job.Bestandsnaam, job.Logbestand)
+        Using kingJobs As Process = Process.Start(New ProcessStartInfo(My.Settings.kingjoblocatie, argumenten) With {.UseShellExecute = False})
+            kingJobs.WaitForExit()
+        End Using
+        Using log As New frmKingJobsLog
+            If IO.File.Exists(job.Logbestand) Then log.txtKingJobsLog.Text = IO.File.ReadAllText(job.Logbestand)
+            log.txtLogMightBeOld.Visible = Not IO.File.Exists(job.Logbestand) OrElse IO.File.GetLastWriteTime(job.Logbestand) < gestart
+            log.ShowDialog()
+        End Using
+    End Sub
 
     Private Sub btnConverteer_Click(sender As Object, e As EventArgs) Handles btnConverteer.Click
         If cmbBestandstype.SelectedItem Is Nothing OrElse excelDataSet.Tables.Count = 0 Then

@@ -57,6 +57,7 @@ Partial Class frmKingJobsLog
         Me.txtLogMightBeOld.Name = "txtLogMightBeOld"
         Me.txtLogMightBeOld.Size = New System.Drawing.Size(436, 85)
         Me.txtLogMightBeOld.TabIndex = 3
+        Me.txtLogMightBeOld.Text = "Let op: King Jobs heeft het logbestand bij deze conversie niet bijgewerkt. De melding hierboven is mogelijk van een eerdere run."
         Me.txtLogMightBeOld.Visible = False
         '
         'txtKingJobsLog

@@ -1,8 +1,6 @@
 Public Class ArtikelenTests
 
-    ' Eerst een ander type, zodat MainForm de tabbladen van Artikelen opnieuw bouwt (zonder extra tabbladen van een vorige test).
     Private Shared Function Start(ByVal ParamArray rijen As Object()()) As MainForm
-        Hoofdscherm.cmbBestandstype.SelectedItem = "Kostenplaatsen"
         Dim scherm = Begin("Artikelen", rijen)
         Koppel(scherm, "ART_NUMMER", "Nummer")
         Koppel(scherm, "ART_STAFFELTABEL", "Staffel")

@@ -4,11 +4,13 @@ Imports System.IO
 Public Class ConfiguratieTests
 
     Private Function MaakConfiguraties(ByVal ParamArray namen As String()) As MainForm
-        Dim scherm = Begin("Besteladviezen", {"Advies", "Artikel", "Artikel2"}, {"A", "ART1", "ART2"})
+        Dim scherm = Begin("Artikelen", {"Nummer", "EAN2", "ART_VRIJERUBRIEK_Datum"}, {"A1", "871", "2024-01-01"})
         scherm.SaveConfigLocation = NieuweMap().TrimEnd(Path.DirectorySeparatorChar)
-        scherm.VoegExtraTabToe("adv_regelextra")
-        Koppel(scherm, "BAK_OMSCHRIJVING", "Advies")
-        Koppel(scherm, "BAR_ARTIKELNUMMER1", "Artikel2")
+        scherm.VoegExtraTabToe("art_eanextra")
+        Koppel(scherm, "ART_NUMMER", "Nummer")
+        Koppel(scherm, "ART_EANCODE_EANCODE1", "EAN2")
+        Koppel(scherm, "ART_VRIJERUBRIEK", "ART_VRIJERUBRIEK_Datum")
+        Vink(scherm, "ART_CHCK_VRIJERUBRIEK_DATUM")
         For Each naam In namen
             scherm.SaveConfig(naam)
         Next
@@ -36,12 +38,15 @@ Public Class ConfiguratieTests
         scherm.OpenExcel(blad)
         KiesInLijst("Mijn koppeling", Function(laden) laden.Button1)
 
-        Assert.Equal("Besteladviezen", scherm.cmbBestandstype.SelectedItem)
-        Assert.True(scherm.comboboxTabControl.TabPages.ContainsKey("adv_regelextra1"))
+        Assert.Equal("Artikelen", scherm.cmbBestandstype.SelectedItem)
+        Assert.True(scherm.comboboxTabControl.TabPages.ContainsKey("art_eanextra1"))
         Dim veld = Function(naam As String) CType(scherm.comboboxTabControl.Controls.Find(naam, True)(0), LabelDropDown.LabelDropDown).ComboSelected
-        Assert.Equal("Advies", veld("BAK_OMSCHRIJVING"))
-        Assert.Equal("Artikel2", veld("BAR_ARTIKELNUMMER1"))
-        Assert.Equal("", veld("BAR_ARTIKELNUMMER"))
+        Assert.Equal("Nummer", veld("ART_NUMMER"))
+        Assert.Equal("EAN2", veld("ART_EANCODE_EANCODE1"))
+        Assert.Equal("ART_VRIJERUBRIEK_Datum", veld("ART_VRIJERUBRIEK"))
+        Assert.Equal("", veld("ART_EANCODE_EANCODE"))
+        Assert.True(scherm.ART_CHCK_VRIJERUBRIEK_DATUM.Checked)
+        Assert.False(scherm.ART_CHCK_VRIJERUBRIEK_GETAL.Checked)
     End Sub
 
     <Fact>
@@ -49,11 +54,11 @@ Public Class ConfiguratieTests
         Dim scherm = MaakConfiguraties("Eerste")
         Assert.False(scherm.LoadConfig(99))
 
-        SchrijfXlsx(scherm.SaveFileLocation & "ander.xlsx", {New Object() {"Advies"}, New Object() {"B"}})
+        SchrijfXlsx(scherm.SaveFileLocation & "ander.xlsx", {New Object() {"Nummer"}, New Object() {"B"}})
         scherm.OpenExcel(scherm.SaveFileLocation & "ander.xlsx")
         Assert.False(scherm.LoadConfig(0))
-        Assert.Equal("Advies", CType(scherm.comboboxTabControl.Controls.Find("BAK_OMSCHRIJVING", True)(0), LabelDropDown.LabelDropDown).ComboSelected)
-        Assert.Equal("", CType(scherm.comboboxTabControl.Controls.Find("BAR_ARTIKELNUMMER1", True)(0), LabelDropDown.LabelDropDown).ComboSelected)
+        Assert.Equal("Nummer", CType(scherm.comboboxTabControl.Controls.Find("ART_NUMMER", True)(0), LabelDropDown.LabelDropDown).ComboSelected)
+        Assert.Equal("", CType(scherm.comboboxTabControl.Controls.Find("ART_EANCODE_EANCODE1", True)(0), LabelDropDown.LabelDropDown).ComboSelected)
     End Sub
 
     <Fact>

@@ -1,20 +1,8 @@
 Public Class DebiteurenTests
 
-    ' Kiest eerst een ander type, zodat NAWDebiteuren zijn tabbladen opnieuw bouwt (zonder extra tabbladen van een
-    ' eerdere test).
     Private Shared Function Start(ByVal ParamArray rijen As Object()()) As MainForm
-        Hoofdscherm.cmbBestandstype.SelectedItem = "Kostenplaatsen"
-        Dim scherm = Begin("NAWDebiteuren", rijen)
-        VinkjesUit(scherm)
-        Return scherm
+        Return Begin("NAWDebiteuren", rijen)
     End Function
-
-    ' De vinkjes van de vrije rubrieken zijn velden van MainForm en blijven dus staan voor de volgende test.
-    Private Shared Sub VinkjesUit(ByVal scherm As MainForm)
-        For Each vinkje In scherm.comboboxTabControl.TabPages.Cast(Of TabPage).SelectMany(Function(t) t.Controls.OfType(Of CheckBox))
-            vinkje.Checked = False
-        Next
-    End Sub
 
     Private Shared Function Debiteuren(ByVal xml As XDocument) As List(Of XElement)
         Return xml.Root.Element("DEBITEUREN").Elements("DEBITEUR").ToList()
@@ -150,7 +138,6 @@ Public Class DebiteurenTests
         Vink(scherm, "NAW_CHCK_VRIJERUBRIEK_DATUM1")
 
         Dim deb = Debiteuren(ExporteerXml(scherm)).Single()
-        VinkjesUit(scherm)
 
         Dim paar = Function(r As XElement) r.Elements().First().Value & "=" & r.Elements().Last().Value
         Assert.Equal({"Bedrag=12.5", "Start=2024-03-04"}, deb.Element("NAW_VRIJERUBRIEKEN").Elements("NAW_VRIJERUBRIEK").Select(paar))

@@ -4,20 +4,13 @@
 ''' </summary>
 Public Class LeveringOntvangstTests
 
-    ' Begin bouwt de tabbladen alleen opnieuw als het bestandstype verandert; zonder dit bleven de extra
-    ' tabbladen van een vorige test staan.
-    Private Shared Function Start(ByVal bestandstype As String, ByVal ParamArray rijen As Object()()) As MainForm
-        Hoofdscherm.cmbBestandstype.SelectedItem = "Kostenplaatsen"
-        Return Begin(bestandstype, rijen)
-    End Function
-
     Private Shared Function Waarden(ByVal elementen As IEnumerable(Of XElement), ByVal veld As String) As String()
         Return elementen.Select(Function(e) e.Element(veld).Value).ToArray()
     End Function
 
     <Fact>
     Public Sub DirecteLeveringen_export_nest_kop_regels_details_en_extra_regel()
-        Dim scherm = Start("DirecteLeveringen", {"Omschrijving", "Leverancier", "Artikel", "Aantal", "Serie", "Extra"},
+        Dim scherm = Begin("DirecteLeveringen", {"Omschrijving", "Leverancier", "Artikel", "Aantal", "Serie", "Extra"},
                            {"Levering 1", 1001, "ART-1", 3, "SN-1", "ART-X1"},
                            {"Levering 2", 1002, "ART-2", 2.5, "SN-2", "ART-X2"})
         scherm.VoegExtraTabToe("drl_leveringsregelextra")
@@ -48,7 +41,7 @@ Public Class LeveringOntvangstTests
     ''' </summary>
     <Fact>
     Public Sub DirecteLeveringen_regels_alleen_onder_een_gevulde_kop_details_bij_hun_regel()
-        Dim scherm = Start("DirecteLeveringen", {"Kop", "Artikel", "Serie"},
+        Dim scherm = Begin("DirecteLeveringen", {"Kop", "Artikel", "Serie"},
                            {"L1", "A1", "S1"}, {Nothing, "A2", "S2"}, {Nothing, Nothing, "S3"}, {"L4", Nothing, Nothing}, {"L5", "A5", Nothing})
         Koppel(scherm, "DLK_OMSCHRIJVING", "Kop")
         Koppel(scherm, "DLR_ARTIKELNUMMER", "Artikel")
@@ -68,7 +61,7 @@ Public Class LeveringOntvangstTests
     ''' <summary>Een extra detailtabblad hoort bij de extra regel van het extra regeltabblad ervoor.</summary>
     <Fact>
     Public Sub DirecteLeveringen_extra_detail_hoort_bij_de_extra_regel_ervoor()
-        Dim scherm = Start("DirecteLeveringen", {"Kop", "Artikel", "Serie", "ExtraArtikel", "ExtraSerie"},
+        Dim scherm = Begin("DirecteLeveringen", {"Kop", "Artikel", "Serie", "ExtraArtikel", "ExtraSerie"},
                            {"L1", "A1", "S1", "X1", "XS1"}, {"L2", "A2", Nothing, "X2", "XS2"})
         scherm.VoegExtraTabToe("drl_leveringsregelextra")
         scherm.VoegExtraTabToe("drl_leveringsregeldetailextra")
@@ -94,7 +87,7 @@ Public Class LeveringOntvangstTests
     ''' </summary>
     <Fact>
     Public Sub DirecteLeveringen_extra_details_zonder_regel_voegen_de_regelgroep_eenmaal_toe()
-        Dim scherm = Start("DirecteLeveringen", {"Kop", "Artikel", "Serie", "Serie1", "Serie2"},
+        Dim scherm = Begin("DirecteLeveringen", {"Kop", "Artikel", "Serie", "Serie1", "Serie2"},
                            {"L1", "A1", "S1", Nothing, Nothing}, {"L2", Nothing, Nothing, "T1", "T2"})
         scherm.VoegExtraTabToe("drl_leveringsregeldetailextra")
         scherm.VoegExtraTabToe("drl_leveringsregeldetailextra")
@@ -114,7 +107,7 @@ Public Class LeveringOntvangstTests
 
     <Fact>
     Public Sub Magazijnontvangsten_export_nest_kop_regels_specificaties_en_extra_regel()
-        Dim scherm = Start("Magazijnontvangsten", {"Magazijn", "Omschrijving", "Artikel", "Aantal", "Serie", "Extra"},
+        Dim scherm = Begin("Magazijnontvangsten", {"Magazijn", "Omschrijving", "Artikel", "Aantal", "Serie", "Extra"},
                            {1, "Ontvangst 1", "ART-1", 3, "SN-1", "ART-X1"},
                            {2, "Ontvangst 2", "ART-2", 4, "SN-2", "ART-X2"})
         scherm.VoegExtraTabToe("mgz_ontvangstregelextra")
@@ -145,7 +138,7 @@ Public Class LeveringOntvangstTests
     ''' </summary>
     <Fact>
     Public Sub Magazijnontvangsten_regels_alleen_onder_een_gevulde_kop_specificaties_bij_hun_regel()
-        Dim scherm = Start("Magazijnontvangsten", {"Magazijn", "Artikel", "Serie"},
+        Dim scherm = Begin("Magazijnontvangsten", {"Magazijn", "Artikel", "Serie"},
                            {1, "A1", "S1"}, {Nothing, "A2", "S2"}, {Nothing, Nothing, "S3"}, {4, Nothing, Nothing}, {5, "A5", Nothing})
         Koppel(scherm, "MOK_MAGAZIJNCODE", "Magazijn")
         Koppel(scherm, "MOR_ARTIKELNUMMER", "Artikel")
@@ -165,7 +158,7 @@ Public Class LeveringOntvangstTests
     ''' <summary>Een extra specificatietabblad hoort bij de extra regel van het extra regeltabblad ervoor.</summary>
     <Fact>
     Public Sub Magazijnontvangsten_extra_specificatie_hoort_bij_de_extra_regel_ervoor()
-        Dim scherm = Start("Magazijnontvangsten", {"Magazijn", "Artikel", "Serie", "ExtraArtikel", "ExtraSerie"},
+        Dim scherm = Begin("Magazijnontvangsten", {"Magazijn", "Artikel", "Serie", "ExtraArtikel", "ExtraSerie"},
                            {1, "A1", "S1", "X1", "XS1"}, {2, "A2", Nothing, "X2", "XS2"})
         scherm.VoegExtraTabToe("mgz_ontvangstregelextra")
         scherm.VoegExtraTabToe("mgz_ontvangstspecificatieregelextra")

@@ -4,13 +4,6 @@
 ''' </summary>
 Public Class TarievenJournaalTests
 
-    ' Kiest men in Begin hetzelfde type als de vorige test, dan bouwt MainForm de tabbladen niet opnieuw
-    ' (geen SelectedIndexChanged) en blijven koppelingen en extra tabbladen staan; eerst een ander type.
-    Private Shared Function Start(ByVal bestandstype As String, ByVal ParamArray rijen As Object()()) As MainForm
-        Hoofdscherm.cmbBestandstype.SelectedItem = "Taken"
-        Return Begin(bestandstype, rijen)
-    End Function
-
     ' paren: veld, kolom, veld, kolom, ...
     Private Shared Sub KoppelAlle(ByVal scherm As MainForm, ByVal ParamArray paren As String())
         For i As Integer = 0 To paren.Length - 1 Step 2
@@ -28,7 +21,7 @@ Public Class TarievenJournaalTests
 
     <Fact>
     Public Sub Tarieven_export_nest_taal_project_en_webwinkel_onder_elk_tarief()
-        Dim scherm = Start("Tarieven", {"Nr", "Oms", "Prijs", "Taal", "TaalOms", "Taal2", "TaalOms2", "Winkel", "Eenheid"},
+        Dim scherm = Begin("Tarieven", {"Nr", "Oms", "Prijs", "Taal", "TaalOms", "Taal2", "TaalOms2", "Winkel", "Eenheid"},
                            {"T1", "Uur", 75.5, "EN", "Hour", "DE", "Stunde", "WS1", "uur"},
                            {"T2", "Dag", 600, "EN", "Day", Nothing, Nothing, "WS2", Nothing})
         scherm.VoegExtraTabToe("tarieventaalextra")
@@ -53,7 +46,7 @@ Public Class TarievenJournaalTests
 
     <Fact>
     Public Sub Tarieven_verwijderteken_1_markeert_de_webwinkels_ook_vanaf_een_extra_tabblad()
-        Dim scherm = Start("Tarieven", {"Nr", "Prijs", "Winkel", "Winkel2", "Weg"},
+        Dim scherm = Begin("Tarieven", {"Nr", "Prijs", "Winkel", "Winkel2", "Weg"},
                            {"T1", 1, "WS1", Nothing, "1"},
                            {"T2", 1, "WS2", Nothing, "ja"},
                            {"T3", 1, Nothing, "WS3", "1"})
@@ -72,7 +65,7 @@ Public Class TarievenJournaalTests
     ' Vóór de reparatie werd de container bij het tweede extra tabblad nogmaals toegevoegd (ArgumentException).
     <Fact>
     Public Sub Tarieven_extra_tabbladen_zonder_hoofdtabblad_delen_een_container()
-        Dim scherm = Start("Tarieven", {"Nr", "Prijs", "Taal1", "Taal2", "Winkel1", "Winkel2"}, {"T1", 1, "EN", "DE", "WS1", "WS2"})
+        Dim scherm = Begin("Tarieven", {"Nr", "Prijs", "Taal1", "Taal2", "Winkel1", "Winkel2"}, {"T1", 1, "EN", "DE", "WS1", "WS2"})
         For Each sleutel In {"tarieventaalextra", "tarieventaalextra", "tarievenwebwinkelextra", "tarievenwebwinkelextra"}
             scherm.VoegExtraTabToe(sleutel)
         Next
@@ -88,7 +81,7 @@ Public Class TarievenJournaalTests
 
     <Fact>
     Public Sub Regels_zonder_gevulde_kop_komen_onder_de_vorige_kop()
-        Dim tarieven = Start("Tarieven", {"Nr", "Prijs", "Taal", "Winkel"}, {"T1", 1, "EN", "WS1"}, {Nothing, Nothing, "DE", "WS2"})
+        Dim tarieven = Begin("Tarieven", {"Nr", "Prijs", "Taal", "Winkel"}, {"T1", 1, "EN", "WS1"}, {Nothing, Nothing, "DE", "WS2"})
         KoppelAlle(tarieven, "TAR_NUMMER", "Nr", "TAR_VERKOOPPRIJSINCLBTW", "Prijs", "TAR_TAALOMSCHRIJVING_TAAL", "Taal", "TAR_WEBWINKEL_WEBWINKEL", "Winkel")
 
         Dim tarief = ExporteerXml(tarieven).Descendants("TARIEF").Single()
@@ -97,7 +90,7 @@ Public Class TarievenJournaalTests
         Assert.Equal({"WS1", "WS2"}, Waarden(tarief, "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
 
         ' Journaal: een regel zonder post valt onder de vorige post, een post zonder boekingsgang onder de vorige boekingsgang.
-        Dim journaal = Start("Journaalposten", {"BG", "Dagboek", "Rek", "Zijde", "Bedrag", "Val"},
+        Dim journaal = Begin("Journaalposten", {"BG", "Dagboek", "Rek", "Zijde", "Bedrag", "Val"},
                              {"Memo", "MEM", "8000", "D", 10, "EUR"},
                              {Nothing, Nothing, "1600", "C", 10, "EUR"},
                              {Nothing, "INK", "4000", "D", 5, "EUR"})
@@ -114,7 +107,7 @@ Public Class TarievenJournaalTests
 
     <Fact>
     Public Sub Journaalposten_export_nest_post_regels_en_hulprekening()
-        Dim scherm = Start("Journaalposten", {"BG", "Dagboek", "Stuk", "Rek", "Zijde", "Bedrag", "Val", "HS", "HZ", "HV", "HB", "Tegen", "TZ"},
+        Dim scherm = Begin("Journaalposten", {"BG", "Dagboek", "Stuk", "Rek", "Zijde", "Bedrag", "Val", "HS", "HZ", "HV", "HB", "Tegen", "TZ"},
                            {"Memoriaal", "MEM", 1, "8000", "D", 100.5, "EUR", "K", "D", "EUR", 5, "1600", "C"},
                            {"Inkoop", "INK", 2, "4000", "D", 20, "EUR", Nothing, Nothing, Nothing, Nothing, "1700", "C"})
         scherm.VoegExtraTabToe("journaal_regelextra")
@@ -140,7 +133,7 @@ Public Class TarievenJournaalTests
 
     <Fact>
     Public Sub Journaal_extra_post_krijgt_de_volgende_extra_regel_en_die_de_extra_hulprekening()
-        Dim scherm = Start("Journaalposten", {"BG", "Dagboek", "Dagboek2", "Rek", "Rek2", "Zijde", "Bedrag", "Val", "HS"},
+        Dim scherm = Begin("Journaalposten", {"BG", "Dagboek", "Dagboek2", "Rek", "Rek2", "Zijde", "Bedrag", "Val", "HS"},
                            {"Memo", "MEM", "MEM2", "8000", "1600", "D", 10, "EUR", "K"})
         For Each sleutel In {"journaal_postextra", "journaal_regelextra", "journaal_hulprekeningextra"}
             scherm.VoegExtraTabToe(sleutel)

@@ -1,20 +1,13 @@
 ''' <summary>Voorraadcorrecties en Partijen: van blad via de tabbladen naar de geneste XML.</summary>
 Public Class VoorraadPartijenTests
 
-    ' Begin kiest het bestandstype; staat dat al gekozen, dan blijven de extra tabbladen van een vorige test
-    ' staan. Eerst een ander type kiezen bouwt de tabbladen opnieuw.
-    Private Shared Function Start(ByVal bestandstype As String, ByVal ParamArray rijen As Object()()) As MainForm
-        Hoofdscherm.cmbBestandstype.SelectedItem = "Kostenplaatsen"
-        Return Begin(bestandstype, rijen)
-    End Function
-
     Private Shared Function Waarden(ByVal elementen As IEnumerable(Of XElement), ByVal veld As String) As String()
         Return elementen.Select(Function(e) e.Element(veld).Value).ToArray()
     End Function
 
     <Fact>
     Public Sub Voorraadcorrecties_export_nest_kop_regels_en_serienummers()
-        Dim scherm = Start("Voorraadcorrecties", {"Soort", "Omschrijving", "Artikel", "Aantal", "Serie", "Artikel2", "Aantal2"},
+        Dim scherm = Begin("Voorraadcorrecties", {"Soort", "Omschrijving", "Artikel", "Aantal", "Serie", "Artikel2", "Aantal2"},
                            {1, "Telling", "A1", 5, "S1", "A2", 2}, {2, "Breuk", "A3", -1, Nothing, Nothing, Nothing})
         Koppel(scherm, "VCK_CORRECTIESOORT", "Soort")
         Koppel(scherm, "VCK_OMSCHRIJVING", "Omschrijving")
@@ -44,7 +37,7 @@ Public Class VoorraadPartijenTests
     ' Ongekoppelde velden staan op elk tabblad (PARTIJ_OMSCHRIJVING, ...): ze worden overgeslagen.
     <Fact>
     Public Sub Partijen_export_nest_artikel_partij_en_factuurtekst_en_slaat_ongekoppelde_velden_over()
-        Dim scherm = Start("Partijen", {"Artikel", "Partij", "Prijs", "Tekst", "Partij2", "Prijs2"},
+        Dim scherm = Begin("Partijen", {"Artikel", "Partij", "Prijs", "Tekst", "Partij2", "Prijs2"},
                            {"ART1", "P1", 10.5, "Eerste tekst", "P2", 11}, {"ART2", "P3", 12, Nothing, Nothing, Nothing})
         Koppel(scherm, "PARTIJ_ART_NUMMER", "Artikel")
         Koppel(scherm, "PARTIJ_NUMMER", "Partij")
@@ -70,7 +63,7 @@ Public Class VoorraadPartijenTests
     ' zonder regel krijgt geen REGELS.
     <Fact>
     Public Sub Voorraadcorrecties_regels_komen_alleen_onder_een_gevulde_kop()
-        Dim scherm = Start("Voorraadcorrecties", {"Soort", "Artikel", "Aantal"}, {1, "A1", 1}, {Nothing, "A2", 2}, {2, Nothing, Nothing})
+        Dim scherm = Begin("Voorraadcorrecties", {"Soort", "Artikel", "Aantal"}, {1, "A1", 1}, {Nothing, "A2", 2}, {2, Nothing, Nothing})
         Koppel(scherm, "VCK_CORRECTIESOORT", "Soort")
         Koppel(scherm, "VCR_ARTIKEL", "Artikel")
         Koppel(scherm, "VCR_AANTAL", "Aantal")
@@ -86,7 +79,7 @@ Public Class VoorraadPartijenTests
     ' Rij 3 heeft geen artikel: haar partij komt onder het vorige artikel.
     <Fact>
     Public Sub Partijen_rijen_zonder_artikel_vullen_het_vorige_artikel_aan()
-        Dim scherm = Start("Partijen", {"Artikel", "Partij", "Prijs", "Tekst", "Tekst2"},
+        Dim scherm = Begin("Partijen", {"Artikel", "Partij", "Prijs", "Tekst", "Tekst2"},
                            {"ART1", "P1", 10, "T1", Nothing}, {Nothing, Nothing, Nothing, "T2", "T3"}, {Nothing, "P2", 11, Nothing, Nothing})
         Koppel(scherm, "PARTIJ_ART_NUMMER", "Artikel")
         Koppel(scherm, "PARTIJ_NUMMER", "Partij")
@@ -105,7 +98,7 @@ Public Class VoorraadPartijenTests
     ' Is het hoofdtabblad leeg, dan voegt het eerste gevulde extra tabblad de container toe, en maar één keer.
     <Fact>
     Public Sub Extra_tabbladen_bij_een_leeg_hoofdtabblad_voegen_de_container_een_keer_toe()
-        Dim vrd = Start("Voorraadcorrecties", {"Soort", "Artikel", "Aantal", "Serie"}, {1, "A1", 1, "S1"})
+        Dim vrd = Begin("Voorraadcorrecties", {"Soort", "Artikel", "Aantal", "Serie"}, {1, "A1", 1, "S1"})
         Koppel(vrd, "VCK_CORRECTIESOORT", "Soort")
         vrd.VoegExtraTabToe("vrdcorrectieregelextra")
         vrd.VoegExtraTabToe("vrdcorrectieregelextra")
@@ -122,7 +115,7 @@ Public Class VoorraadPartijenTests
         Assert.Null(regels(0).Element("VOORRAADCORRECTIESERIENUMMERS"))
         Assert.Equal({"S1"}, Waarden(regels(1).Descendants("VOORRAADCORRECTIESERIENUMMER"), "VCS_SERIENUMMER"))
 
-        Dim par = Start("Partijen", {"Artikel", "Partij", "Prijs", "Tekst"}, {"ART1", "P1", 10, "T1"})
+        Dim par = Begin("Partijen", {"Artikel", "Partij", "Prijs", "Tekst"}, {"ART1", "P1", 10, "T1"})
         Koppel(par, "PARTIJ_ART_NUMMER", "Artikel")
         par.VoegExtraTabToe("par_partijextra")
         par.VoegExtraTabToe("par_partijextra")
