@@ -93,4 +93,29 @@ Public Class ConfiguratieTests
         Assert.False(File.Exists(scherm.SaveFileLocation & "Kostenplaatsen.xml"))
     End Sub
 
+    <Fact>
+    Public Sub Instellingen_bewaren_de_exportmap_en_de_export_gaat_erheen()
+        Dim scherm = Begin("Kostenplaatsen", {"Nummer"}, {1})
+        Koppel(scherm, "KP_NUMMER", "Nummer")
+        Dim map = NieuweMap().TrimEnd(Path.DirectorySeparatorChar) & "\"
+        Try
+            Using dialoog As New Configuratie, beantwoorder = BeantwoordVensters(Sub(venster) venster.Close())
+                dialoog.Show()
+                dialoog.txtSaveLocation.Text = map
+                dialoog.btnSaveConfig.PerformClick()
+                Assert.Equal({"Fout met licentie"}, beantwoorder.Titels)
+            End Using
+            Assert.Equal(map, scherm.SaveFileLocation)
+            Using opnieuw As New Configuratie
+                opnieuw.Show()
+                Assert.Equal(map, opnieuw.txtSaveLocation.Text)
+            End Using
+            scherm.Exporteer()
+            Assert.True(File.Exists(Path.Combine(map.TrimEnd("\"c), "Kostenplaatsen.xml")))
+        Finally
+            Excel2King20.My.Settings.exportlocatie = ""
+            Excel2King20.My.Settings.Save()
+        End Try
+    End Sub
+
 End Class
