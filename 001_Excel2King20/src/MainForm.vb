@@ -508,6 +508,8 @@ Public Class MainForm
     Public Function LoadConfig(ByVal id As Integer) As Boolean
         Dim configuratie = CType(dsEXCEL_CONFIG.CONFIGURATIE.Rows.Find(id), EXCEL_CONFIG.CONFIGURATIERow)
         If configuratie Is Nothing OrElse Not cmbBestandstype.Items.Contains(configuratie.BESTANDSTYPE) Then Return False
+        ' Ook bij hetzelfde bestandstype worden de tabbladen opnieuw gebouwd, zonder extra tabbladen en koppelingen.
+        If CStr(cmbBestandstype.SelectedItem) = configuratie.BESTANDSTYPE Then cmbBestandstype_SelectedIndexChanged(Nothing, Nothing)
         cmbBestandstype.SelectedItem = configuratie.BESTANDSTYPE
         For Each tabs In configuratie.GetTABSRows()
             For Each extraTab In tabs.GetTABRows()

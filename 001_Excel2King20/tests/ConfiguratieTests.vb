@@ -35,11 +35,15 @@ Public Class ConfiguratieTests
 
         scherm = Hoofdscherm
         scherm.SaveConfigLocation = configMap
+        scherm.cmbBestandstype.SelectedItem = "Artikelen"
         scherm.OpenExcel(blad)
+        scherm.VoegExtraTabToe("art_eanextra")
+        Koppel(scherm, "ART_EANCODE_EANCODE", "EAN2")
         KiesInLijst("Mijn koppeling", Function(laden) laden.Button1)
 
         Assert.Equal("Artikelen", scherm.cmbBestandstype.SelectedItem)
         Assert.True(scherm.comboboxTabControl.TabPages.ContainsKey("art_eanextra1"))
+        Assert.False(scherm.comboboxTabControl.TabPages.ContainsKey("art_eanextra2"))
         Dim veld = Function(naam As String) CType(scherm.comboboxTabControl.Controls.Find(naam, True)(0), LabelDropDown.LabelDropDown).ComboSelected
         Assert.Equal("Nummer", veld("ART_NUMMER"))
         Assert.Equal("EAN2", veld("ART_EANCODE_EANCODE1"))
