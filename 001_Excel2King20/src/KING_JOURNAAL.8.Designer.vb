@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Written for issue 8: the parts of the KING_JOURNAAL typed DataSet that the first commit lacks
+' The parts of the KING_JOURNAAL typed DataSet that the first commit lacks
 ' (the DataSet class is in KING_JOURNAAL.Designer.vb, the other pieces in KING_JOURNAAL.2-7), in the
 ' style of the generated code, with the members those pieces and KingJournaal.vb use.
 Partial Public Class KING_JOURNAAL

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Written for issue 8: the parts of the KING_TARIEVEN typed DataSet that the first commit lacks
+' The parts of the KING_TARIEVEN typed DataSet that the first commit lacks
 ' (KING_TARIEVEN.Designer.vb, KING_TARIEVEN.2.Designer.vb and KING_TARIEVEN.vb hold the rest), in
 ' the style of the generated code. The columns of TAR_TAALOMSCHRIJVING and TAR_WEBWINKEL are
 ' inferred as for ART_TAALOMSCHRIJVING/ART_WEBWINKEL of KING_ARTIKELEN (no piece of either is in the
