@@ -158,9 +158,8 @@ Public Class KingRelaties
                             ' relation is still added if another field was filled.
                             MessageBox.Show("Fout op regel " & lineCount & " voor kolom: '" & ex.Message & "'")
                         Catch ex2 As ArgumentException
-                            ' If displayDutcherror returns False, the whole import stops here.
-                            ' Rows added so far stay in the dataset, and importCancelled keeps its
-                            ' current value.
+                            ' If displayDutcherror returns False, the whole import stops here and
+                            ' importCancelled is set, so nothing is written.
                             If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                         End Try
                     End If

@@ -249,6 +249,8 @@ Public Class MainForm
             Dim y As Integer = 3
             For Each c As Control In tab.Controls
                 y = Math.Max(y, c.Bottom + 3)
+                ' Een nieuw gebouwd tabblad begint zonder vinkjes van eerder.
+                If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = False
             Next
             For Each kolom In kolommen
                 tab.Controls.Add(New LabelDropDown.LabelDropDown With {.Name = t(2) & kolom, .LabelText = kolom, .Location = New Point(3, y)})
@@ -371,13 +373,16 @@ Public Class MainForm
     End Function
 
     ''' <summary>
-    ''' Toont een fout bij een regel (en veld) en vraagt of de conversie door moet gaan: Ja geeft True.
+    ''' Toont een fout bij een regel (en veld) en vraagt of de conversie door moet gaan: Ja geeft True,
+    ''' Nee annuleert de conversie (importCancelled).
     ''' </summary>
     Public Function displayDutcherror(ByVal regel As Integer, ByVal melding As String, Optional ByVal veld As String = "") As Boolean
         Dim tekst As String = "Er is een fout opgetreden op regel " & regel
         If veld <> "" Then tekst &= " in veld '" & veld & "'"
         tekst &= ":" & vbCrLf & melding & vbCrLf & vbCrLf & "Wilt u doorgaan met converteren?"
-        Return MessageBox.Show(tekst, "Fout bij converteren", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes
+        If MessageBox.Show(tekst, "Fout bij converteren", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes Then Return True
+        importCancelled = True
+        Return False
     End Function
 
     ''' <summary>
@@ -393,7 +398,8 @@ Public Class MainForm
         ProgressBar1.Maximum = Math.Max(excelDataSet.Tables(0).Rows.Count, 1)
         MatchVelden(bestandstype)
         If importCancelled Then Return Nothing
-        Dim bestand As String = SaveFileLocation & bestandstype & ".xml"
+        ' Configuratie bewaart een lege exportlocatie als "\": dan de map van het programma.
+        Dim bestand As String = If(SaveFileLocation = "\", Application.StartupPath & "\", SaveFileLocation) & bestandstype & ".xml"
         If My.Settings.usekingjobs AndAlso KingJobsInstelling("jobfile" & bestandstype) <> "" Then bestand = KingJobsInstelling("jobfile" & bestandstype)
         ds.WriteXml(bestand)
         If My.Settings.usekingjobs Then StartKingJobs(bestandstype, bestand)

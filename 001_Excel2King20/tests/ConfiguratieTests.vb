@@ -122,4 +122,16 @@ Public Class ConfiguratieTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Laden_zonder_vinkje_laat_een_eerder_aangevinkt_vakje_leeg()
+        Dim scherm = Begin("Artikelen", {"Nummer"}, {"A1"})
+        scherm.SaveConfigLocation = NieuweMap().TrimEnd(Path.DirectorySeparatorChar)
+        Koppel(scherm, "ART_NUMMER", "Nummer")
+        scherm.SaveConfig("Zonder vinkje")
+        Vink(scherm, "ART_CHCK_VRIJERUBRIEK_GETAL")
+
+        Assert.True(scherm.LoadConfig(0))
+        Assert.False(scherm.ART_CHCK_VRIJERUBRIEK_GETAL.Checked)
+    End Sub
+
 End Class

@@ -45,4 +45,32 @@ Public Class MainFormTests
         Assert.Equal("", veld.ComboSelected)
     End Sub
 
+    <Fact>
+    Public Sub Nee_bij_een_fout_annuleert_de_conversie_zonder_bestand()
+        Dim scherm = Begin("Orders", {"Ordernr", "ORK_VRIJERUBRIEK_LEVERING"}, {1001, "2024-03-05"}, {1002, "morgen"})
+        Koppel(scherm, "ORK_ORDERNUMMER", "Ordernr")
+        Koppel(scherm, "ORK_VRIJERUBRIEK", "ORK_VRIJERUBRIEK_LEVERING")
+        Vink(scherm, "ORK_CHCK_VRIJERUBRIEK_DATUM")
+
+        Using beantwoorder = BeantwoordVensters(Sub(venster) venster.DialogResult = DialogResult.No)
+            Assert.Null(scherm.Exporteer())
+            Assert.Equal({"Fout bij converteren"}, beantwoorder.Titels)
+        End Using
+        Assert.False(File.Exists(scherm.SaveFileLocation & "Orders.xml"))
+    End Sub
+
+    <Fact>
+    Public Sub Exportmap_backslash_is_de_map_van_het_programma()
+        Dim scherm = Begin("Kostenplaatsen", {"Nummer"}, {1})
+        Koppel(scherm, "KP_NUMMER", "Nummer")
+        scherm.SaveFileLocation = "\"
+        Dim bestand = Path.Combine(Application.StartupPath, "Kostenplaatsen.xml")
+        Try
+            scherm.Exporteer()
+            Assert.True(File.Exists(bestand))
+        Finally
+            File.Delete(bestand)
+        End Try
+    End Sub
+
 End Class
