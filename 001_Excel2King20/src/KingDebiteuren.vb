@@ -1299,9 +1299,10 @@ Public Class KingDebiteuren
 
                     If DD_NEW_incassomachtigingFound = False Then
                         ' When the base mandate tab had no data, the container is added here once
-                        ' per spreadsheet row.
+                        ' per spreadsheet row. It hangs off the last bank account added; the row of
+                        ' an empty extra bank tab was never added, so the earlier link stays.
                         If DDIncassomachtigingenFound = True Then
-                            BANK_INCASSOMACHTIGINGEN.NAW_BANKREKENING_Id = dsKING_Bankrekening.NAW_BANKREKENING_Id
+                            If dsKING_Bankrekening.RowState <> DataRowState.Detached Then BANK_INCASSOMACHTIGINGEN.NAW_BANKREKENING_Id = dsKING_Bankrekening.NAW_BANKREKENING_Id
                             MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGINGEN.AddBANK_INCASSOMACHTIGINGENRow(BANK_INCASSOMACHTIGINGEN)
                             DDIncassomachtigingenFound = False
                         End If

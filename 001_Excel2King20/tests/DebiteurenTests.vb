@@ -63,6 +63,24 @@ Public Class DebiteurenTests
     End Sub
 
     <Fact>
+    Public Sub Machtiging_op_extra_tabblad_hangt_onder_de_basisbank_als_de_extra_bank_leeg_is()
+        Dim scherm = Start({"Nummer", "Iban", "Iban2", "Mandaat", "Mandaat2"},
+                           {301, "NL30BANK0003", Nothing, Nothing, "M-3002"})
+        Koppel(scherm, "DEB_NAW_NUMMER", "Nummer")
+        Koppel(scherm, "BANK_REKENINGNUMMER", "Iban")
+        Koppel(scherm, "BANK_MACHTIGINGKENMERK", "Mandaat")
+        scherm.VoegExtraTabToe("naw_bankextra")
+        scherm.VoegExtraTabToe("incassomachtigingenextra")
+        Koppel(scherm, "BANK_REKENINGNUMMER1", "Iban2")
+        Koppel(scherm, "BANK_MACHTIGINGKENMERK1", "Mandaat2")
+
+        Dim rek = Debiteuren(ExporteerXml(scherm)).Single().Element("NAW_BANKREKENINGEN").Elements("NAW_BANKREKENING").Single()
+
+        Assert.Equal("NL30BANK0003", rek.Element("BANK_REKENINGNUMMER").Value)
+        Assert.Equal("M-3002", rek.Element("BANK_INCASSOMACHTIGINGEN").Element("BANK_INCASSOMACHTIGING").Element("BANK_MACHTIGINGKENMERK").Value)
+    End Sub
+
+    <Fact>
     Public Sub Verwijdermarkeringen_zetten_action_delete_alleen_bij_1_en_alleen_met_gegevens()
         Dim scherm = Start({"Nummer", "Web", "Verw", "Web2", "Sel", "Cp", "CpSel"},
                            {301, "SHOP-A", "1", Nothing, "S1", 31, "A"},
