@@ -395,6 +395,8 @@ Public Class KingDebiteuren
                     End If
                 Next
             Catch IEx As InvalidCastException
+            Catch LEx As FormatException
+                If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
             ' The container for contact free fields needs both contact data and free-field data in
             ' this spreadsheet row.
@@ -484,6 +486,8 @@ Public Class KingDebiteuren
                     End If
                 Next
             Catch IEx As InvalidCastException
+            Catch LEx As FormatException
+                If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
             ' This container belongs to the base shipping address and is added only when that
             ' address has data in this spreadsheet row.
@@ -767,6 +771,8 @@ Public Class KingDebiteuren
                     End If
                 Next
             Catch IEx As InvalidCastException
+            Catch LEx As FormatException
+                If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
             If DDVrijerubriekFound = False And DDFound = False Then
                 NAW_VRIJERUBRIEKEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id

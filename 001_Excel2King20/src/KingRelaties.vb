@@ -807,6 +807,8 @@ Public Class KingRelaties
                     End If
                 Next
             Catch ex As InvalidCastException
+            Catch ex2 As FormatException
+                If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
             End Try
             ' The free-field container needs relation data and free-field data on this line.
             If Not emptyRelatieRecord And Not emptyNaw_vrijerubrieksRecord Then '07042016

@@ -117,6 +117,23 @@ Public Class CrediteurenRelatiesTests
         Assert.Equal("12.5", adressen(1).Elements("ADR_VRIJERUBRIEKEN").Single().Element("ADR_VRIJERUBRIEK").Element("ADR_VRIJERUBRIEK_WAARDE").Value)
     End Sub
 
+    <Fact>
+    Public Sub Geen_datum_in_de_vrije_rubriek_DATUM_geeft_de_foutmelding_en_Ja_gaat_door()
+        Dim scherm = Begin("NAWRelaties", {"Nr", "NAW_VRIJERUBRIEK_Datum"}, {5, "morgen"}, {6, "2024-03-04"})
+        Koppel(scherm, "REL_NAW_NUMMER", "Nr")
+        Koppel(scherm, "NAW_VRIJERUBRIEK", "NAW_VRIJERUBRIEK_Datum")
+        Vink(scherm, "NAW_CHCK_VRIJERUBRIEK_DATUM")
+
+        Using vensters = BeantwoordVensters(Sub(f)
+                                                If TypeOf f Is UserQuestion Then CType(f, UserQuestion).Answer.Text = "1" : CType(f, UserQuestion).btnOK.PerformClick() Else f.DialogResult = DialogResult.Yes
+                                            End Sub)
+            Dim relatie = ExporteerXml(scherm).Descendants("RELATIE").ToList()
+            Assert.Contains("Fout bij converteren", vensters.Titels)
+            Assert.Equal({"5", "6"}, relatie.Select(Function(r) r.Element("NAW_NUMMER").Value))
+            Assert.Equal({"2024-03-04"}, relatie.Descendants("NAW_VRIJERUBRIEK_WAARDE").Select(Function(w) w.Value))
+        End Using
+    End Sub
+
     Private Shared Function ExporteerRelaties(scherm As MainForm, nummer As String) As XDocument
         Using BeantwoordVensters(Sub(f)
                                      CType(f, UserQuestion).Answer.Text = nummer

@@ -144,4 +144,19 @@ Public Class DebiteurenTests
         Assert.Equal("Tijd=14:05", paar(deb.Descendants("CP_VRIJERUBRIEK").Single()))
     End Sub
 
+    <Fact>
+    Public Sub Geen_datum_in_de_vrije_rubriek_DATUM_geeft_de_foutmelding_en_Ja_gaat_door()
+        Dim scherm = Start({"Nummer", "NAW_VRIJERUBRIEK_Datum"}, {1, "binnenkort"}, {2, "2024-03-04"})
+        Koppel(scherm, "DEB_NAW_NUMMER", "Nummer")
+        Koppel(scherm, "NAW_VRIJERUBRIEK", "NAW_VRIJERUBRIEK_Datum")
+        Vink(scherm, "NAW_CHCK_VRIJERUBRIEK_DATUM")
+
+        Using vensters = BeantwoordVensters(Sub(venster) venster.DialogResult = DialogResult.Yes)
+            Dim deb = Debiteuren(ExporteerXml(scherm))
+            Assert.Equal({"Fout bij converteren"}, vensters.Titels)
+            Assert.Equal({"1", "2"}, deb.Select(Function(d) d.Element("NAW_NUMMER").Value))
+            Assert.Equal({"2024-03-04"}, deb.Descendants("NAW_VRIJERUBRIEK_WAARDE").Select(Function(w) w.Value))
+        End Using
+    End Sub
+
 End Class
