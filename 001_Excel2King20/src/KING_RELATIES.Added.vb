@@ -460,6 +460,9 @@ Partial Public Class KING_RELATIES
             Me.columnRELATIES_Id = New Global.System.Data.DataColumn("RELATIES_Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Hidden)
             MyBase.Columns.Add(Me.columnRELATIES_Id)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRELATIE_Id}, true))
+            Me.columnNAW_ZOEKCODE.MaxLength = 10
+            Me.columnNAW_TAALCODE.MaxLength = 3
+            Me.columnNAW_WEBSITE.MaxLength = 250
             Me.columnRELATIE_Id.AutoIncrement = true
             Me.columnRELATIE_Id.AllowDBNull = false
             Me.columnRELATIE_Id.Unique = true

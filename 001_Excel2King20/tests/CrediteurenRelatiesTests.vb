@@ -117,6 +117,17 @@ Public Class CrediteurenRelatiesTests
         Assert.Equal("12.5", adressen(1).Elements("ADR_VRIJERUBRIEKEN").Single().Element("ADR_VRIJERUBRIEK").Element("ADR_VRIJERUBRIEK_WAARDE").Value)
     End Sub
 
+    <Fact>
+    Public Sub Lange_zoekcode_van_een_relatie_wordt_op_10_tekens_afgekapt()
+        Dim scherm = Begin("NAWRelaties", {"Nr", "Zoek"}, {5, "GEMEENTEZWOLLE"})
+        Koppel(scherm, "REL_NAW_NUMMER", "Nr")
+        Koppel(scherm, "REL_NAW_ZOEKCODE", "Zoek")
+
+        Dim relatie = ExporteerRelaties(scherm, "1").Root.Element("RELATIES").Element("RELATIE")
+
+        Assert.Equal("GEMEENTEZW", relatie.Element("NAW_ZOEKCODE").Value)
+    End Sub
+
     Private Shared Function ExporteerRelaties(scherm As MainForm, nummer As String) As XDocument
         Using BeantwoordVensters(Sub(f)
                                      CType(f, UserQuestion).Answer.Text = nummer
