@@ -9,6 +9,7 @@
 '''                            tabel zonder filter delen de overige kolommen, op volgorde
 '''    "Tab="                  geen velden, alleen de speciale controls van dat tabblad
 '''    "sleutelwoord>Tab"      een soort extra tabblad: kopie van Tab, Name = sleutelwoord &amp; n
+'''    "+sleutelwoord>Tab"     idem, zonder menu-item: wordt steeds direct na de soort ervoor toegevoegd
 ''' 2. speciale controls: een veld in MainForm.Designer.vb en een Case in PlaatsSpecialeControls.
 ''' 3. het veld dsKING_... en een Case in NieuweDataset; 4. een Case in MatchVelden.
 ''' </summary>
@@ -97,7 +98,7 @@ Public Class MainForm
         {"Orders", {"ORD_Orderkop1=ORDERKOP", "ORD_Orderkop2=ORDERKOP", "ORD_Orderkop3=ORDERKOP", "ORD_KopVrijeRubrieken=", "ORD_Ordercolli=ORDERCOLLO",
             "ORD_Verzendadres=ORK_VERZENDADRES/ORK_VERZ_", "ORD_Eindbestemmingadres=ORK_EINDBESTEMMINGADRES/ORK_EIN_", "ORD_Orderregels=ORDERREGEL",
             "ORD_Orderregels2=ORDERREGEL", "ORD_Orderregeldetails=ORDERREGELDETAIL", "order_vrijerubriekenextra>ORD_KopVrijeRubrieken",
-            "order_ordercolliextra>ORD_Ordercolli", "order_orderregelsextra>ORD_Orderregels", "order_orderregels2extra>ORD_Orderregels2",
+            "order_ordercolliextra>ORD_Ordercolli", "order_orderregelsextra>ORD_Orderregels", "+order_orderregels2extra>ORD_Orderregels2",
             "order_orderregeldetailsextra>ORD_Orderregeldetails"}},
         {"Partijen", {"PAR_Artikel=ARTIKEL/PARTIJ_", "PAR_Partij=PARTIJ", "PAR_Factuurtekst=PARTIJ_FACTUURTEKST", "par_partijextra>PAR_Partij", "par_factuurtekstextra>PAR_Factuurtekst"}},
         {"Prijsafspraken", {"PRIJS_Afspraken=PRIJSAFSPRAAK"}},
@@ -111,6 +112,8 @@ Public Class MainForm
 
     ' sleutelwoord van een extra tabblad -> Name van het tabblad dat het herhaalt
     Private ReadOnly extraSoorten As New Dictionary(Of String, String)
+    ' sleutelwoord -> sleutelwoord van de soort die er steeds direct na wordt toegevoegd ("+" in tabDefinities)
+    Private ReadOnly volgers As New Dictionary(Of String, String)
     Private excelBestand As String
 
     Public Sub New()
@@ -209,14 +212,15 @@ Public Class MainForm
         Dim ds As DataSet = NieuweDataset(bestandstype)
         comboboxTabControl.TabPages.Clear()
         extraSoorten.Clear()
+        volgers.Clear()
         mnuExtraTab.DropDownItems.Clear()
 
         Dim tabs As New List(Of String())   ' {naam, tabel, prefix, filter}
         For Each definitie As String In tabDefinities(bestandstype)
             If definitie.Contains(">") Then
-                Dim delen = definitie.Split(">"c)
+                Dim delen = definitie.TrimStart("+"c).Split(">"c)
                 extraSoorten(delen(0)) = delen(1)
-                mnuExtraTab.DropDownItems.Add(delen(1)).Tag = delen(0)
+                If definitie.StartsWith("+") Then volgers(CStr(mnuExtraTab.DropDownItems(mnuExtraTab.DropDownItems.Count - 1).Tag)) = delen(0) Else mnuExtraTab.DropDownItems.Add(delen(1)).Tag = delen(0)
             Else
                 Dim naam = definitie.Split("="c)(0), rest = definitie.Split("="c)(1)
                 Dim filter = If(rest.Contains(":"), rest.Split(":"c)(1), "")
@@ -265,7 +269,7 @@ Public Class MainForm
 
     ''' <summary>
     ''' Voegt een kopie toe van het tabblad dat het sleutelwoord herhaalt: Name = sleutelwoord &amp; n, elke
-    ''' control gekloond met Name = oorspronkelijke Name &amp; n.
+    ''' control gekloond met Name = oorspronkelijke Name &amp; n. Heeft de soort een volger, dan komt die er direct na.
     ''' </summary>
     Public Function VoegExtraTabToe(ByVal sleutelwoord As String) As TabPage
         Dim basis As TabPage = comboboxTabControl.TabPages(extraSoorten(sleutelwoord))
@@ -282,6 +286,7 @@ Public Class MainForm
             If TypeOf kopie Is LabelDropDown.LabelDropDown Then KoppelKolommen(CType(kopie, LabelDropDown.LabelDropDown))
         Next
         comboboxTabControl.TabPages.Add(tab)
+        If volgers.ContainsKey(sleutelwoord) Then VoegExtraTabToe(volgers(sleutelwoord))
         Return tab
     End Function
 
@@ -513,7 +518,8 @@ Public Class MainForm
         cmbBestandstype.SelectedItem = configuratie.BESTANDSTYPE
         For Each tabs In configuratie.GetTABSRows()
             For Each extraTab In tabs.GetTABRows()
-                VoegExtraTabToe(extraSoorten.Keys.First(Function(k) extraTab.TABNAAM.StartsWith(k)))
+                Dim soort = extraSoorten.Keys.First(Function(k) extraTab.TABNAAM.StartsWith(k))
+                If Not volgers.ContainsValue(soort) Then VoegExtraTabToe(soort)   ' een volger komt met zijn soort mee
             Next
         Next
         Dim gelukt As Boolean = True

@@ -93,9 +93,8 @@ Public Class OrdersVerzendTests
         Dim scherm = Begin("Orders", {"Ordernr", "Art", "Art2", "Art3"}, {1001, "A1", "A2", Nothing}, {1002, "B1", Nothing, "B3"})
         Koppel(scherm, "ORK_ORDERNUMMER", "Ordernr")
         Koppel(scherm, "ORR_ARTIKELNUMMER", "Art")
-        For Each soort In {"order_orderregelsextra", "order_orderregels2extra", "order_orderregelsextra", "order_orderregels2extra"}
-            scherm.VoegExtraTabToe(soort)
-        Next
+        scherm.VoegExtraTabToe("order_orderregelsextra")
+        scherm.VoegExtraTabToe("order_orderregelsextra")
         Koppel(scherm, "ORR_ARTIKELNUMMER1", "Art2")
         Koppel(scherm, "ORR_ARTIKELNUMMER2", "Art3")
 
@@ -103,6 +102,23 @@ Public Class OrdersVerzendTests
 
         Assert.Equal({"A1", "A2"}, Regels(orders(0)))
         Assert.Equal({"B1", "B3"}, Regels(orders(1)))
+    End Sub
+
+    <Fact>
+    Public Sub Orders_extra_regelpaar_heeft_een_menu_item_en_komt_na_opslaan_en_laden_eenmaal_terug()
+        Dim scherm = Begin("Orders", {"Ordernr", "Art2"}, {1001, "A2"})
+        scherm.SaveConfigLocation = NieuweMap().TrimEnd(IO.Path.DirectorySeparatorChar)
+        Assert.DoesNotContain("ORD_Orderregels2", scherm.mnuExtraTab.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text))
+        Koppel(scherm, "ORK_ORDERNUMMER", "Ordernr")
+        scherm.VoegExtraTabToe("order_orderregelsextra")
+        Koppel(scherm, "ORR_ARTIKELNUMMER1", "Art2")
+        scherm.SaveConfig("Regels")
+
+        Assert.True(scherm.LoadConfig(0))
+
+        Dim extra = scherm.comboboxTabControl.TabPages.Cast(Of TabPage).Select(Function(t) t.Name).Where(Function(n) n.Contains("extra"))
+        Assert.Equal({"order_orderregelsextra1", "order_orderregels2extra1"}, extra)
+        Assert.Equal({"A2"}, Regels(Orders(ExporteerXml(scherm))(0)))
     End Sub
 
     <Fact>
