@@ -222,7 +222,8 @@ Public Class KingProjectMutaties
             drprojectmutatieseriennr.PROJECTMUTATIEREGEL_Id = drprojectmutatieregel.PROJECTMUTATIEREGEL_Id
             MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMERS.AddPMR_SERIENUMMERSRow(drprojectmutatieseriennr)
             bIsEmptyMutatieextaBool = False
-            bprojectmutatieserieIsEmpty = False ' the header is added now, so the check below must not add it a second time
+            ' The header is added now, so the check below must not add it a second time.
+            bprojectmutatieserieIsEmpty = False
           End If
 
 

@@ -216,11 +216,17 @@ Public Class MainForm
         mnuExtraTab.DropDownItems.Clear()
 
         Dim tabs As New List(Of String())   ' {naam, tabel, prefix, filter}
+        Dim vorigeSoort As String = ""
         For Each definitie As String In tabDefinities(bestandstype)
             If definitie.Contains(">") Then
                 Dim delen = definitie.TrimStart("+"c).Split(">"c)
                 extraSoorten(delen(0)) = delen(1)
-                If definitie.StartsWith("+") Then volgers(CStr(mnuExtraTab.DropDownItems(mnuExtraTab.DropDownItems.Count - 1).Tag)) = delen(0) Else mnuExtraTab.DropDownItems.Add(delen(1)).Tag = delen(0)
+                If definitie.StartsWith("+") Then
+                    volgers(vorigeSoort) = delen(0)
+                Else
+                    mnuExtraTab.DropDownItems.Add(delen(1)).Tag = delen(0)
+                End If
+                vorigeSoort = delen(0)
             Else
                 Dim naam = definitie.Split("="c)(0), rest = definitie.Split("="c)(1)
                 Dim filter = If(rest.Contains(":"), rest.Split(":"c)(1), "")
