@@ -734,8 +734,9 @@ Public Class KingArtikelen
                     artikelTaalOmschrijvingItem.ART_TAALOMSCHRIJVINGEN_Id = artikelTaalomschrijvingenItem.ART_TAALOMSCHRIJVINGEN_Id
                     Try
                         For Each tabcontrol As Control In MainForm.comboboxTabControl.TabPages(extratab.Name).Controls
-                            ' Any exception raised while handling this control is swallowed by the
-                            ' catch below, so the control is skipped and the scan continues with
+                            ' Any exception raised while handling this control is reported by the
+                            ' catch below; unless the user stops the import, the control is skipped
+                            ' and the scan continues with
                             ' the next one. This covers a control whose stripped name is not a
                             ' column, and a FormatException from cleanUpData, which therefore
                             ' never reaches the outer FormatException handler. A tab named exactly
@@ -765,6 +766,9 @@ Public Class KingArtikelen
                                     End With
                                 End If
                             Catch ex As Exception
+                                If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, tabcontrol.Name) = False Then
+                                    Exit Sub
+                                End If
                             End Try
                         Next
                     Catch ex As InvalidCastException
@@ -798,7 +802,7 @@ Public Class KingArtikelen
                     artikelEanCodeItem.ART_EANCODES_Id = artikelEanCodesItem.ART_EANCODES_Id
                     Try
                         For Each tabcontrol As Control In MainForm.comboboxTabControl.TabPages(extratab.Name).Controls
-                            ' Same rule as the language-description extra tab: an exception on one
+                            ' Unlike the language-description extra tab, an exception on one
                             ' control is swallowed and that control is skipped. A tab named
                             ' exactly "art_eanextra" has an empty suffix, which String.Replace
                             ' rejects, so none of its controls are applied.
