@@ -127,8 +127,8 @@ Public Class KingBesteladviezen
                     Try
                         For Each ctrl As Control In MainForm.comboboxTabControl.TabPages(tab.Name).Controls
                             ' Any other exception for a single control is caught below and
-                            ' ignored, so that field is skipped and the rest of the tab is still
-                            ' read.
+                            ' reported, so that field is skipped and the rest of the tab is still
+                            ' read unless the import is stopped.
                             Try
                                 If ctrl.GetType Is GetType(LabelDropDown.LabelDropDown) Then
 
@@ -156,6 +156,9 @@ Public Class KingBesteladviezen
                                     End If
                                 End If
                             Catch ex As Exception
+                                If MainForm.displayDutcherror(counter, ex.Message.ToString, ctrl.Name) = False Then
+                                    Exit Sub
+                                End If
                             End Try
                         Next
                     Catch excepion As InvalidCastException
@@ -166,10 +169,10 @@ Public Class KingBesteladviezen
                         End If
                     End Try
 
-                    ' If the main line tab gave no values but an extra tab did, the REGELS
-                    ' container is added here instead. Setting empty2 to False stops later extra
-                    ' tabs from adding it a second time.
-                    If empty2 = True And empty3 = False Then
+                    ' If a header was added and the main line tab gave no values but an extra tab
+                    ' did, the REGELS container is added here instead. Setting empty2 to False
+                    ' stops later extra tabs from adding it a second time.
+                    If empty = False And empty2 = True And empty3 = False Then
                         methodenBESTELADVIESREGELSRow.BESTELADVIESREGELS_Id = methodenBESTELADVIESREGELSRow.BESTELADVIESREGELS_Id
                         MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGELS.AddBESTELADVIESREGELSRow(methodenBESTELADVIESREGELSRow)
                         empty2 = False
