@@ -974,7 +974,7 @@ Public Class KingCrediteuren
                         End If
                     End Try
                     'insert row if data is available
-                    If isADR_VRIJERUBRIEKEmpty = True And iscustomnaw_emty = False Then
+                    If isADR_VRIJERUBRIEKEmpty = True And iscustomnaw_emty = False And isNAW_VERZENDADRESEmpty = False Then
                         newADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = newNAW_VERZENDADRES.NAW_VERZENDADRES_Id
                         MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(newADR_VRIJERUBRIEKEN)
                         isADR_VRIJERUBRIEKEmpty = False
@@ -1061,7 +1061,7 @@ Public Class KingCrediteuren
                         End If
                     End Try
                     'insert row if data is available
-                    If isCP_RECORDVREmpty = True And iscustomnaw_emty = False Then
+                    If isCP_RECORDVREmpty = True And iscustomnaw_emty = False And isCpEmpty = False Then
                         newCP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(newCP_VRIJERUBRIEKEN)
                         isCP_RECORDVREmpty = False
@@ -1182,7 +1182,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isCP_FUNCTIEEmpty = True And iscustomnaw_cpf_emty = False Then
+                    If isCP_FUNCTIEEmpty = True And iscustomnaw_cpf_emty = False And isCpEmpty = False Then
                         newCP_FUNCTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(newCP_FUNCTIES)
                         isCP_FUNCTIEEmpty = False
@@ -1234,7 +1234,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isCP_RECORDEmpty = True And iscustomnaw_cpf_emty = False Then
+                    If isCP_RECORDEmpty = True And iscustomnaw_cpf_emty = False And isCpEmpty = False Then
                         newCP_SELECTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(newCP_SELECTIES)
                         isCP_RECORDEmpty = False
