@@ -116,9 +116,10 @@ Public Class KingJournaal
                 If lastId <> -1 Then
                     ' Links to the last JOURNAALPOSTEN row in the table. That is jprw if it was
                     ' just added; otherwise the entry joins the container of an earlier sheet row.
-                    ' With an empty table the Id copied above is kept, pointing at a row that was
-                    ' never added.
+                    ' With an empty table jprw is added as the first container.
                     jrrw.JOURNAALPOSTEN_Id = MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.Rows(lastId)("JOURNAALPOSTEN_Id")
+                Else
+                    addJournaalpostenRow(jprw, brw)
                 End If
                 MainForm.dsKING_JOURNAAL.JOURNAALPOST.AddJOURNAALPOSTRow(jrrw)
             End If
@@ -257,9 +258,9 @@ Public Class KingJournaal
                         End If
                     End Try
                     'Check of de Extra Data probleemloos kan toegevoegd worden dan Voeg nu pas de extra rijen toe.
-                    If OKjprw = True And njpError = False Then
-                        jprw.BOEKINGSGANG_Id = brw.BOEKINGSGANG_Id
-                        MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.AddJOURNAALPOSTENRow(jprw)
+                    ' As on the Journaalpost tab, a row without Boekingsgang data joins the last container.
+                    If OKjprw = True And njpError = False And (OKbrw = False Or MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.Rows.Count = 0) Then
+                        addJournaalpostenRow(jprw, brw)
                         OKjprw = False
                     End If
                     If njpError = False Then
@@ -324,8 +325,13 @@ Public Class KingJournaal
                         If lastId <> -1 Then
                             jrrrw.JOURNAALREGELS_Id = MainForm.dsKING_JOURNAAL.JOURNAALREGELS.Rows(lastId)("JOURNAALREGELS_Id")
                         Else
-                            ' With no JOURNAALREGELS rows at all, the line gets Id 0.
-                            jrrrw.JOURNAALREGELS_Id = 0
+                            ' With no JOURNAALREGELS rows at all, a container is opened under the last entry.
+                            Dim lastJpId As Integer = MainForm.dsKING_JOURNAAL.JOURNAALPOST.Rows.Count - 1
+                            If lastJpId <> -1 Then
+                                jrlrw.JOURNAALPOST_Id = MainForm.dsKING_JOURNAAL.JOURNAALPOST.Rows(lastJpId)("JOURNAALPOST_Id")
+                            End If
+                            MainForm.dsKING_JOURNAAL.JOURNAALREGELS.AddJOURNAALREGELSRow(jrlrw)
+                            jrrrw.JOURNAALREGELS_Id = jrlrw.JOURNAALREGELS_Id
                         End If
                         MainForm.dsKING_JOURNAAL.JOURNAALREGEL.AddJOURNAALREGELRow(jrrrw)
                         ' Allows one extra sub-account for this line.
@@ -389,6 +395,23 @@ Public Class KingJournaal
             rowindex += 1
         Next
 
+    End Sub
+
+    Private Shared Sub addJournaalpostenRow(ByVal jprw As KING_JOURNAAL.JOURNAALPOSTENRow, ByVal brw As KING_JOURNAAL.BOEKINGSGANGRow)
+        ' Links the container to brw when brw is in its table, otherwise to the last
+        ' BOEKINGSGANG row, adding brw when that table is still empty.
+        If brw.RowState = DataRowState.Detached Then
+            Dim lastId As Integer = MainForm.dsKING_JOURNAAL.BOEKINGSGANG.Rows.Count - 1
+            If lastId <> -1 Then
+                jprw.BOEKINGSGANG_Id = MainForm.dsKING_JOURNAAL.BOEKINGSGANG.Rows(lastId)("BOEKINGSGANG_Id")
+            Else
+                MainForm.dsKING_JOURNAAL.BOEKINGSGANG.AddBOEKINGSGANGRow(brw)
+                jprw.BOEKINGSGANG_Id = brw.BOEKINGSGANG_Id
+            End If
+        Else
+            jprw.BOEKINGSGANG_Id = brw.BOEKINGSGANG_Id
+        End If
+        MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.AddJOURNAALPOSTENRow(jprw)
     End Sub
 
 
