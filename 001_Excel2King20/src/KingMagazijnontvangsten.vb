@@ -214,7 +214,8 @@ Public Class KingMagazijnontvangsten
 
                     Try
                         For Each control As Windows.Forms.Control In My.Forms.MainForm.comboboxTabControl.TabPages(tabpage.Name).Controls
-                            ' Any error not caught inside this block skips only this control.
+                            ' Any error not caught inside this block is reported and, unless the
+                            ' user stops the import, skips only this control.
                             Try
                                 If control.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                                     Dim Label As LabelDropDown.LabelDropDown = control
@@ -242,6 +243,9 @@ Public Class KingMagazijnontvangsten
                                     End If
                                 End If
                             Catch ex As Exception
+                                If Not MainForm.displayDutcherror(i, ex.Message.ToString) Then
+                                    Exit Sub
+                                End If
                             End Try
                         Next
                     Catch ex As InvalidCastException
@@ -251,9 +255,10 @@ Public Class KingMagazijnontvangsten
                         End If
                     End Try
 
-                    ' If the row's main line was empty, the first filled extra line adds the line
-                    ' container. Clearing the flag means later tabs reuse that container.
-                    If regelallfieldsempty And Not regelExtraEmptyfields Then
+                    ' If the row added a receipt and its main line was empty, the first filled extra
+                    ' line adds the line container. Clearing the flag means later tabs reuse that
+                    ' container.
+                    If Not allfieldsempty And regelallfieldsempty And Not regelExtraEmptyfields Then
                         magazijnontvangstregelsRow.MAGAZIJNONTVANGST_Id = magazijnontvangstRow.MAGAZIJNONTVANGST_Id
                         MainForm.dsKING_MAGAZIJNONTVANGSTEN.MAGAZIJNONTVANGSTREGELS.AddMAGAZIJNONTVANGSTREGELSRow(magazijnontvangstregelsRow)
                         regelallfieldsempty = False
@@ -314,6 +319,9 @@ Public Class KingMagazijnontvangsten
                                     End If
                                 End If
                             Catch ex As Exception
+                                If Not MainForm.displayDutcherror(i, ex.Message.ToString) Then
+                                    Exit Sub
+                                End If
                             End Try
                         Next
                     Catch ex As InvalidCastException
@@ -324,8 +332,8 @@ Public Class KingMagazijnontvangsten
                     End Try
 
                     ' The same rule as for extra lines applies: the first filled extra tab of a
-                    ' row without line data adds the line container.
-                    If regelallfieldsempty And Not regelDetailXtraisEmpty Then
+                    ' row with a receipt but without line data adds the line container.
+                    If Not allfieldsempty And regelallfieldsempty And Not regelDetailXtraisEmpty Then
                         magazijnontvangstregelsRow.MAGAZIJNONTVANGST_Id = magazijnontvangstRow.MAGAZIJNONTVANGST_Id
                         MainForm.dsKING_MAGAZIJNONTVANGSTEN.MAGAZIJNONTVANGSTREGELS.AddMAGAZIJNONTVANGSTREGELSRow(magazijnontvangstregelsRow)
                         regelallfieldsempty = False
