@@ -120,6 +120,10 @@ Public Class KingOpenstaandePosBonnen
                                     If Not MainForm.displayDutcherror(excelRowCounter, ex.Message.ToString()) Then
                                         Exit Sub
                                     End If
+                                Catch ex As FormatException
+                                    If Not MainForm.displayDutcherror(excelRowCounter, ex.Message.ToString()) Then
+                                        Exit Sub
+                                    End If
                                 End Try
                             End If
                         End If
@@ -198,6 +202,9 @@ Public Class KingOpenstaandePosBonnen
 
                                 End If
                             Catch ex As Exception
+                                If Not MainForm.displayDutcherror(excelRowCounter, ex.Message.ToString()) Then
+                                    Exit Sub
+                                End If
                             End Try
                         Next
 
@@ -208,10 +215,10 @@ Public Class KingOpenstaandePosBonnen
                         End If
                     End Try
 
-                    ' When the main line tab filled nothing but an extra tab did, the POSREGELS
-                    ' row is added here. Setting addNewRegel to False stops later extra tabs from
-                    ' adding it a second time.
-                    If addNewRegel And addnewextraregel = False Then
+                    ' When this row started a receipt and the main line tab filled nothing but an
+                    ' extra tab did, the POSREGELS row is added here. Setting addNewRegel to False
+                    ' stops later extra tabs from adding it a second time.
+                    If Not (addedRow) And addNewRegel And addnewextraregel = False Then
                         bonRegelsRow.POSREGELS_Id = bonRegelsRow.POSREGELS_Id
                         MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGELS.AddPOSREGELSRow(bonRegelsRow)
                         addNewRegel = False
