@@ -124,8 +124,8 @@ Public Class KingStaffeltabellen
 
                     Try
                         For Each Control1 As Control In MainForm.comboboxTabControl.TabPages.Item(TabPage.Name).Controls
-                            ' Any other error on one control is swallowed here, so that column
-                            ' stays unset and the next control is tried.
+                            ' Any other error on one control is reported here; that column
+                            ' stays unset and the next control is tried unless the import stops.
                             Try
                                 If Control1.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                                     Dim LabelDropDown1 As LabelDropDown.LabelDropDown = CType(Control1, LabelDropDown.LabelDropDown)
@@ -153,7 +153,9 @@ Public Class KingStaffeltabellen
 
                                 End If
                             Catch ex As Exception
-
+                                If MainForm.displayDutcherror(COUNT, ex.Message.ToString, Control1.Name) = False Then
+                                    Exit Sub
+                                End If
                             End Try
                         Next
 
@@ -168,9 +170,10 @@ Public Class KingStaffeltabellen
                     End Try
 
 
-                    ' When the rule tab gave nothing, the rule set is added here so the extra rule
-                    ' row still has a parent; clearing tekst1 keeps later extra tabs from adding it again.
-                    If tekst1 = True And tekst2 = False Then
+                    ' When this row added a table but the rule tab gave nothing, the rule set is added
+                    ' here so the extra rule row still has a parent; clearing tekst1 keeps later extra
+                    ' tabs from adding it again. Without a table the rule goes to the last rule set.
+                    If tekst = False And tekst1 = True And tekst2 = False Then
                         newSTAFFELTABELREGELSRow.STAFFELTABEL_Id = newSTAFFELTABELRow.STAFFELTABEL_Id
 
                         MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGELS.AddSTAFFELTABELREGELSRow(newSTAFFELTABELREGELSRow)
