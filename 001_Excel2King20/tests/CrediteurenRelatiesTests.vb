@@ -117,6 +117,35 @@ Public Class CrediteurenRelatiesTests
         Assert.Equal("12.5", adressen(1).Elements("ADR_VRIJERUBRIEKEN").Single().Element("ADR_VRIJERUBRIEK").Element("ADR_VRIJERUBRIEK_WAARDE").Value)
     End Sub
 
+    ' A row without creditor, address or contact person continues the previous creditor: a value on an
+    ' extra address free-field tab or an extra function tab joins the previous address or contact person,
+    ' as on the fixed tabs, instead of a container under an address or person that was never added.
+    <Fact>
+    Public Sub Regel_zonder_crediteur_hangt_extra_vrije_rubrieken_functie_selectie_en_bank_onder_de_vorige()
+        Dim scherm = Begin("NAWCrediteuren", {"Nr", "AdrNr", "CpNr", "Vr", "Fn", "CpVr", "Sel", "Iban"}, {1, 1, 1, "a", 10, "c", "S1", "NL01"}, {Nothing, Nothing, Nothing, "b", 20, "d", "S2", "NL02"})
+        Koppel(scherm, "CRED_NAW_NUMMER", "Nr")
+        Koppel(scherm, "BEST_ADR_NUMMER", "AdrNr")
+        Koppel(scherm, "CP_NUMMER", "CpNr")
+        scherm.VoegExtraTabToe("naw_verzvrextra")
+        Koppel(scherm, "ADR_VRIJERUBRIEK1", "Vr")
+        scherm.VoegExtraTabToe("naw_cpfunctieextra")
+        Koppel(scherm, "CP_FUNCTIENUMMER1", "Fn")
+        scherm.VoegExtraTabToe("naw_cpvrextra")
+        Koppel(scherm, "CP_VRIJERUBRIEK1", "CpVr")
+        scherm.VoegExtraTabToe("naw_cpselectieextra")
+        Koppel(scherm, "CP_SELECTIECODE1", "Sel")
+        scherm.VoegExtraTabToe("naw_bankextra")
+        Koppel(scherm, "BANK_REKENINGNUMMER1", "Iban")
+
+        Dim crediteur = ExporteerXml(scherm).Descendants("CREDITEUR").Single()
+
+        Assert.Equal({"a", "b"}, crediteur.Descendants("ADR_VRIJERUBRIEKEN").Single().Descendants("ADR_VRIJERUBRIEK_WAARDE").Select(Function(w) w.Value))
+        Assert.Equal({"10", "20"}, crediteur.Descendants("CP_FUNCTIES").Single().Descendants("CP_FUNCTIENUMMER").Select(Function(f) f.Value))
+        Assert.Equal({"c", "d"}, crediteur.Descendants("CP_VRIJERUBRIEKEN").Single().Descendants("CP_VRIJERUBRIEK_WAARDE").Select(Function(w) w.Value))
+        Assert.Equal({"S1", "S2"}, crediteur.Descendants("CP_SELECTIES").Single().Descendants("CP_SELECTIECODE").Select(Function(c) c.Value))
+        Assert.Equal({"NL01", "NL02"}, crediteur.Descendants("NAW_BANKREKENINGEN").Single().Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
+    End Sub
+
     <Fact>
     Public Sub Geen_datum_in_de_vrije_rubriek_DATUM_geeft_de_foutmelding_en_Ja_gaat_door()
         Dim scherm = Begin("NAWRelaties", {"Nr", "NAW_VRIJERUBRIEK_Datum"}, {5, "morgen"}, {6, "2024-03-04"})
