@@ -177,4 +177,26 @@ Public Class LeveringOntvangstTests
         Assert.Equal({"XS2"}, regels(3).Descendants("MORD_SERIENUMMER").Select(Function(e) e.Value))
     End Sub
 
+    ''' <summary>
+    ''' Een rij zonder kop met alleen een extra regel of alleen een extra specificatie hoort, zoals bij de
+    ''' gewone regel, bij de vorige ontvangst: er komt geen regelgroep voor een ontvangst die niet bestaat.
+    ''' </summary>
+    <Fact>
+    Public Sub Magazijnontvangsten_rij_zonder_kop_met_alleen_extra_tabbladen_hoort_bij_de_vorige_ontvangst()
+        Dim scherm = Begin("Magazijnontvangsten", {"Magazijn", "ExtraArtikel", "ExtraSerie"},
+                           {1, "X1", "XS1"}, {Nothing, "X2", Nothing}, {Nothing, Nothing, "XS3"})
+        scherm.VoegExtraTabToe("mgz_ontvangstregelextra")
+        scherm.VoegExtraTabToe("mgz_ontvangstspecificatieregelextra")
+        Koppel(scherm, "MOK_MAGAZIJNCODE", "Magazijn")
+        Koppel(scherm, "MOR_ARTIKELNUMMER1", "ExtraArtikel")
+        Koppel(scherm, "MORD_SERIENUMMER1", "ExtraSerie")
+
+        Dim ontvangst = ExporteerXml(scherm).Root.Element("MAGAZIJNONTVANGSTEN").Elements("MAGAZIJNONTVANGST").Single()
+
+        Dim regels = ontvangst.Element("MAGAZIJNONTVANGSTREGELS").Elements("MAGAZIJNONTVANGSTREGEL").ToList()
+        Assert.Equal({"X1", "X2"}, Waarden(regels, "MOR_ARTIKELNUMMER"))
+        Assert.Equal({"XS1"}, regels(0).Descendants("MORD_SERIENUMMER").Select(Function(e) e.Value))
+        Assert.Equal({"XS3"}, regels(1).Descendants("MORD_SERIENUMMER").Select(Function(e) e.Value))
+    End Sub
+
 End Class
