@@ -152,4 +152,23 @@ Public Class TarievenJournaalTests
         Assert.Equal({"K"}, Waarden(posten(1), "JOURNAALREGELS/JOURNAALREGEL/HULPREKENING", "HULP_SOORT"))
     End Sub
 
+
+    ' Vóór de reparatie brak de export af (ForeignKeyConstraint): een post zonder boekingsgang, een extra regel zonder
+    ' regelcontainer en een extra post zonder boekingsgang verwezen naar een container die nooit was toegevoegd.
+    <Fact>
+    Public Sub Journaal_post_en_extra_regel_zonder_container_krijgen_er_een_en_een_extra_post_komt_onder_de_vorige()
+        Dim scherm = Begin("Journaalposten", {"BG", "Dagboek", "Dagboek2", "Rek", "Zijde", "Bedrag", "Val"},
+                           {Nothing, "MEM", Nothing, "1600", "C", 10, "EUR"},
+                           {Nothing, Nothing, "MEM2", Nothing, Nothing, Nothing, Nothing})
+        For Each sleutel In {"journaal_postextra", "journaal_regelextra"}
+            scherm.VoegExtraTabToe(sleutel)
+        Next
+        KoppelAlle(scherm, "BG_OMSCHRIJVING", "BG", "JP_DAGBOEKCODE", "Dagboek", "JP_DAGBOEKCODE1", "Dagboek2",
+                   "JR_REKENINGNUMMER1", "Rek", "JR_BOEKZIJDE1", "Zijde", "JR_VALUTABEDRAG1", "Bedrag", "JR_VALUTACODE1", "Val")
+
+        Dim posten = ExporteerXml(scherm).Descendants("JOURNAALPOSTEN").Single().Elements("JOURNAALPOST").ToList()
+
+        Assert.Equal({"MEM", "MEM2"}, posten.Select(Function(p) CStr(p.Element("JP_DAGBOEKCODE"))))
+        Assert.Equal({"1600"}, Waarden(posten(0), "JOURNAALREGELS/JOURNAALREGEL", "JR_REKENINGNUMMER"))
+    End Sub
 End Class
