@@ -936,10 +936,11 @@ Public Class KingDebiteuren
 
                     ' When the base free-field tab had no data, the container is added here
                     ' instead. DDVrijerubriekFound is then cleared, so a second extra tab in the
-                    ' same spreadsheet row reuses it rather than adding another. Unlike the base
-                    ' section, this does not require debtor data.
+                    ' same spreadsheet row reuses it rather than adding another. As in the base
+                    ' section, it needs debtor data in this row; without it the free field joins
+                    ' the last container.
                     If DD_NEW_vrFound = False Then
-                        If DDVrijerubriekFound = True Then
+                        If DDVrijerubriekFound = True And DDFound = False Then
                             NAW_VRIJERUBRIEKEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(NAW_VRIJERUBRIEKEN)
                             DDVrijerubriekFound = False
@@ -1014,7 +1015,7 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_cpVrFound = False Then
-                        If DDContactpersoonvrijerubriekFound = True Then
+                        If DDContactpersoonvrijerubriekFound = True And DDcontactpersoonFound = False Then
                             CP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(CP_VRIJERUBRIEKEN)
                             DDContactpersoonvrijerubriekFound = False
@@ -1088,8 +1089,8 @@ Public Class KingDebiteuren
 
                     If DD_NEW_cpFound = False Then
                         ' When the base contact tab had no data, the container is added here
-                        ' without checking debtor data, and only once per spreadsheet row.
-                        If DDcontactpersoonFound = True Then
+                        ' once per spreadsheet row, if the row has debtor data.
+                        If DDcontactpersoonFound = True And DDFound = False Then
                             NAW_CONTACTPERSONEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(NAW_CONTACTPERSONEN)
                             DDcontactpersoonFound = False
@@ -1139,7 +1140,7 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_cpFunctieFo = False Then
-                        If DDcontactpersoonfunctiesFound = True Then
+                        If DDcontactpersoonfunctiesFound = True And DDcontactpersoonFound = False Then
                             CP_FUNCTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(CP_FUNCTIES)
                             DDcontactpersoonfunctiesFound = False
@@ -1197,7 +1198,7 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_cpSelectieFo = False Then
-                        If DDContactpersoonselectieFound = True Then
+                        If DDContactpersoonselectieFound = True And DDcontactpersoonFound = False Then
                             CP_SELECTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(CP_SELECTIES)
                             DDContactpersoonselectieFound = False
@@ -1255,8 +1256,8 @@ Public Class KingDebiteuren
 
                     If DD_NEW_verzendadresFound = False Then
                         ' The container is added here once per spreadsheet row when the base
-                        ' address tab had none.
-                        If DDverzendadressenFound = True Then
+                        ' address tab had none and the row has debtor data.
+                        If DDverzendadressenFound = True And DDFound = False Then
                             NAW_VERZENDADRESSEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(NAW_VERZENDADRESSEN)
                             DDverzendadressenFound = False
@@ -1305,9 +1306,10 @@ Public Class KingDebiteuren
 
                     If DD_NEW_incassomachtigingFound = False Then
                         ' When the base mandate tab had no data, the container is added here once
-                        ' per spreadsheet row. It hangs off the last bank account added; the row of
-                        ' an empty extra bank tab was never added, so the earlier link stays.
-                        If DDIncassomachtigingenFound = True Then
+                        ' per spreadsheet row, if this row added a bank account. It hangs off the
+                        ' last bank account added; the row of an empty extra bank tab was never
+                        ' added, so the earlier link stays.
+                        If DDIncassomachtigingenFound = True And (DDBankrekeningFound = False Or dsKING_Bankrekening.RowState <> DataRowState.Detached) Then
                             If dsKING_Bankrekening.RowState <> DataRowState.Detached Then BANK_INCASSOMACHTIGINGEN.NAW_BANKREKENING_Id = dsKING_Bankrekening.NAW_BANKREKENING_Id
                             MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGINGEN.AddBANK_INCASSOMACHTIGINGENRow(BANK_INCASSOMACHTIGINGEN)
                             DDIncassomachtigingenFound = False
@@ -1355,7 +1357,7 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_incassomachtiginggebruiktFo = False Then
-                        If DDMachtiginggebruiktFound = True Then
+                        If DDMachtiginggebruiktFound = True And DDIncassomachtigingenFound = False Then
                             INCASSOMACHTIGINGEN_GEBRUIKT.BANK_INCASSOMACHTIGING_Id = dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id
                             MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.AddINCASSOMACHTIGINGEN_GEBRUIKTRow(INCASSOMACHTIGINGEN_GEBRUIKT)
                             DDMachtiginggebruiktFound = False
@@ -1440,9 +1442,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_verzendadresvrijerubriekFound = False Then
-                        ' When the base free-field tab had no data, the container is added here,
-                        ' linked to the shipping address that the variable currently holds.
-                        If DDVerzendadresvrijerubriekFound = True Then
+                        ' When the base free-field tab had no data and this row added a shipping
+                        ' address, the container is added here, linked to the shipping address
+                        ' that the variable currently holds.
+                        If DDVerzendadresvrijerubriekFound = True And DDverzendadressenFound = False Then
                             ADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = dsKING_Verzendadressen.NAW_VERZENDADRES_Id
                             MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(ADR_VRIJERUBRIEKEN)
                             DDVerzendadresvrijerubriekFound = False
@@ -1503,9 +1506,9 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_selectieFound = False Then
-                        ' The container is added once per spreadsheet row without reading the
-                        ' delete marker, which only the base section looks at.
-                        If ddSelectieFound = True Then
+                        ' The container is added once per spreadsheet row with debtor data,
+                        ' without reading the delete marker, which only the base section looks at.
+                        If ddSelectieFound = True And DDFound = False Then
                             NAW_SELECTIES.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_SELECTIES.AddNAW_SELECTIESRow(NAW_SELECTIES)
                             ddSelectieFound = False
@@ -1552,8 +1555,8 @@ Public Class KingDebiteuren
 
                     If DD_NEW_bankFound = False Then
                         ' The container is added here once per spreadsheet row when the base bank
-                        ' tab had none.
-                        If DDBankrekeningFound = True Then
+                        ' tab had none and the row has debtor data.
+                        If DDBankrekeningFound = True And DDFound = False Then
                             NAW_BANKREKENINGEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(NAW_BANKREKENINGEN)
                             DDBankrekeningFound = False
@@ -1599,8 +1602,8 @@ Public Class KingDebiteuren
 
                     If DD_NEW_documentinstellingFound = False Then
                         ' The container is added once per spreadsheet row when the base document
-                        ' tab had none.
-                        If DDDocumentinstellingFound = True Then
+                        ' tab had none and the row has debtor data.
+                        If DDDocumentinstellingFound = True And DDFound = False Then
                             NAW_DOCUMENTEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(NAW_DOCUMENTEN)
                             DDDocumentinstellingFound = False
@@ -1647,7 +1650,7 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_documentregelsFo = False Then
-                        If DDDocumentregelsFound = True Then
+                        If DDDocumentregelsFound = True And DDDocumentinstellingFound = False Then
                             DOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = dsKING_Documentinstelling.NAW_DOCUMENT_INSTELLING_Id
                             MainForm.dsKING_DEBITEUREN.DOC_REGELS.AddDOC_REGELSRow(DOC_REGELS)
                             DDDocumentregelsFound = False
@@ -1702,9 +1705,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_NAWwebwinkelFound = False Then
-                        ' When the base webshop tab had no data, the container is added here and
-                        ' the delete marker is read the same way, with only "1" counting.
-                        If DDNAWWebwinkelFound = True Then
+                        ' When the base webshop tab had no data and the row has debtor data, the
+                        ' container is added here and the delete marker is read the same way, with
+                        ' only "1" counting.
+                        If DDNAWWebwinkelFound = True And DDFound = False Then
                             NAW_WEBWINKELS.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             If MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected <> "" Then
                                 If rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected) IsNot DBNull.Value And rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected).ToString <> "" Then
