@@ -917,9 +917,9 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container is added here only when the main free-field tab found nothing on
-                    ' this line, and it does not depend on relation data. Clearing the flag makes
-                    ' later extra tabs reuse this container.
-                    If emptyNaw_vrijerubrieksRecord And Not foundExtra Then
+                    ' this line and, as on the main tab, the line has relation data. Clearing the
+                    ' flag makes later extra tabs reuse this container.
+                    If emptyNaw_vrijerubrieksRecord And Not foundExtra And Not emptyRelatieRecord Then
                         naw_vrijerubrieken.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(naw_vrijerubrieken)
                         emptyNaw_vrijerubrieksRecord = False
@@ -1013,8 +1013,8 @@ Public Class KingRelaties
                     End Try
                     ' When no container came from an extra address, and the main address
                     ' free-field tab found nothing, a container is added for the current address
-                    ' row.
-                    If emptyVerzendadresvrijerubriekRecord And Not foundExtra Then
+                    ' row if this line added an address.
+                    If emptyVerzendadresvrijerubriekRecord And Not foundExtra And Not emptyVerzendadresRecord Then
                         adr_rubrieken.NAW_VERZENDADRES_Id = verzadres.NAW_VERZENDADRES_Id
                         MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(adr_rubrieken)
                         emptyVerzendadresvrijerubriekRecord = False
@@ -1105,10 +1105,10 @@ Public Class KingRelaties
                     Catch ex2 As FormatException
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
-                    ' A container for the current contact is added when the main contact
-                    ' free-field tab found nothing and no earlier extra tab on this line added
-                    ' one.
-                    If emptyCPVrijerubriekRecord And Not foundExtra Then
+                    ' A container for the current contact is added when this line added a
+                    ' contact, the main contact free-field tab found nothing and no earlier extra
+                    ' tab on this line added one.
+                    If emptyCPVrijerubriekRecord And Not foundExtra And Not emptyContactPersoonRecord Then
                         cp_vr_rubrieken.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(cp_vr_rubrieken)
                         emptyCPVrijerubriekRecord = False
@@ -1167,8 +1167,8 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A contacts container is added here only when the main contact tab found
-                    ' nothing. Unlike the main tab, this does not depend on relation data.
-                    If emptyContactPersoonRecord And Not foundExtra Then '07042016
+                    ' nothing. As on the main tab, this needs relation data on this line.
+                    If emptyContactPersoonRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
                         contactpersonen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(contactpersonen)
                         emptyContactPersoonRecord = False
@@ -1229,9 +1229,10 @@ Public Class KingRelaties
                     Catch ex2 As FormatException
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
-                    ' A container for the current contact is added only when the main functions
-                    ' tab found nothing on this line and no container was added above.
-                    If emptyCPFunctieRecord And Not foundExtra Then '07042016
+                    ' A container for the current contact is added only when this line added a
+                    ' contact, the main functions tab found nothing on this line and no container
+                    ' was added above.
+                    If emptyCPFunctieRecord And Not foundExtra And Not emptyContactPersoonRecord Then '07042016
                         cpFuncties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_FUNCTIES.AddCP_FUNCTIESRow(cpFuncties)
                         emptyCPFunctieRecord = False
@@ -1285,9 +1286,10 @@ Public Class KingRelaties
                     Catch ex2 As FormatException
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
-                    ' A container for the current contact is added only when the main
-                    ' selection-code tab found nothing on this line and none was added above.
-                    If emptyCPSelectieRecord And Not foundExtra Then '07042016
+                    ' A container for the current contact is added only when this line added a
+                    ' contact, the main selection-code tab found nothing on this line and none was
+                    ' added above.
+                    If emptyCPSelectieRecord And Not foundExtra And Not emptyContactPersoonRecord Then '07042016
                         cpSelecties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_SELECTIES.AddCP_SELECTIESRow(cpSelecties)
                         emptyCPSelectieRecord = False
@@ -1334,9 +1336,9 @@ Public Class KingRelaties
                     Catch ex2 As FormatException
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
-                    ' A container is added only when the main shipping-address tab found nothing,
-                    ' and it does not depend on relation data here.
-                    If emptyVerzendadresRecord And Not foundExtra Then '07042016
+                    ' A container is added only when the main shipping-address tab found nothing
+                    ' and, as on the main tab, the line has relation data.
+                    If emptyVerzendadresRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
                         verzadressen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(verzadressen)
                         emptyVerzendadresRecord = False
@@ -1384,8 +1386,8 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container is added only when the main selection-code tab found nothing on
-                    ' this line.
-                    If emptySelectieRecord And Not foundExtra Then '07042016
+                    ' this line and the line has relation data.
+                    If emptySelectieRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
                         naw_selecties.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_SELECTIES.AddNAW_SELECTIESRow(naw_selecties)
                         emptySelectieRecord = False
@@ -1428,9 +1430,9 @@ Public Class KingRelaties
                     Catch ex2 As FormatException
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
-                    ' A container is added only when the main bank tab found nothing on this line;
-                    ' it does not depend on relation data here.
-                    If emptyNaw_bankrekeningRecord And Not foundExtra Then '07042016
+                    ' A container is added only when the main bank tab found nothing on this line
+                    ' and, as on the main tab, the line has relation data.
+                    If emptyNaw_bankrekeningRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
                         naw_bankrekeningen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(naw_bankrekeningen)
                         emptyNaw_bankrekeningRecord = False
@@ -1475,8 +1477,8 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container is added only when the main document-setting tab found nothing
-                    ' on this line.
-                    If emptyDocumentinstellingRecord And Not foundExtra Then '07042016
+                    ' on this line and the line has relation data.
+                    If emptyDocumentinstellingRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
                         naw_documenten.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(naw_documenten)
                         emptyDocumentinstellingRecord = False
@@ -1531,9 +1533,10 @@ Public Class KingRelaties
                     Catch ex2 As FormatException
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
-                    ' A container linked to the current setting is added only when the main
-                    ' document-lines tab found nothing on this line and none was added above.
-                    If emptydocRegelRecord And Not foundExtra Then '07042016
+                    ' A container linked to the current setting is added only when this line
+                    ' added a setting, the main document-lines tab found nothing on this line and
+                    ' none was added above.
+                    If emptydocRegelRecord And Not foundExtra And Not emptyDocumentinstellingRecord Then '07042016
                         doc_regels.NAW_DOCUMENT_INSTELLING_Id = naw_doc_inst.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dsKING_RELATIES.DOC_REGELS.AddDOC_REGELSRow(doc_regels)
                         emptydocRegelRecord = False
