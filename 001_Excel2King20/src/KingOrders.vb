@@ -548,9 +548,9 @@ Public Class KingOrders
                         End If
                     End Try
                     ' Adds the wrapper only if neither the main page nor an earlier extra page did
-                    ' so for this row, then clears the flag so later extra pages share it. Unlike
-                    ' the main page, this does not depend on orderkopEmpty.
-                    If OrderkopVrijeRubriekenEmpty = True And AllOrderkopVrijeRubriekenEmpty = False Then
+                    ' so for this row, then clears the flag so later extra pages share it. As on
+                    ' the main page, this needs kop fields in this row (orderkopEmpty).
+                    If OrderkopVrijeRubriekenEmpty = True And AllOrderkopVrijeRubriekenEmpty = False And orderkopEmpty = False Then
                         orderkopvrijerubrieken.ORDERKOP_Id = orderkop.ORDERKOP_Id
                         MainForm.dsKING_ORDERS.ORK_VRIJERUBRIEKEN.AddORK_VRIJERUBRIEKENRow(orderkopvrijerubrieken)
                         OrderkopVrijeRubriekenEmpty = False
@@ -617,8 +617,8 @@ Public Class KingOrders
                     End Try
 
                     ' Same wrapper rule as the free-field pages: ORDERCOLLI is added once per
-                    ' spreadsheet row, without checking orderkopEmpty.
-                    If OrderkopCollosEmpty = True And AllOrderkopCollosEmpty = False Then
+                    ' spreadsheet row with kop fields.
+                    If OrderkopCollosEmpty = True And AllOrderkopCollosEmpty = False And orderkopEmpty = False Then
 
                         collis.ORDER_Id = order.ORDER_Id
                         MainForm.dsKING_ORDERS.ORDERCOLLI.AddORDERCOLLIRow(collis)
@@ -705,9 +705,9 @@ Public Class KingOrders
                             Exit Sub
                         End If
                     End Try
-                    ' ORDERREGELS is added once per spreadsheet row by whichever page maps line
-                    ' data first, without checking orderkopEmpty.
-                    If orderregelsEmpty = True And AllOrderregelsEmpty = False Then
+                    ' ORDERREGELS is added once per spreadsheet row with kop fields, by whichever
+                    ' page maps line data first.
+                    If orderregelsEmpty = True And AllOrderregelsEmpty = False And orderkopEmpty = False Then
                         orderregels.ORDER_Id = order.ORDER_Id
                         MainForm.dsKING_ORDERS.ORDERREGELS.AddORDERREGELSRow(orderregels)
                         orderregelsEmpty = False
