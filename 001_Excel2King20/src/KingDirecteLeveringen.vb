@@ -233,9 +233,10 @@ Public Class KingDirecteLeveringen
                         If MainForm.displayDutcherror(intlijn, ex.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    ' If the main lines tab had no data, the first extra line with data adds the
-                    ' group. Clearing regelsLeeg stops later pages from adding it again.
-                    If regelsLeeg And Not blnRegelLeeg Then
+                    ' If the row has a head and the main lines tab had no data, the first extra
+                    ' line with data adds the group. Clearing regelsLeeg stops later pages from
+                    ' adding it again.
+                    If Not kopLeeg And regelsLeeg And Not blnRegelLeeg Then
                         _drgDirecteLeveringRegels.DIRECTELEVERING_Id = _drgDirecteLevering.DIRECTELEVERING_Id
                         MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.AddDIRECTELEVERINGREGELSRow(_drgDirecteLeveringRegels)
                         regelsLeeg = False
@@ -299,7 +300,7 @@ Public Class KingDirecteLeveringen
                         If MainForm.displayDutcherror(intlijn, ex.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If regelsLeeg And Not blnRegelLeeg Then
+                    If Not kopLeeg And regelsLeeg And Not blnRegelLeeg Then
                         _drgDirecteLeveringRegels.DIRECTELEVERING_Id = _drgDirecteLevering.DIRECTELEVERING_Id
                         MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.AddDIRECTELEVERINGREGELSRow(_drgDirecteLeveringRegels)
                         regelsLeeg = False
