@@ -291,9 +291,10 @@ Public Class KingVerzendgegevens
                         End If
                     End Try
 
-                    ' When the main collo tab had no data, the first extra collo creates the colli
-                    ' itself. Clearing the flag keeps this to once per Excel row.
-                    If OrdercolliTabAanwezig = True And OrdercolloRecordEmpty = False Then
+                    ' When the main collo tab had no data and this row added an order, the first
+                    ' extra collo creates the colli itself. Clearing the flag keeps this to once
+                    ' per Excel row.
+                    If OrdercolliTabAanwezig = True And OrdercolloRecordEmpty = False And OrderTabAanwezig = False Then
                         verzendOrdercolliOrderColliRij.ORDER_Id = verzendOrderOrderInfoRij.ORDER_Id
                         MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.AddORDERCOLLIRow(verzendOrdercolliOrderColliRij)
                         OrdercolliTabAanwezig = False
