@@ -308,9 +308,8 @@ Public Class KingTarieven
 
 
                     ' If the main language tab had no data, the first extra tab with data adds the
-                    ' parent group. This check uses EmptyTaal only, not whether the tariff row was
-                    ' added.
-                    If EmptyTaal And Not EmptyTaalExtra Then
+                    ' parent group, when the tariff row was added (as on the main tab).
+                    If Not EmptyRow And EmptyTaal And Not EmptyTaalExtra Then
                         ' Link ID tussen tabel King_tarieven en kingtarievenomschrijving
                         newTAR_TAALOMSCHRIJVINGEN.TARIEF_Id = newTARIEF.TARIEF_Id
                         MainForm.dsKING_TARIEVEN.TAR_TAALOMSCHRIJVINGEN.AddTAR_TAALOMSCHRIJVINGENRow(newTAR_TAALOMSCHRIJVINGEN)
@@ -362,9 +361,9 @@ Public Class KingTarieven
                     End Try
 
                     ' If the main webshop tab had no data, the first extra webshop tab with data
-                    ' adds the parent and applies the deletion flag. It also checks only
-                    ' EmptyWebwinkel, not EmptyRow.
-                    If EmptyWebwinkel And Not EmptyWebwinkelExtra Then
+                    ' adds the parent and applies the deletion flag, when the tariff row was added
+                    ' (as on the main tab).
+                    If Not EmptyRow And EmptyWebwinkel And Not EmptyWebwinkelExtra Then
                         ' Link ID tussen tabel King_tarieven en King_tarieven_webwinkel
                         newTAR_WEBWINKELS.TARIEF_Id = newTARIEF.TARIEF_Id
                         If MainForm.VERWIJDERTARWEBWINKEL.ComboSelected <> "" Then
