@@ -201,9 +201,9 @@ Public Class KingPartijen
                         End If
                     End Try
 
-                    ' If the main lot page filled nothing, the first filled extra lot adds the
-                    ' PARTIJEN container itself.
-                    If writeRowPartij = True And writeRowPAR = False Then
+                    ' If the row has an article and the main lot page filled nothing, the first
+                    ' filled extra lot adds the PARTIJEN container itself.
+                    If writeRow = False And writeRowPartij = True And writeRowPAR = False Then
                         fvartrow3.ARTIKEL_Id = fvartrow2.ARTIKEL_Id
                         MainForm.dsKING_PARTIJEN.PARTIJEN.AddPARTIJENRow(fvartrow3)
                         writeRowPartij = False
@@ -266,7 +266,7 @@ Public Class KingPartijen
                         End If
                     End Try
 
-                    If writeRowFactuurtekst = True And writefactuurtekst = False Then
+                    If writeRowPartij = False And writeRowFactuurtekst = True And writefactuurtekst = False Then
                         fvartrow5.PARTIJ_FACTUURTEKSTEN_Id = fvartrow5.PARTIJ_FACTUURTEKSTEN_Id
                         MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.AddPARTIJ_FACTUURTEKSTENRow(fvartrow5)
                         writeRowFactuurtekst = False
