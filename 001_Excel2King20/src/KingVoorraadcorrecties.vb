@@ -246,7 +246,7 @@ Public Class KingVoorraadcorrecties
                     End Try
 
                     ' Even checken als de kopPartRow niet helemaal leeg is , dan moet de regelPartRows ook worden toegevoegd
-                    If _tabRegelError And Not _tabExtraRegelError Then
+                    If Not _tabError And _tabRegelError And Not _tabExtraRegelError Then
                         VOORRAADCORRECTIE_REGELSrow.VOORRAADCORRECTIE_Id = VOORRAADCORRECTIErow.VOORRAADCORRECTIE_Id
                         MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_REGELS.AddVOORRAADCORRECTIE_REGELSRow(VOORRAADCORRECTIE_REGELSrow)
                         _tabRegelError = False
@@ -328,7 +328,7 @@ Public Class KingVoorraadcorrecties
                     End Try
 
                     ' Even checken als de regelPartRow niet helemaal leeg is , dan moet de serieRows ook worden toegevoegd
-                    If _tabSerieError And Not _tabSernumExtraError Then
+                    If Not _tabRegelError And _tabSerieError And Not _tabSernumExtraError Then
                         VOORRAADCORRECTIESERIENUMMERSrow.VOORRAADCORRECTIEREGEL_Id = VOORRAADCORRECTIEREGELrow.VOORRAADCORRECTIEREGEL_Id
                         MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMERS.AddVOORRAADCORRECTIESERIENUMMERSRow(VOORRAADCORRECTIESERIENUMMERSrow)
                         ' Clearing _tabSerieError stops later extra serial tabs in this Excel row
