@@ -197,8 +197,8 @@ Public Class KingProjectMutaties
           End Try
 
           ' When the main mutation tab was empty for this row, the extra line still needs a regels
-          ' row to hang under.
-          If bprojectmutatieIsEmpty And isEmptyMutatieextaBool = False Then
+          ' row to hang under, added only on the row that added the PROJECTMUTATIE (the first).
+          If bprojectmutatieIsEmpty And isEmptyMutatieextaBool = False And drprojectmutatie.RowState <> DataRowState.Detached Then
             drprojectmutatieregels.PROJECTMUTATIE_Id = drprojectmutatie.PROJECTMUTATIE_Id
             MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.AddPROJECTMUTATIEREGELSRow(drprojectmutatieregels)
             bprojectmutatieIsEmpty = False
