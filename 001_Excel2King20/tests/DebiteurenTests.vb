@@ -177,4 +177,24 @@ Public Class DebiteurenTests
         End Using
     End Sub
 
+    ' Een rij zonder debiteur met alleen gegevens op extra tabbladen hoort bij de vorige debiteur: een
+    ' extra functie zonder contact op de rij komt bij de vorige functies, een extra contact bij de vorige contacten.
+    <Fact>
+    Public Sub Rij_zonder_debiteur_met_alleen_extra_tabbladen_hangt_onder_de_vorige_debiteur()
+        Dim scherm = Start({"Nummer", "Cp", "Functie", "Cp2", "Functie2"},
+                           {1, 11, 3, Nothing, Nothing}, {Nothing, Nothing, Nothing, Nothing, 4}, {Nothing, Nothing, Nothing, 12, Nothing})
+        Koppel(scherm, "DEB_NAW_NUMMER", "Nummer")
+        Koppel(scherm, "CP_NUMMER", "Cp")
+        Koppel(scherm, "CP_FUNCTIENUMMER", "Functie")
+        scherm.VoegExtraTabToe("naw_cpextra")
+        scherm.VoegExtraTabToe("naw_cpfunctieextra")
+        Koppel(scherm, "CP_NUMMER1", "Cp2")
+        Koppel(scherm, "CP_FUNCTIENUMMER1", "Functie2")
+
+        Dim contacten = Debiteuren(ExporteerXml(scherm)).Single().Element("NAW_CONTACTPERSONEN").Elements("NAW_CONTACTPERSOON").ToList()
+
+        Assert.Equal({"11", "12"}, contacten.Select(Function(c) c.Element("CP_NUMMER").Value))
+        Assert.Equal({"3", "4"}, contacten(0).Descendants("CP_FUNCTIENUMMER").Select(Function(f) f.Value))
+    End Sub
+
 End Class
