@@ -174,6 +174,26 @@ Public Class CrediteurenRelatiesTests
         Assert.Equal("GEMEENTEZW", relatie.Element("NAW_ZOEKCODE").Value)
     End Sub
 
+    ' Zo ook met alleen extra tabbladen: een extra functie zonder contact op de regel en een extra contact.
+    <Fact>
+    Public Sub Regel_zonder_relatie_met_alleen_extra_tabbladen_hangt_onder_de_vorige_relatie()
+        Dim scherm = Begin("NAWRelaties", {"Nr", "CpNr", "Functie", "CpNr2", "Functie2"},
+                           {5, 1, 3, Nothing, Nothing}, {Nothing, Nothing, Nothing, Nothing, 4}, {Nothing, Nothing, Nothing, 2, Nothing})
+        Koppel(scherm, "REL_NAW_NUMMER", "Nr")
+        Koppel(scherm, "CP_NUMMER", "CpNr")
+        Koppel(scherm, "CP_FUNCTIENUMMER", "Functie")
+        scherm.VoegExtraTabToe("naw_cpextra")
+        scherm.VoegExtraTabToe("naw_cpfunctieextra")
+        Koppel(scherm, "CP_NUMMER1", "CpNr2")
+        Koppel(scherm, "CP_FUNCTIENUMMER1", "Functie2")
+
+        Dim relatie = ExporteerRelaties(scherm, "1").Root.Element("RELATIES").Elements("RELATIE").Single()
+
+        Dim contacten = relatie.Element("NAW_CONTACTPERSONEN").Elements("NAW_CONTACTPERSOON").ToList()
+        Assert.Equal({"1", "2"}, contacten.Select(Function(c) c.Element("CP_NUMMER").Value))
+        Assert.Equal({"3", "4"}, contacten(0).Descendants("CP_FUNCTIENUMMER").Select(Function(f) f.Value))
+    End Sub
+
     Private Shared Function ExporteerRelaties(scherm As MainForm, nummer As String) As XDocument
         Using BeantwoordVensters(Sub(f)
                                      CType(f, UserQuestion).Answer.Text = nummer
