@@ -178,4 +178,33 @@ Public Class OrdersVerzendTests
         Assert.Equal({"3", "0.5"}, orders2.Select(Function(o) o.Element("ORDERCOLLI").Element("ORDERCOLLO").Element("COLLO_GEWICHT").Value))
     End Sub
 
+    ' Een rij zonder kop met alleen extra tabbladen vult de vorige order (en de vorige order van de pakbon) aan.
+    <Fact>
+    Public Sub Rij_zonder_kop_met_alleen_extra_tabbladen_vult_de_vorige_order_aan()
+        Dim scherm = Begin("Orders", {"Ordernr", "Artikel", "Colli", "Artikel2", "Colli2"}, {1001, "A1", 1, Nothing, Nothing}, {Nothing, Nothing, Nothing, "A2", 2})
+        Koppel(scherm, "ORK_ORDERNUMMER", "Ordernr")
+        Koppel(scherm, "ORR_ARTIKELNUMMER", "Artikel")
+        Koppel(scherm, "COLLO_AANTAL", "Colli")
+        scherm.VoegExtraTabToe("order_orderregelsextra")
+        scherm.VoegExtraTabToe("order_ordercolliextra")
+        Koppel(scherm, "ORR_ARTIKELNUMMER1", "Artikel2")
+        Koppel(scherm, "COLLO_AANTAL1", "Colli2")
+
+        Dim order = Orders(ExporteerXml(scherm)).Single()
+
+        Assert.Equal({"A1", "A2"}, Regels(order))
+        Assert.Equal({"1", "2"}, order.Element("ORDERCOLLI").Elements("ORDERCOLLO").Select(Function(c) c.Element("COLLO_AANTAL").Value))
+
+        Dim verzend = Begin("Verzendgegevens", {"Uitlev", "Ordernr", "Gewicht", "Gewicht2"}, {501, 1002, 3, Nothing}, {Nothing, Nothing, Nothing, 0.5})
+        Koppel(verzend, "UITLEVERNUMMER", "Uitlev")
+        Koppel(verzend, "ORDERNUMMER", "Ordernr")
+        Koppel(verzend, "COLLO_GEWICHT", "Gewicht")
+        verzend.VoegExtraTabToe("verz_ordercolloextra")
+        Koppel(verzend, "COLLO_GEWICHT1", "Gewicht2")
+
+        Dim colli = ExporteerXml(verzend).Root.Element("PAKBONNEN").Elements("PAKBON").Single().Descendants("ORDERCOLLI").Single()
+
+        Assert.Equal({"3", "0.5"}, colli.Elements("ORDERCOLLO").Select(Function(c) c.Element("COLLO_GEWICHT").Value))
+    End Sub
+
 End Class
