@@ -105,6 +105,26 @@ Public Class LeveringOntvangstTests
         Assert.Equal({"S1", "T1", "T2"}, leveringen(0).Descendants("DLRD_SERIENUMMER").Select(Function(e) e.Value))
     End Sub
 
+    ''' <summary>Een rij zonder kop met alleen een extra detail of een extra regel vult de vorige levering aan.</summary>
+    <Fact>
+    Public Sub DirecteLeveringen_rij_zonder_kop_met_alleen_extra_tabbladen_vult_de_vorige_levering_aan()
+        Dim scherm = Begin("DirecteLeveringen", {"Kop", "Artikel", "Serie", "Artikel2", "Serie2"},
+                           {"L1", "A1", "S1", Nothing, Nothing}, {Nothing, Nothing, Nothing, Nothing, "S2"}, {Nothing, Nothing, Nothing, "A2", Nothing})
+        Koppel(scherm, "DLK_OMSCHRIJVING", "Kop")
+        Koppel(scherm, "DLR_ARTIKELNUMMER", "Artikel")
+        Koppel(scherm, "DLRD_SERIENUMMER", "Serie")
+        scherm.VoegExtraTabToe("drl_leveringsregelextra")
+        scherm.VoegExtraTabToe("drl_leveringsregeldetailextra")
+        Koppel(scherm, "DLR_ARTIKELNUMMER1", "Artikel2")
+        Koppel(scherm, "DLRD_SERIENUMMER1", "Serie2")
+
+        Dim levering = ExporteerXml(scherm).Root.Element("DIRECTELEVERINGEN").Elements("DIRECTELEVERING").Single()
+
+        Dim regels = levering.Element("DIRECTELEVERINGREGELS").Elements("DIRECTELEVERINGREGEL").ToList()
+        Assert.Equal({"A1", "A2"}, Waarden(regels, "DLR_ARTIKELNUMMER"))
+        Assert.Equal({"S1", "S2"}, regels(0).Descendants("DLRD_SERIENUMMER").Select(Function(e) e.Value))
+    End Sub
+
     <Fact>
     Public Sub Magazijnontvangsten_export_nest_kop_regels_specificaties_en_extra_regel()
         Dim scherm = Begin("Magazijnontvangsten", {"Magazijn", "Omschrijving", "Artikel", "Aantal", "Serie", "Extra"},
