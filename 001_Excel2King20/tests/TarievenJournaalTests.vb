@@ -79,6 +79,21 @@ Public Class TarievenJournaalTests
         Assert.Equal({"WS1", "WS2"}, Waarden(tarief, "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
     End Sub
 
+    ' Een rij zonder tarief met alleen extra tabbladen vult het vorige tarief aan.
+    <Fact>
+    Public Sub Tarieven_rij_zonder_tarief_met_alleen_extra_tabbladen_vult_het_vorige_tarief_aan()
+        Dim scherm = Begin("Tarieven", {"Nr", "Prijs", "Taal", "Winkel", "Taal2", "Winkel2"}, {"T1", 1, "EN", "WS1", Nothing, Nothing}, {Nothing, Nothing, Nothing, Nothing, "DE", "WS2"})
+        scherm.VoegExtraTabToe("tarieventaalextra")
+        scherm.VoegExtraTabToe("tarievenwebwinkelextra")
+        KoppelAlle(scherm, "TAR_NUMMER", "Nr", "TAR_VERKOOPPRIJSINCLBTW", "Prijs", "TAR_TAALOMSCHRIJVING_TAAL", "Taal", "TAR_WEBWINKEL_WEBWINKEL", "Winkel",
+                   "TAR_TAALOMSCHRIJVING_TAAL1", "Taal2", "TAR_WEBWINKEL_WEBWINKEL1", "Winkel2")
+
+        Dim tarief = ExporteerXml(scherm).Descendants("TARIEF").Single()
+
+        Assert.Equal({"EN", "DE"}, Waarden(tarief, "TAR_TAALOMSCHRIJVINGEN/TAR_TAALOMSCHRIJVING", "TAR_TAALOMSCHRIJVING_TAAL"))
+        Assert.Equal({"WS1", "WS2"}, Waarden(tarief, "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
+    End Sub
+
     <Fact>
     Public Sub Regels_zonder_gevulde_kop_komen_onder_de_vorige_kop()
         Dim tarieven = Begin("Tarieven", {"Nr", "Prijs", "Taal", "Winkel"}, {"T1", 1, "EN", "WS1"}, {Nothing, Nothing, "DE", "WS2"})
