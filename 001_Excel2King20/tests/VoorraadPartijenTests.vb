@@ -133,4 +133,41 @@ Public Class VoorraadPartijenTests
         Assert.Equal({"T1"}, Waarden(partijen(1).Descendants("PARTIJ_FACTUURTEKST"), "PARTIJ_TEKST"))
     End Sub
 
+    ' Een rij zonder kop (of artikel) met alleen extra tabbladen vult de vorige aan: een extra serienummer
+    ' zonder regel op de rij komt bij de vorige regel, een extra regel onder de vorige kop; zo ook bij partijen.
+    <Fact>
+    Public Sub Rijen_met_alleen_extra_tabbladen_vullen_de_vorige_kop_aan()
+        Dim vrd = Begin("Voorraadcorrecties", {"Soort", "Artikel", "Aantal", "Serie", "Artikel2", "Aantal2", "Serie2"},
+                        {1, "A1", 1, "S1", Nothing, Nothing, Nothing}, {Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "S2"}, {Nothing, Nothing, Nothing, Nothing, "A2", 2, Nothing})
+        For Each veld In {"VCK_CORRECTIESOORT=Soort", "VCR_ARTIKEL=Artikel", "VCR_AANTAL=Aantal", "VCS_SERIENUMMER=Serie"}
+            Koppel(vrd, veld.Split("="c)(0), veld.Split("="c)(1))
+        Next
+        vrd.VoegExtraTabToe("vrdcorrectieregelextra")
+        vrd.VoegExtraTabToe("vrdserienummerextra")
+        For Each veld In {"VCR_ARTIKEL1=Artikel2", "VCR_AANTAL1=Aantal2", "VCS_SERIENUMMER1=Serie2"}
+            Koppel(vrd, veld.Split("="c)(0), veld.Split("="c)(1))
+        Next
+
+        Dim regels = ExporteerXml(vrd).Root.Descendants("VOORRAADCORRECTIE").Single().Descendants("VOORRAADCORRECTIEREGEL").ToList()
+
+        Assert.Equal({"A1", "A2"}, Waarden(regels, "VCR_ARTIKEL"))
+        Assert.Equal({"S1", "S2"}, Waarden(regels(0).Descendants("VOORRAADCORRECTIESERIENUMMER"), "VCS_SERIENUMMER"))
+
+        Dim par = Begin("Partijen", {"Artikel", "Partij", "Prijs", "Tekst", "Partij2", "Prijs2", "Tekst2"},
+                        {"ART1", "P1", 10, "T1", Nothing, Nothing, Nothing}, {Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "T2"}, {Nothing, Nothing, Nothing, Nothing, "P2", 11, Nothing})
+        For Each veld In {"PARTIJ_ART_NUMMER=Artikel", "PARTIJ_NUMMER=Partij", "PARTIJ_VERKOOPPRIJS_INCLBTW=Prijs", "PARTIJ_TEKST=Tekst"}
+            Koppel(par, veld.Split("="c)(0), veld.Split("="c)(1))
+        Next
+        par.VoegExtraTabToe("par_partijextra")
+        par.VoegExtraTabToe("par_factuurtekstextra")
+        For Each veld In {"PARTIJ_NUMMER1=Partij2", "PARTIJ_VERKOOPPRIJS_INCLBTW1=Prijs2", "PARTIJ_TEKST1=Tekst2"}
+            Koppel(par, veld.Split("="c)(0), veld.Split("="c)(1))
+        Next
+
+        Dim partijen = ExporteerXml(par).Root.Element("ARTIKELEN").Elements("ARTIKEL").Single().Element("PARTIJEN").Elements("PARTIJ").ToList()
+
+        Assert.Equal({"P1", "P2"}, Waarden(partijen, "PARTIJ_NUMMER"))
+        Assert.Equal({"T1", "T2"}, Waarden(partijen(0).Descendants("PARTIJ_FACTUURTEKST"), "PARTIJ_TEKST"))
+    End Sub
+
 End Class
