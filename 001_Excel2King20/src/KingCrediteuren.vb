@@ -897,7 +897,7 @@ Public Class KingCrediteuren
                         End If
                     End Try
                     'insert row if data is available
-                    If isNAW_RECORDVREmpty = True And iscustomnaw_emty = False Then
+                    If isNAW_RECORDVREmpty = True And iscustomnaw_emty = False And isCreditEmpty = False Then
                         newNAW_VRIJERUBRIEKEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(newNAW_VRIJERUBRIEKEN)
                         isNAW_RECORDVREmpty = False
@@ -1132,7 +1132,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isCpEmpty = True And iscustomnaw_empty = False Then
+                    If isCpEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
                         newNAW_CONTACTPERSONEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(newNAW_CONTACTPERSONEN)
                         isCpEmpty = False
@@ -1293,7 +1293,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_VERZENDADRESEmpty = True And iscustomnaw_cpf_emty = False Then
+                    If isNAW_VERZENDADRESEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
                         newNAW_VERZENDADRESSEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(newNAW_VERZENDADRESSEN)
                         isNAW_VERZENDADRESEmpty = False
@@ -1341,7 +1341,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_SELECTIEEmpty = True And iscustomnaw_cpf_emty = False Then
+                    If isNAW_SELECTIEEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
                         newNAW_SELECTIES.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_SELECTIES.AddNAW_SELECTIESRow(newNAW_SELECTIES)
                         isNAW_SELECTIEEmpty = False
@@ -1386,7 +1386,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_BANKREKENINGEmpty = True And iscustomnaw_cpf_emty = False Then
+                    If isNAW_BANKREKENINGEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
                         newNAW_BANKREKENINGEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(newNAW_BANKREKENINGEN)
                         isNAW_BANKREKENINGEmpty = False
@@ -1431,7 +1431,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_DOCUMENT_INSTELLINGEmpty = True And iscustomnaw_cpf_emty = False Then
+                    If isNAW_DOCUMENT_INSTELLINGEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
                         newNAW_DOCUMENTEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(newNAW_DOCUMENTEN)
                         isNAW_DOCUMENT_INSTELLINGEmpty = False
@@ -1476,7 +1476,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isDOC_REGELSEmpty = True And iscustomnaw_cpf_emty = False Then
+                    If isDOC_REGELSEmpty = True And iscustomnaw_cpf_emty = False And isNAW_DOCUMENT_INSTELLINGEmpty = False Then
                         newDOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = newNAW_DOCUMENT_INSTELLING.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dskING_CREDITEUREN.DOC_REGELS.AddDOC_REGELSRow(newDOC_REGELS)
                         isDOC_REGELSEmpty = False
@@ -1533,7 +1533,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isAFLEVERDAGENEmpty = True And iscustomnaw_cpf_emty = False Then
+                    If isAFLEVERDAGENEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
                         newNAW_AFLEVERDAGEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAGEN.AddNAW_AFLEVERDAGENRow(newNAW_AFLEVERDAGEN)
                         isAFLEVERDAGENEmpty = False
