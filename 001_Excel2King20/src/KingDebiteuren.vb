@@ -96,7 +96,7 @@ Public Class KingDebiteuren
             NAW_WEBWINKELS.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
             dsKING_NAWWebwinkel.NAW_WEBWINKELS_Id = NAW_WEBWINKELS.NAW_WEBWINKELS_Id
 
-            Dim DDFound As Boolean = True
+            Dim DDdebiteurLeeg As Boolean = True
             ' A For Each with a LabelDropDown loop variable casts every control on the tab. Any
             ' other control type placed here throws InvalidCastException outside the Try below.
             ' The later tabs loop over Control and test the type instead.
@@ -116,13 +116,11 @@ Public Class KingDebiteuren
                             ' the column's .NET type name such as "System.String", and its
                             ' MaxLength, which is -1 for columns without a length limit.
                             dsKING_Debiteur.Item(Replace(Debiteur.Name, "DEB_", "")) = MainForm.cleanUpData(rwExcel(Debiteur.ComboSelected), Replace(Debiteur.Name, "DEB_", ""), MainForm.dsKING_DEBITEUREN.DEBITEUR.Columns(Replace(Debiteur.Name, "DEB_", "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.DEBITEUR.Columns(Replace(Debiteur.Name, "DEB_", "")).MaxLength)
-                            ' DDFound starts True and drops to False once any field was written.
-                            ' False therefore means the debtor row has data, and the later
-                            ' sections test it that way.
-                            DDFound = False
+                            ' Any field written means the debtor row is no longer empty.
+                            DDdebiteurLeeg = False
                         Catch IEx As InvalidCastException
                             ' After this message the import goes on. The field stays unset and
-                            ' does not count toward DDFound.
+                            ' does not clear DDdebiteurLeeg.
                             MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                         Catch AEx As ArgumentException
                             ' displayDutcherror returning False ends the whole import. Rows
@@ -140,7 +138,7 @@ Public Class KingDebiteuren
                     If rwExcel(Debiteur.ComboSelected) IsNot DBNull.Value And rwExcel(Debiteur.ComboSelected).ToString <> "" Then
                         Try
                             dsKING_Debiteur.Item(Replace(Debiteur.Name, "DEB_", "")) = MainForm.cleanUpData(rwExcel(Debiteur.ComboSelected), Replace(Debiteur.Name, "DEB_", ""), MainForm.dsKING_DEBITEUREN.DEBITEUR.Columns(Replace(Debiteur.Name, "DEB_", "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.DEBITEUR.Columns(Replace(Debiteur.Name, "DEB_", "")).MaxLength)
-                            DDFound = False
+                            DDdebiteurLeeg = False
                         Catch IEx As InvalidCastException
                             MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                         Catch AEx As ArgumentException
@@ -151,11 +149,11 @@ Public Class KingDebiteuren
             Next
             ' A spreadsheet row whose mapped debtor cells are all empty adds no DEBITEUR row. The
             ' sections below still run for it, and some of them add rows on their own flag alone.
-            If DDFound = False Then
+            If DDdebiteurLeeg = False Then
                 MainForm.dsKING_DEBITEUREN.DEBITEUR.AddDEBITEURRow(dsKING_Debiteur)
             End If
 
-            Dim DDvestigingFound As Boolean = True
+            Dim DDvestigingLeeg As Boolean = True
             ' Controls named "VEST_" plus the NAW_VESTIGINGADRES column name. As with the debtor
             ' tabs, every control on this tab must be a LabelDropDown.
             For Each Vestigingsadres As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("NAW_Vestigingsadressen").Controls
@@ -163,7 +161,7 @@ Public Class KingDebiteuren
                     If rwExcel(Vestigingsadres.ComboSelected) IsNot DBNull.Value And rwExcel(Vestigingsadres.ComboSelected).ToString <> "" Then
                         Try
                             dsKING_Vestigingsadres.Item(Replace(Vestigingsadres.Name, "VEST_", "")) = MainForm.cleanUpData(rwExcel(Vestigingsadres.ComboSelected), Replace(Vestigingsadres.Name, "VEST_", ""), MainForm.dsKING_DEBITEUREN.NAW_VESTIGINGADRES.Columns(Replace(Vestigingsadres.Name, "VEST_", "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_VESTIGINGADRES.Columns(Replace(Vestigingsadres.Name, "VEST_", "")).MaxLength)
-                            DDvestigingFound = False
+                            DDvestigingLeeg = False
                         Catch IEx As InvalidCastException
                             MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                         Catch AEx As ArgumentException
@@ -172,13 +170,13 @@ Public Class KingDebiteuren
                     End If
                 End If
             Next
-            ' The branch address is added on its own flag without looking at DDFound. It keeps the
-            ' DEBITEUR_Id set at the top in either case.
-            If DDvestigingFound = False Then
+            ' The branch address is added on its own flag without looking at DDdebiteurLeeg. It
+            ' keeps the DEBITEUR_Id set at the top in either case.
+            If DDvestigingLeeg = False Then
                 MainForm.dsKING_DEBITEUREN.NAW_VESTIGINGADRES.AddNAW_VESTIGINGADRESRow(dsKING_Vestigingsadres)
             End If
 
-            Dim DDcorrespondentieFound As Boolean = True
+            Dim DDcorrespondentieLeeg As Boolean = True
             ' Controls named "CORR_" plus the NAW_CORRESPONDENTIEADRES column name. Every control
             ' on this tab must be a LabelDropDown.
             For Each Correspondentieadressen As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("NAW_Correspondentieadressen").Controls
@@ -186,7 +184,7 @@ Public Class KingDebiteuren
                     If rwExcel(Correspondentieadressen.ComboSelected) IsNot DBNull.Value And rwExcel(Correspondentieadressen.ComboSelected).ToString <> "" Then
                         Try
                             dsKING_Correspondentieadres.Item(Replace(Correspondentieadressen.Name, "CORR_", "")) = MainForm.cleanUpData(rwExcel(Correspondentieadressen.ComboSelected), Replace(Correspondentieadressen.Name, "CORR_", ""), MainForm.dsKING_DEBITEUREN.NAW_CORRESPONDENTIEADRES.Columns(Replace(Correspondentieadressen.Name, "CORR_", "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_CORRESPONDENTIEADRES.Columns(Replace(Correspondentieadressen.Name, "CORR_", "")).MaxLength)
-                            DDcorrespondentieFound = False
+                            DDcorrespondentieLeeg = False
                         Catch IEx As InvalidCastException
                             MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                         Catch AEx As ArgumentException
@@ -196,11 +194,11 @@ Public Class KingDebiteuren
                 End If
             Next
             ' Like the branch address, this is added on its own flag only.
-            If DDcorrespondentieFound = False Then
+            If DDcorrespondentieLeeg = False Then
                 MainForm.dsKING_DEBITEUREN.NAW_CORRESPONDENTIEADRES.AddNAW_CORRESPONDENTIEADRESRow(dsKING_Correspondentieadres)
             End If
 
-            Dim DDcontactpersoonFound As Boolean = True
+            Dim DDcontactpersoonLeeg As Boolean = True
             ' The outer Try can end the control loop early. An InvalidCastException escaping it is
             ' ignored, and a FormatException goes to displayDutcherror. In both cases the fields
             ' set so far are kept and the add steps below still run.
@@ -216,7 +214,7 @@ Public Class KingDebiteuren
                                     ' Here the control name is the NAW_CONTACTPERSOON column name
                                     ' itself, with no prefix to strip.
                                     dsKING_Contactpersoon.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSOON.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSOON.Columns(LabelDropDown.Name).MaxLength)
-                                    DDcontactpersoonFound = False
+                                    DDcontactpersoonLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -233,13 +231,13 @@ Public Class KingDebiteuren
 
             ' The NAW_CONTACTPERSONEN container is added only when the debtor and the contact both
             ' have data. This section adds at most one per spreadsheet row.
-            If DDFound = False And DDcontactpersoonFound = False Then
+            If DDdebiteurLeeg = False And DDcontactpersoonLeeg = False Then
                 NAW_CONTACTPERSONEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(NAW_CONTACTPERSONEN)
             End If
             ' The contact row is added whenever it has data, even if its container was not added
             ' above. Its link then comes from the lookup below.
-            If DDcontactpersoonFound = False Then
+            If DDcontactpersoonLeeg = False Then
                 ' Rows.Count - 1 is the index of the last container row, or -1 when the table is
                 ' empty. With three NAW_CONTACTPERSONEN rows it reads index 2. The contact is
                 ' attached to that last row. That is the container added just above when the
@@ -253,7 +251,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSOON.AddNAW_CONTACTPERSOONRow(dsKING_Contactpersoon)
             End If
 
-            Dim DDcontactpersoonfunctiesFound As Boolean = True
+            Dim DDcontactpersoonfunctiesLeeg As Boolean = True
             Try
                 For Each Contactpersoonfuncties As Control In MainForm.comboboxTabControl.TabPages("NAW_Contactpersoonfuncties").Controls
                     If Contactpersoonfuncties.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -262,7 +260,7 @@ Public Class KingDebiteuren
                             If rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_Contactpersoonfuncties.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.CP_FUNCTIE.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.CP_FUNCTIE.Columns(LabelDropDown.Name).MaxLength)
-                                    DDcontactpersoonfunctiesFound = False
+                                    DDcontactpersoonfunctiesLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -278,13 +276,13 @@ Public Class KingDebiteuren
             End Try
             ' The function container needs both a contact and a function with data in this
             ' spreadsheet row, and it is linked to that contact.
-            If DDcontactpersoonfunctiesFound = False And DDcontactpersoonFound = False Then
+            If DDcontactpersoonfunctiesLeeg = False And DDcontactpersoonLeeg = False Then
                 CP_FUNCTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                 MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(CP_FUNCTIES)
             End If
             ' Function items attach to the last CP_FUNCTIES row, following the same rule as the
             ' contact lookup above.
-            If DDcontactpersoonfunctiesFound = False Then
+            If DDcontactpersoonfunctiesLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Contactpersoonfuncties.CP_FUNCTIES_Id = MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.Rows(currentmaxId)("CP_FUNCTIES_Id")
@@ -292,7 +290,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.CP_FUNCTIE.AddCP_FUNCTIERow(dsKING_Contactpersoonfuncties)
             End If
 
-            Dim DDContactpersoonselectieFound As Boolean = True
+            Dim DDContactpersoonselectieLeeg As Boolean = True
             Try
                 For Each Contactpersoonselectiecodes As Control In MainForm.comboboxTabControl.TabPages("NAW_Contactpersoonselectiecodes").Controls
                     If Contactpersoonselectiecodes.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -305,7 +303,7 @@ Public Class KingDebiteuren
                                 rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value AndAlso rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_Contactpersoonselectiecodes.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.CP_SELECTIE.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.CP_SELECTIE.Columns(LabelDropDown.Name).MaxLength)
-                                    DDContactpersoonselectieFound = False
+                                    DDContactpersoonselectieLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -321,7 +319,7 @@ Public Class KingDebiteuren
             End Try
             ' The selection container needs contact data and selection data. The delete marker is
             ' looked at only in this branch, so a row without both ignores it.
-            If DDContactpersoonselectieFound = False AndAlso DDcontactpersoonFound = False Then
+            If DDContactpersoonselectieLeeg = False AndAlso DDcontactpersoonLeeg = False Then
                 CP_SELECTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                 If MainForm.VERWIJDERCPSELECTIECODE.ComboSelected <> "" Then
                     If rwExcel(MainForm.VERWIJDERCPSELECTIECODE.ComboSelected) IsNot DBNull.Value AndAlso rwExcel(MainForm.VERWIJDERCPSELECTIECODE.ComboSelected).ToString <> "" Then
@@ -342,7 +340,7 @@ Public Class KingDebiteuren
 
                 MainForm.dsKING_DEBITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(CP_SELECTIES)
             End If
-            If DDContactpersoonselectieFound = False Then
+            If DDContactpersoonselectieLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.CP_SELECTIES.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Contactpersoonselectiecodes.CP_SELECTIES_Id = MainForm.dsKING_DEBITEUREN.CP_SELECTIES.Rows(currentmaxId)("CP_SELECTIES_Id")
@@ -350,7 +348,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.CP_SELECTIE.AddCP_SELECTIERow(dsKING_Contactpersoonselectiecodes)
             End If
 
-            Dim DDContactpersoonvrijerubriekFound As Boolean = True
+            Dim DDContactpersoonvrijerubriekLeeg As Boolean = True
             Try
                 For Each Contactpersoonvrijerubrieken As Control In MainForm.comboboxTabControl.TabPages("NAW_Contactpersoonvrijerubrieken").Controls
                     If Contactpersoonvrijerubrieken.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -386,7 +384,7 @@ Public Class KingDebiteuren
                                     Else
                                         dsKING_Contactpersoonvrijerubriek.CP_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEK.Columns("CP_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEK.Columns("CP_VRIJERUBRIEK_WAARDE").MaxLength)
                                     End If
-                                    DDContactpersoonvrijerubriekFound = False
+                                    DDContactpersoonvrijerubriekLeeg = False
                                 Catch IEx As InvalidCastException
                                     If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                 End Try
@@ -400,11 +398,11 @@ Public Class KingDebiteuren
             End Try
             ' The container for contact free fields needs both contact data and free-field data in
             ' this spreadsheet row.
-            If DDContactpersoonvrijerubriekFound = False And DDcontactpersoonFound = False Then
+            If DDContactpersoonvrijerubriekLeeg = False And DDcontactpersoonLeeg = False Then
                 CP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                 MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(CP_VRIJERUBRIEKEN)
             End If
-            If DDContactpersoonvrijerubriekFound = False Then
+            If DDContactpersoonvrijerubriekLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Contactpersoonvrijerubriek.CP_VRIJERUBRIEKEN_Id = MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.Rows(currentmaxId)("CP_VRIJERUBRIEKEN_Id")
@@ -412,7 +410,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEK.AddCP_VRIJERUBRIEKRow(dsKING_Contactpersoonvrijerubriek)
             End If
 
-            Dim DDverzendadressenFound As Boolean = True
+            Dim DDverzendadressenLeeg As Boolean = True
             Try
                 For Each Verzendadressen As Control In MainForm.comboboxTabControl.TabPages("NAW_Verzendadressen").Controls
                     If Verzendadressen.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -423,7 +421,7 @@ Public Class KingDebiteuren
                                     ' The "VERZ_" prefix is stripped for the NAW_VERZENDADRES
                                     ' column. cleanUpData still receives the full control name.
                                     dsKING_Verzendadressen.Item(Replace(LabelDropDown.Name, "VERZ_", "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRES.Columns(Replace(LabelDropDown.Name, "VERZ_", "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRES.Columns(Replace(LabelDropDown.Name, "VERZ_", "")).MaxLength)
-                                    DDverzendadressenFound = False
+                                    DDverzendadressenLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -439,11 +437,11 @@ Public Class KingDebiteuren
             End Try
             ' The shipping-address container needs debtor data as well. The address itself is
             ' added below on its own flag.
-            If DDverzendadressenFound = False And DDFound = False Then
+            If DDverzendadressenLeeg = False And DDdebiteurLeeg = False Then
                 NAW_VERZENDADRESSEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(NAW_VERZENDADRESSEN)
             End If
-            If DDverzendadressenFound = False Then
+            If DDverzendadressenLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRESSEN.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Verzendadressen.NAW_VERZENDADRESSEN_Id = MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRESSEN.Rows(currentmaxId)("NAW_VERZENDADRESSEN_Id")
@@ -451,7 +449,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRES.AddNAW_VERZENDADRESRow(dsKING_Verzendadressen)
             End If
 
-            Dim DDVerzendadresvrijerubriekFound As Boolean = True
+            Dim DDVerzendadresvrijerubriekLeeg As Boolean = True
             Try
                 For Each Verzendadressenvrijerubrieken As Control In MainForm.comboboxTabControl.TabPages("NAW_Verzendadresvrijerubriek").Controls
                     If Verzendadressenvrijerubrieken.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -477,7 +475,7 @@ Public Class KingDebiteuren
                                     Else
                                         dsKING_Verzendadressenvrijerubriek.ADR_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)
                                     End If
-                                    DDVerzendadresvrijerubriekFound = False
+                                    DDVerzendadresvrijerubriekLeeg = False
                                 Catch IEx As InvalidCastException
                                     If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                 End Try
@@ -491,11 +489,11 @@ Public Class KingDebiteuren
             End Try
             ' This container belongs to the base shipping address and is added only when that
             ' address has data in this spreadsheet row.
-            If DDVerzendadresvrijerubriekFound = False And DDverzendadressenFound = False Then
+            If DDVerzendadresvrijerubriekLeeg = False And DDverzendadressenLeeg = False Then
                 ADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = dsKING_Verzendadressen.NAW_VERZENDADRES_Id
                 MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(ADR_VRIJERUBRIEKEN)
             End If
-            If DDVerzendadresvrijerubriekFound = False Then
+            If DDVerzendadresvrijerubriekLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Verzendadressenvrijerubriek.ADR_VRIJERUBRIEKEN_Id = MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.Rows(currentmaxId)("ADR_VRIJERUBRIEKEN_Id")
@@ -504,18 +502,18 @@ Public Class KingDebiteuren
             End If
 
             ' Controls here carry the NAW_SELECTIE column names without a prefix.
-            Dim ddSelectieFound As Boolean = True
+            Dim ddSelectieLeeg As Boolean = True
             Try
                 For Each Selectiecodes As Control In MainForm.comboboxTabControl.TabPages("NAW_Selectiecodes").Controls
                     If Selectiecodes.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                         Dim LabelDropDown As LabelDropDown.LabelDropDown = CType(Selectiecodes, LabelDropDown.LabelDropDown)
                         If LabelDropDown.ComboSelected <> "" Then
                             ' VERWIJDERSELECTIECODE is the delete marker for the NAW_SELECTIES
-                            ' container, not a selection field, so it never sets ddSelectieFound.
+                            ' container, not a selection field, so it never clears ddSelectieLeeg.
                             If LabelDropDown IsNot MainForm.VERWIJDERSELECTIECODE AndAlso rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value AndAlso rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_Selectiecodes.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_SELECTIE.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_SELECTIE.Columns(LabelDropDown.Name).MaxLength)
-                                    ddSelectieFound = False
+                                    ddSelectieLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -529,7 +527,7 @@ Public Class KingDebiteuren
             Catch LEx As FormatException
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
-            If ddSelectieFound = False And DDFound = False Then
+            If ddSelectieLeeg = False And DDdebiteurLeeg = False Then
                 NAW_SELECTIES.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 If MainForm.VERWIJDERSELECTIECODE.ComboSelected <> "" Then
                     If rwExcel(MainForm.VERWIJDERSELECTIECODE.ComboSelected) IsNot DBNull.Value AndAlso rwExcel(MainForm.VERWIJDERSELECTIECODE.ComboSelected).ToString <> "" Then
@@ -549,7 +547,7 @@ Public Class KingDebiteuren
 
                 MainForm.dsKING_DEBITEUREN.NAW_SELECTIES.AddNAW_SELECTIESRow(NAW_SELECTIES)
             End If
-            If ddSelectieFound = False Then
+            If ddSelectieLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_SELECTIES.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Selectiecodes.NAW_SELECTIES_Id = MainForm.dsKING_DEBITEUREN.NAW_SELECTIES.Rows(currentmaxId)("NAW_SELECTIES_Id")
@@ -557,7 +555,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.NAW_SELECTIE.AddNAW_SELECTIERow(dsKING_Selectiecodes)
             End If
 
-            Dim DDBankrekeningFound As Boolean = True
+            Dim DDBankrekeningLeeg As Boolean = True
             Try
                 For Each Bankrekening As Control In MainForm.comboboxTabControl.TabPages("NAW_Bankrekeningen").Controls
                     If Bankrekening.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -566,7 +564,7 @@ Public Class KingDebiteuren
                             If rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_Bankrekening.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_BANKREKENING.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_BANKREKENING.Columns(LabelDropDown.Name).MaxLength)
-                                    DDBankrekeningFound = False
+                                    DDBankrekeningLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -581,11 +579,11 @@ Public Class KingDebiteuren
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
             ' The bank-account container needs debtor data and bank data.
-            If DDBankrekeningFound = False And DDFound = False Then
+            If DDBankrekeningLeeg = False And DDdebiteurLeeg = False Then
                 NAW_BANKREKENINGEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(NAW_BANKREKENINGEN)
             End If
-            If DDBankrekeningFound = False Then
+            If DDBankrekeningLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_BANKREKENINGEN.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Bankrekening.NAW_BANKREKENINGEN_Id = MainForm.dsKING_DEBITEUREN.NAW_BANKREKENINGEN.Rows(currentmaxId)("NAW_BANKREKENINGEN_Id")
@@ -593,7 +591,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.NAW_BANKREKENING.AddNAW_BANKREKENINGRow(dsKING_Bankrekening)
             End If
 
-            Dim DDIncassomachtigingenFound As Boolean = True
+            Dim DDIncassomachtigingenLeeg As Boolean = True
             Try
                 For Each Incassomachtigingen As Control In MainForm.comboboxTabControl.TabPages("NAW_Incassomachtigingen").Controls
                     If Incassomachtigingen.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -602,7 +600,7 @@ Public Class KingDebiteuren
                             If rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_Incassomachtigingen.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGING.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGING.Columns(LabelDropDown.Name).MaxLength)
-                                    DDIncassomachtigingenFound = False
+                                    DDIncassomachtigingenLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -618,11 +616,11 @@ Public Class KingDebiteuren
             End Try
             ' The mandate container hangs off the base bank account and needs data on both tabs.
             ' Debtor data is not checked here.
-            If DDBankrekeningFound = False And DDIncassomachtigingenFound = False Then
+            If DDBankrekeningLeeg = False And DDIncassomachtigingenLeeg = False Then
                 BANK_INCASSOMACHTIGINGEN.NAW_BANKREKENING_Id = dsKING_Bankrekening.NAW_BANKREKENING_Id
                 MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGINGEN.AddBANK_INCASSOMACHTIGINGENRow(BANK_INCASSOMACHTIGINGEN)
             End If
-            If DDIncassomachtigingenFound = False Then
+            If DDIncassomachtigingenLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGINGEN.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGINGEN_Id = MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGINGEN.Rows(currentmaxId)("BANK_INCASSOMACHTIGINGEN_Id")
@@ -630,7 +628,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGING.AddBANK_INCASSOMACHTIGINGRow(dsKING_Incassomachtigingen)
             End If
 
-            Dim DDMachtiginggebruiktFound As Boolean = True
+            Dim DDMachtiginggebruiktLeeg As Boolean = True
             Try
                 For Each Machtiginggebruikt As Control In MainForm.comboboxTabControl.TabPages("NAW_Machtiginggebruikt").Controls
                     If Machtiginggebruikt.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -639,7 +637,7 @@ Public Class KingDebiteuren
                             If rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_Incassomachtiginggebruikt.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGING_GEBRUIKT.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGING_GEBRUIKT.Columns(LabelDropDown.Name).MaxLength)
-                                    DDMachtiginggebruiktFound = False
+                                    DDMachtiginggebruiktLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -654,11 +652,11 @@ Public Class KingDebiteuren
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
             ' The usage container hangs off the base mandate and needs data on both tabs.
-            If DDIncassomachtigingenFound = False And DDMachtiginggebruiktFound = False Then
+            If DDIncassomachtigingenLeeg = False And DDMachtiginggebruiktLeeg = False Then
                 INCASSOMACHTIGINGEN_GEBRUIKT.BANK_INCASSOMACHTIGING_Id = dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id
                 MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.AddINCASSOMACHTIGINGEN_GEBRUIKTRow(INCASSOMACHTIGINGEN_GEBRUIKT)
             End If
-            If DDMachtiginggebruiktFound = False Then
+            If DDMachtiginggebruiktLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Incassomachtiginggebruikt.INCASSOMACHTIGINGEN_GEBRUIKT_Id = MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.Rows(currentmaxId)("INCASSOMACHTIGINGEN_GEBRUIKT_Id")
@@ -666,7 +664,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGING_GEBRUIKT.AddINCASSOMACHTIGING_GEBRUIKTRow(dsKING_Incassomachtiginggebruikt)
             End If
 
-            Dim DDDocumentinstellingFound As Boolean = True
+            Dim DDDocumentinstellingLeeg As Boolean = True
             Try
                 For Each Documentinstellingen As Control In MainForm.comboboxTabControl.TabPages("NAW_Documentinstelling").Controls
                     If Documentinstellingen.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -675,7 +673,7 @@ Public Class KingDebiteuren
                             If rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_Documentinstelling.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_DOCUMENT_INSTELLING.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_DOCUMENT_INSTELLING.Columns(LabelDropDown.Name).MaxLength)
-                                    DDDocumentinstellingFound = False
+                                    DDDocumentinstellingLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -690,11 +688,11 @@ Public Class KingDebiteuren
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
             ' The document container needs debtor data and document-setting data.
-            If DDDocumentinstellingFound = False And DDFound = False Then
+            If DDDocumentinstellingLeeg = False And DDdebiteurLeeg = False Then
                 NAW_DOCUMENTEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(NAW_DOCUMENTEN)
             End If
-            If DDDocumentinstellingFound = False Then
+            If DDDocumentinstellingLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_DOCUMENTEN.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Documentinstelling.NAW_DOCUMENTEN_Id = MainForm.dsKING_DEBITEUREN.NAW_DOCUMENTEN.Rows(currentmaxId)("NAW_DOCUMENTEN_Id")
@@ -702,7 +700,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.NAW_DOCUMENT_INSTELLING.AddNAW_DOCUMENT_INSTELLINGRow(dsKING_Documentinstelling)
             End If
 
-            Dim DDDocumentregelsFound As Boolean = True
+            Dim DDDocumentregelsLeeg As Boolean = True
             Try
                 For Each Documentregels As Control In MainForm.comboboxTabControl.TabPages("NAW_Documentregels").Controls
                     If Documentregels.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -711,7 +709,7 @@ Public Class KingDebiteuren
                             If rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_Documentregels.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.DOC_REGEL.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.DOC_REGEL.Columns(LabelDropDown.Name).MaxLength)
-                                    DDDocumentregelsFound = False
+                                    DDDocumentregelsLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -726,11 +724,11 @@ Public Class KingDebiteuren
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
             ' DOC_REGELS hangs off the base document setting and needs data on both tabs.
-            If DDDocumentregelsFound = False And DDDocumentinstellingFound = False Then
+            If DDDocumentregelsLeeg = False And DDDocumentinstellingLeeg = False Then
                 DOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = dsKING_Documentinstelling.NAW_DOCUMENT_INSTELLING_Id
                 MainForm.dsKING_DEBITEUREN.DOC_REGELS.AddDOC_REGELSRow(DOC_REGELS)
             End If
-            If DDDocumentregelsFound = False Then
+            If DDDocumentregelsLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.DOC_REGELS.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Documentregels.DOC_REGELS_Id = MainForm.dsKING_DEBITEUREN.DOC_REGELS.Rows(currentmaxId)("DOC_REGELS_Id")
@@ -738,7 +736,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.DOC_REGEL.AddDOC_REGELRow(dsKING_Documentregels)
             End If
 
-            Dim DDVrijerubriekFound As Boolean = True
+            Dim DDVrijerubriekLeeg As Boolean = True
             Try
                 For Each Vrijerubriek As Control In MainForm.comboboxTabControl.TabPages("NAW_Vrijerubrieken").Controls
                     If Vrijerubriek.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -762,7 +760,7 @@ Public Class KingDebiteuren
                                     Else
                                         dsKING_Vrijerubriek.NAW_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEK.Columns("NAW_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEK.Columns("NAW_VRIJERUBRIEK_WAARDE").MaxLength)
                                     End If
-                                    DDVrijerubriekFound = False
+                                    DDVrijerubriekLeeg = False
                                 Catch IEx As InvalidCastException
                                     If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                 End Try
@@ -774,11 +772,11 @@ Public Class KingDebiteuren
             Catch LEx As FormatException
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
-            If DDVrijerubriekFound = False And DDFound = False Then
+            If DDVrijerubriekLeeg = False And DDdebiteurLeeg = False Then
                 NAW_VRIJERUBRIEKEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(NAW_VRIJERUBRIEKEN)
             End If
-            If DDVrijerubriekFound = False Then
+            If DDVrijerubriekLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEKEN.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Vrijerubriek.NAW_VRIJERUBRIEKEN_Id = MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEKEN.Rows(currentmaxId)("NAW_VRIJERUBRIEKEN_Id")
@@ -786,7 +784,7 @@ Public Class KingDebiteuren
                 MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEK.AddNAW_VRIJERUBRIEKRow(dsKING_Vrijerubriek)
             End If
 
-            Dim DDNAWWebwinkelFound As Boolean = True
+            Dim DDNAWWebwinkelLeeg As Boolean = True
             Try
                 For Each NAWWebwinkel As Control In MainForm.comboboxTabControl.TabPages("NAW_Webwinkel").Controls
                     If NAWWebwinkel.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -797,7 +795,7 @@ Public Class KingDebiteuren
                             If rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "" Then
                                 Try
                                     dsKING_NAWWebwinkel.Item(LabelDropDown.Name) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_WEBWINKEL.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_WEBWINKEL.Columns(LabelDropDown.Name).MaxLength)
-                                    DDNAWWebwinkelFound = False
+                                    DDNAWWebwinkelLeeg = False
                                 Catch IEx As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", linecounter, IEx.Message))
                                 Catch AEx As ArgumentException
@@ -813,7 +811,7 @@ Public Class KingDebiteuren
             End Try
             ' The webshop container needs debtor data and webshop data. The marker below is read
             ' only in this branch.
-            If DDFound = False And DDNAWWebwinkelFound = False Then
+            If DDdebiteurLeeg = False And DDNAWWebwinkelLeeg = False Then
                 NAW_WEBWINKELS.NAW_WEBWINKELS_Id = dsKING_Debiteur.DEBITEUR_Id
                 If MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected <> "" Then
                     If rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected) IsNot DBNull.Value And rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected).ToString <> "" Then
@@ -831,7 +829,7 @@ Public Class KingDebiteuren
                 End If
                 MainForm.dsKING_DEBITEUREN.NAW_WEBWINKELS.AddNAW_WEBWINKELSRow(NAW_WEBWINKELS)
             End If
-            If DDNAWWebwinkelFound = False Then
+            If DDNAWWebwinkelLeeg = False Then
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_WEBWINKELS.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_NAWWebwinkel.NAW_WEBWINKELS_Id = MainForm.dsKING_DEBITEUREN.NAW_WEBWINKELS.Rows(currentmaxId)("NAW_WEBWINKELS_Id")
@@ -935,15 +933,15 @@ Public Class KingDebiteuren
                     End Try
 
                     ' When the base free-field tab had no data, the container is added here
-                    ' instead. DDVrijerubriekFound is then cleared, so a second extra tab in the
+                    ' instead. DDVrijerubriekLeeg is then cleared, so a second extra tab in the
                     ' same spreadsheet row reuses it rather than adding another. As in the base
                     ' section, it needs debtor data in this row; without it the free field joins
                     ' the last container.
                     If DD_NEW_vrFound = False Then
-                        If DDVrijerubriekFound = True And DDFound = False Then
+                        If DDVrijerubriekLeeg = True And DDdebiteurLeeg = False Then
                             NAW_VRIJERUBRIEKEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(NAW_VRIJERUBRIEKEN)
-                            DDVrijerubriekFound = False
+                            DDVrijerubriekLeeg = False
                         End If
 
                         ' Links the new free field to the last NAW_VRIJERUBRIEKEN row, which is
@@ -1015,10 +1013,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_cpVrFound = False Then
-                        If DDContactpersoonvrijerubriekFound = True And DDcontactpersoonFound = False Then
+                        If DDContactpersoonvrijerubriekLeeg = True And DDcontactpersoonLeeg = False Then
                             CP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(CP_VRIJERUBRIEKEN)
-                            DDContactpersoonvrijerubriekFound = False
+                            DDContactpersoonvrijerubriekLeeg = False
                             DD_NEW_cpVrijerubriekFound = False
                         End If
 
@@ -1090,10 +1088,10 @@ Public Class KingDebiteuren
                     If DD_NEW_cpFound = False Then
                         ' When the base contact tab had no data, the container is added here
                         ' once per spreadsheet row, if the row has debtor data.
-                        If DDcontactpersoonFound = True And DDFound = False Then
+                        If DDcontactpersoonLeeg = True And DDdebiteurLeeg = False Then
                             NAW_CONTACTPERSONEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(NAW_CONTACTPERSONEN)
-                            DDcontactpersoonFound = False
+                            DDcontactpersoonLeeg = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSONEN.Rows.Count - 1
@@ -1140,10 +1138,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_cpFunctieFo = False Then
-                        If DDcontactpersoonfunctiesFound = True And DDcontactpersoonFound = False Then
+                        If DDcontactpersoonfunctiesLeeg = True And DDcontactpersoonLeeg = False Then
                             CP_FUNCTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(CP_FUNCTIES)
-                            DDcontactpersoonfunctiesFound = False
+                            DDcontactpersoonfunctiesLeeg = False
                             DD_NEW_cpFunctieFound = False
                         End If
 
@@ -1198,10 +1196,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_cpSelectieFo = False Then
-                        If DDContactpersoonselectieFound = True And DDcontactpersoonFound = False Then
+                        If DDContactpersoonselectieLeeg = True And DDcontactpersoonLeeg = False Then
                             CP_SELECTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(CP_SELECTIES)
-                            DDContactpersoonselectieFound = False
+                            DDContactpersoonselectieLeeg = False
                             DD_NEW_cpSelectieFound = False
                         End If
 
@@ -1257,10 +1255,10 @@ Public Class KingDebiteuren
                     If DD_NEW_verzendadresFound = False Then
                         ' The container is added here once per spreadsheet row when the base
                         ' address tab had none and the row has debtor data.
-                        If DDverzendadressenFound = True And DDFound = False Then
+                        If DDverzendadressenLeeg = True And DDdebiteurLeeg = False Then
                             NAW_VERZENDADRESSEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(NAW_VERZENDADRESSEN)
-                            DDverzendadressenFound = False
+                            DDverzendadressenLeeg = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRESSEN.Rows.Count - 1
@@ -1309,10 +1307,10 @@ Public Class KingDebiteuren
                         ' per spreadsheet row, if this row added a bank account. It hangs off the
                         ' last bank account added; the row of an empty extra bank tab was never
                         ' added, so the earlier link stays.
-                        If DDIncassomachtigingenFound = True And (DDBankrekeningFound = False Or dsKING_Bankrekening.RowState <> DataRowState.Detached) Then
+                        If DDIncassomachtigingenLeeg = True And (DDBankrekeningLeeg = False Or dsKING_Bankrekening.RowState <> DataRowState.Detached) Then
                             If dsKING_Bankrekening.RowState <> DataRowState.Detached Then BANK_INCASSOMACHTIGINGEN.NAW_BANKREKENING_Id = dsKING_Bankrekening.NAW_BANKREKENING_Id
                             MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGINGEN.AddBANK_INCASSOMACHTIGINGENRow(BANK_INCASSOMACHTIGINGEN)
-                            DDIncassomachtigingenFound = False
+                            DDIncassomachtigingenLeeg = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGINGEN.Rows.Count - 1
@@ -1357,10 +1355,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_incassomachtiginggebruiktFo = False Then
-                        If DDMachtiginggebruiktFound = True And DDIncassomachtigingenFound = False Then
+                        If DDMachtiginggebruiktLeeg = True And DDIncassomachtigingenLeeg = False Then
                             INCASSOMACHTIGINGEN_GEBRUIKT.BANK_INCASSOMACHTIGING_Id = dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id
                             MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.AddINCASSOMACHTIGINGEN_GEBRUIKTRow(INCASSOMACHTIGINGEN_GEBRUIKT)
-                            DDMachtiginggebruiktFound = False
+                            DDMachtiginggebruiktLeeg = False
                             DD_NEW_incassomachtiginggebruiktFound = False
                         End If
 
@@ -1445,10 +1443,10 @@ Public Class KingDebiteuren
                         ' When the base free-field tab had no data and this row added a shipping
                         ' address, the container is added here, linked to the shipping address
                         ' that the variable currently holds.
-                        If DDVerzendadresvrijerubriekFound = True And DDverzendadressenFound = False Then
+                        If DDVerzendadresvrijerubriekLeeg = True And DDverzendadressenLeeg = False Then
                             ADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = dsKING_Verzendadressen.NAW_VERZENDADRES_Id
                             MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(ADR_VRIJERUBRIEKEN)
-                            DDVerzendadresvrijerubriekFound = False
+                            DDVerzendadresvrijerubriekLeeg = False
                             DD_new_Vestigingsegevens = False
                         End If
 
@@ -1508,10 +1506,10 @@ Public Class KingDebiteuren
                     If DD_NEW_selectieFound = False Then
                         ' The container is added once per spreadsheet row with debtor data,
                         ' without reading the delete marker, which only the base section looks at.
-                        If ddSelectieFound = True And DDFound = False Then
+                        If ddSelectieLeeg = True And DDdebiteurLeeg = False Then
                             NAW_SELECTIES.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_SELECTIES.AddNAW_SELECTIESRow(NAW_SELECTIES)
-                            ddSelectieFound = False
+                            ddSelectieLeeg = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_SELECTIES.Rows.Count - 1
@@ -1556,10 +1554,10 @@ Public Class KingDebiteuren
                     If DD_NEW_bankFound = False Then
                         ' The container is added here once per spreadsheet row when the base bank
                         ' tab had none and the row has debtor data.
-                        If DDBankrekeningFound = True And DDFound = False Then
+                        If DDBankrekeningLeeg = True And DDdebiteurLeeg = False Then
                             NAW_BANKREKENINGEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(NAW_BANKREKENINGEN)
-                            DDBankrekeningFound = False
+                            DDBankrekeningLeeg = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_BANKREKENINGEN.Rows.Count - 1
@@ -1603,10 +1601,10 @@ Public Class KingDebiteuren
                     If DD_NEW_documentinstellingFound = False Then
                         ' The container is added once per spreadsheet row when the base document
                         ' tab had none and the row has debtor data.
-                        If DDDocumentinstellingFound = True And DDFound = False Then
+                        If DDDocumentinstellingLeeg = True And DDdebiteurLeeg = False Then
                             NAW_DOCUMENTEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(NAW_DOCUMENTEN)
-                            DDDocumentinstellingFound = False
+                            DDDocumentinstellingLeeg = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_DOCUMENTEN.Rows.Count - 1
@@ -1650,10 +1648,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_documentregelsFo = False Then
-                        If DDDocumentregelsFound = True And DDDocumentinstellingFound = False Then
+                        If DDDocumentregelsLeeg = True And DDDocumentinstellingLeeg = False Then
                             DOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = dsKING_Documentinstelling.NAW_DOCUMENT_INSTELLING_Id
                             MainForm.dsKING_DEBITEUREN.DOC_REGELS.AddDOC_REGELSRow(DOC_REGELS)
-                            DDDocumentregelsFound = False
+                            DDDocumentregelsLeeg = False
                             DD_NEW_documentregelsFound = False
                         End If
 
@@ -1708,7 +1706,7 @@ Public Class KingDebiteuren
                         ' When the base webshop tab had no data and the row has debtor data, the
                         ' container is added here and the delete marker is read the same way, with
                         ' only "1" counting.
-                        If DDNAWWebwinkelFound = True And DDFound = False Then
+                        If DDNAWWebwinkelLeeg = True And DDdebiteurLeeg = False Then
                             NAW_WEBWINKELS.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             If MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected <> "" Then
                                 If rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected) IsNot DBNull.Value And rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected).ToString <> "" Then
@@ -1724,7 +1722,7 @@ Public Class KingDebiteuren
                                 End If
                             End If
                             MainForm.dsKING_DEBITEUREN.NAW_WEBWINKELS.AddNAW_WEBWINKELSRow(NAW_WEBWINKELS)
-                            DDNAWWebwinkelFound = False
+                            DDNAWWebwinkelLeeg = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_WEBWINKELS.Rows.Count - 1
