@@ -859,7 +859,7 @@ Public Class KingDebiteuren
                 ' exactly this casing. For the field tabs, the rest of the tab name is the suffix
                 ' that gets stripped from control names.
                 If tpg.Name.Contains("naw_vrextra") Then
-                    Dim DD_NEW_vrFound As Boolean = True
+                    Dim DD_NEW_vrLeeg As Boolean = True
                     ' Reassigning the variable leaves any free-field row already added above
                     ' untouched in its table. This row becomes a separate record.
                     dsKING_Vrijerubriek = MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEK.NewNAW_VRIJERUBRIEKRow
@@ -916,7 +916,7 @@ Public Class KingDebiteuren
                                             Else
                                                 dsKING_Vrijerubriek.NAW_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEK.Columns("NAW_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEK.Columns("NAW_VRIJERUBRIEK_WAARDE").MaxLength)
                                             End If
-                                            DD_NEW_vrFound = False
+                                            DD_NEW_vrLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -928,7 +928,7 @@ Public Class KingDebiteuren
                     Catch LEx As FormatException
                         ' An unparsable date or time leaves the inner Try, which catches only
                         ' InvalidCastException, and ends the loop over this tab here. Whether the
-                        ' row is added still depends on DD_NEW_vrFound.
+                        ' row is added still depends on DD_NEW_vrLeeg.
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
@@ -937,7 +937,7 @@ Public Class KingDebiteuren
                     ' same spreadsheet row reuses it rather than adding another. As in the base
                     ' section, it needs debtor data in this row; without it the free field joins
                     ' the last container.
-                    If DD_NEW_vrFound = False Then
+                    If DD_NEW_vrLeeg = False Then
                         If DDVrijerubriekLeeg = True And DDdebiteurLeeg = False Then
                             NAW_VRIJERUBRIEKEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(NAW_VRIJERUBRIEKEN)
@@ -954,7 +954,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_cpvrextra") Then
-                    Dim DD_NEW_cpVrFound As Boolean = True
+                    Dim DD_NEW_cpVrLeeg As Boolean = True
                     ' No container id is preset here. It is set below from a new or the last
                     ' CP_VRIJERUBRIEKEN row.
                     dsKING_Contactpersoonvrijerubriek = MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEK.NewCP_VRIJERUBRIEKRow
@@ -999,7 +999,7 @@ Public Class KingDebiteuren
                                             Else
                                                 dsKING_Contactpersoonvrijerubriek.CP_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEK.Columns("CP_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEK.Columns("CP_VRIJERUBRIEK_WAARDE").MaxLength)
                                             End If
-                                            DD_NEW_cpVrFound = False
+                                            DD_NEW_cpVrLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1012,7 +1012,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_cpVrFound = False Then
+                    If DD_NEW_cpVrLeeg = False Then
                         If DDContactpersoonvrijerubriekLeeg = True And DDcontactpersoonLeeg = False Then
                             CP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(CP_VRIJERUBRIEKEN)
@@ -1042,7 +1042,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_cpextra") Then
-                    Dim DD_NEW_cpFound As Boolean = True
+                    Dim DD_NEW_cpLeeg As Boolean = True
                     ' A new contact row that starts on the base container id. The lookup below
                     ' replaces it whenever the table has rows.
                     dsKING_Contactpersoon = MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSOON.NewNAW_CONTACTPERSOONRow
@@ -1070,7 +1070,7 @@ Public Class KingDebiteuren
                                             ' the per-control Catch swallows it, and no field on
                                             ' such a tab is read.
                                             dsKING_Contactpersoon.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSOON.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSOON.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpextra", ""), "")).MaxLength)
-                                            DD_NEW_cpFound = False
+                                            DD_NEW_cpLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1085,7 +1085,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_cpFound = False Then
+                    If DD_NEW_cpLeeg = False Then
                         ' When the base contact tab had no data, the container is added here
                         ' once per spreadsheet row, if the row has debtor data.
                         If DDcontactpersoonLeeg = True And DDdebiteurLeeg = False Then
@@ -1111,7 +1111,7 @@ Public Class KingDebiteuren
                 ElseIf tpg.Name.Contains("naw_cpfunctieextra") Then
                     ' Local to this tab, unlike DD_NEW_cpFunctieFound, which spans tabs and marks
                     ' a new contact.
-                    Dim DD_NEW_cpFunctieFo As Boolean = True
+                    Dim DD_NEW_cpFunctieLeeg As Boolean = True
                     dsKING_Contactpersoonfuncties = MainForm.dsKING_DEBITEUREN.CP_FUNCTIE.NewCP_FUNCTIERow
 
                     Try
@@ -1122,7 +1122,7 @@ Public Class KingDebiteuren
                                     If LabelDropDown.ComboSelected <> "" AndAlso (rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "") Then
                                         Try
                                             dsKING_Contactpersoonfuncties.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpfunctieextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.CP_FUNCTIE.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpfunctieextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.CP_FUNCTIE.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpfunctieextra", ""), "")).MaxLength)
-                                            DD_NEW_cpFunctieFo = False
+                                            DD_NEW_cpFunctieLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1137,7 +1137,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_cpFunctieFo = False Then
+                    If DD_NEW_cpFunctieLeeg = False Then
                         If DDcontactpersoonfunctiesLeeg = True And DDcontactpersoonLeeg = False Then
                             CP_FUNCTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(CP_FUNCTIES)
@@ -1169,7 +1169,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_cpselectieextra") Then
-                    Dim DD_NEW_cpSelectieFo As Boolean = True
+                    Dim DD_NEW_cpSelectieLeeg As Boolean = True
                     dsKING_Contactpersoonselectiecodes = MainForm.dsKING_DEBITEUREN.CP_SELECTIE.NewCP_SELECTIERow
 
                     Try
@@ -1180,7 +1180,7 @@ Public Class KingDebiteuren
                                     If LabelDropDown.ComboSelected <> "" AndAlso (rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "") Then
                                         Try
                                             dsKING_Contactpersoonselectiecodes.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpselectieextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.CP_SELECTIE.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpselectieextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.CP_SELECTIE.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_cpselectieextra", ""), "")).MaxLength)
-                                            DD_NEW_cpSelectieFo = False
+                                            DD_NEW_cpSelectieLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1195,7 +1195,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_cpSelectieFo = False Then
+                    If DD_NEW_cpSelectieLeeg = False Then
                         If DDContactpersoonselectieLeeg = True And DDcontactpersoonLeeg = False Then
                             CP_SELECTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(CP_SELECTIES)
@@ -1219,7 +1219,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_verzendadrextra") Then
-                    Dim DD_NEW_verzendadresFound As Boolean = True
+                    Dim DD_NEW_verzendadresLeeg As Boolean = True
                     ' A new shipping address, first linked to the base container. The lookup below
                     ' replaces that link whenever the table has rows.
                     dsKING_Verzendadressen = MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRES.NewNAW_VERZENDADRESRow
@@ -1236,7 +1236,7 @@ Public Class KingDebiteuren
                                             ' "naw_verzendadrextra2" and control "VERZ_X2" give
                                             ' column "X".
                                             dsKING_Verzendadressen.Item(Replace(LabelDropDown.Name, "VERZ_", "").Replace(tpg.Name.Replace("naw_verzendadrextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), Replace(LabelDropDown.Name, "BEST_", ""), MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRES.Columns(Replace(LabelDropDown.Name, "VERZ_", "").Replace(tpg.Name.Replace("naw_verzendadrextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRES.Columns(Replace(LabelDropDown.Name, "VERZ_", "").Replace(tpg.Name.Replace("naw_verzendadrextra", ""), "")).MaxLength)
-                                            DD_NEW_verzendadresFound = False
+                                            DD_NEW_verzendadresLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1252,7 +1252,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_verzendadresFound = False Then
+                    If DD_NEW_verzendadresLeeg = False Then
                         ' The container is added here once per spreadsheet row when the base
                         ' address tab had none and the row has debtor data.
                         If DDverzendadressenLeeg = True And DDdebiteurLeeg = False Then
@@ -1274,7 +1274,7 @@ Public Class KingDebiteuren
                 ElseIf tpg.Name.Contains("incassomachtigingenextra") Then
                     ' A new mandate row. Its container link is set below from the last
                     ' BANK_INCASSOMACHTIGINGEN row.
-                    Dim DD_NEW_incassomachtigingFound As Boolean = True
+                    Dim DD_NEW_incassomachtigingLeeg As Boolean = True
                     dsKING_Incassomachtigingen = MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGING.NewBANK_INCASSOMACHTIGINGRow
                     dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id = dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id
 
@@ -1286,7 +1286,7 @@ Public Class KingDebiteuren
                                     If LabelDropDown.ComboSelected <> "" AndAlso (rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "") Then
                                         Try
                                             dsKING_Incassomachtigingen.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("incassomachtigingenextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGING.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("incassomachtigingenextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGING.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("incassomachtigingenextra", ""), "")).MaxLength)
-                                            DD_NEW_incassomachtigingFound = False
+                                            DD_NEW_incassomachtigingLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1302,7 +1302,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_incassomachtigingFound = False Then
+                    If DD_NEW_incassomachtigingLeeg = False Then
                         ' When the base mandate tab had no data, the container is added here once
                         ' per spreadsheet row, if this row added a bank account. It hangs off the
                         ' last bank account added; the row of an empty extra bank tab was never
@@ -1324,7 +1324,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("incassomachtiginggebruiktextra") Then
-                    Dim DD_NEW_incassomachtiginggebruiktFo As Boolean = True
+                    Dim DD_NEW_incassomachtiginggebruiktLeeg As Boolean = True
                     dsKING_Incassomachtiginggebruikt = MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGING_GEBRUIKT.NewINCASSOMACHTIGING_GEBRUIKTRow
                     ' Starts on the base usage container id. The lookup below replaces it whenever
                     ' the table has rows.
@@ -1338,7 +1338,7 @@ Public Class KingDebiteuren
                                     If LabelDropDown.ComboSelected <> "" AndAlso (rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "") Then
                                         Try
                                             dsKING_Incassomachtiginggebruikt.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("incassomachtiginggebruiktextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGING_GEBRUIKT.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("incassomachtiginggebruiktextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGING_GEBRUIKT.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("incassomachtiginggebruiktextra", ""), "")).MaxLength)
-                                            DD_NEW_incassomachtiginggebruiktFo = False
+                                            DD_NEW_incassomachtiginggebruiktLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1354,7 +1354,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_incassomachtiginggebruiktFo = False Then
+                    If DD_NEW_incassomachtiginggebruiktLeeg = False Then
                         If DDMachtiginggebruiktLeeg = True And DDIncassomachtigingenLeeg = False Then
                             INCASSOMACHTIGINGEN_GEBRUIKT.BANK_INCASSOMACHTIGING_Id = dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id
                             MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.AddINCASSOMACHTIGINGEN_GEBRUIKTRow(INCASSOMACHTIGINGEN_GEBRUIKT)
@@ -1382,7 +1382,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_verzvrextra") Then
-                    Dim DD_NEW_verzendadresvrijerubriekFound As Boolean = True
+                    Dim DD_NEW_verzendadresvrijerubriekLeeg As Boolean = True
                     ' Free fields for a shipping address. The container link is set below.
                     dsKING_Verzendadressenvrijerubriek = MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEK.NewADR_VRIJERUBRIEKRow
 
@@ -1426,7 +1426,7 @@ Public Class KingDebiteuren
                                             Else
                                                 dsKING_Verzendadressenvrijerubriek.ADR_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)
                                             End If
-                                            DD_NEW_verzendadresvrijerubriekFound = False
+                                            DD_NEW_verzendadresvrijerubriekLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1439,7 +1439,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_verzendadresvrijerubriekFound = False Then
+                    If DD_NEW_verzendadresvrijerubriekLeeg = False Then
                         ' When the base free-field tab had no data and this row added a shipping
                         ' address, the container is added here, linked to the shipping address
                         ' that the variable currently holds.
@@ -1471,7 +1471,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_selectieextra") Then
-                    Dim DD_NEW_selectieFound As Boolean = True
+                    Dim DD_NEW_selectieLeeg As Boolean = True
                     ' A new selection row, first linked to the base container. The lookup below
                     ' replaces the link whenever the table has rows.
                     dsKING_Selectiecodes = MainForm.dsKING_DEBITEUREN.NAW_SELECTIE.NewNAW_SELECTIERow
@@ -1487,7 +1487,7 @@ Public Class KingDebiteuren
                                             ' The column is the control name minus the rest of the
                                             ' tab name, following the contact rule.
                                             dsKING_Selectiecodes.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_selectieextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_SELECTIE.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_selectieextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_SELECTIE.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_selectieextra", ""), "")).MaxLength)
-                                            DD_NEW_selectieFound = False
+                                            DD_NEW_selectieLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1503,7 +1503,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_selectieFound = False Then
+                    If DD_NEW_selectieLeeg = False Then
                         ' The container is added once per spreadsheet row with debtor data,
                         ' without reading the delete marker, which only the base section looks at.
                         If ddSelectieLeeg = True And DDdebiteurLeeg = False Then
@@ -1520,7 +1520,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_bankextra") Then
-                    Dim DD_NEW_bankFound As Boolean = True
+                    Dim DD_NEW_bankLeeg As Boolean = True
                     ' A new bank account, first linked to the base container.
                     dsKING_Bankrekening = MainForm.dsKING_DEBITEUREN.NAW_BANKREKENING.NewNAW_BANKREKENINGRow
                     dsKING_Bankrekening.NAW_BANKREKENINGEN_Id = NAW_BANKREKENINGEN.NAW_BANKREKENINGEN_Id
@@ -1535,7 +1535,7 @@ Public Class KingDebiteuren
                                             ' The column is the control name minus the rest of the
                                             ' tab name.
                                             dsKING_Bankrekening.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_bankextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_BANKREKENING.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_bankextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_BANKREKENING.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_bankextra", ""), "")).MaxLength)
-                                            DD_NEW_bankFound = False
+                                            DD_NEW_bankLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1551,7 +1551,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_bankFound = False Then
+                    If DD_NEW_bankLeeg = False Then
                         ' The container is added here once per spreadsheet row when the base bank
                         ' tab had none and the row has debtor data.
                         If DDBankrekeningLeeg = True And DDdebiteurLeeg = False Then
@@ -1568,7 +1568,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_documentextra") Then
-                    Dim DD_NEW_documentinstellingFound As Boolean = True
+                    Dim DD_NEW_documentinstellingLeeg As Boolean = True
 
                     ' A new document setting, first linked to the base container.
                     dsKING_Documentinstelling = MainForm.dsKING_DEBITEUREN.NAW_DOCUMENT_INSTELLING.NewNAW_DOCUMENT_INSTELLINGRow
@@ -1582,7 +1582,7 @@ Public Class KingDebiteuren
                                     If LabelDropDown.ComboSelected <> "" AndAlso (rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "") Then
                                         Try
                                             dsKING_Documentinstelling.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_documentextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_DOCUMENT_INSTELLING.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_documentextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_DOCUMENT_INSTELLING.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_documentextra", ""), "")).MaxLength)
-                                            DD_NEW_documentinstellingFound = False
+                                            DD_NEW_documentinstellingLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1598,7 +1598,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_documentinstellingFound = False Then
+                    If DD_NEW_documentinstellingLeeg = False Then
                         ' The container is added once per spreadsheet row when the base document
                         ' tab had none and the row has debtor data.
                         If DDDocumentinstellingLeeg = True And DDdebiteurLeeg = False Then
@@ -1618,7 +1618,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_documentregelsextra") Then
-                    Dim DD_NEW_documentregelsFo As Boolean = True
+                    Dim DD_NEW_documentregelsLeeg As Boolean = True
 
                     ' A new document line. Its container link is set below.
                     dsKING_Documentregels = MainForm.dsKING_DEBITEUREN.DOC_REGEL.NewDOC_REGELRow
@@ -1631,7 +1631,7 @@ Public Class KingDebiteuren
                                     If LabelDropDown.ComboSelected <> "" AndAlso (rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "") Then
                                         Try
                                             dsKING_Documentregels.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_documentregelsextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.DOC_REGEL.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_documentregelsextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.DOC_REGEL.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_documentregelsextra", ""), "")).MaxLength)
-                                            DD_NEW_documentregelsFo = False
+                                            DD_NEW_documentregelsLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1647,7 +1647,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_documentregelsFo = False Then
+                    If DD_NEW_documentregelsLeeg = False Then
                         If DDDocumentregelsLeeg = True And DDDocumentinstellingLeeg = False Then
                             DOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = dsKING_Documentinstelling.NAW_DOCUMENT_INSTELLING_Id
                             MainForm.dsKING_DEBITEUREN.DOC_REGELS.AddDOC_REGELSRow(DOC_REGELS)
@@ -1673,7 +1673,7 @@ Public Class KingDebiteuren
                     End If
 
                 ElseIf tpg.Name.Contains("naw_webwinkelextra") Then
-                    Dim DD_NEW_NAWwebwinkelFound As Boolean = True
+                    Dim DD_NEW_NAWwebwinkelLeeg As Boolean = True
                     ' A new webshop row, first linked to the base container.
                     dsKING_NAWWebwinkel = MainForm.dsKING_DEBITEUREN.NAW_WEBWINKEL.NewNAW_WEBWINKELRow
                     dsKING_NAWWebwinkel.NAW_WEBWINKELS_Id = NAW_WEBWINKELS.NAW_WEBWINKELS_Id
@@ -1686,7 +1686,7 @@ Public Class KingDebiteuren
                                     If LabelDropDown.ComboSelected <> "" AndAlso (rwExcel(LabelDropDown.ComboSelected) IsNot DBNull.Value And rwExcel(LabelDropDown.ComboSelected).ToString <> "") Then
                                         Try
                                             dsKING_NAWWebwinkel.Item(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_webwinkelextra", ""), "")) = MainForm.cleanUpData(rwExcel(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_DEBITEUREN.NAW_WEBWINKEL.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_webwinkelextra", ""), "")).DataType.ToString, MainForm.dsKING_DEBITEUREN.NAW_WEBWINKEL.Columns(LabelDropDown.Name.Replace(tpg.Name.Replace("naw_webwinkelextra", ""), "")).MaxLength)
-                                            DD_NEW_NAWwebwinkelFound = False
+                                            DD_NEW_NAWwebwinkelLeeg = False
                                         Catch IEx As InvalidCastException
                                             If MainForm.displayDutcherror(linecounter, IEx.Message.ToString, LabelDropDown.Name) = False Then Exit Sub
                                         End Try
@@ -1702,7 +1702,7 @@ Public Class KingDebiteuren
                         If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If DD_NEW_NAWwebwinkelFound = False Then
+                    If DD_NEW_NAWwebwinkelLeeg = False Then
                         ' When the base webshop tab had no data and the row has debtor data, the
                         ' container is added here and the delete marker is read the same way, with
                         ' only "1" counting.
