@@ -841,16 +841,16 @@ Public Class KingDebiteuren
             ' adds a new parent (contact, shipping address, mandate, document setting). The
             ' matching child extra tab then starts a new container for that parent and lowers the
             ' flag again.
-            Dim DD_NEW_cpFunctieFound As Boolean = False
-            Dim DD_NEW_cpSelectieFound As Boolean = False
-            Dim DD_NEW_cpVrijerubriekFound As Boolean = False
-            Dim DD_new_Vestigingsegevens As Boolean = False
-            Dim DD_NEW_documentregelsFound As Boolean = False
-            Dim DD_NEW_incassomachtiginggebruiktFound As Boolean = False
+            Dim DD_NEW_cpFunctiesNodig As Boolean = False
+            Dim DD_NEW_cpSelectiesNodig As Boolean = False
+            Dim DD_NEW_cpVrijerubriekenNodig As Boolean = False
+            Dim DD_NEW_adrVrijerubriekenNodig As Boolean = False
+            Dim DD_NEW_docRegelsNodig As Boolean = False
+            Dim DD_NEW_incassomachtigingenGebruiktNodig As Boolean = False
 
             ' The extra tabs are handled one by one in TabPages order. Each match creates a fresh
             ' row of its kind. A tab that maps no non-empty cell adds nothing. Flags such as
-            ' DD_NEW_cpFunctieFound are raised by one tab and read by a later one. An extra
+            ' DD_NEW_cpFunctiesNodig are raised by one tab and read by a later one. An extra
             ' contact tab therefore has to come before the extra function, selection and
             ' free-field tabs meant for that contact.
             For Each tpg As TabPage In MainForm.comboboxTabControl.TabPages
@@ -1017,18 +1017,18 @@ Public Class KingDebiteuren
                             CP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(CP_VRIJERUBRIEKEN)
                             DDContactpersoonvrijerubriekLeeg = False
-                            DD_NEW_cpVrijerubriekFound = False
+                            DD_NEW_cpVrijerubriekenNodig = False
                         End If
 
                         ' This runs only after an extra contact was added. A new container is
                         ' linked to that contact and the flag is lowered, so later free-field tabs
                         ' share it.
-                        If DD_NEW_cpVrijerubriekFound = True Then
+                        If DD_NEW_cpVrijerubriekenNodig = True Then
                             CP_VRIJERUBRIEKEN = MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.NewCP_VRIJERUBRIEKENRow
                             CP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(CP_VRIJERUBRIEKEN)
                             dsKING_Contactpersoonvrijerubriek.CP_VRIJERUBRIEKEN_Id = CP_VRIJERUBRIEKEN.CP_VRIJERUBRIEKEN_Id
-                            DD_NEW_cpVrijerubriekFound = False
+                            DD_NEW_cpVrijerubriekenNodig = False
                         End If
 
                         ' The container just added is the last row, so this returns it. Otherwise
@@ -1103,13 +1103,13 @@ Public Class KingDebiteuren
                         ' free-field tabs of this spreadsheet row that a new contact person
                         ' exists. Each of those tabs then opens its own container row linked to
                         ' this contact rather than reusing the one of the first contact.
-                        DD_NEW_cpFunctieFound = True
-                        DD_NEW_cpSelectieFound = True
-                        DD_NEW_cpVrijerubriekFound = True
+                        DD_NEW_cpFunctiesNodig = True
+                        DD_NEW_cpSelectiesNodig = True
+                        DD_NEW_cpVrijerubriekenNodig = True
                     End If
 
                 ElseIf tpg.Name.Contains("naw_cpfunctieextra") Then
-                    ' Local to this tab, unlike DD_NEW_cpFunctieFound, which spans tabs and marks
+                    ' Local to this tab, unlike DD_NEW_cpFunctiesNodig, which spans tabs and marks
                     ' a new contact.
                     Dim DD_NEW_cpFunctieLeeg As Boolean = True
                     dsKING_Contactpersoonfuncties = MainForm.dsKING_DEBITEUREN.CP_FUNCTIE.NewCP_FUNCTIERow
@@ -1142,19 +1142,19 @@ Public Class KingDebiteuren
                             CP_FUNCTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(CP_FUNCTIES)
                             DDcontactpersoonfunctiesLeeg = False
-                            DD_NEW_cpFunctieFound = False
+                            DD_NEW_cpFunctiesNodig = False
                         End If
 
                         ' This runs only after an extra contact tab added a contact. A new
                         ' CP_FUNCTIES container is created for that contact and the flag is
                         ' cleared. Further function tabs before the next extra contact then share
                         ' this container.
-                        If DD_NEW_cpFunctieFound = True Then
+                        If DD_NEW_cpFunctiesNodig = True Then
                             CP_FUNCTIES = MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.NewCP_FUNCTIESRow
                             CP_FUNCTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(CP_FUNCTIES)
                             dsKING_Contactpersoonfuncties.CP_FUNCTIES_Id = CP_FUNCTIES.CP_FUNCTIES_Id
-                            DD_NEW_cpFunctieFound = False
+                            DD_NEW_cpFunctiesNodig = False
                         End If
 
                         ' The container added just above is now the last row, so this lookup
@@ -1200,15 +1200,15 @@ Public Class KingDebiteuren
                             CP_SELECTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(CP_SELECTIES)
                             DDContactpersoonselectieLeeg = False
-                            DD_NEW_cpSelectieFound = False
+                            DD_NEW_cpSelectiesNodig = False
                         End If
 
-                        If DD_NEW_cpSelectieFound = True Then
+                        If DD_NEW_cpSelectiesNodig = True Then
                             CP_SELECTIES = MainForm.dsKING_DEBITEUREN.CP_SELECTIES.NewCP_SELECTIESRow
                             CP_SELECTIES.NAW_CONTACTPERSOON_Id = dsKING_Contactpersoon.NAW_CONTACTPERSOON_Id
                             MainForm.dsKING_DEBITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(CP_SELECTIES)
                             dsKING_Contactpersoonselectiecodes.CP_SELECTIES_Id = CP_SELECTIES.CP_SELECTIES_Id
-                            DD_NEW_cpSelectieFound = False
+                            DD_NEW_cpSelectiesNodig = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.CP_SELECTIES.Rows.Count - 1
@@ -1268,7 +1268,7 @@ Public Class KingDebiteuren
                         MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRES.AddNAW_VERZENDADRESRow(dsKING_Verzendadressen)
                         ' This lets the next naw_verzvrextra tab open a free-field container
                         ' linked to this address.
-                        DD_new_Vestigingsegevens = True
+                        DD_NEW_adrVrijerubriekenNodig = True
                     End If
 
                 ElseIf tpg.Name.Contains("incassomachtigingenextra") Then
@@ -1320,7 +1320,7 @@ Public Class KingDebiteuren
                         MainForm.dsKING_DEBITEUREN.BANK_INCASSOMACHTIGING.AddBANK_INCASSOMACHTIGINGRow(dsKING_Incassomachtigingen)
                         ' This lets the next incassomachtiginggebruiktextra tab open a new
                         ' INCASSOMACHTIGINGEN_GEBRUIKT container linked to the mandate just added.
-                        DD_NEW_incassomachtiginggebruiktFound = True
+                        DD_NEW_incassomachtigingenGebruiktNodig = True
                     End If
 
                 ElseIf tpg.Name.Contains("incassomachtiginggebruiktextra") Then
@@ -1359,17 +1359,17 @@ Public Class KingDebiteuren
                             INCASSOMACHTIGINGEN_GEBRUIKT.BANK_INCASSOMACHTIGING_Id = dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id
                             MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.AddINCASSOMACHTIGINGEN_GEBRUIKTRow(INCASSOMACHTIGINGEN_GEBRUIKT)
                             DDMachtiginggebruiktLeeg = False
-                            DD_NEW_incassomachtiginggebruiktFound = False
+                            DD_NEW_incassomachtigingenGebruiktNodig = False
                         End If
 
                         ' This runs only after an extra mandate was added. The new usage container
                         ' is linked to that mandate.
-                        If DD_NEW_incassomachtiginggebruiktFound = True Then
+                        If DD_NEW_incassomachtigingenGebruiktNodig = True Then
                             INCASSOMACHTIGINGEN_GEBRUIKT = MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.NewINCASSOMACHTIGINGEN_GEBRUIKTRow
                             INCASSOMACHTIGINGEN_GEBRUIKT.BANK_INCASSOMACHTIGING_Id = dsKING_Incassomachtigingen.BANK_INCASSOMACHTIGING_Id
                             MainForm.dsKING_DEBITEUREN.INCASSOMACHTIGINGEN_GEBRUIKT.AddINCASSOMACHTIGINGEN_GEBRUIKTRow(INCASSOMACHTIGINGEN_GEBRUIKT)
                             dsKING_Incassomachtiginggebruikt.INCASSOMACHTIGINGEN_GEBRUIKT_Id = INCASSOMACHTIGINGEN_GEBRUIKT.INCASSOMACHTIGINGEN_GEBRUIKT_Id
-                            DD_NEW_incassomachtiginggebruiktFound = False
+                            DD_NEW_incassomachtigingenGebruiktNodig = False
                         End If
 
                         ' Takes the last usage container, which is the one added just above when
@@ -1447,18 +1447,18 @@ Public Class KingDebiteuren
                             ADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = dsKING_Verzendadressen.NAW_VERZENDADRES_Id
                             MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(ADR_VRIJERUBRIEKEN)
                             DDVerzendadresvrijerubriekLeeg = False
-                            DD_new_Vestigingsegevens = False
+                            DD_NEW_adrVrijerubriekenNodig = False
                         End If
 
-                        ' DD_new_Vestigingsegevens is raised only after an extra shipping address
-                        ' was added. Free fields that follow it get a new ADR_VRIJERUBRIEKEN
+                        ' DD_NEW_adrVrijerubriekenNodig is raised only after an extra shipping
+                        ' address was added. Free fields that follow it get a new ADR_VRIJERUBRIEKEN
                         ' container linked to that address rather than to the first one.
-                        If DD_new_Vestigingsegevens = True Then
+                        If DD_NEW_adrVrijerubriekenNodig = True Then
                             ADR_VRIJERUBRIEKEN = MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.NewADR_VRIJERUBRIEKENRow
                             ADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = dsKING_Verzendadressen.NAW_VERZENDADRES_Id
                             MainForm.dsKING_DEBITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(ADR_VRIJERUBRIEKEN)
                             dsKING_Verzendadressenvrijerubriek.ADR_VRIJERUBRIEKEN_Id = ADR_VRIJERUBRIEKEN.ADR_VRIJERUBRIEKEN_Id
-                            DD_new_Vestigingsegevens = False
+                            DD_NEW_adrVrijerubriekenNodig = False
                         End If
 
                         ' After either branch above, the last container is the one this field
@@ -1614,7 +1614,7 @@ Public Class KingDebiteuren
                         MainForm.dsKING_DEBITEUREN.NAW_DOCUMENT_INSTELLING.AddNAW_DOCUMENT_INSTELLINGRow(dsKING_Documentinstelling)
                         ' This lets the next naw_documentregelsextra tab open a new DOC_REGELS
                         ' container linked to the document setting just added.
-                        DD_NEW_documentregelsFound = True
+                        DD_NEW_docRegelsNodig = True
                     End If
 
                 ElseIf tpg.Name.Contains("naw_documentregelsextra") Then
@@ -1652,17 +1652,17 @@ Public Class KingDebiteuren
                             DOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = dsKING_Documentinstelling.NAW_DOCUMENT_INSTELLING_Id
                             MainForm.dsKING_DEBITEUREN.DOC_REGELS.AddDOC_REGELSRow(DOC_REGELS)
                             DDDocumentregelsLeeg = False
-                            DD_NEW_documentregelsFound = False
+                            DD_NEW_docRegelsNodig = False
                         End If
 
                         ' This runs only after an extra document setting was added. The new
                         ' DOC_REGELS container is linked to that setting.
-                        If DD_NEW_documentregelsFound = True Then
+                        If DD_NEW_docRegelsNodig = True Then
                             DOC_REGELS = MainForm.dsKING_DEBITEUREN.DOC_REGELS.NewDOC_REGELSRow
                             DOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = dsKING_Documentinstelling.NAW_DOCUMENT_INSTELLING_Id
                             MainForm.dsKING_DEBITEUREN.DOC_REGELS.AddDOC_REGELSRow(DOC_REGELS)
                             dsKING_Documentregels.DOC_REGELS_Id = DOC_REGELS.DOC_REGELS_Id
-                            DD_NEW_documentregelsFound = False
+                            DD_NEW_docRegelsNodig = False
                         End If
 
                         Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.DOC_REGELS.Rows.Count - 1
