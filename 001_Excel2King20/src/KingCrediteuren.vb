@@ -805,15 +805,15 @@ Public Class KingCrediteuren
 
 
             'code for custom mapping insertion
-            Dim cpfunctieteller As Boolean = False
-            Dim selectieteller As Boolean = False
-            Dim documentteller As Boolean = False
-            Dim besteladrteller As Boolean = False
-            Dim cptteller As Boolean = False
+            Dim needNewCP_FUNCTIES As Boolean = False
+            Dim needNewCP_SELECTIES As Boolean = False
+            Dim needNewDOC_REGELS As Boolean = False
+            Dim needNewADR_VRIJERUBRIEKEN As Boolean = False
+            Dim needNewCP_VRIJERUBRIEKEN As Boolean = False
             ' Tabs are visited in TabPages order, and that order carries state between them. A
-            ' naw_cpextra tab sets cpfunctieteller, selectieteller and cptteller. A
-            ' naw_besteladrextra tab sets besteladrteller, and a naw_documentextra tab sets
-            ' documentteller. The next matching child tab reads its flag and opens a new container
+            ' naw_cpextra tab sets needNewCP_FUNCTIES, needNewCP_SELECTIES and needNewCP_VRIJERUBRIEKEN. A
+            ' naw_besteladrextra tab sets needNewADR_VRIJERUBRIEKEN, and a naw_documentextra tab sets
+            ' needNewDOC_REGELS. The next matching child tab reads its flag and opens a new container
             ' under the parent row that was just added. A child tab placed before its parent tab
             ' therefore joins the container of the fixed tabs instead.
             For Each t As TabPage In MainForm.comboboxTabControl.TabPages
@@ -978,19 +978,19 @@ Public Class KingCrediteuren
                         newADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = newNAW_VERZENDADRES.NAW_VERZENDADRES_Id
                         MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(newADR_VRIJERUBRIEKEN)
                         isADR_VRIJERUBRIEKEmpty = False
-                        besteladrteller = False
+                        needNewADR_VRIJERUBRIEKEN = False
                     End If
                     If iscustomnaw_emty = False Then
-                        ' This consumes besteladrteller, set by a preceding naw_besteladrextra
+                        ' This consumes needNewADR_VRIJERUBRIEKEN, set by a preceding naw_besteladrextra
                         ' tab. newNAW_VERZENDADRES then holds that extra address, so the new
                         ' container hangs under it. Clearing the flag lets further free-field tabs
                         ' for the same address share this container.
-                        If besteladrteller Then
+                        If needNewADR_VRIJERUBRIEKEN Then
                             newADR_VRIJERUBRIEKEN = MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEKEN.NewADR_VRIJERUBRIEKENRow
                             newADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = newNAW_VERZENDADRES.NAW_VERZENDADRES_Id
                             MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(newADR_VRIJERUBRIEKEN)
                             newADR_VRIJERUBRIEK.ADR_VRIJERUBRIEKEN_Id = newADR_VRIJERUBRIEKEN.ADR_VRIJERUBRIEKEN_Id
-                            besteladrteller = False
+                            needNewADR_VRIJERUBRIEKEN = False
                         End If
                         'maak marker voor het toeveogen van rijen in andere tabellen met verwijzing naar nieuwe primarykey van de geimporteerde rij
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEKEN.Rows.Count - 1
@@ -1065,18 +1065,18 @@ Public Class KingCrediteuren
                         newCP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(newCP_VRIJERUBRIEKEN)
                         isCP_RECORDVREmpty = False
-                        cptteller = False
+                        needNewCP_VRIJERUBRIEKEN = False
                     End If
                     If iscustomnaw_emty = False Then
-                        ' This consumes cptteller, set by a preceding naw_cpextra tab. It opens a
+                        ' This consumes needNewCP_VRIJERUBRIEKEN, set by a preceding naw_cpextra tab. It opens a
                         ' CP_VRIJERUBRIEKEN container under the newest contact person, then clears
                         ' the flag so later free-field tabs for that person reuse it.
-                        If cptteller Then
+                        If needNewCP_VRIJERUBRIEKEN Then
                             newCP_VRIJERUBRIEKEN = MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEKEN.NewCP_VRIJERUBRIEKENRow
                             newCP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                             MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(newCP_VRIJERUBRIEKEN)
                             newCP_VRIJERUBRIEK.CP_VRIJERUBRIEKEN_Id = newCP_VRIJERUBRIEKEN.CP_VRIJERUBRIEKEN_Id
-                            cptteller = False
+                            needNewCP_VRIJERUBRIEKEN = False
                         End If
                         'maak marker voor het toeveogen van rijen in andere tabellen met verwijzing naar nieuwe primarykey van de geimporteerde rij
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEKEN.Rows.Count - 1
@@ -1146,9 +1146,9 @@ Public Class KingCrediteuren
                         ' and naw_cpvrextra tabs each open a fresh container for this extra
                         ' contact person. Without them, those rows would join the container that
                         ' belongs to the previous contact person.
-                        cpfunctieteller = True
-                        selectieteller = True
-                        cptteller = True
+                        needNewCP_FUNCTIES = True
+                        needNewCP_SELECTIES = True
+                        needNewCP_VRIJERUBRIEKEN = True
                     End If
                 ElseIf t.Name.Contains("naw_cpfunctieextra") Then
                     Dim iscustomnaw_cpf_emty As Boolean = True
@@ -1186,18 +1186,18 @@ Public Class KingCrediteuren
                         newCP_FUNCTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(newCP_FUNCTIES)
                         isCP_FUNCTIEEmpty = False
-                        cpfunctieteller = False
+                        needNewCP_FUNCTIES = False
                     End If
                     If iscustomnaw_cpf_emty = False Then
-                        ' This consumes cpfunctieteller, set by a preceding naw_cpextra tab. A new
+                        ' This consumes needNewCP_FUNCTIES, set by a preceding naw_cpextra tab. A new
                         ' CP_FUNCTIES container is linked to the newest contact person. The flag
                         ' is then cleared so further function tabs for that person share it.
-                        If cpfunctieteller Then
+                        If needNewCP_FUNCTIES Then
                             newCP_FUNCTIES = MainForm.dskING_CREDITEUREN.CP_FUNCTIES.NewCP_FUNCTIESRow
                             newCP_FUNCTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                             MainForm.dskING_CREDITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(newCP_FUNCTIES)
                             newCP_FUNCTIE.CP_FUNCTIES_Id = newCP_FUNCTIES.CP_FUNCTIES_Id
-                            cpfunctieteller = False
+                            needNewCP_FUNCTIES = False
                         End If
                         'maak marker voor het toeveogen van rijen in andere tabellen met verwijzing naar nieuwe primarykey van de geimporteerde rij
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.CP_FUNCTIES.Rows.Count - 1
@@ -1238,18 +1238,18 @@ Public Class KingCrediteuren
                         newCP_SELECTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(newCP_SELECTIES)
                         isCP_RECORDEmpty = False
-                        selectieteller = False
+                        needNewCP_SELECTIES = False
                     End If
                     If iscustomnaw_cpf_emty = False Then
-                        ' This consumes selectieteller in the same way. It opens a CP_SELECTIES
+                        ' This consumes needNewCP_SELECTIES in the same way. It opens a CP_SELECTIES
                         ' container for the newest contact person. No delete marker is read for
                         ' selection codes on extra tabs.
-                        If selectieteller Then
+                        If needNewCP_SELECTIES Then
                             newCP_SELECTIES = MainForm.dskING_CREDITEUREN.CP_SELECTIES.NewCP_SELECTIESRow
                             newCP_SELECTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                             MainForm.dskING_CREDITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(newCP_SELECTIES)
                             newCP_SELECTIE.CP_SELECTIES_Id = newCP_SELECTIES.CP_SELECTIES_Id
-                            selectieteller = False
+                            needNewCP_SELECTIES = False
                         End If
                         'maak marker voor het toeveogen van rijen in andere tabellen met verwijzing naar nieuwe primarykey van de geimporteerde rij
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.CP_SELECTIES.Rows.Count - 1
@@ -1306,7 +1306,7 @@ Public Class KingCrediteuren
                         ' This lets the next naw_verzvrextra tab open an ADR_VRIJERUBRIEKEN
                         ' container for this extra address, rather than adding to the one from the
                         ' fixed tab.
-                        besteladrteller = True
+                        needNewADR_VRIJERUBRIEKEN = True
                     End If
                 ElseIf t.Name.Contains("naw_selectieextra") Then
                     Dim iscustomnaw_cpf_emty As Boolean = True
@@ -1442,7 +1442,7 @@ Public Class KingCrediteuren
                         MainForm.dskING_CREDITEUREN.NAW_DOCUMENT_INSTELLING.AddNAW_DOCUMENT_INSTELLINGRow(newNAW_DOCUMENT_INSTELLING)
                         ' This lets the next naw_documentregelsextra tab open a DOC_REGELS
                         ' container under this document setting.
-                        documentteller = True
+                        needNewDOC_REGELS = True
                     End If
                 ElseIf t.Name.Contains("naw_documentregelsextra") Then
                     Dim iscustomnaw_cpf_emty As Boolean = True
@@ -1480,18 +1480,18 @@ Public Class KingCrediteuren
                         newDOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = newNAW_DOCUMENT_INSTELLING.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dskING_CREDITEUREN.DOC_REGELS.AddDOC_REGELSRow(newDOC_REGELS)
                         isDOC_REGELSEmpty = False
-                        documentteller = False
+                        needNewDOC_REGELS = False
                     End If
                     If iscustomnaw_cpf_emty = False Then
-                        ' This consumes documentteller, set by a preceding naw_documentextra tab.
+                        ' This consumes needNewDOC_REGELS, set by a preceding naw_documentextra tab.
                         ' A new DOC_REGELS1 container goes under the newest document setting, and
                         ' the lookup below then links this line to it.
-                        If documentteller Then
+                        If needNewDOC_REGELS Then
                             newDOC_REGELS1 = MainForm.dskING_CREDITEUREN.DOC_REGELS.NewDOC_REGELSRow
                             newDOC_REGELS1.NAW_DOCUMENT_INSTELLING_Id = newNAW_DOCUMENT_INSTELLING.NAW_DOCUMENT_INSTELLING_Id
                             MainForm.dskING_CREDITEUREN.DOC_REGELS.AddDOC_REGELSRow(newDOC_REGELS1)
                             newDOC_REGEL.DOC_REGELS_Id = newDOC_REGELS.DOC_REGELS_Id
-                            documentteller = False
+                            needNewDOC_REGELS = False
                         End If
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.DOC_REGELS.Rows.Count - 1
                         ' Rows.Count - 1 is the newest DOC_REGELS row, which is the container just
