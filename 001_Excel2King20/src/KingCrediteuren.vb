@@ -821,7 +821,7 @@ Public Class KingCrediteuren
                 ' contain one of these markers to be read at all. If a name held two markers, the
                 ' first branch in this chain would win.
                 If t.Name.Contains("naw_vrextra") Then
-                    Dim iscustomnaw_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     ' A fresh row is needed for each extra tab, because the row from the fixed tab
                     ' may already be in the table. The container link set next is only a default
                     ' until the lookup below.
@@ -881,7 +881,7 @@ Public Class KingCrediteuren
                                                 Else
                                                     newNAW_VRIJERUBRIEK.NAW_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.NAW_VRIJERUBRIEK.Columns("NAW_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dskING_CREDITEUREN.NAW_VRIJERUBRIEK.Columns("NAW_VRIJERUBRIEK_WAARDE").MaxLength)
                                                 End If
-                                                iscustomnaw_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -897,12 +897,12 @@ Public Class KingCrediteuren
                         End If
                     End Try
                     'insert row if data is available
-                    If isNAW_RECORDVREmpty = True And iscustomnaw_emty = False And isCreditEmpty = False Then
+                    If isNAW_RECORDVREmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
                         newNAW_VRIJERUBRIEKEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(newNAW_VRIJERUBRIEKEN)
                         isNAW_RECORDVREmpty = False
                     End If
-                    If iscustomnaw_emty = False Then
+                    If iscustomnaw_empty = False Then
                         'maak marker voor het toeveogen van rijen in andere tabellen met verwijzing naar nieuwe primarykey van de geimporteerde rij
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.NAW_VRIJERUBRIEKEN.Rows.Count - 1
                         If AddedRowcount <> -1 Then newNAW_VRIJERUBRIEK.NAW_VRIJERUBRIEKEN_Id = MainForm.dskING_CREDITEUREN.NAW_VRIJERUBRIEKEN.Rows(AddedRowcount)("NAW_VRIJERUBRIEKEN_Id")
@@ -912,7 +912,7 @@ Public Class KingCrediteuren
 
 
                 ElseIf t.Name.Contains("naw_verzvrextra") Then
-                    Dim iscustomnaw_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     ' No container Id is set here. It comes from the last ADR_VRIJERUBRIEKEN row
                     ' once this tab has data.
                     newADR_VRIJERUBRIEK = MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.NewADR_VRIJERUBRIEKRow
@@ -958,7 +958,7 @@ Public Class KingCrediteuren
                                                 Else
                                                     newADR_VRIJERUBRIEK.ADR_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)
                                                 End If
-                                                iscustomnaw_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -974,13 +974,13 @@ Public Class KingCrediteuren
                         End If
                     End Try
                     'insert row if data is available
-                    If isADR_VRIJERUBRIEKEmpty = True And iscustomnaw_emty = False And isNAW_VERZENDADRESEmpty = False Then
+                    If isADR_VRIJERUBRIEKEmpty = True And iscustomnaw_empty = False And isNAW_VERZENDADRESEmpty = False Then
                         newADR_VRIJERUBRIEKEN.NAW_VERZENDADRES_Id = newNAW_VERZENDADRES.NAW_VERZENDADRES_Id
                         MainForm.dskING_CREDITEUREN.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(newADR_VRIJERUBRIEKEN)
                         isADR_VRIJERUBRIEKEmpty = False
                         needNewADR_VRIJERUBRIEKEN = False
                     End If
-                    If iscustomnaw_emty = False Then
+                    If iscustomnaw_empty = False Then
                         ' This consumes needNewADR_VRIJERUBRIEKEN, set by a preceding naw_besteladrextra
                         ' tab. newNAW_VERZENDADRES then holds that extra address, so the new
                         ' container hangs under it. Clearing the flag lets further free-field tabs
@@ -999,7 +999,7 @@ Public Class KingCrediteuren
                     End If
 
                 ElseIf t.Name.Contains("naw_cpvrextra") Then
-                    Dim iscustomnaw_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     ' A fresh row for each extra tab. Its container Id is taken from the last
                     ' CP_VRIJERUBRIEKEN row once it has data.
                     newCP_VRIJERUBRIEK = MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEK.NewCP_VRIJERUBRIEKRow
@@ -1045,7 +1045,7 @@ Public Class KingCrediteuren
                                                 Else
                                                     newCP_VRIJERUBRIEK.CP_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEK.Columns("CP_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEK.Columns("CP_VRIJERUBRIEK_WAARDE").MaxLength)
                                                 End If
-                                                iscustomnaw_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1061,13 +1061,13 @@ Public Class KingCrediteuren
                         End If
                     End Try
                     'insert row if data is available
-                    If isCP_RECORDVREmpty = True And iscustomnaw_emty = False And isCpEmpty = False Then
+                    If isCP_RECORDVREmpty = True And iscustomnaw_empty = False And isCpEmpty = False Then
                         newCP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(newCP_VRIJERUBRIEKEN)
                         isCP_RECORDVREmpty = False
                         needNewCP_VRIJERUBRIEKEN = False
                     End If
-                    If iscustomnaw_emty = False Then
+                    If iscustomnaw_empty = False Then
                         ' This consumes needNewCP_VRIJERUBRIEKEN, set by a preceding naw_cpextra tab. It opens a
                         ' CP_VRIJERUBRIEKEN container under the newest contact person, then clears
                         ' the flag so later free-field tabs for that person reuse it.
@@ -1151,7 +1151,7 @@ Public Class KingCrediteuren
                         needNewCP_VRIJERUBRIEKEN = True
                     End If
                 ElseIf t.Name.Contains("naw_cpfunctieextra") Then
-                    Dim iscustomnaw_cpf_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     ' A fresh row for each extra tab. Its CP_FUNCTIES_Id is set only after a
                     ' container is known to exist.
                     newCP_FUNCTIE = MainForm.dskING_CREDITEUREN.CP_FUNCTIE.NewCP_FUNCTIERow
@@ -1164,7 +1164,7 @@ Public Class KingCrediteuren
                                         If currentRij(ctrl.ComboSelected) IsNot DBNull.Value And currentRij(ctrl.ComboSelected).ToString <> "" Then
                                             Try
                                                 newCP_FUNCTIE(ctrl.Name.Replace(t.Name.Replace("naw_cpfunctieextra", ""), "")) = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.CP_FUNCTIE.Columns(ctrl.Name.Replace(t.Name.Replace("naw_cpfunctieextra", ""), "")).DataType.ToString, MainForm.dskING_CREDITEUREN.CP_FUNCTIE.Columns(ctrl.Name.Replace(t.Name.Replace("naw_cpfunctieextra", ""), "")).MaxLength)
-                                                iscustomnaw_cpf_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1182,13 +1182,13 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isCP_FUNCTIEEmpty = True And iscustomnaw_cpf_emty = False And isCpEmpty = False Then
+                    If isCP_FUNCTIEEmpty = True And iscustomnaw_empty = False And isCpEmpty = False Then
                         newCP_FUNCTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_FUNCTIES.AddCP_FUNCTIESRow(newCP_FUNCTIES)
                         isCP_FUNCTIEEmpty = False
                         needNewCP_FUNCTIES = False
                     End If
-                    If iscustomnaw_cpf_emty = False Then
+                    If iscustomnaw_empty = False Then
                         ' This consumes needNewCP_FUNCTIES, set by a preceding naw_cpextra tab. A new
                         ' CP_FUNCTIES container is linked to the newest contact person. The flag
                         ' is then cleared so further function tabs for that person share it.
@@ -1205,7 +1205,7 @@ Public Class KingCrediteuren
                         MainForm.dskING_CREDITEUREN.CP_FUNCTIE.AddCP_FUNCTIERow(newCP_FUNCTIE)
                     End If
                 ElseIf t.Name.Contains("naw_cpselectieextra") Then
-                    Dim iscustomnaw_cpf_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     newCP_SELECTIE = MainForm.dskING_CREDITEUREN.CP_SELECTIE.NewCP_SELECTIERow
                     Try
                         For Each ctrl1 As Control In MainForm.comboboxTabControl.TabPages(t.Name).Controls
@@ -1216,7 +1216,7 @@ Public Class KingCrediteuren
                                         If currentRij(ctrl.ComboSelected) IsNot DBNull.Value And currentRij(ctrl.ComboSelected).ToString <> "" Then
                                             Try
                                                 newCP_SELECTIE(ctrl.Name.Replace(t.Name.Replace("naw_cpselectieextra", ""), "")) = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.CP_SELECTIE.Columns(ctrl.Name.Replace(t.Name.Replace("naw_cpselectieextra", ""), "")).DataType.ToString, MainForm.dskING_CREDITEUREN.CP_SELECTIE.Columns(ctrl.Name.Replace(t.Name.Replace("naw_cpselectieextra", ""), "")).MaxLength)
-                                                iscustomnaw_cpf_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1234,13 +1234,13 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isCP_RECORDEmpty = True And iscustomnaw_cpf_emty = False And isCpEmpty = False Then
+                    If isCP_RECORDEmpty = True And iscustomnaw_empty = False And isCpEmpty = False Then
                         newCP_SELECTIES.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
                         MainForm.dskING_CREDITEUREN.CP_SELECTIES.AddCP_SELECTIESRow(newCP_SELECTIES)
                         isCP_RECORDEmpty = False
                         needNewCP_SELECTIES = False
                     End If
-                    If iscustomnaw_cpf_emty = False Then
+                    If iscustomnaw_empty = False Then
                         ' This consumes needNewCP_SELECTIES in the same way. It opens a CP_SELECTIES
                         ' container for the newest contact person. No delete marker is read for
                         ' selection codes on extra tabs.
@@ -1257,7 +1257,7 @@ Public Class KingCrediteuren
                         MainForm.dskING_CREDITEUREN.CP_SELECTIE.AddCP_SELECTIERow(newCP_SELECTIE)
                     End If
                 ElseIf t.Name.Contains("naw_besteladrextra") Then
-                    Dim iscustomnaw_cpf_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     ' Each extra order-address tab builds its own row. Replacing the variable also
                     ' makes later free-field tabs link to this address.
                     newNAW_VERZENDADRES = MainForm.dskING_CREDITEUREN.NAW_VERZENDADRES.NewNAW_VERZENDADRESRow
@@ -1275,7 +1275,7 @@ Public Class KingCrediteuren
                                                 ' removed, while Columns is looked up with the
                                                 ' suffix removed as well.
                                                 newNAW_VERZENDADRES(Replace(ctrl.Name, "BEST_", "").Replace(t.Name.Replace("naw_besteladrextra", ""), "")) = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), Replace(ctrl.Name, "BEST_", ""), MainForm.dskING_CREDITEUREN.NAW_VERZENDADRES.Columns(Replace(ctrl.Name, "BEST_", "").Replace(t.Name.Replace("naw_besteladrextra", ""), "")).DataType.ToString, MainForm.dskING_CREDITEUREN.NAW_VERZENDADRES.Columns(Replace(ctrl.Name, "BEST_", "").Replace(t.Name.Replace("naw_besteladrextra", ""), "")).MaxLength)
-                                                iscustomnaw_cpf_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1293,12 +1293,12 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_VERZENDADRESEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
+                    If isNAW_VERZENDADRESEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
                         newNAW_VERZENDADRESSEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(newNAW_VERZENDADRESSEN)
                         isNAW_VERZENDADRESEmpty = False
                     End If
-                    If iscustomnaw_cpf_emty = False Then
+                    If iscustomnaw_empty = False Then
                         'maak marker voor het toeveogen van rijen in andere tabellen met verwijzing naar nieuwe primarykey van de geimporteerde rij
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.NAW_VERZENDADRESSEN.Rows.Count - 1
                         If AddedRowcount <> -1 Then newNAW_VERZENDADRES.NAW_VERZENDADRESSEN_Id = MainForm.dskING_CREDITEUREN.NAW_VERZENDADRESSEN.Rows(AddedRowcount)("NAW_VERZENDADRESSEN_Id")
@@ -1309,7 +1309,7 @@ Public Class KingCrediteuren
                         needNewADR_VRIJERUBRIEKEN = True
                     End If
                 ElseIf t.Name.Contains("naw_selectieextra") Then
-                    Dim iscustomnaw_cpf_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     newNAW_SELECTIE = MainForm.dskING_CREDITEUREN.NAW_SELECTIE.NewNAW_SELECTIERow
                     ' This pre-links to this row's selection container. The lookup below replaces
                     ' it once the code has data.
@@ -1323,7 +1323,7 @@ Public Class KingCrediteuren
                                         If currentRij(ctrl.ComboSelected) IsNot DBNull.Value And currentRij(ctrl.ComboSelected).ToString <> "" Then
                                             Try
                                                 newNAW_SELECTIE(ctrl.Name.Replace(t.Name.Replace("naw_selectieextra", ""), "")) = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.NAW_SELECTIE.Columns(ctrl.Name.Replace(t.Name.Replace("naw_selectieextra", ""), "")).DataType.ToString, MainForm.dskING_CREDITEUREN.NAW_SELECTIE.Columns(ctrl.Name.Replace(t.Name.Replace("naw_selectieextra", ""), "")).MaxLength)
-                                                iscustomnaw_cpf_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1341,20 +1341,20 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_SELECTIEEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
+                    If isNAW_SELECTIEEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
                         newNAW_SELECTIES.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_SELECTIES.AddNAW_SELECTIESRow(newNAW_SELECTIES)
                         isNAW_SELECTIEEmpty = False
                     End If
                     ' No flag is involved here. All extra selection codes of a spreadsheet row
                     ' share its one NAW_SELECTIES container.
-                    If iscustomnaw_cpf_emty = False Then
+                    If iscustomnaw_empty = False Then
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.NAW_SELECTIES.Rows.Count - 1
                         If AddedRowcount <> -1 Then newNAW_SELECTIE.NAW_SELECTIES_Id = MainForm.dskING_CREDITEUREN.NAW_SELECTIES.Rows(AddedRowcount)("NAW_SELECTIES_Id")
                         MainForm.dskING_CREDITEUREN.NAW_SELECTIE.AddNAW_SELECTIERow(newNAW_SELECTIE)
                     End If
                 ElseIf t.Name.Contains("naw_bankextra") Then
-                    Dim iscustomnaw_cpf_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     newNAW_BANKREKENING = MainForm.dskING_CREDITEUREN.NAW_BANKREKENING.NewNAW_BANKREKENINGRow
                     ' This pre-links to this row's bank container. The lookup below replaces it
                     ' once the account has data.
@@ -1368,7 +1368,7 @@ Public Class KingCrediteuren
                                         If currentRij(ctrl.ComboSelected) IsNot DBNull.Value And currentRij(ctrl.ComboSelected).ToString <> "" Then
                                             Try
                                                 newNAW_BANKREKENING(ctrl.Name.Replace(t.Name.Replace("naw_bankextra", ""), "")) = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.NAW_BANKREKENING.Columns(ctrl.Name.Replace(t.Name.Replace("naw_bankextra", ""), "")).DataType.ToString, MainForm.dskING_CREDITEUREN.NAW_BANKREKENING.Columns(ctrl.Name.Replace(t.Name.Replace("naw_bankextra", ""), "")).MaxLength)
-                                                iscustomnaw_cpf_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1386,20 +1386,20 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_BANKREKENINGEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
+                    If isNAW_BANKREKENINGEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
                         newNAW_BANKREKENINGEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(newNAW_BANKREKENINGEN)
                         isNAW_BANKREKENINGEmpty = False
                     End If
                     ' All extra bank accounts of a spreadsheet row share its one
                     ' NAW_BANKREKENINGEN container.
-                    If iscustomnaw_cpf_emty = False Then
+                    If iscustomnaw_empty = False Then
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.NAW_BANKREKENINGEN.Rows.Count - 1
                         If AddedRowcount <> -1 Then newNAW_BANKREKENING.NAW_BANKREKENINGEN_Id = MainForm.dskING_CREDITEUREN.NAW_BANKREKENINGEN.Rows(AddedRowcount)("NAW_BANKREKENINGEN_Id")
                         MainForm.dskING_CREDITEUREN.NAW_BANKREKENING.AddNAW_BANKREKENINGRow(newNAW_BANKREKENING)
                     End If
                 ElseIf t.Name.Contains("naw_documentextra") Then
-                    Dim iscustomnaw_cpf_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     newNAW_DOCUMENT_INSTELLING = MainForm.dskING_CREDITEUREN.NAW_DOCUMENT_INSTELLING.NewNAW_DOCUMENT_INSTELLINGRow
                     ' This pre-links to this row's document container. The lookup below replaces
                     ' it once the setting has data.
@@ -1413,7 +1413,7 @@ Public Class KingCrediteuren
                                         If currentRij(ctrl.ComboSelected) IsNot DBNull.Value And currentRij(ctrl.ComboSelected).ToString <> "" Then
                                             Try
                                                 newNAW_DOCUMENT_INSTELLING(ctrl.Name.Replace(t.Name.Replace("naw_documentextra", ""), "")) = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.NAW_DOCUMENT_INSTELLING.Columns(ctrl.Name.Replace(t.Name.Replace("naw_documentextra", ""), "")).DataType.ToString, MainForm.dskING_CREDITEUREN.NAW_DOCUMENT_INSTELLING.Columns(ctrl.Name.Replace(t.Name.Replace("naw_documentextra", ""), "")).MaxLength)
-                                                iscustomnaw_cpf_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1431,12 +1431,12 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_DOCUMENT_INSTELLINGEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
+                    If isNAW_DOCUMENT_INSTELLINGEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
                         newNAW_DOCUMENTEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(newNAW_DOCUMENTEN)
                         isNAW_DOCUMENT_INSTELLINGEmpty = False
                     End If
-                    If iscustomnaw_cpf_emty = False Then
+                    If iscustomnaw_empty = False Then
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.NAW_DOCUMENTEN.Rows.Count - 1
                         If AddedRowcount <> -1 Then newNAW_DOCUMENT_INSTELLING.NAW_DOCUMENTEN_Id = MainForm.dskING_CREDITEUREN.NAW_DOCUMENTEN.Rows(AddedRowcount)("NAW_DOCUMENTEN_Id")
                         MainForm.dskING_CREDITEUREN.NAW_DOCUMENT_INSTELLING.AddNAW_DOCUMENT_INSTELLINGRow(newNAW_DOCUMENT_INSTELLING)
@@ -1445,7 +1445,7 @@ Public Class KingCrediteuren
                         needNewDOC_REGELS = True
                     End If
                 ElseIf t.Name.Contains("naw_documentregelsextra") Then
-                    Dim iscustomnaw_cpf_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     ' Without a pre-link, the container Id comes from the last DOC_REGELS row once
                     ' this line has data.
                     newDOC_REGEL = MainForm.dskING_CREDITEUREN.DOC_REGEL.NewDOC_REGELRow
@@ -1458,7 +1458,7 @@ Public Class KingCrediteuren
                                         If currentRij(ctrl.ComboSelected) IsNot DBNull.Value And currentRij(ctrl.ComboSelected).ToString <> "" Then
                                             Try
                                                 newDOC_REGEL(ctrl.Name.Replace(t.Name.Replace("naw_documentregelsextra", ""), "")) = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.DOC_REGEL.Columns(ctrl.Name.Replace(t.Name.Replace("naw_documentregelsextra", ""), "")).DataType.ToString, MainForm.dskING_CREDITEUREN.DOC_REGEL.Columns(ctrl.Name.Replace(t.Name.Replace("naw_documentregelsextra", ""), "")).MaxLength)
-                                                iscustomnaw_cpf_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1476,13 +1476,13 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isDOC_REGELSEmpty = True And iscustomnaw_cpf_emty = False And isNAW_DOCUMENT_INSTELLINGEmpty = False Then
+                    If isDOC_REGELSEmpty = True And iscustomnaw_empty = False And isNAW_DOCUMENT_INSTELLINGEmpty = False Then
                         newDOC_REGELS.NAW_DOCUMENT_INSTELLING_Id = newNAW_DOCUMENT_INSTELLING.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dskING_CREDITEUREN.DOC_REGELS.AddDOC_REGELSRow(newDOC_REGELS)
                         isDOC_REGELSEmpty = False
                         needNewDOC_REGELS = False
                     End If
-                    If iscustomnaw_cpf_emty = False Then
+                    If iscustomnaw_empty = False Then
                         ' This consumes needNewDOC_REGELS, set by a preceding naw_documentextra tab.
                         ' A new DOC_REGELS1 container goes under the newest document setting, and
                         ' the lookup below then links this line to it.
@@ -1501,7 +1501,7 @@ Public Class KingCrediteuren
                     End If
 
                 ElseIf t.Name.Contains("naw_afleverextra") Then
-                    Dim iscustomnaw_cpf_emty As Boolean = True
+                    Dim iscustomnaw_empty As Boolean = True
                     newNAW_AFLEVERDAG = MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAG.NewNAW_AFLEVERDAGRow
                     ' This pre-links to this row's delivery-day container. The lookup below
                     ' replaces it once the day has data.
@@ -1515,7 +1515,7 @@ Public Class KingCrediteuren
                                         If currentRij(ctrl.ComboSelected) IsNot DBNull.Value And currentRij(ctrl.ComboSelected).ToString <> "" Then
                                             Try
                                                 newNAW_AFLEVERDAG(ctrl.Name.Replace(t.Name.Replace("naw_afleverextra", ""), "")) = MainForm.cleanUpData(currentRij(ctrl.ComboSelected), ctrl.Name, MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAG.Columns(ctrl.Name.Replace(t.Name.Replace("naw_afleverextra", ""), "")).DataType.ToString, MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAG.Columns(ctrl.Name.Replace(t.Name.Replace("naw_afleverextra", ""), "")).MaxLength)
-                                                iscustomnaw_cpf_emty = False
+                                                iscustomnaw_empty = False
                                             Catch InvEx As InvalidCastException
                                                 If MainForm.displayDutcherror(rijnummer, InvEx.Message.ToString, ctrl.Name) = False Then Exit Sub
                                             End Try
@@ -1533,14 +1533,14 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isAFLEVERDAGENEmpty = True And iscustomnaw_cpf_emty = False And isCreditEmpty = False Then
+                    If isAFLEVERDAGENEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
                         newNAW_AFLEVERDAGEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAGEN.AddNAW_AFLEVERDAGENRow(newNAW_AFLEVERDAGEN)
                         isAFLEVERDAGENEmpty = False
                     End If
                     ' All extra delivery-day rows of a spreadsheet row share its one
                     ' NAW_AFLEVERDAGEN container.
-                    If iscustomnaw_cpf_emty = False Then
+                    If iscustomnaw_empty = False Then
                         'maak marker voor het toeveogen van rijen in andere tabellen met verwijzing naar nieuwe primarykey van de geimporteerde rij
                         Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAGEN.Rows.Count - 1
                         If AddedRowcount <> -1 Then newNAW_AFLEVERDAG.NAW_AFLEVERDAGEN_Id = MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAGEN.Rows(AddedRowcount)("NAW_AFLEVERDAGEN_Id")
