@@ -839,10 +839,9 @@ Public Class KingRelaties
 
             For Each tp As TabPage In MainForm.comboboxTabControl.TabPages
                 If tp.Name.Contains("naw_vrextra") Then
-                    ' foundExtra True means no field on this tab has been filled yet. It turns
-                    ' False at the first converted cell and then decides whether the row and its
-                    ' container are added.
-                    Dim foundExtra As Boolean = True
+                    ' emptyExtraRecord turns False at the first converted cell and then decides
+                    ' whether the row and its container are added.
+                    Dim emptyExtraRecord As Boolean = True
                     ' Each naw_vrextra tab adds its own NAW_VRIJERUBRIEK row, so every additional
                     ' free field needs its own tab.
                     naw_vrijerubriek = MainForm.dsKING_RELATIES.NAW_VRIJERUBRIEK.NewNAW_VRIJERUBRIEKRow
@@ -903,7 +902,7 @@ Public Class KingRelaties
                                                 Else
                                                     naw_vrijerubriek.NAW_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.NAW_VRIJERUBRIEK.Columns("NAW_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_RELATIES.NAW_VRIJERUBRIEK.Columns("NAW_VRIJERUBRIEK_WAARDE").MaxLength)
                                                 End If
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -919,12 +918,12 @@ Public Class KingRelaties
                     ' A container is added here only when the main free-field tab found nothing on
                     ' this line and, as on the main tab, the line has relation data. Clearing the
                     ' flag makes later extra tabs reuse this container.
-                    If emptyNaw_vrijerubrieksRecord And Not foundExtra And Not emptyRelatieRecord Then
+                    If emptyNaw_vrijerubrieksRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then
                         naw_vrijerubrieken.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(naw_vrijerubrieken)
                         emptyNaw_vrijerubrieksRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The free field joins the newest NAW_VRIJERUBRIEKEN row. That is this
                         ' line's container when one was added, otherwise an earlier line's.
                         Dim aantalRows As Integer = MainForm.dsKING_RELATIES.NAW_VRIJERUBRIEKEN.Rows.Count - 1
@@ -947,7 +946,7 @@ Public Class KingRelaties
                         emptyVerzAdresExtraRecord = False
                         emptyVerzendadresvrijerubriekRecord = False
                     End If
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     adr_rubriek = MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.NewADR_VRIJERUBRIEKRow
                     adr_rubriek.ADR_VRIJERUBRIEKEN_Id = adr_rubrieken.ADR_VRIJERUBRIEKEN_Id
                     Dim maakGetal As Boolean = False
@@ -998,7 +997,7 @@ Public Class KingRelaties
                                                 Else
                                                     adr_rubriek.ADR_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEK.Columns("ADR_VRIJERUBRIEK_WAARDE").MaxLength)
                                                 End If
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1014,12 +1013,12 @@ Public Class KingRelaties
                     ' When no container came from an extra address, and the main address
                     ' free-field tab found nothing, a container is added for the current address
                     ' row if this line added an address.
-                    If emptyVerzendadresvrijerubriekRecord And Not foundExtra And Not emptyVerzendadresRecord Then
+                    If emptyVerzendadresvrijerubriekRecord And Not emptyExtraRecord And Not emptyVerzendadresRecord Then
                         adr_rubrieken.NAW_VERZENDADRES_Id = verzadres.NAW_VERZENDADRES_Id
                         MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(adr_rubrieken)
                         emptyVerzendadresvrijerubriekRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The free field joins the newest ADR_VRIJERUBRIEKEN row, which may belong
                         ' to an earlier line when none was added on this one.
                         Dim aantalRows As Integer = MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEKEN.Rows.Count - 1
@@ -1042,7 +1041,7 @@ Public Class KingRelaties
                         emptyCPVrijerubriekRecord = False
                     End If
 
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     cp_vr_rubriek = MainForm.dsKING_RELATIES.CP_VRIJERUBRIEK.NewCP_VRIJERUBRIEKRow
                     cp_vr_rubriek.CP_VRIJERUBRIEKEN_Id = cp_vr_rubrieken.CP_VRIJERUBRIEKEN_Id
                     Dim maakGetal As Boolean = False
@@ -1092,7 +1091,7 @@ Public Class KingRelaties
                                                 Else
                                                     cp_vr_rubriek.CP_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.CP_VRIJERUBRIEK.Columns("CP_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_RELATIES.CP_VRIJERUBRIEK.Columns("CP_VRIJERUBRIEK_WAARDE").MaxLength)
                                                 End If
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1108,12 +1107,12 @@ Public Class KingRelaties
                     ' A container for the current contact is added when this line added a
                     ' contact, the main contact free-field tab found nothing and no earlier extra
                     ' tab on this line added one.
-                    If emptyCPVrijerubriekRecord And Not foundExtra And Not emptyContactPersoonRecord Then
+                    If emptyCPVrijerubriekRecord And Not emptyExtraRecord And Not emptyContactPersoonRecord Then
                         cp_vr_rubrieken.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(cp_vr_rubrieken)
                         emptyCPVrijerubriekRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The free field joins the newest CP_VRIJERUBRIEKEN row, this line's or an
                         ' earlier line's.
                         Dim aantalRows As Integer = MainForm.dsKING_RELATIES.CP_VRIJERUBRIEKEN.Rows.Count - 1
@@ -1125,7 +1124,7 @@ Public Class KingRelaties
                     End If
 
                 ElseIf tp.Name.Contains("naw_cpextra") Then
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     ' Each naw_cpextra tab yields one more contact, linked to the newest
                     ' NAW_CONTACTPERSONEN container.
                     contactpersoon = MainForm.dsKING_RELATIES.NAW_CONTACTPERSOON.NewNAW_CONTACTPERSOONRow
@@ -1152,7 +1151,7 @@ Public Class KingRelaties
                                                 ' with ArgumentException, which the catch-all below
                                                 ' swallows, so such a tab fills nothing.
                                                 contactpersoon(clb.Name.Replace(tp.Name.Replace("naw_cpextra", ""), "")) = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.NAW_CONTACTPERSOON.Columns(clb.Name.Replace(tp.Name.Replace("naw_cpextra", ""), "")).DataType.ToString, MainForm.dsKING_RELATIES.NAW_CONTACTPERSOON.Columns(clb.Name.Replace(tp.Name.Replace("naw_cpextra", ""), "")).MaxLength)
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1168,12 +1167,12 @@ Public Class KingRelaties
                     End Try
                     ' A contacts container is added here only when the main contact tab found
                     ' nothing. As on the main tab, this needs relation data on this line.
-                    If emptyContactPersoonRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
+                    If emptyContactPersoonRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
                         contactpersonen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(contactpersonen)
                         emptyContactPersoonRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The contact joins the newest NAW_CONTACTPERSONEN row, this line's or an
                         ' earlier line's.
                         Dim aantalRows As Integer = MainForm.dsKING_RELATIES.NAW_CONTACTPERSONEN.Rows.Count - 1
@@ -1200,7 +1199,7 @@ Public Class KingRelaties
                         emptyCPFunctieExtraRecord = False
                         emptyCPFunctieRecord = False
                     End If
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     cpFunctie = MainForm.dsKING_RELATIES.CP_FUNCTIE.NewCP_FUNCTIERow
                     cpFunctie.CP_FUNCTIES_Id = cpFuncties.CP_FUNCTIES_Id
                     Try
@@ -1215,7 +1214,7 @@ Public Class KingRelaties
                                                 ' suffix removed from every control name to get the
                                                 ' CP_FUNCTIE column.
                                                 cpFunctie(clb.Name.Replace(tp.Name.Replace("naw_cpfunctieextra", ""), "")) = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.CP_FUNCTIE.Columns(clb.Name.Replace(tp.Name.Replace("naw_cpfunctieextra", ""), "")).DataType.ToString, MainForm.dsKING_RELATIES.CP_FUNCTIE.Columns(clb.Name.Replace(tp.Name.Replace("naw_cpfunctieextra", ""), "")).MaxLength)
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1232,12 +1231,12 @@ Public Class KingRelaties
                     ' A container for the current contact is added only when this line added a
                     ' contact, the main functions tab found nothing on this line and no container
                     ' was added above.
-                    If emptyCPFunctieRecord And Not foundExtra And Not emptyContactPersoonRecord Then '07042016
+                    If emptyCPFunctieRecord And Not emptyExtraRecord And Not emptyContactPersoonRecord Then '07042016
                         cpFuncties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_FUNCTIES.AddCP_FUNCTIESRow(cpFuncties)
                         emptyCPFunctieRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The function joins the newest CP_FUNCTIES row.
                         Dim aantalRows As Integer = MainForm.dsKING_RELATIES.CP_FUNCTIES.Rows.Count - 1
                         If aantalRows <> -1 Then
@@ -1257,7 +1256,7 @@ Public Class KingRelaties
                         emptyCPSelExtraRecord = False
                         emptyCPSelectieRecord = False
                     End If
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     cpSelectie = MainForm.dsKING_RELATIES.CP_SELECTIE.NewCP_SELECTIERow
                     cpSelectie.CP_SELECTIES_Id = cpSelecties.CP_SELECTIES_Id
                     Try
@@ -1272,7 +1271,7 @@ Public Class KingRelaties
                                                 ' suffix removed from every control name to get the
                                                 ' CP_SELECTIE column.
                                                 cpSelectie(clb.Name.Replace(tp.Name.Replace("naw_cpselectieextra", ""), "")) = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.CP_SELECTIE.Columns(clb.Name.Replace(tp.Name.Replace("naw_cpselectieextra", ""), "")).DataType.ToString, MainForm.dsKING_RELATIES.CP_SELECTIE.Columns(clb.Name.Replace(tp.Name.Replace("naw_cpselectieextra", ""), "")).MaxLength)
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1289,12 +1288,12 @@ Public Class KingRelaties
                     ' A container for the current contact is added only when this line added a
                     ' contact, the main selection-code tab found nothing on this line and none was
                     ' added above.
-                    If emptyCPSelectieRecord And Not foundExtra And Not emptyContactPersoonRecord Then '07042016
+                    If emptyCPSelectieRecord And Not emptyExtraRecord And Not emptyContactPersoonRecord Then '07042016
                         cpSelecties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_SELECTIES.AddCP_SELECTIESRow(cpSelecties)
                         emptyCPSelectieRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The selection code joins the newest CP_SELECTIES row.
                         Dim aantalRows As Integer = MainForm.dsKING_RELATIES.CP_SELECTIES.Rows.Count - 1
                         If aantalRows <> -1 Then
@@ -1305,7 +1304,7 @@ Public Class KingRelaties
                     End If
 
                 ElseIf tp.Name.Contains("naw_verzendadrextra") Then
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     ' Each naw_verzendadrextra tab yields one more shipping address under the
                     ' newest NAW_VERZENDADRESSEN container.
                     verzadres = MainForm.dsKING_RELATIES.NAW_VERZENDADRES.NewNAW_VERZENDADRESRow
@@ -1322,7 +1321,7 @@ Public Class KingRelaties
                                                 ' control name to get the NAW_VERZENDADRES column;
                                                 ' every occurrence of either is removed.
                                                 verzadres(Replace(clb.Name, "VERZ_", "").Replace(tp.Name.Replace("naw_verzendadrextra", ""), "")) = MainForm.cleanUpData(row(clb.ComboSelected), Replace(clb.Name, "BEST_", ""), MainForm.dsKING_RELATIES.NAW_VERZENDADRES.Columns(Replace(clb.Name, "VERZ_", "").Replace(tp.Name.Replace("naw_verzendadrextra", ""), "")).DataType.ToString, MainForm.dsKING_RELATIES.NAW_VERZENDADRES.Columns(Replace(clb.Name, "VERZ_", "").Replace(tp.Name.Replace("naw_verzendadrextra", ""), "")).MaxLength)
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1338,12 +1337,12 @@ Public Class KingRelaties
                     End Try
                     ' A container is added only when the main shipping-address tab found nothing
                     ' and, as on the main tab, the line has relation data.
-                    If emptyVerzendadresRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
+                    If emptyVerzendadresRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
                         verzadressen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(verzadressen)
                         emptyVerzendadresRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         Dim aantalRows As Integer = MainForm.dsKING_RELATIES.NAW_VERZENDADRESSEN.Rows.Count - 1
                         If aantalRows <> -1 Then
                             verzadres.NAW_VERZENDADRESSEN_Id = MainForm.dsKING_RELATIES.NAW_VERZENDADRESSEN.Rows(aantalRows).Item("NAW_VERZENDADRESSEN_Id")
@@ -1354,7 +1353,7 @@ Public Class KingRelaties
                         emptyVerzAdresExtraRecord = True
                     End If
                 ElseIf tp.Name.Contains("naw_selectieextra") Then
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     ' Extra selection-code tabs read no delete marker; a container they add keeps
                     ' an unset action.
                     naw_selectie = MainForm.dsKING_RELATIES.NAW_SELECTIE.NewNAW_SELECTIERow
@@ -1371,7 +1370,7 @@ Public Class KingRelaties
                                                 ' removed from every control name to get the
                                                 ' NAW_SELECTIE column.
                                                 naw_selectie(clb.Name.Replace(tp.Name.Replace("naw_selectieextra", ""), "")) = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.NAW_SELECTIE.Columns(clb.Name.Replace(tp.Name.Replace("naw_selectieextra", ""), "")).DataType.ToString, MainForm.dsKING_RELATIES.NAW_SELECTIE.Columns(clb.Name.Replace(tp.Name.Replace("naw_selectieextra", ""), "")).MaxLength)
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1387,12 +1386,12 @@ Public Class KingRelaties
                     End Try
                     ' A container is added only when the main selection-code tab found nothing on
                     ' this line and the line has relation data.
-                    If emptySelectieRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
+                    If emptySelectieRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
                         naw_selecties.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_SELECTIES.AddNAW_SELECTIESRow(naw_selecties)
                         emptySelectieRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The selection code joins the newest NAW_SELECTIES row.
                         Dim aantalRows As Integer = MainForm.dsKING_RELATIES.NAW_SELECTIES.Rows.Count - 1
                         If aantalRows <> -1 Then
@@ -1401,7 +1400,7 @@ Public Class KingRelaties
                         MainForm.dsKING_RELATIES.NAW_SELECTIE.AddNAW_SELECTIERow(naw_selectie)
                     End If
                 ElseIf tp.Name.Contains("naw_bankextra") Then
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     naw_bankrekening = MainForm.dsKING_RELATIES.NAW_BANKREKENING.NewNAW_BANKREKENINGRow
                     naw_bankrekening.NAW_BANKREKENINGEN_Id = naw_bankrekeningen.NAW_BANKREKENINGEN_Id
                     Try
@@ -1416,7 +1415,7 @@ Public Class KingRelaties
                                                 ' removed from every control name to get the
                                                 ' NAW_BANKREKENING column.
                                                 naw_bankrekening(clb.Name.Replace(tp.Name.Replace("naw_bankextra", ""), "")) = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.NAW_BANKREKENING.Columns(clb.Name.Replace(tp.Name.Replace("naw_bankextra", ""), "")).DataType.ToString, MainForm.dsKING_RELATIES.NAW_BANKREKENING.Columns(clb.Name.Replace(tp.Name.Replace("naw_bankextra", ""), "")).MaxLength)
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1432,13 +1431,13 @@ Public Class KingRelaties
                     End Try
                     ' A container is added only when the main bank tab found nothing on this line
                     ' and, as on the main tab, the line has relation data.
-                    If emptyNaw_bankrekeningRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
+                    If emptyNaw_bankrekeningRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
                         naw_bankrekeningen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(naw_bankrekeningen)
                         emptyNaw_bankrekeningRecord = False
 
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The bank account joins the newest NAW_BANKREKENINGEN row.
                         Dim aantalrows As Integer = MainForm.dsKING_RELATIES.NAW_BANKREKENINGEN.Rows.Count - 1
                         If aantalrows <> -1 Then
@@ -1447,7 +1446,7 @@ Public Class KingRelaties
                         MainForm.dsKING_RELATIES.NAW_BANKREKENING.AddNAW_BANKREKENINGRow(naw_bankrekening)
                     End If
                 ElseIf tp.Name.Contains("naw_documentextra") Then
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     naw_doc_inst = MainForm.dsKING_RELATIES.NAW_DOCUMENT_INSTELLING.NewNAW_DOCUMENT_INSTELLINGRow
                     naw_doc_inst.NAW_DOCUMENTEN_Id = naw_documenten.NAW_DOCUMENTEN_Id
                     Try
@@ -1462,7 +1461,7 @@ Public Class KingRelaties
                                                 ' removed from every control name to get the
                                                 ' NAW_DOCUMENT_INSTELLING column.
                                                 naw_doc_inst(clb.Name.Replace(tp.Name.Replace("naw_documentextra", ""), "")) = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.NAW_DOCUMENT_INSTELLING.Columns(clb.Name.Replace(tp.Name.Replace("naw_documentextra", ""), "")).DataType.ToString, MainForm.dsKING_RELATIES.NAW_DOCUMENT_INSTELLING.Columns(clb.Name.Replace(tp.Name.Replace("naw_documentextra", ""), "")).MaxLength)
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1478,12 +1477,12 @@ Public Class KingRelaties
                     End Try
                     ' A container is added only when the main document-setting tab found nothing
                     ' on this line and the line has relation data.
-                    If emptyDocumentinstellingRecord And Not foundExtra And Not emptyRelatieRecord Then '07042016
+                    If emptyDocumentinstellingRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
                         naw_documenten.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(naw_documenten)
                         emptyDocumentinstellingRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         Dim aantalrows As Integer = MainForm.dsKING_RELATIES.NAW_DOCUMENTEN.Rows.Count - 1
                         If aantalrows <> -1 Then
                             naw_doc_inst.NAW_DOCUMENTEN_Id = MainForm.dsKING_RELATIES.NAW_DOCUMENTEN.Rows(aantalrows).Item("NAW_DOCUMENTEN_Id")
@@ -1504,7 +1503,7 @@ Public Class KingRelaties
                         emptyDocRegelsExtraRecord = False
                         emptydocRegelRecord = False
                     End If
-                    Dim foundExtra As Boolean = True
+                    Dim emptyExtraRecord As Boolean = True
                     doc_regel = MainForm.dsKING_RELATIES.DOC_REGEL.NewDOC_REGELRow
                     doc_regel.DOC_REGELS_Id = doc_regels.DOC_REGELS_ID
                     Try
@@ -1519,7 +1518,7 @@ Public Class KingRelaties
                                                 ' suffix removed from every control name to get the
                                                 ' DOC_REGEL column.
                                                 doc_regel(clb.Name.Replace(tp.Name.Replace("naw_documentregelsextra", ""), "")) = MainForm.cleanUpData(row(clb.ComboSelected), clb.Name, MainForm.dsKING_RELATIES.DOC_REGEL.Columns(clb.Name.Replace(tp.Name.Replace("naw_documentregelsextra", ""), "")).DataType.ToString, MainForm.dsKING_RELATIES.DOC_REGEL.Columns(clb.Name.Replace(tp.Name.Replace("naw_documentregelsextra", ""), "")).MaxLength)
-                                                foundExtra = False
+                                                emptyExtraRecord = False
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(lineCount, ex.Message.ToString, clb.Name) Then Exit Sub
                                             End Try
@@ -1536,12 +1535,12 @@ Public Class KingRelaties
                     ' A container linked to the current setting is added only when this line
                     ' added a setting, the main document-lines tab found nothing on this line and
                     ' none was added above.
-                    If emptydocRegelRecord And Not foundExtra And Not emptyDocumentinstellingRecord Then '07042016
+                    If emptydocRegelRecord And Not emptyExtraRecord And Not emptyDocumentinstellingRecord Then '07042016
                         doc_regels.NAW_DOCUMENT_INSTELLING_Id = naw_doc_inst.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dsKING_RELATIES.DOC_REGELS.AddDOC_REGELSRow(doc_regels)
                         emptydocRegelRecord = False
                     End If
-                    If Not foundExtra Then
+                    If Not emptyExtraRecord Then
                         ' The document line joins the newest DOC_REGELS row.
                         Dim aantalrows As Integer = MainForm.dsKING_RELATIES.DOC_REGELS.Rows.Count - 1
                         If aantalrows <> -1 Then
