@@ -829,11 +829,11 @@ Public Class KingRelaties
             ' an extra contact, shipping address or document setting has been added on this line.
             ' While a flag is True, the matching extra child tab adds a fresh container row before
             ' reading any field, so that container exists even when the tab then finds no data.
-            Dim emptyDocRegelsExtraRecord As Boolean = False
-            Dim emptyVerzAdresExtraRecord As Boolean = False
-            Dim emptyCPSelExtraRecord As Boolean = False
-            Dim emptyCPFunctieExtraRecord As Boolean = False
-            Dim emptyCPVRextraRecord As Boolean = False
+            Dim needNewDocRegels As Boolean = False
+            Dim needNewAdrVrijerubrieken As Boolean = False
+            Dim needNewCPSelecties As Boolean = False
+            Dim needNewCPFuncties As Boolean = False
+            Dim needNewCPVrijerubrieken As Boolean = False
 
             '******************EXTRA RECORDS
 
@@ -939,11 +939,11 @@ Public Class KingRelaties
                     ' This free field then gets its own ADR_VRIJERUBRIEKEN container linked to
                     ' that newest address. The container is added before any field is read, so it
                     ' is added even if the tab then yields nothing.
-                    If emptyVerzAdresExtraRecord = True Then
+                    If needNewAdrVrijerubrieken = True Then
                         adr_rubrieken = MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEKEN.NewADR_VRIJERUBRIEKENRow
                         adr_rubrieken.NAW_VERZENDADRES_Id = verzadres.NAW_VERZENDADRES_Id
                         MainForm.dsKING_RELATIES.ADR_VRIJERUBRIEKEN.AddADR_VRIJERUBRIEKENRow(adr_rubrieken)
-                        emptyVerzAdresExtraRecord = False
+                        needNewAdrVrijerubrieken = False
                         emptyVerzendadresvrijerubriekRecord = False
                     End If
                     Dim emptyExtraRecord As Boolean = True
@@ -1033,11 +1033,11 @@ Public Class KingRelaties
                     ' This flag is set by an extra contact added earlier in this loop. It gives
                     ' that contact a CP_VRIJERUBRIEKEN container of its own, added before any
                     ' field is read.
-                    If emptyCPVRextraRecord = True Then
+                    If needNewCPVrijerubrieken = True Then
                         cp_vr_rubrieken = MainForm.dsKING_RELATIES.CP_VRIJERUBRIEKEN.NewCP_VRIJERUBRIEKENRow
                         cp_vr_rubrieken.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_VRIJERUBRIEKEN.AddCP_VRIJERUBRIEKENRow(cp_vr_rubrieken)
-                        emptyCPVRextraRecord = False
+                        needNewCPVrijerubrieken = False
                         emptyCPVrijerubriekRecord = False
                     End If
 
@@ -1183,20 +1183,20 @@ Public Class KingRelaties
                         ' These flags make the next extra function, selection-code and contact
                         ' free-field tabs each open a new container for this contact rather than
                         ' reuse the previous one.
-                        emptyCPFunctieExtraRecord = True
-                        emptyCPSelExtraRecord = True
-                        emptyCPVRextraRecord = True
+                        needNewCPFuncties = True
+                        needNewCPSelecties = True
+                        needNewCPVrijerubrieken = True
 
                     End If
                 ElseIf tp.Name.Contains("naw_cpfunctieextra") Then
                     ' This flag is set by the newest extra contact. The function gets a new
                     ' CP_FUNCTIES container linked to that contact, added before any field is
                     ' read.
-                    If emptyCPFunctieExtraRecord = True Then
+                    If needNewCPFuncties = True Then
                         cpFuncties = MainForm.dsKING_RELATIES.CP_FUNCTIES.NewCP_FUNCTIESRow
                         cpFuncties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_FUNCTIES.AddCP_FUNCTIESRow(cpFuncties)
-                        emptyCPFunctieExtraRecord = False
+                        needNewCPFuncties = False
                         emptyCPFunctieRecord = False
                     End If
                     Dim emptyExtraRecord As Boolean = True
@@ -1249,11 +1249,11 @@ Public Class KingRelaties
                     ' This flag is set by the newest extra contact. The selection code gets a new
                     ' CP_SELECTIES container linked to that contact, added before any field is
                     ' read.
-                    If emptyCPSelExtraRecord = True Then
+                    If needNewCPSelecties = True Then
                         cpSelecties = MainForm.dsKING_RELATIES.CP_SELECTIES.NewCP_SELECTIESRow
                         cpSelecties.NAW_CONTACTPERSOON_Id = contactpersoon.NAW_CONTACTPERSOON_Id
                         MainForm.dsKING_RELATIES.CP_SELECTIES.AddCP_SELECTIESRow(cpSelecties)
-                        emptyCPSelExtraRecord = False
+                        needNewCPSelecties = False
                         emptyCPSelectieRecord = False
                     End If
                     Dim emptyExtraRecord As Boolean = True
@@ -1350,7 +1350,7 @@ Public Class KingRelaties
                         MainForm.dsKING_RELATIES.NAW_VERZENDADRES.AddNAW_VERZENDADRESRow(verzadres)
                         ' This makes the next naw_verzvrextra tab open a free-field container for
                         ' this address.
-                        emptyVerzAdresExtraRecord = True
+                        needNewAdrVrijerubrieken = True
                     End If
                 ElseIf tp.Name.Contains("naw_selectieextra") Then
                     Dim emptyExtraRecord As Boolean = True
@@ -1490,17 +1490,17 @@ Public Class KingRelaties
                         MainForm.dsKING_RELATIES.NAW_DOCUMENT_INSTELLING.AddNAW_DOCUMENT_INSTELLINGRow(naw_doc_inst)
                         ' This makes the next naw_documentregelsextra tab open a DOC_REGELS
                         ' container for this setting.
-                        emptyDocRegelsExtraRecord = True
+                        needNewDocRegels = True
                     End If
                 ElseIf tp.Name.Contains("naw_documentregelsextra") Then
                     ' This flag is set by an extra document setting added earlier in this loop.
                     ' The document line gets a new DOC_REGELS container linked to that setting,
                     ' added before any field is read.
-                    If emptyDocRegelsExtraRecord = True Then
+                    If needNewDocRegels = True Then
                         doc_regels = MainForm.dsKING_RELATIES.DOC_REGELS.NewDOC_REGELSRow
                         doc_regels.NAW_DOCUMENT_INSTELLING_Id = naw_doc_inst.NAW_DOCUMENT_INSTELLING_Id
                         MainForm.dsKING_RELATIES.DOC_REGELS.AddDOC_REGELSRow(doc_regels)
-                        emptyDocRegelsExtraRecord = False
+                        needNewDocRegels = False
                         emptydocRegelRecord = False
                     End If
                     Dim emptyExtraRecord As Boolean = True
