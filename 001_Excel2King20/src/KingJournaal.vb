@@ -37,7 +37,7 @@ Public Class KingJournaal
             jrrrw.JOURNAALREGELS_Id = jrlrw.JOURNAALREGELS_Id
             hrrw.JOURNAALREGEL_Id = jrrrw.JOURNAALREGEL_Id
             'Boekingsgang Data
-            Dim OKbrw As Boolean = True
+            Dim boekingsgangLeeg As Boolean = True
             ' The loop itself casts every control on this tab to LabelDropDown, so this tab must
             ' hold nothing else. The Journaalpost and Journaalregel tabs filter by type instead.
             For Each comboBox As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("JP_Boekingsgang").Controls
@@ -49,10 +49,8 @@ Public Class KingJournaal
                     If rowExcel.Item(comboBox.ComboSelected) IsNot DBNull.Value And rowExcel.Item(comboBox.ComboSelected).ToString <> "" Then
                         Try
                             brw.Item(comboBox.Name) = MainForm.cleanUpData(rowExcel.Item(comboBox.ComboSelected), comboBox.Name, MainForm.dsKING_JOURNAAL.BOEKINGSGANG.Columns(comboBox.Name).DataType.ToString, MainForm.dsKING_JOURNAAL.BOEKINGSGANG.Columns(comboBox.Name).MaxLength)
-                            ' OKbrw reads inverted: False means at least one field was set, which
-                            ' is the signal to add the row. A field that failed to convert does
-                            ' not count.
-                            OKbrw = False
+                            ' A field that failed to convert does not clear boekingsgangLeeg.
+                            boekingsgangLeeg = False
                         Catch ex As System.InvalidCastException
                             ' A cast failure is only reported. The field keeps its default and the
                             ' rest of the row is still processed.
@@ -69,14 +67,14 @@ Public Class KingJournaal
                 End If
             Next
 
-            If OKbrw = False Then
+            If boekingsgangLeeg = False Then
                 MainForm.dsKING_JOURNAAL.BOEKINGSGANG.AddBOEKINGSGANGRow(brw)
             End If
 
             'Boekingspost
-            Dim OKjprw As Boolean = True
+            Dim journaalpostLeeg As Boolean = True
             ' A FormatException from a field ends the loop over this tab for this sheet row.
-            ' Fields assigned before it still count through OKjprw.
+            ' Fields assigned before it still clear journaalpostLeeg.
             Try
 
                 For Each comboBox As Control In MainForm.comboboxTabControl.TabPages("JP_Journaalpost").Controls
@@ -86,7 +84,7 @@ Public Class KingJournaal
                             If rowExcel.Item(comboBox1.ComboSelected) IsNot DBNull.Value And rowExcel.Item(comboBox1.ComboSelected).ToString <> "" Then
                                 Try
                                     jrrw.Item(comboBox1.Name) = MainForm.cleanUpData(rowExcel.Item(comboBox1.ComboSelected), comboBox1.Name, MainForm.dsKING_JOURNAAL.JOURNAALPOST.Columns(comboBox1.Name).DataType.ToString, MainForm.dsKING_JOURNAAL.JOURNAALPOST.Columns(comboBox1.Name).MaxLength)
-                                    OKjprw = False
+                                    journaalpostLeeg = False
                                 Catch ex As System.InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", rowindex, ex.Message))
                                 Catch ex As System.ArgumentException
@@ -107,11 +105,11 @@ Public Class KingJournaal
 
             ' The JOURNAALPOSTEN container is added only when this sheet row has both Boekingsgang
             ' and Journaalpost data.
-            If OKbrw = False And OKjprw = False Then
+            If boekingsgangLeeg = False And journaalpostLeeg = False Then
                 jprw.BOEKINGSGANG_Id = brw.BOEKINGSGANG_Id
                 MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.AddJOURNAALPOSTENRow(jprw)
             End If
-            If OKjprw = False Then
+            If journaalpostLeeg = False Then
                 Dim lastId As Integer = MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.Rows.Count - 1
                 If lastId <> -1 Then
                     ' Links to the last JOURNAALPOSTEN row in the table. That is jprw if it was
@@ -126,7 +124,7 @@ Public Class KingJournaal
 
 
             'Boekingsregel
-            Dim OKjrlrw As Boolean = True
+            Dim journaalregelLeeg As Boolean = True
             Try
 
                 For Each comboBox As Control In MainForm.comboboxTabControl.TabPages("JP_Journaalregel").Controls
@@ -136,7 +134,7 @@ Public Class KingJournaal
                             If rowExcel.Item(comboBox1.ComboSelected) IsNot DBNull.Value And rowExcel.Item(comboBox1.ComboSelected).ToString <> "" Then
                                 Try
                                     jrrrw.Item(comboBox1.Name) = MainForm.cleanUpData(rowExcel.Item(comboBox1.ComboSelected), comboBox1.Name, MainForm.dsKING_JOURNAAL.JOURNAALREGEL.Columns(comboBox1.Name).DataType.ToString, MainForm.dsKING_JOURNAAL.JOURNAALREGEL.Columns(comboBox1.Name).MaxLength)
-                                    OKjrlrw = False
+                                    journaalregelLeeg = False
                                 Catch ex As System.InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", rowindex, ex.Message))
                                 Catch ex As System.ArgumentException
@@ -157,11 +155,11 @@ Public Class KingJournaal
 
             ' A new JOURNAALREGELS container needs both entry and line data on this row. Otherwise
             ' the line joins the last existing container below.
-            If OKjprw = False And OKjrlrw = False Then
+            If journaalpostLeeg = False And journaalregelLeeg = False Then
                 jrlrw.JOURNAALPOST_Id = jrrw.JOURNAALPOST_Id
                 MainForm.dsKING_JOURNAAL.JOURNAALREGELS.AddJOURNAALREGELSRow(jrlrw)
             End If
-            If OKjrlrw = False Then
+            If journaalregelLeeg = False Then
                 Dim lastId As Integer = MainForm.dsKING_JOURNAAL.JOURNAALREGELS.Rows.Count - 1
                 If lastId <> -1 Then
                     jrrrw.JOURNAALREGELS_Id = MainForm.dsKING_JOURNAAL.JOURNAALREGELS.Rows(lastId)("JOURNAALREGELS_Id")
@@ -171,7 +169,7 @@ Public Class KingJournaal
 
 
             'Hulprekening
-            Dim OKhrrw As Boolean = True
+            Dim hulprekeningLeeg As Boolean = True
             ' As with Boekingsgang, every control on this tab must be a LabelDropDown or the
             ' loop's cast fails.
             For Each comboBox As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("JP_Hulprekening").Controls
@@ -180,7 +178,7 @@ Public Class KingJournaal
                     If rowExcel.Item(comboBox.ComboSelected) IsNot DBNull.Value And rowExcel.Item(comboBox.ComboSelected).ToString <> "" Then
                         Try
                             hrrw.Item(comboBox.Name) = MainForm.cleanUpData(rowExcel.Item(comboBox.ComboSelected), comboBox.Name, MainForm.dsKING_JOURNAAL.HULPREKENING.Columns(comboBox.Name).DataType.ToString, MainForm.dsKING_JOURNAAL.HULPREKENING.Columns(comboBox.Name).MaxLength)
-                            OKhrrw = False
+                            hulprekeningLeeg = False
                         Catch ex As System.InvalidCastException
                             MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", rowindex, ex.Message))
                         Catch ex As ArgumentException
@@ -192,7 +190,7 @@ Public Class KingJournaal
                 End If
             Next
 
-            If OKhrrw = False Then
+            If hulprekeningLeeg = False Then
                 Dim lastId As Integer = MainForm.dsKING_JOURNAAL.JOURNAALREGEL.Rows.Count - 1
                 If lastId <> -1 Then
                     ' The sub-account links to the last JOURNAALREGEL in the table. That is this
@@ -203,8 +201,8 @@ Public Class KingJournaal
             End If
 
             'Handle extra elements of JP, JR, JPL and The_Hulprekening
-            Dim nJRwasAdded As Boolean = False
-            Dim nHRwasAdded As Boolean = False
+            Dim extraPostZonderRegels As Boolean = False
+            Dim extraRegelZonderHulprekening As Boolean = False
             ' Tabs are visited in tab order, and that order matters. A regelextra tab opens a new
             ' JOURNAALREGELS only after a postextra tab added an entry. A hulprekeningextra tab
             ' only fills after a regelextra tab added a line. Keep post, regel and hulprekening
@@ -213,7 +211,7 @@ Public Class KingJournaal
 
                 'Handle Journaal Entry extra Element
                 If xtraTabPage.Name.Contains("journaal_postextra") Then
-                    Dim njpError As Boolean = True
+                    Dim extraPostLeeg As Boolean = True
                     ' A fresh JOURNAALPOST row per extra tab, placed under this sheet row's
                     ' JOURNAALPOSTEN by default.
                     jrrw = MainForm.dsKING_JOURNAAL.JOURNAALPOST.NewJOURNAALPOSTRow()
@@ -239,7 +237,7 @@ Public Class KingJournaal
                                                 ' throws ArgumentException, and every field on that
                                                 ' tab is skipped.
                                                 jrrw.Item(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_postextra", ""), "")) = MainForm.cleanUpData(rowExcel.Item(comboBox1.ComboSelected), comboBox1.Name, MainForm.dsKING_JOURNAAL.JOURNAALPOST.Columns(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_postextra", ""), "")).DataType.ToString, MainForm.dsKING_JOURNAAL.JOURNAALPOST.Columns(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_postextra", ""), "")).MaxLength)
-                                                njpError = False
+                                                extraPostLeeg = False
                                             Catch ex As System.InvalidCastException
                                                 If MainForm.displayDutcherror(rowindex, ex.Message.ToString, comboBox1.Name) = False Then
                                                     Return
@@ -259,17 +257,17 @@ Public Class KingJournaal
                     End Try
                     'Check of de Extra Data probleemloos kan toegevoegd worden dan Voeg nu pas de extra rijen toe.
                     ' As on the Journaalpost tab, a row without Boekingsgang data joins the last container.
-                    If OKjprw = True And njpError = False And (OKbrw = False Or MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.Rows.Count = 0) Then
+                    If journaalpostLeeg = True And extraPostLeeg = False And (boekingsgangLeeg = False Or MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.Rows.Count = 0) Then
                         addJournaalpostenRow(jprw, brw)
-                        OKjprw = False
+                        journaalpostLeeg = False
                     End If
-                    If njpError = False Then
+                    If extraPostLeeg = False Then
                         Dim lastId As Integer = MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.Rows.Count - 1
                         If lastId <> -1 Then
                             jrrw.JOURNAALPOSTEN_Id = MainForm.dsKING_JOURNAAL.JOURNAALPOSTEN.Rows(lastId)("JOURNAALPOSTEN_Id")
                         End If
                         MainForm.dsKING_JOURNAAL.JOURNAALPOST.AddJOURNAALPOSTRow(jrrw)
-                        nJRwasAdded = True
+                        extraPostZonderRegels = True
                     End If
 
 
@@ -280,15 +278,15 @@ Public Class KingJournaal
                     ' if this tab then maps nothing. Resetting the flag lets the following
                     ' regelextra tabs share it. It links to jrrw, the entry from the most recent
                     ' postextra tab.
-                    If nJRwasAdded = True Then
+                    If extraPostZonderRegels = True Then
                         jrlrw = MainForm.dsKING_JOURNAAL.JOURNAALREGELS.NewJOURNAALREGELSRow
                         jrlrw.JOURNAALPOST_Id = jrrw.JOURNAALPOST_Id
 
                         MainForm.dsKING_JOURNAAL.JOURNAALREGELS.AddJOURNAALREGELSRow(jrlrw)
-                        nJRwasAdded = False
+                        extraPostZonderRegels = False
                     End If
 
-                    Dim njrError As Boolean = True
+                    Dim extraRegelLeeg As Boolean = True
                     jrrrw = MainForm.dsKING_JOURNAAL.JOURNAALREGEL.NewJOURNAALREGELRow()
                     jrrrw.JOURNAALREGELS_Id = jrlrw.JOURNAALREGELS_Id
                     Try
@@ -300,7 +298,7 @@ Public Class KingJournaal
                                         If rowExcel.Item(comboBox1.ComboSelected) IsNot DBNull.Value And rowExcel.Item(comboBox1.ComboSelected).ToString <> "" Then
                                             Try
                                                 jrrrw.Item(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_regelextra", ""), "")) = MainForm.cleanUpData(rowExcel.Item(comboBox1.ComboSelected), comboBox1.Name, MainForm.dsKING_JOURNAAL.JOURNAALREGEL.Columns(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_regelextra", ""), "")).DataType.ToString, MainForm.dsKING_JOURNAAL.JOURNAALREGEL.Columns(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_regelextra", ""), "")).MaxLength)
-                                                njrError = False
+                                                extraRegelLeeg = False
                                             Catch ex As System.InvalidCastException
                                                 If MainForm.displayDutcherror(rowindex, ex.Message.ToString, comboBox1.Name) = False Then
                                                     Return
@@ -320,7 +318,7 @@ Public Class KingJournaal
                     End Try
                     'Check of de Extra Data probleemloos kan toegevoegd worden dan Voeg nu pas de extra rijen toe.
 
-                    If njrError = False Then
+                    If extraRegelLeeg = False Then
                         Dim lastId As Integer = MainForm.dsKING_JOURNAAL.JOURNAALREGELS.Rows.Count - 1
                         If lastId <> -1 Then
                             jrrrw.JOURNAALREGELS_Id = MainForm.dsKING_JOURNAAL.JOURNAALREGELS.Rows(lastId)("JOURNAALREGELS_Id")
@@ -335,15 +333,15 @@ Public Class KingJournaal
                         End If
                         MainForm.dsKING_JOURNAAL.JOURNAALREGEL.AddJOURNAALREGELRow(jrrrw)
                         ' Allows one extra sub-account for this line.
-                        nHRwasAdded = True
+                        extraRegelZonderHulprekening = True
                     End If
 
 
                     'Handle The_Hulprekening extra Element
                 ElseIf xtraTabPage.Name.Contains("journaal_hulprekeningextra") Then
                     ' If the Extra RegelJournal Tab was not added to the dataset it will nog be added and will have no Hulprekening
-                    If nHRwasAdded Then
-                        Dim nHRError As Boolean = True
+                    If extraRegelZonderHulprekening Then
+                        Dim extraHulprekeningLeeg As Boolean = True
                         hrrw = MainForm.dsKING_JOURNAAL.HULPREKENING.NewHULPREKENINGRow()
                         ' Linked straight to the line from the most recent regelextra tab, not
                         ' through a last-row lookup.
@@ -357,7 +355,7 @@ Public Class KingJournaal
                                             If rowExcel.Item(comboBox1.ComboSelected) IsNot DBNull.Value And rowExcel.Item(comboBox1.ComboSelected).ToString <> "" Then
                                                 Try
                                                     hrrw.Item(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_hulprekeningextra", ""), "")) = MainForm.cleanUpData(rowExcel.Item(comboBox1.ComboSelected), comboBox1.Name, MainForm.dsKING_JOURNAAL.HULPREKENING.Columns(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_hulprekeningextra", ""), "")).DataType.ToString, MainForm.dsKING_JOURNAAL.HULPREKENING.Columns(comboBox1.Name.Replace(xtraTabPage.Name.Replace("journaal_hulprekeningextra", ""), "")).MaxLength)
-                                                    nHRError = False
+                                                    extraHulprekeningLeeg = False
                                                 Catch ex As System.InvalidCastException
                                                     If MainForm.displayDutcherror(rowindex, ex.Message.ToString, comboBox1.Name) = False Then
                                                         Return
@@ -377,11 +375,11 @@ Public Class KingJournaal
                         End Try
 
                         'Check of de Extra Data probleemloos kan toegevoegd worden dan Voeg nu pas de extra rij toe.
-                        If nHRError = False Then
+                        If extraHulprekeningLeeg = False Then
                             MainForm.dsKING_JOURNAAL.HULPREKENING.AddHULPREKENINGRow(hrrw)
                             ' Reset only on success, so after a failed sub-account tab the next
                             ' hulprekeningextra tab can still attach to the same line.
-                            nHRwasAdded = False
+                            extraRegelZonderHulprekening = False
                         End If
                     End If
                 End If
