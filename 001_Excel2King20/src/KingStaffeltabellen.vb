@@ -31,9 +31,9 @@ Public Class KingStaffeltabellen
             newSTAFFELTABELREGELRow.STAFFELTABELREGELS_Id = newSTAFFELTABELREGELSRow.STAFFELTABELREGELS_Id
 
 
-            ' tekst stays True until a header value converts; without one, neither the table row
+            ' kopLeeg stays True until a header value converts; without one, neither the table row
             ' nor its header row is added.
-            Dim tekst As Boolean = True
+            Dim kopLeeg As Boolean = True
             ' The For Each casts every control on this page, so the page must hold only
             ' LabelDropDown controls; the rule pages below skip other types.
             For Each Control As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages.Item("STAF_Tabelkop").Controls
@@ -44,7 +44,7 @@ Public Class KingStaffeltabellen
                             ' The control name must match a STAFFELTABELKOP column; cleanUpData
                             ' gets that column's type name and MaxLength.
                             newSTAFFELTABELKOPRow.Item(Control.Name) = MainForm.cleanUpData(dRow.Item(Control.ComboSelected), Control.Name, MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELKOP.Columns(Control.Name).DataType.ToString, MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELKOP.Columns(Control.Name).MaxLength)
-                            tekst = False
+                            kopLeeg = False
 
                         Catch ex As System.InvalidCastException
                             ' A failed cast only shows a message; the column stays unset and the
@@ -62,12 +62,12 @@ Public Class KingStaffeltabellen
                 End If
 
             Next
-            If tekst = False Then
+            If kopLeeg = False Then
                 MainForm.dsKING_STAFFELTABELLEN.STAFFELTABEL.AddSTAFFELTABELRow(newSTAFFELTABELRow)
                 MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELKOP.AddSTAFFELTABELKOPRow(newSTAFFELTABELKOPRow)
             End If
 
-            Dim tekst1 As Boolean = True
+            Dim regelLeeg As Boolean = True
 
             For Each Control As Control In MainForm.comboboxTabControl.TabPages.Item("STAF_Tabelregel").Controls
                 If Control.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -76,7 +76,7 @@ Public Class KingStaffeltabellen
                         If dRow.Item(LabelTest.ComboSelected) IsNot DBNull.Value And dRow.Item(LabelTest.ComboSelected).ToString <> "" Then
                             Try
                                 newSTAFFELTABELREGELRow.Item(LabelTest.Name) = MainForm.cleanUpData(dRow.Item(LabelTest.ComboSelected), LabelTest.Name, MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGEL.Columns(LabelTest.Name).DataType.ToString, MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGEL.Columns(LabelTest.Name).MaxLength)
-                                tekst1 = False
+                                regelLeeg = False
                             Catch ex As System.InvalidCastException
                                 MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", COUNT, ex.Message))
                             Catch ex As ArgumentException
@@ -90,12 +90,12 @@ Public Class KingStaffeltabellen
 
             Next
             ' A rule set is added only when both the header and the rule tab gave a value.
-            If tekst = False And tekst1 = False Then
+            If kopLeeg = False And regelLeeg = False Then
                 newSTAFFELTABELREGELSRow.STAFFELTABEL_Id = newSTAFFELTABELRow.STAFFELTABEL_Id
                 MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGELS.AddSTAFFELTABELREGELSRow(newSTAFFELTABELREGELSRow)
 
             End If
-            If tekst1 = False Then
+            If regelLeeg = False Then
 
                 ' A rule row is added whenever the rule tab gave a value, even without a header.
                 ' It then points at the last rule set in the table, which is this Excel row's set
@@ -116,7 +116,7 @@ Public Class KingStaffeltabellen
             ' this Excel row.
             For Each TabPage As TabPage In MainForm.comboboxTabControl.TabPages
                 If TabPage.Name.Contains("staffeltabelregelextra") Then
-                    Dim tekst2 As Boolean = True
+                    Dim extraRegelLeeg As Boolean = True
 
                     newSTAFFELTABELREGELRow = MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGEL.NewSTAFFELTABELREGELRow
                     newSTAFFELTABELREGELRow.STAFFELTABELREGELS_Id = newSTAFFELTABELREGELSRow.STAFFELTABELREGELS_Id
@@ -142,7 +142,7 @@ Public Class KingStaffeltabellen
                                                 ' this gives "Kolom"; every "2" in the name is
                                                 ' removed, not only the last.
                                                 newSTAFFELTABELREGELRow.Item(LabelDropDown1.Name.Replace(TabPage.Name.Replace("staffeltabelregelextra", ""), "")) = MainForm.cleanUpData(dRow.Item(LabelDropDown1.ComboSelected), LabelDropDown1.Name, MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGEL.Columns(LabelDropDown1.Name.Replace(TabPage.Name.Replace("staffeltabelregelextra", ""), "")).DataType.ToString, MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGEL.Columns(LabelDropDown1.Name.Replace(TabPage.Name.Replace("staffeltabelregelextra", ""), "")).MaxLength)
-                                                tekst2 = False
+                                                extraRegelLeeg = False
                                             Catch exInvalidCast As System.InvalidCastException
                                                 If MainForm.displayDutcherror(COUNT, exInvalidCast.Message.ToString, LabelDropDown1.Name) = False Then
                                                     Exit Sub
@@ -171,17 +171,17 @@ Public Class KingStaffeltabellen
 
 
                     ' When this row added a table but the rule tab gave nothing, the rule set is added
-                    ' here so the extra rule row still has a parent; clearing tekst1 keeps later extra
+                    ' here so the extra rule row still has a parent; clearing regelLeeg keeps later extra
                     ' tabs from adding it again. Without a table the rule goes to the last rule set.
-                    If tekst = False And tekst1 = True And tekst2 = False Then
+                    If kopLeeg = False And regelLeeg = True And extraRegelLeeg = False Then
                         newSTAFFELTABELREGELSRow.STAFFELTABEL_Id = newSTAFFELTABELRow.STAFFELTABEL_Id
 
                         MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGELS.AddSTAFFELTABELREGELSRow(newSTAFFELTABELREGELSRow)
-                        tekst1 = False
+                        regelLeeg = False
                     End If
 
 
-                    If tekst2 = False Then
+                    If extraRegelLeeg = False Then
                         Dim RowIndex As Integer
                         RowIndex = MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGELS.Rows.Count - 1
 
