@@ -19,7 +19,7 @@ Public Class KingBesteladviezen
             methodenBESTELADVIESREGELSRow.BESTELADVIES_Id = methodenBESTELADVIESRow.BESTELADVIES_Id
             methodenBESTELADVIESREGELRow.BESTELADVIESREGELS_Id = methodenBESTELADVIESREGELSRow.BESTELADVIESREGELS_Id
 
-            Dim empty As Boolean = True
+            Dim kopEmpty As Boolean = True
 
             'lees alle labeldropdownboxen op het active excel werkblad en plaats data in de velden van de
             'king tabel BESTELADVIEZEN
@@ -36,7 +36,7 @@ Public Class KingBesteladviezen
                             ' The cell value is cleaned against the target column's data type and
                             ' MaxLength.
                             methodenBESTELADVIESKOPRow(kopDropDown.Name) = MainForm.cleanUpData(row(kopDropDown.ComboSelected), kopDropDown.Name, MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESKOP.Columns(kopDropDown.Name).DataType.ToString, MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESKOP.Columns(kopDropDown.Name).MaxLength)
-                            empty = False
+                            kopEmpty = False
                         Catch castEx As System.InvalidCastException
                             ' A failed cast only shows a message, leaves the field unset, and
                             ' carries on with the next dropdown.
@@ -54,12 +54,12 @@ Public Class KingBesteladviezen
             Next
             ' The advice and its header are only added when at least one header field got a value.
             ' Rows with only empty mapped cells add nothing here.
-            If empty = False Then
+            If kopEmpty = False Then
                 MainForm.dsKING_BESTELADVIEZEN.BESTELADVIES.AddBESTELADVIESRow(methodenBESTELADVIESRow)
                 MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESKOP.AddBESTELADVIESKOPRow(methodenBESTELADVIESKOPRow)
             End If
 
-            Dim empty2 As Boolean = True
+            Dim regelEmpty As Boolean = True
             Try
                 For Each cntrl As Control In MainForm.comboboxTabControl.TabPages("ADV_Regel").Controls
                     ' Controls that are not LabelDropDown, such as plain labels, are skipped.
@@ -73,7 +73,7 @@ Public Class KingBesteladviezen
 
                                 Try
                                     methodenBESTELADVIESREGELRow(regelDropDown.Name) = MainForm.cleanUpData(row(regelDropDown.ComboSelected), regelDropDown.Name, MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGEL.Columns(regelDropDown.Name).DataType.ToString, MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGEL.Columns(regelDropDown.Name).MaxLength)
-                                    empty2 = False
+                                    regelEmpty = False
                                 Catch castEx As System.InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", counter, castEx.Message))
                                 Catch ex As ArgumentException
@@ -95,11 +95,11 @@ Public Class KingBesteladviezen
 
             ' The REGELS container is only added when this spreadsheet row produced both a header
             ' and at least one line value.
-            If empty = False And empty2 = False Then
+            If kopEmpty = False And regelEmpty = False Then
                 methodenBESTELADVIESREGELSRow.BESTELADVIES_Id = methodenBESTELADVIESRow.BESTELADVIES_Id
                 MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGELS.AddBESTELADVIESREGELSRow(methodenBESTELADVIESREGELSRow)
             End If
-            If empty2 = False Then
+            If regelEmpty = False Then
                 ' The line row links to the last REGELS row in the table, which is only the one
                 ' added above when this spreadsheet row added one. When the table is empty, the Id
                 ' set before the loop is kept.
@@ -117,7 +117,7 @@ Public Class KingBesteladviezen
                 ' this spreadsheet row.
                 If tab.Name.Contains("adv_regelextra") Then
 
-                    Dim empty3 As Boolean = True
+                    Dim extraRegelEmpty As Boolean = True
 
                     ' A fresh line row is created for each extra tab. The row added before stays
                     ' in its table.
@@ -146,7 +146,7 @@ Public Class KingBesteladviezen
                                                 ' of the suffix is removed, and cleanUpData still
                                                 ' receives the full control name.
                                                 methodenBESTELADVIESREGELRow(extraDropDown.Name.Replace(tab.Name.Replace("adv_regelextra", ""), "")) = MainForm.cleanUpData(row(extraDropDown.ComboSelected), extraDropDown.Name, MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGEL.Columns(extraDropDown.Name.Replace(tab.Name.Replace("adv_regelextra", ""), "")).DataType.ToString, MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGEL.Columns(extraDropDown.Name.Replace(tab.Name.Replace("adv_regelextra", ""), "")).MaxLength)
-                                                empty3 = False
+                                                extraRegelEmpty = False
                                             Catch castEx As System.InvalidCastException
                                                 If MainForm.displayDutcherror(counter, castEx.Message.ToString, extraDropDown.Name) = False Then
                                                     Exit Sub
@@ -170,15 +170,15 @@ Public Class KingBesteladviezen
                     End Try
 
                     ' If a header was added and the main line tab gave no values but an extra tab
-                    ' did, the REGELS container is added here instead. Setting empty2 to False
+                    ' did, the REGELS container is added here instead. Setting regelEmpty to False
                     ' stops later extra tabs from adding it a second time.
-                    If empty = False And empty2 = True And empty3 = False Then
+                    If kopEmpty = False And regelEmpty = True And extraRegelEmpty = False Then
                         methodenBESTELADVIESREGELSRow.BESTELADVIESREGELS_Id = methodenBESTELADVIESREGELSRow.BESTELADVIESREGELS_Id
                         MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGELS.AddBESTELADVIESREGELSRow(methodenBESTELADVIESREGELSRow)
-                        empty2 = False
+                        regelEmpty = False
                     End If
 
-                    If empty3 = False Then
+                    If extraRegelEmpty = False Then
                         Dim arraylengte As Integer = MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGELS.Rows.Count - 1
                         If Not arraylengte = -1 Then
                             methodenBESTELADVIESREGELRow.BESTELADVIESREGELS_Id = MainForm.dsKING_BESTELADVIEZEN.BESTELADVIESREGELS.Rows(arraylengte).Item("BESTELADVIESREGELS_Id")
