@@ -11,13 +11,13 @@ Public Class KingOpenstaandePosBonnen
     ''' </summary>------------------------------------------------------------------------------------------------------
     Public Shared Sub matchOPENSTAANDEBONNENFields()
         Dim excelRowCounter As Integer
-        Dim addNewRegel As Boolean
+        Dim regelLeeg As Boolean
         Dim bonnenRow As KING_OPENSTAANDEPOSBONNEN.POSBONNENRow
         Dim bonRow As KING_OPENSTAANDEPOSBONNEN.POSBONRow
         Dim bonKopRow As KING_OPENSTAANDEPOSBONNEN.POSKOPRow
         Dim bonRegelsRow As KING_OPENSTAANDEPOSBONNEN.POSREGELSRow
         Dim bonRegelRow As KING_OPENSTAANDEPOSBONNEN.POSREGELRow
-        Dim addedRow As Boolean
+        Dim kopLeeg As Boolean
 
         ' Start out at row 1 of the spreadsheet so later (when negative values possible) invalid values can be reported to the user before KING starts.
 
@@ -54,9 +54,8 @@ Public Class KingOpenstaandePosBonnen
             bonRegelsRow.POSBON_Id = bonRow.POSBON_Id
             bonRegelRow.POSREGELS_Id = bonRegelsRow.POSREGELS_Id
 
-            ' addedRow stays True while no header field is filled. False means the receipt has
-            ' data and must be added.
-            addedRow = True
+            ' kopLeeg stays True while no header field is filled.
+            kopLeeg = True
             ' Every control on the POS_kop tab is cast to LabelDropDown by this loop, so that tab
             ' must hold only these controls or an InvalidCastException is thrown.
             For Each conKop As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("POS_kop").Controls
@@ -69,7 +68,7 @@ Public Class KingOpenstaandePosBonnen
                             bonKopRow.Item(conKop.Name) = MainForm.cleanUpData(excelRow(conKop.ComboSelected), conKop.Name, MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSKOP.Columns(conKop.Name).DataType.ToString(), MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSKOP.Columns(conKop.Name).MaxLength)
 
                             '1e veld in de rij is gevuld dus de rij toevoegen.
-                            addedRow = False
+                            kopLeeg = False
 
                         Catch ex As InvalidCastException
                             ' A cast failure only shows a message and leaves this field unset. The
@@ -89,12 +88,12 @@ Public Class KingOpenstaandePosBonnen
             Next
             ' The receipt and its header are added only when at least one header field had data.
             ' Rows without it are treated as continuation lines.
-            If Not addedRow Then
+            If Not kopLeeg Then
                 MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSBON.AddPOSBONRow(bonRow)
                 MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSKOP.AddPOSKOPRow(bonKopRow)
             End If
 
-            addNewRegel = True
+            regelLeeg = True
             ' check of er een regel field gevuld is:
             ' loop over alle velden
             Try
@@ -113,7 +112,7 @@ Public Class KingOpenstaandePosBonnen
                                 Try
                                     bonRegelRow.Item(c.Name) = MainForm.cleanUpData(excelRow(c.ComboSelected), c.Name, MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGEL.Columns(c.Name).DataType.ToString(), MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGEL.Columns(c.Name).MaxLength)
 
-                                    addNewRegel = False
+                                    regelLeeg = False
                                 Catch ex As InvalidCastException
                                     System.Windows.Forms.MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", excelRowCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -140,13 +139,13 @@ Public Class KingOpenstaandePosBonnen
 
             ' A new POSREGELS row is added only when this Excel row started a receipt and also
             ' filled a line field.
-            If Not (addedRow) And Not (addNewRegel) Then
+            If Not (kopLeeg) And Not (regelLeeg) Then
                 bonRegelsRow.POSBON_Id = bonRow.POSBON_Id
                 MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGELS.AddPOSREGELSRow(bonRegelsRow)
             End If
 
             ' voeg regel pas toe nadat je de POSREGELSRow hebt toegevoegd
-            If addNewRegel = False Then
+            If regelLeeg = False Then
                 ' haal de laatst aangemaakte bonregel id op
                 Dim row As Integer = MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGELS.Rows.Count - 1
                 ' When this Excel row filled no header, this line is attached to the most recent
@@ -163,7 +162,7 @@ Public Class KingOpenstaandePosBonnen
             'Loop for extra tab pages
             For Each TAB As TabPage In MainForm.comboboxTabControl.TabPages
                 If TAB.Name.Contains("pos_bonregelextra") Then
-                    Dim addnewextraregel As Boolean = True
+                    Dim extraRegelLeeg As Boolean = True
 
                     'nieuw record maken
                     bonRegelRow = MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGEL.NewPOSREGELRow
@@ -190,7 +189,7 @@ Public Class KingOpenstaandePosBonnen
                                                 ' contain it.
                                                 bonRegelRow.Item(cbCombo.Name.Replace(TAB.Name.Replace("pos_bonregelextra", ""), "")) = MainForm.cleanUpData(excelRow(cbCombo.ComboSelected), cbCombo.Name, MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGEL.Columns(cbCombo.Name.Replace(TAB.Name.Replace("pos_bonregelextra", ""), "")).DataType.ToString(), MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGEL.Columns(cbCombo.Name.Replace(TAB.Name.Replace("pos_bonregelextra", ""), "")).MaxLength)
 
-                                                addnewextraregel = False
+                                                extraRegelLeeg = False
 
                                             Catch ex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(excelRowCounter, ex.Message.ToString(), cbCombo.Name) Then
@@ -216,15 +215,15 @@ Public Class KingOpenstaandePosBonnen
                     End Try
 
                     ' When this row started a receipt and the main line tab filled nothing but an
-                    ' extra tab did, the POSREGELS row is added here. Setting addNewRegel to False
+                    ' extra tab did, the POSREGELS row is added here. Setting regelLeeg to False
                     ' stops later extra tabs from adding it a second time.
-                    If Not (addedRow) And addNewRegel And addnewextraregel = False Then
+                    If Not (kopLeeg) And regelLeeg And extraRegelLeeg = False Then
                         bonRegelsRow.POSREGELS_Id = bonRegelsRow.POSREGELS_Id
                         MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGELS.AddPOSREGELSRow(bonRegelsRow)
-                        addNewRegel = False
+                        regelLeeg = False
                     End If
 
-                    If addnewextraregel = False Then
+                    If extraRegelLeeg = False Then
                         ' haal de laatst aangemaakte bonregel id op
                         Dim RIjnummer As Integer = MainForm.dsKING_OPENSTAANDEPOSBONNEN.POSREGELS.Rows.Count - 1
                         If RIjnummer <> -1 Then
