@@ -57,9 +57,9 @@ Public Class KingArtikelen
             artikelWebwinkelsItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
             artikelWebwinkelItem.ART_WEBWINKELS_Id = artikelWebwinkelsItem.ART_WEBWINKELS_Id
 
-            ' The Available flags are inverted. True means nothing has been written yet, and False
-            ' means at least one mapped cell had a value, so the row must be added.
-            Dim artikelAvailable As Boolean = True
+            ' Each ...Empty flag stays True until a mapped cell of its tab had a value; then the
+            ' row must be added.
+            Dim artikelEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_Artikelen1").Controls
@@ -76,7 +76,7 @@ Public Class KingArtikelen
                                     ' convert and trim the cell. MaxLength is -1 for columns that
                                     ' are not strings.
                                     artikelItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).MaxLength)
-                                    artikelAvailable = False
+                                    artikelEmpty = False
                                 Catch ex As InvalidCastException
                                     ' A cast failure only shows a message. The field stays unset
                                     ' and its flag is not cleared, and processing of this row
@@ -110,7 +110,7 @@ Public Class KingArtikelen
                 If c.ComboSelected <> "" AndAlso (Not erow(c.ComboSelected) Is DBNull.Value And erow(c.ComboSelected).ToString <> "") Then
                     Try
                         artikelItem(c.Name) = MainForm.cleanUpData(erow(c.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).MaxLength)
-                        artikelAvailable = False
+                        artikelEmpty = False
                     Catch ex As InvalidCastException
                         MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                     Catch ex As ArgumentException
@@ -125,7 +125,7 @@ Public Class KingArtikelen
                 If c.ComboSelected <> "" AndAlso (Not erow(c.ComboSelected) Is DBNull.Value And erow(c.ComboSelected).ToString <> "") Then
                     Try
                         artikelItem(c.Name) = MainForm.cleanUpData(erow(c.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).MaxLength)
-                        artikelAvailable = False
+                        artikelEmpty = False
                     Catch ex As InvalidCastException
                         MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                     Catch ex As ArgumentException
@@ -140,7 +140,7 @@ Public Class KingArtikelen
                 If c.ComboSelected <> "" AndAlso (Not erow(c.ComboSelected) Is DBNull.Value And erow(c.ComboSelected).ToString <> "") Then
                     Try
                         artikelItem(c.Name) = MainForm.cleanUpData(erow(c.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).MaxLength)
-                        artikelAvailable = False
+                        artikelEmpty = False
                     Catch ex As InvalidCastException
                         MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                     Catch ex As ArgumentException
@@ -155,7 +155,7 @@ Public Class KingArtikelen
                 If c.ComboSelected <> "" AndAlso (Not erow(c.ComboSelected) Is DBNull.Value And erow(c.ComboSelected).ToString <> "") Then
                     Try
                         artikelItem(c.Name) = MainForm.cleanUpData(erow(c.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ARTIKEL.Columns(c.Name).MaxLength)
-                        artikelAvailable = False
+                        artikelEmpty = False
                     Catch ex As InvalidCastException
                         MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                     Catch ex As ArgumentException
@@ -169,11 +169,11 @@ Public Class KingArtikelen
             ' An article row is only added when at least one of the article tabs gave a value. The
             ' Art_Artikelen tabs, Art_Serienummers and Art_Partijenregistratie all write into this
             ' same row.
-            If artikelAvailable = False Then
+            If artikelEmpty = False Then
                 MainForm.dsKING_ARTIKELEN.ARTIKEL.AddARTIKELRow(artikelItem)
             End If
 
-            Dim EanCodesAvailable As Boolean = True
+            Dim EanCodesEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_EanCode").Controls
@@ -181,11 +181,11 @@ Public Class KingArtikelen
                         With DirectCast(c, LabelDropDown.LabelDropDown)
                             ' The EAN tab is handled like the article tab. A mapped, non-empty
                             ' cell writes into the single EAN child row and clears
-                            ' EanCodesAvailable.
+                            ' EanCodesEmpty.
                             If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                 Try
                                     artikelEanCodeItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_EANCODE.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_EANCODE.Columns(c.Name).MaxLength)
-                                    EanCodesAvailable = False
+                                    EanCodesEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -206,12 +206,12 @@ Public Class KingArtikelen
 
             ' The EANCODES parent is only added when both the article and an EAN value exist for
             ' this spreadsheet row.
-            If artikelAvailable = False And EanCodesAvailable = False Then
+            If artikelEmpty = False And EanCodesEmpty = False Then
                 artikelEanCodesItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                 MainForm.dsKING_ARTIKELEN.ART_EANCODES.AddART_EANCODESRow(artikelEanCodesItem)
             End If
 
-            If EanCodesAvailable = False Then
+            If EanCodesEmpty = False Then
                 ' The child is linked to the last row of the parent table, which is the row just
                 ' added when the condition above held. The parent add must therefore stay before
                 ' this lookup. When the parent table is still empty (-1), the child keeps the id
@@ -223,7 +223,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_EANCODE.AddART_EANCODERow(artikelEanCodeItem)
             End If
 
-            Dim VerkoopEenhedenAvailable As Boolean = True
+            Dim VerkoopEenhedenEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_Verkoopeenheid").Controls
@@ -232,7 +232,7 @@ Public Class KingArtikelen
                             If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                 Try
                                     artikelVerkoopeenheidItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEID.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEID.Columns(c.Name).MaxLength)
-                                    VerkoopEenhedenAvailable = False
+                                    VerkoopEenhedenEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -253,12 +253,12 @@ Public Class KingArtikelen
 
             ' The sales-unit parent needs both an article and a sales-unit value for this
             ' spreadsheet row.
-            If artikelAvailable = False And VerkoopEenhedenAvailable = False Then
+            If artikelEmpty = False And VerkoopEenhedenEmpty = False Then
                 artikelVerkoopeenhedenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                 MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEDEN.AddART_VERKOOPEENHEDENRow(artikelVerkoopeenhedenItem)
             End If
 
-            If VerkoopEenhedenAvailable = False Then
+            If VerkoopEenhedenEmpty = False Then
                 Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEDEN.Rows.Count - 1
                 If rowcount <> -1 Then
                     artikelVerkoopeenheidItem.ART_VERKOOPEENHEDEN_Id = MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEDEN.Rows(rowcount).Item("ART_VERKOOPEENHEDEN_ID")
@@ -266,7 +266,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEID.AddART_VERKOOPEENHEIDRow(artikelVerkoopeenheidItem)
             End If
 
-            Dim InkoopGegevensAvailable As Boolean = True
+            Dim InkoopGegevensEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_inkoopgegevens").Controls
@@ -275,7 +275,7 @@ Public Class KingArtikelen
                             If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                 Try
                                     artikelInkoopGegevenItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVEN.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVEN.Columns(c.Name).MaxLength)
-                                    InkoopGegevensAvailable = False
+                                    InkoopGegevensEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -296,12 +296,12 @@ Public Class KingArtikelen
 
             ' The purchase-data parent needs both an article and a purchase-data value for this
             ' spreadsheet row.
-            If artikelAvailable = False And InkoopGegevensAvailable = False Then
+            If artikelEmpty = False And InkoopGegevensEmpty = False Then
                 artikelInkoopGegevensItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                 MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVENS.AddART_INKOOPGEGEVENSRow(artikelInkoopGegevensItem)
             End If
 
-            If InkoopGegevensAvailable = False Then
+            If InkoopGegevensEmpty = False Then
                 Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVENS.Rows.Count - 1
                 If rowcount <> -1 Then
                     artikelInkoopGegevenItem.ART_INKOOPGEGEVENS_Id = MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVENS.Rows(rowcount).Item("ART_INKOOPGEGEVENS_Id")
@@ -309,7 +309,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVEN.AddART_INKOOPGEGEVENRow(artikelInkoopGegevenItem)
             End If
 
-            Dim InkoopeenHedenAvailable As Boolean = True
+            Dim InkoopEenhedenEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_inkoopeenheid").Controls
@@ -318,7 +318,7 @@ Public Class KingArtikelen
                             If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                 Try
                                     artikelInkoopEenheidItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEID.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEID.Columns(c.Name).MaxLength)
-                                    InkoopeenHedenAvailable = False
+                                    InkoopEenhedenEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -338,14 +338,14 @@ Public Class KingArtikelen
             End Try
 
             ' Purchase units hang under the purchase-data row, not under the article. Their parent
-            ' therefore depends on InkoopGegevensAvailable and takes its id from
+            ' therefore depends on InkoopGegevensEmpty and takes its id from
             ' artikelInkoopGegevenItem.
-            If InkoopGegevensAvailable = False And InkoopeenHedenAvailable = False Then
+            If InkoopGegevensEmpty = False And InkoopEenhedenEmpty = False Then
                 artikelInkoopEenheidenItem.ART_INKOOPGEGEVEN_Id = artikelInkoopGegevenItem.ART_INKOOPGEGEVEN_Id
                 MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEDEN.AddART_INKOOPEENHEDENRow(artikelInkoopEenheidenItem)
             End If
 
-            If InkoopeenHedenAvailable = False Then
+            If InkoopEenhedenEmpty = False Then
                 Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEDEN.Rows.Count - 1
                 If rowcount <> -1 Then
                     artikelInkoopEenheidItem.ART_INKOOPEENHEDEN_Id = MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEDEN.Rows(rowcount).Item("ART_INKOOPEENHEDEN_Id")
@@ -357,7 +357,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEID.AddART_INKOOPEENHEIDRow(artikelInkoopEenheidItem)
             End If
 
-            Dim MagazijnenAvailable As Boolean = True
+            Dim MagazijnenEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_Magazijngegevens").Controls
@@ -366,7 +366,7 @@ Public Class KingArtikelen
                             If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                 Try
                                     artikelMagazijnItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_MAGAZIJN.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_MAGAZIJN.Columns(c.Name).MaxLength)
-                                    MagazijnenAvailable = False
+                                    MagazijnenEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -387,12 +387,12 @@ Public Class KingArtikelen
 
             ' The warehouse parent needs both an article and a warehouse value for this
             ' spreadsheet row.
-            If artikelAvailable = False And MagazijnenAvailable = False Then
+            If artikelEmpty = False And MagazijnenEmpty = False Then
                 artikelMagazijnenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                 MainForm.dsKING_ARTIKELEN.ART_MAGAZIJNEN.AddART_MAGAZIJNENRow(artikelMagazijnenItem)
             End If
 
-            If MagazijnenAvailable = False Then
+            If MagazijnenEmpty = False Then
                 Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_MAGAZIJNEN.Rows.Count - 1
                 If rowcount <> -1 Then
                     artikelMagazijnItem.ART_MAGAZIJNEN_Id = MainForm.dsKING_ARTIKELEN.ART_MAGAZIJNEN.Rows(rowcount).Item("ART_MAGAZIJNEN_Id")
@@ -400,7 +400,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_MAGAZIJN.AddART_MAGAZIJNRow(artikelMagazijnItem)
             End If
 
-            Dim TaalomschrijvingenAvailable As Boolean = True
+            Dim TaalomschrijvingenEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_Taalomschrijvingen").Controls
@@ -409,7 +409,7 @@ Public Class KingArtikelen
                             If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                 Try
                                     artikelTaalOmschrijvingItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVING.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVING.Columns(c.Name).MaxLength)
-                                    TaalomschrijvingenAvailable = False
+                                    TaalomschrijvingenEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -430,12 +430,12 @@ Public Class KingArtikelen
 
             ' The language-description parent needs both an article and a description value for
             ' this spreadsheet row.
-            If artikelAvailable = False And TaalomschrijvingenAvailable = False Then
+            If artikelEmpty = False And TaalomschrijvingenEmpty = False Then
                 artikelTaalomschrijvingenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                 MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVINGEN.AddART_TAALOMSCHRIJVINGENRow(artikelTaalomschrijvingenItem)
             End If
 
-            If TaalomschrijvingenAvailable = False Then
+            If TaalomschrijvingenEmpty = False Then
                 Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVINGEN.Rows.Count - 1
                 If rowcount <> -1 Then
                     artikelTaalOmschrijvingItem.ART_TAALOMSCHRIJVINGEN_Id = MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVINGEN.Rows(rowcount).Item("ART_TAALOMSCHRIJVINGEN_Id")
@@ -443,7 +443,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVING.AddART_TAALOMSCHRIJVINGRow(artikelTaalOmschrijvingItem)
             End If
 
-            Dim VolgArtikelenAvailable As Boolean = True
+            Dim VolgArtikelenEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_Volgartikelen").Controls
@@ -452,7 +452,7 @@ Public Class KingArtikelen
                             If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                 Try
                                     artikelVolgArtikelItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKEL.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKEL.Columns(c.Name).MaxLength)
-                                    VolgArtikelenAvailable = False
+                                    VolgArtikelenEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -473,12 +473,12 @@ Public Class KingArtikelen
 
             ' The follow-up article parent needs both an article and a follow-up value for this
             ' spreadsheet row.
-            If artikelAvailable = False And VolgArtikelenAvailable = False Then
+            If artikelEmpty = False And VolgArtikelenEmpty = False Then
                 artikelVolgArtikelenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                 MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKELEN.AddART_VOLGARTIKELENRow(artikelVolgArtikelenItem)
             End If
 
-            If VolgArtikelenAvailable = False Then
+            If VolgArtikelenEmpty = False Then
                 Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKELEN.Rows.Count - 1
                 If rowcount <> -1 Then
                     artikelVolgArtikelItem.ART_VOLGARTIKELEN_Id = MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKELEN.Rows(rowcount).Item("ART_VOLGARTIKELEN_Id")
@@ -486,7 +486,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKEL.AddART_VOLGARTIKELRow(artikelVolgArtikelItem)
             End If
 
-            Dim VrijeRubriekenAvailable As Boolean = True
+            Dim VrijeRubriekenEmpty As Boolean = True
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_VrijeRubrieken").Controls
                     If c.GetType() Is GetType(LabelDropDown.LabelDropDown) Then
@@ -525,7 +525,7 @@ Public Class KingArtikelen
                                         artikelVrijeRubriekItem.ART_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEK.Columns("ART_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEK.Columns("ART_VRIJERUBRIEK_WAARDE").MaxLength)
                                     End If
 
-                                    VrijeRubriekenAvailable = False
+                                    VrijeRubriekenEmpty = False
                                 Catch ex As InvalidCastException
                                     If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, c.Name) = False Then
                                         Exit Sub
@@ -548,12 +548,12 @@ Public Class KingArtikelen
 
             ' The free-field parent needs both an article and a free-field value for this
             ' spreadsheet row.
-            If artikelAvailable = False And VrijeRubriekenAvailable = False Then
+            If artikelEmpty = False And VrijeRubriekenEmpty = False Then
                 artikelVrijeRubriekenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                 MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEKEN.AddART_VRIJERUBRIEKENRow(artikelVrijeRubriekenItem)
             End If
 
-            If VrijeRubriekenAvailable = False Then
+            If VrijeRubriekenEmpty = False Then
                 Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEKEN.Rows.Count - 1
                 If rowcount <> -1 Then
                     artikelVrijeRubriekItem.ART_VRIJERUBRIEKEN_Id = MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEKEN.Rows(rowcount).Item("ART_VRIJERUBRIEKEN_Id")
@@ -561,7 +561,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEK.AddART_VRIJERUBRIEKRow(artikelVrijeRubriekItem)
             End If
 
-            Dim WebWinkelAvailable As Boolean = True
+            Dim WebWinkelEmpty As Boolean = True
 
             Try
                 For Each c As Control In MainForm.comboboxTabControl.TabPages("Art_Webwinkel").Controls
@@ -572,7 +572,7 @@ Public Class KingArtikelen
                             If .ComboSelected <> "" And Not c Is MainForm.VERWIJDERARTWEBWINKEL AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                 Try
                                     artikelWebwinkelItem(c.Name) = MainForm.cleanUpData(erow(.ComboSelected), c.Name, MainForm.dsKING_ARTIKELEN.ART_WEBWINKEL.Columns(c.Name).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_WEBWINKEL.Columns(c.Name).MaxLength)
-                                    WebWinkelAvailable = False
+                                    WebWinkelEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", LineCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -593,7 +593,7 @@ Public Class KingArtikelen
 
             ' The webshop parent needs both an article and a webshop value for this spreadsheet
             ' row.
-            If artikelAvailable = False And WebWinkelAvailable = False Then
+            If artikelEmpty = False And WebWinkelEmpty = False Then
                 artikelWebwinkelsItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                 ' The delete marker is read only while adding the webshop parent, so it has an
                 ' effect only for spreadsheet rows that also fill a webshop field.
@@ -616,7 +616,7 @@ Public Class KingArtikelen
                 MainForm.dsKING_ARTIKELEN.ART_WEBWINKELS.AddART_WEBWINKELSRow(artikelWebwinkelsItem)
             End If
 
-            If WebWinkelAvailable = False Then
+            If WebWinkelEmpty = False Then
                 Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_WEBWINKELS.Rows.Count - 1
                 If rowcount <> -1 Then
                     artikelWebwinkelItem.ART_WEBWINKELS_Id = MainForm.dsKING_ARTIKELEN.ART_WEBWINKELS.Rows(rowcount).Item("ART_WEBWINKELS_Id")
@@ -625,14 +625,14 @@ Public Class KingArtikelen
             End If
 
             'Next Tabs extra's
-            Dim extraverkoopeenheidscreated As Boolean = False
+            Dim extraInkoopGegevenCreated As Boolean = False
             ' Extra tabs are recognised by a substring of their name and handled in TabPages
             ' order. That order decides which purchase-data row a purchase-unit extra tab hangs
             ' under. A name that contains more than one keyword is handled only by the first
             ' matching branch.
             For Each extratab As TabPage In MainForm.comboboxTabControl.TabPages
                 If extratab.Name.Contains("art_vrextra") Then
-                    Dim vrextraAvailable As Boolean = True
+                    Dim vrextraEmpty As Boolean = True
 
                     ' Each free-field extra tab gets a fresh child row, so the row added by the
                     ' main tab or an earlier extra tab is not overwritten.
@@ -692,7 +692,7 @@ Public Class KingArtikelen
                                                 artikelVrijeRubriekItem.ART_VRIJERUBRIEK_WAARDE = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEK.Columns("ART_VRIJERUBRIEK_WAARDE").DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEK.Columns("ART_VRIJERUBRIEK_WAARDE").MaxLength)
                                             End If
 
-                                            vrextraAvailable = False
+                                            vrextraEmpty = False
                                         Catch ex As InvalidCastException
                                             If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                 Exit Sub
@@ -712,13 +712,13 @@ Public Class KingArtikelen
                     ' Only the first tab of this kind that has data adds the shared parent.
                     ' Clearing the flag makes later extra tabs of the same kind attach to it
                     ' instead of adding another parent.
-                    If VrijeRubriekenAvailable = True And vrextraAvailable = False Then
+                    If VrijeRubriekenEmpty = True And vrextraEmpty = False Then
                         artikelVrijeRubriekenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                         MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEKEN.AddART_VRIJERUBRIEKENRow(artikelVrijeRubriekenItem)
-                        VrijeRubriekenAvailable = False
+                        VrijeRubriekenEmpty = False
                     End If
 
-                    If vrextraAvailable = False Then
+                    If vrextraEmpty = False Then
                         'check rowcounts
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEKEN.Rows.Count - 1
                         If rowcount <> -1 Then
@@ -727,7 +727,7 @@ Public Class KingArtikelen
                         MainForm.dsKING_ARTIKELEN.ART_VRIJERUBRIEK.AddART_VRIJERUBRIEKRow(artikelVrijeRubriekItem)
                     End If
                 ElseIf extratab.Name.Contains("art_taalomschrijvingextra") Then
-                    Dim oTaalomschrijvingenAvailable As Boolean = True
+                    Dim oTaalomschrijvingenEmpty As Boolean = True
                     ' A fresh child row per extra tab, preset to the main language-description
                     ' parent id until the last-row lookup below replaces it.
                     artikelTaalOmschrijvingItem = MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVING.NewART_TAALOMSCHRIJVINGRow
@@ -756,7 +756,7 @@ Public Class KingArtikelen
                                                 ' a column whose own name contains the suffix text
                                                 ' no longer matches its control.
                                                 artikelTaalOmschrijvingItem(.Name.Replace(extratab.Name.Replace("art_taalomschrijvingextra", ""), "")) = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVING.Columns(.Name.Replace(extratab.Name.Replace("art_taalomschrijvingextra", ""), "")).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVING.Columns(.Name.Replace(extratab.Name.Replace("art_taalomschrijvingextra", ""), "")).MaxLength)
-                                                oTaalomschrijvingenAvailable = False
+                                                oTaalomschrijvingenEmpty = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                     Exit Sub
@@ -778,13 +778,13 @@ Public Class KingArtikelen
                         End If
                     End Try
 
-                    If TaalomschrijvingenAvailable = True And oTaalomschrijvingenAvailable = False Then
+                    If TaalomschrijvingenEmpty = True And oTaalomschrijvingenEmpty = False Then
                         artikelTaalomschrijvingenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                         MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVINGEN.AddART_TAALOMSCHRIJVINGENRow(artikelTaalomschrijvingenItem)
-                        TaalomschrijvingenAvailable = False
+                        TaalomschrijvingenEmpty = False
                     End If
 
-                    If oTaalomschrijvingenAvailable = False Then
+                    If oTaalomschrijvingenEmpty = False Then
                         'check rowcounts
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_TAALOMSCHRIJVINGEN.Rows.Count - 1
                         If rowcount <> -1 Then
@@ -795,7 +795,7 @@ Public Class KingArtikelen
 
 
                 ElseIf extratab.Name.Contains("art_eanextra") Then
-                    Dim oEanCodesAvalible As Boolean = True
+                    Dim oEanCodesEmpty As Boolean = True
                     ' A fresh EAN child row per extra tab, so the main tab's row is not
                     ' overwritten.
                     artikelEanCodeItem = MainForm.dsKING_ARTIKELEN.ART_EANCODE.NewART_EANCODERow
@@ -816,7 +816,7 @@ Public Class KingArtikelen
                                                 ' "art_eanextra3" gives suffix "3", so control
                                                 ' "ABC3" fills column "ABC".
                                                 artikelEanCodeItem(.Name.Replace(extratab.Name.Replace("art_eanextra", ""), "")) = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_EANCODE.Columns(.Name.Replace(extratab.Name.Replace("art_eanextra", ""), "")).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_EANCODE.Columns(.Name.Replace(extratab.Name.Replace("art_eanextra", ""), "")).MaxLength)
-                                                oEanCodesAvalible = False
+                                                oEanCodesEmpty = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                     Exit Sub
@@ -837,13 +837,13 @@ Public Class KingArtikelen
                     End Try
                     'Only copy master if the subdata if filled
 
-                    If EanCodesAvailable = True And oEanCodesAvalible = False Then
+                    If EanCodesEmpty = True And oEanCodesEmpty = False Then
                         artikelEanCodesItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                         MainForm.dsKING_ARTIKELEN.ART_EANCODES.AddART_EANCODESRow(artikelEanCodesItem)
-                        EanCodesAvailable = False
+                        EanCodesEmpty = False
                     End If
 
-                    If oEanCodesAvalible = False Then
+                    If oEanCodesEmpty = False Then
                         'check rowcounts
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_EANCODES.Rows.Count - 1
                         If rowcount <> -1 Then
@@ -852,7 +852,7 @@ Public Class KingArtikelen
                         MainForm.dsKING_ARTIKELEN.ART_EANCODE.AddART_EANCODERow(artikelEanCodeItem)
                     End If
                 ElseIf extratab.Name.Contains("art_verkoopeenheidextra") Then
-                    Dim oVerkoopEenhedenAvailable As Boolean = True
+                    Dim oVerkoopEenhedenEmpty As Boolean = True
                     artikelVerkoopeenheidItem = MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEID.NewART_VERKOOPEENHEIDRow
                     artikelVerkoopeenheidItem.ART_VERKOOPEENHEDEN_Id = artikelVerkoopeenhedenItem.ART_VERKOOPEENHEDEN_Id
                     Try
@@ -863,7 +863,7 @@ Public Class KingArtikelen
                                         If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                             Try
                                                 artikelVerkoopeenheidItem(.Name.Replace(extratab.Name.Replace("art_verkoopeenheidextra", ""), "")) = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEID.Columns(.Name.Replace(extratab.Name.Replace("art_verkoopeenheidextra", ""), "")).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEID.Columns(.Name.Replace(extratab.Name.Replace("art_verkoopeenheidextra", ""), "")).MaxLength)
-                                                oVerkoopEenhedenAvailable = False
+                                                oVerkoopEenhedenEmpty = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                     Exit Sub
@@ -883,13 +883,13 @@ Public Class KingArtikelen
                     End Try
                     'Only copy master if the subdata if filled
 
-                    If VerkoopEenhedenAvailable = True And oVerkoopEenhedenAvailable = False Then
+                    If VerkoopEenhedenEmpty = True And oVerkoopEenhedenEmpty = False Then
                         artikelVerkoopeenhedenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                         MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEDEN.AddART_VERKOOPEENHEDENRow(artikelVerkoopeenhedenItem)
-                        VerkoopEenhedenAvailable = False
+                        VerkoopEenhedenEmpty = False
                     End If
 
-                    If oVerkoopEenhedenAvailable = False Then
+                    If oVerkoopEenhedenEmpty = False Then
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEDEN.Rows.Count - 1
                         If rowcount <> -1 Then
                             artikelVerkoopeenheidItem.ART_VERKOOPEENHEDEN_Id = MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEDEN.Rows(rowcount).Item("ART_VERKOOPEENHEDEN_Id")
@@ -897,7 +897,7 @@ Public Class KingArtikelen
                         MainForm.dsKING_ARTIKELEN.ART_VERKOOPEENHEID.AddART_VERKOOPEENHEIDRow(artikelVerkoopeenheidItem)
                     End If
                 ElseIf extratab.Name.Contains("art_inkoopgegevenextra") Then
-                    Dim oInkoopGegevensAvailable As Boolean = True
+                    Dim oInkoopGegevensEmpty As Boolean = True
                     artikelInkoopGegevenItem = MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVEN.NewART_INKOOPGEGEVENRow
                     artikelInkoopGegevenItem.ART_INKOOPGEGEVENS_Id = artikelInkoopGegevensItem.ART_INKOOPGEGEVENS_Id
                     Try
@@ -908,7 +908,7 @@ Public Class KingArtikelen
                                         If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                             Try
                                                 artikelInkoopGegevenItem(.Name.Replace(extratab.Name.Replace("art_inkoopgegevenextra", ""), "")) = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVEN.Columns(.Name.Replace(extratab.Name.Replace("art_inkoopgegevenextra", ""), "")).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVEN.Columns(.Name.Replace(extratab.Name.Replace("art_inkoopgegevenextra", ""), "")).MaxLength)
-                                                oInkoopGegevensAvailable = False
+                                                oInkoopGegevensEmpty = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                     Exit Sub
@@ -927,13 +927,13 @@ Public Class KingArtikelen
                         End If
                     End Try
 
-                    If InkoopGegevensAvailable = True And oInkoopGegevensAvailable = False Then
+                    If InkoopGegevensEmpty = True And oInkoopGegevensEmpty = False Then
                         artikelInkoopGegevensItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                         MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVENS.AddART_INKOOPGEGEVENSRow(artikelInkoopGegevensItem)
-                        InkoopGegevensAvailable = False
+                        InkoopGegevensEmpty = False
                     End If
 
-                    If oInkoopGegevensAvailable = False Then
+                    If oInkoopGegevensEmpty = False Then
                         'check rowcounts
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVENS.Rows.Count - 1
                         If rowcount <> -1 Then
@@ -943,7 +943,7 @@ Public Class KingArtikelen
                         ' opens its own ART_INKOOPEENHEDEN parent under it.
                         MainForm.dsKING_ARTIKELEN.ART_INKOOPGEGEVEN.AddART_INKOOPGEGEVENRow(artikelInkoopGegevenItem)
                         'indicates InkoopGegevensItem has been added
-                        extraverkoopeenheidscreated = True
+                        extraInkoopGegevenCreated = True
                     End If
                 ElseIf extratab.Name.Contains("art_inkoopeenheidextra") Then
 
@@ -952,15 +952,15 @@ Public Class KingArtikelen
                     ' read, and it does so even when this tab turns out to have no values.
                     ' Resetting the flag makes later unit extra tabs share this parent until
                     ' another purchase-data extra tab adds a row.
-                    If extraverkoopeenheidscreated = True Then
+                    If extraInkoopGegevenCreated = True Then
                         artikelInkoopEenheidenItem = MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEDEN.NewART_INKOOPEENHEDENRow
                         artikelInkoopEenheidenItem.ART_INKOOPGEGEVEN_Id = artikelInkoopGegevenItem.ART_INKOOPGEGEVEN_Id
                         MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEDEN.AddART_INKOOPEENHEDENRow(artikelInkoopEenheidenItem)
-                        extraverkoopeenheidscreated = False
+                        extraInkoopGegevenCreated = False
                     End If
 
 
-                    Dim oInkoopeenHedenAvailable As Boolean = True
+                    Dim oInkoopEenhedenEmpty As Boolean = True
                     artikelInkoopEenheidItem = MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEID.NewART_INKOOPEENHEIDRow
                     ' Preset parent id. It is replaced below by the last ART_INKOOPEENHEDEN row
                     ' whenever that table is not empty, and set to 0 when it is.
@@ -973,7 +973,7 @@ Public Class KingArtikelen
                                         If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                             Try
                                                 artikelInkoopEenheidItem(.Name.Replace(extratab.Name.Replace("art_inkoopeenheidextra", ""), "")) = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEID.Columns(.Name.Replace(extratab.Name.Replace("art_inkoopeenheidextra", ""), "")).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEID.Columns(.Name.Replace(extratab.Name.Replace("art_inkoopeenheidextra", ""), "")).MaxLength)
-                                                oInkoopeenHedenAvailable = False
+                                                oInkoopEenhedenEmpty = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                     Exit Sub
@@ -993,7 +993,7 @@ Public Class KingArtikelen
                         End If
                     End Try
 
-                    If oInkoopeenHedenAvailable = False Then
+                    If oInkoopEenhedenEmpty = False Then
                         'check rowcounts
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEDEN.Rows.Count - 1
                         If rowcount <> -1 Then
@@ -1008,7 +1008,7 @@ Public Class KingArtikelen
                         MainForm.dsKING_ARTIKELEN.ART_INKOOPEENHEID.AddART_INKOOPEENHEIDRow(artikelInkoopEenheidItem)
                     End If
                 ElseIf extratab.Name.Contains("art_volgartikelextra") Then
-                    Dim oVolgArtikelenAvailable As Boolean = True
+                    Dim oVolgArtikelenEmpty As Boolean = True
                     artikelVolgArtikelItem = MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKEL.NewART_VOLGARTIKELRow
                     artikelVolgArtikelItem.ART_VOLGARTIKELEN_Id = artikelVolgArtikelenItem.ART_VOLGARTIKELEN_Id
                     Try
@@ -1019,7 +1019,7 @@ Public Class KingArtikelen
                                         If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                             Try
                                                 artikelVolgArtikelItem(.Name.Replace(extratab.Name.Replace("art_volgartikelextra", ""), "")) = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKEL.Columns(.Name.Replace(extratab.Name.Replace("art_volgartikelextra", ""), "")).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKEL.Columns(.Name.Replace(extratab.Name.Replace("art_volgartikelextra", ""), "")).MaxLength)
-                                                oVolgArtikelenAvailable = False
+                                                oVolgArtikelenEmpty = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                     Exit Sub
@@ -1038,13 +1038,13 @@ Public Class KingArtikelen
                             Exit Sub
                         End If
                     End Try
-                    If VolgArtikelenAvailable = True And oVolgArtikelenAvailable = False Then
+                    If VolgArtikelenEmpty = True And oVolgArtikelenEmpty = False Then
                         artikelVolgArtikelenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                         MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKELEN.AddART_VOLGARTIKELENRow(artikelVolgArtikelenItem)
-                        VolgArtikelenAvailable = False
+                        VolgArtikelenEmpty = False
                     End If
 
-                    If oVolgArtikelenAvailable = False Then
+                    If oVolgArtikelenEmpty = False Then
                         'check rowcounts
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKELEN.Rows.Count - 1
                         If rowcount <> -1 Then
@@ -1053,7 +1053,7 @@ Public Class KingArtikelen
                         MainForm.dsKING_ARTIKELEN.ART_VOLGARTIKEL.AddART_VOLGARTIKELRow(artikelVolgArtikelItem)
                     End If
                 ElseIf extratab.Name.Contains("art_magazijnextra") Then
-                    Dim oMagazijnenAvailable As Boolean = True
+                    Dim oMagazijnenEmpty As Boolean = True
                     artikelMagazijnItem = MainForm.dsKING_ARTIKELEN.ART_MAGAZIJN.NewART_MAGAZIJNRow
                     artikelMagazijnItem.ART_MAGAZIJNEN_Id = artikelMagazijnenItem.ART_MAGAZIJNEN_Id
                     Try
@@ -1064,7 +1064,7 @@ Public Class KingArtikelen
                                         If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                             Try
                                                 artikelMagazijnItem(.Name.Replace(extratab.Name.Replace("art_magazijnextra", ""), "")) = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_MAGAZIJN.Columns(.Name.Replace(extratab.Name.Replace("art_magazijnextra", ""), "")).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_MAGAZIJN.Columns(.Name.Replace(extratab.Name.Replace("art_magazijnextra", ""), "")).MaxLength)
-                                                oMagazijnenAvailable = False
+                                                oMagazijnenEmpty = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                     Exit Sub
@@ -1085,13 +1085,13 @@ Public Class KingArtikelen
                     End Try
                     'Only copy master if the subdata if filled
 
-                    If MagazijnenAvailable = True And oMagazijnenAvailable = False Then
+                    If MagazijnenEmpty = True And oMagazijnenEmpty = False Then
                         artikelMagazijnenItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                         MainForm.dsKING_ARTIKELEN.ART_MAGAZIJNEN.AddART_MAGAZIJNENRow(artikelMagazijnenItem)
-                        MagazijnenAvailable = False
+                        MagazijnenEmpty = False
                     End If
 
-                    If oMagazijnenAvailable = False Then
+                    If oMagazijnenEmpty = False Then
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_MAGAZIJNEN.Rows.Count - 1
                         If rowcount <> -1 Then
                             artikelMagazijnItem.ART_MAGAZIJNEN_Id = MainForm.dsKING_ARTIKELEN.ART_MAGAZIJNEN.Rows(rowcount).Item("ART_MAGAZIJNEN_Id")
@@ -1100,7 +1100,7 @@ Public Class KingArtikelen
                     End If
 
                 ElseIf extratab.Name.Contains("art_webwinkelextra") Then
-                    Dim oWebWinkelAvailable As Boolean = True
+                    Dim oWebWinkelEmpty As Boolean = True
                     artikelWebwinkelItem = MainForm.dsKING_ARTIKELEN.ART_WEBWINKEL.NewART_WEBWINKELRow
                     artikelWebwinkelItem.ART_WEBWINKELS_Id = artikelWebwinkelsItem.ART_WEBWINKELS_Id
                     Try
@@ -1111,7 +1111,7 @@ Public Class KingArtikelen
                                         If .ComboSelected <> "" AndAlso (Not erow(.ComboSelected) Is DBNull.Value And erow(.ComboSelected).ToString <> "") Then
                                             Try
                                                 artikelWebwinkelItem(.Name.Replace(extratab.Name.Replace("art_webwinkelextra", ""), "")) = MainForm.cleanUpData(erow(.ComboSelected), .Name, MainForm.dsKING_ARTIKELEN.ART_WEBWINKEL.Columns(.Name.Replace(extratab.Name.Replace("art_webwinkelextra", ""), "")).DataType.ToString, MainForm.dsKING_ARTIKELEN.ART_WEBWINKEL.Columns(.Name.Replace(extratab.Name.Replace("art_webwinkelextra", ""), "")).MaxLength)
-                                                oWebWinkelAvailable = False
+                                                oWebWinkelEmpty = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(LineCounter, ex.Message.ToString, .Name) = False Then
                                                     Exit Sub
@@ -1130,7 +1130,7 @@ Public Class KingArtikelen
                             Exit Sub
                         End If
                     End Try
-                    If WebWinkelAvailable = True And oWebWinkelAvailable = False Then
+                    If WebWinkelEmpty = True And oWebWinkelEmpty = False Then
                         artikelWebwinkelsItem.ARTIKEL_Id = artikelItem.ARTIKEL_Id
                         ' Same delete rule as the main webshop tab. It only applies when this
                         ' extra tab is the first one to add the ART_WEBWINKELS parent.
@@ -1151,10 +1151,10 @@ Public Class KingArtikelen
 
                         ' Later webshop extra tabs reuse this parent instead of adding a second
                         ' one.
-                        WebWinkelAvailable = False
+                        WebWinkelEmpty = False
                     End If
 
-                    If oWebWinkelAvailable = False Then
+                    If oWebWinkelEmpty = False Then
                         Dim rowcount As Integer = MainForm.dsKING_ARTIKELEN.ART_WEBWINKELS.Rows.Count - 1
                         If rowcount <> -1 Then
                             artikelWebwinkelItem.ART_WEBWINKELS_Id = MainForm.dsKING_ARTIKELEN.ART_WEBWINKELS.Rows(rowcount).Item("ART_WEBWINKELS_Id")
