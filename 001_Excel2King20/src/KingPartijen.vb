@@ -26,9 +26,9 @@ Public Class KingPartijen
             fvartrow6.PARTIJ_FACTUURTEKSTEN_Id = fvartrow5.PARTIJ_FACTUURTEKSTEN_Id
 
             ''ARTIKEL
-            Dim writeRow As Boolean = True
+            Dim artikelEmpty As Boolean = True
             ' Every control on this page is cast to LabelDropDown, so the page must hold no other
-            ' control type. writeRow stays True until a field is filled, and only then is the
+            ' control type. artikelEmpty stays True until a field is filled, and only then is the
             ' article row added.
             For Each wControl As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("PAR_Artikel").Controls
                 ' Unmapped controls and empty or DBNull cells are skipped, so a blank cell never
@@ -40,7 +40,7 @@ Public Class KingPartijen
                         ' cleanUpData gets the target column's type name and MaxLength so the
                         ' value can be made to fit that column.
                         fvartrow2.Item(fieldName) = MainForm.cleanUpData((wDatarow.Item(wControl.ComboSelected)), fieldName, MainForm.dsKING_PARTIJEN.ARTIKEL.Columns(fieldName).DataType.ToString, MainForm.dsKING_PARTIJEN.ARTIKEL.Columns(fieldName).MaxLength)
-                        writeRow = False
+                        artikelEmpty = False
                     Catch ex As InvalidCastException
                         ' A cast failure is reported, and the import goes on with the next field.
                         MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", wRowCounter, ex.Message))
@@ -54,12 +54,12 @@ Public Class KingPartijen
                 End If
             Next
 
-            If writeRow = False Then
+            If artikelEmpty = False Then
                 MainForm.dsKING_PARTIJEN.ARTIKEL.AddARTIKELRow(fvartrow2)
             End If
 
             ''partij
-            Dim writeRowPartij As Boolean = True
+            Dim partijEmpty As Boolean = True
             Try
                 ' Unlike the article page, this page may hold other controls, and only
                 ' LabelDropDown controls are read.
@@ -70,7 +70,7 @@ Public Class KingPartijen
                             Try
 
                                 fvartrow4.Item(wControl.Name) = MainForm.cleanUpData((wDatarow.Item(wControl.ComboSelected)), wControl.Name, MainForm.dsKING_PARTIJEN.PARTIJ.Columns(wControl.Name).DataType.ToString, MainForm.dsKING_PARTIJEN.PARTIJ.Columns(wControl.Name).MaxLength)
-                                writeRowPartij = False
+                                partijEmpty = False
                             Catch ex As InvalidCastException
                                 MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", wRowCounter, ex.Message))
                             Catch ex As ArgumentException
@@ -91,13 +91,13 @@ Public Class KingPartijen
 
             ' The PARTIJEN container is added only when this spreadsheet row filled both the
             ' article and the lot.
-            If writeRow = False And writeRowPartij = False Then
+            If artikelEmpty = False And partijEmpty = False Then
                 fvartrow3.ARTIKEL_Id = fvartrow2.ARTIKEL_Id
                 MainForm.dsKING_PARTIJEN.PARTIJEN.AddPARTIJENRow(fvartrow3)
             End If
 
-            ' Reads as (writeRowPartij = False) = True, meaning the lot got data.
-            If writeRowPartij = False = True Then
+            ' Reads as (partijEmpty = False) = True, meaning the lot got data.
+            If partijEmpty = False = True Then
                 ' The lot goes under the last PARTIJEN row in the table. When this spreadsheet row
                 ' added none, that is an earlier row's container, and when the table is empty the
                 ' id copied earlier stays.
@@ -109,7 +109,7 @@ Public Class KingPartijen
             End If
 
             ''partijfactuurtekst
-            Dim writeRowFactuurtekst As Boolean = True
+            Dim factuurtekstEmpty As Boolean = True
             Try
                 For Each wControlx As Control In MainForm.comboboxTabControl.TabPages("PAR_Factuurtekst").Controls
                     If wControlx.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -117,7 +117,7 @@ Public Class KingPartijen
                         If wControl.ComboSelected <> "" AndAlso wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value AndAlso wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
                             Try
                                 fvartrow6.Item(wControl.Name) = MainForm.cleanUpData((wDatarow.Item(wControl.ComboSelected)), wControl.Name, MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKST.Columns(wControl.Name).DataType.ToString, MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKST.Columns(wControl.Name).MaxLength)
-                                writeRowFactuurtekst = False
+                                factuurtekstEmpty = False
                             Catch ex As InvalidCastException
                                 MessageBox.Show(String.Format("Fout op regel {0} voor kolom: {1}", wRowCounter, ex.Message))
                             Catch ex As ArgumentException
@@ -138,12 +138,12 @@ Public Class KingPartijen
 
             ' The text container needs both a filled lot and a filled text, and it takes the id of
             ' the main lot.
-            If writeRowPartij = False And writeRowFactuurtekst = False Then
+            If partijEmpty = False And factuurtekstEmpty = False Then
                 fvartrow5.PARTIJ_Id = fvartrow4.PARTIJ_Id
                 MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.AddPARTIJ_FACTUURTEKSTENRow(fvartrow5)
             End If
 
-            If writeRowFactuurtekst = False = True Then
+            If factuurtekstEmpty = False = True Then
                 ' This uses the same parent lookup as the lot: the last container in the table, or
                 ' the copied id when there is none.
                 Dim parentrow As Integer = MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.Rows.Count - 1
@@ -161,7 +161,7 @@ Public Class KingPartijen
 
                 ''partijextra
                 If wTabPage.Name.Contains("par_partijextra") Then
-                    Dim writeRowPAR As Boolean = True
+                    Dim partijExtraEmpty As Boolean = True
 
                     ' fvartrow4 is replaced, so later text extras link to this extra lot instead
                     ' of the main one.
@@ -181,7 +181,7 @@ Public Class KingPartijen
                                             ' control X2 fills column X. Replace removes every
                                             ' occurrence of the suffix, not only a trailing one.
                                             fvartrow4.Item(wControl.Name.Replace(wTabPage.Name.Replace("par_partijextra", ""), "")) = MainForm.cleanUpData((wDatarow.Item(wControl.ComboSelected)), wControl.Name, MainForm.dsKING_PARTIJEN.PARTIJ.Columns(wControl.Name.Replace(wTabPage.Name.Replace("par_partijextra", ""), "")).DataType.ToString, MainForm.dsKING_PARTIJEN.PARTIJ.Columns(wControl.Name.Replace(wTabPage.Name.Replace("par_partijextra", ""), "")).MaxLength)
-                                            writeRowPAR = False
+                                            partijExtraEmpty = False
                                         Catch ex As InvalidCastException
                                             If MainForm.displayDutcherror(wRowCounter, ex.Message.ToString, wControl.Name) = False Then
                                                 Return
@@ -203,13 +203,13 @@ Public Class KingPartijen
 
                     ' If the row has an article and the main lot page filled nothing, the first
                     ' filled extra lot adds the PARTIJEN container itself.
-                    If writeRow = False And writeRowPartij = True And writeRowPAR = False Then
+                    If artikelEmpty = False And partijEmpty = True And partijExtraEmpty = False Then
                         fvartrow3.ARTIKEL_Id = fvartrow2.ARTIKEL_Id
                         MainForm.dsKING_PARTIJEN.PARTIJEN.AddPARTIJENRow(fvartrow3)
-                        writeRowPartij = False
+                        partijEmpty = False
                     End If
 
-                    If writeRowPAR = False = True Then
+                    If partijExtraEmpty = False = True Then
                         Dim parentrow As Integer = MainForm.dsKING_PARTIJEN.PARTIJEN.Rows.Count - 1
                         If parentrow <> -1 Then
                             fvartrow4.PARTIJEN_Id = CInt(MainForm.dsKING_PARTIJEN.PARTIJEN.Rows(parentrow).Item("PARTIJEN_Id"))
@@ -229,10 +229,10 @@ Public Class KingPartijen
                         fvartrow5.PARTIJ_Id = fvartrow4.PARTIJ_Id
                         MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.AddPARTIJ_FACTUURTEKSTENRow(fvartrow5)
                         addPartijFactuurtekstEXTRAS = False
-                        writeRowFactuurtekst = False
+                        factuurtekstEmpty = False
                     End If
 
-                    Dim writefactuurtekst As Boolean = True
+                    Dim factuurtekstExtraEmpty As Boolean = True
                     fvartrow6 = MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKST.NewPARTIJ_FACTUURTEKSTRow
                     fvartrow6.PARTIJ_FACTUURTEKSTEN_Id = fvartrow5.PARTIJ_FACTUURTEKSTEN_Id
                     Try
@@ -246,7 +246,7 @@ Public Class KingPartijen
                                             ' The same suffix rule as for lot extras applies here,
                                             ' with par_factuurtekstextra as the prefix.
                                             fvartrow6.Item(wControl.Name.Replace(wTabPage.Name.Replace("par_factuurtekstextra", ""), "")) = MainForm.cleanUpData((wDatarow.Item(wControl.ComboSelected)), wControl.Name, MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKST.Columns(wControl.Name.Replace(wTabPage.Name.Replace("par_factuurtekstextra", ""), "")).DataType.ToString, MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKST.Columns(wControl.Name.Replace(wTabPage.Name.Replace("par_factuurtekstextra", ""), "")).MaxLength)
-                                            writefactuurtekst = False
+                                            factuurtekstExtraEmpty = False
                                         Catch ex As InvalidCastException
                                             If MainForm.displayDutcherror(wRowCounter, ex.Message.ToString, wControl.Name) = False Then
                                                 Return
@@ -266,13 +266,13 @@ Public Class KingPartijen
                         End If
                     End Try
 
-                    If writeRowPartij = False And writeRowFactuurtekst = True And writefactuurtekst = False Then
+                    If partijEmpty = False And factuurtekstEmpty = True And factuurtekstExtraEmpty = False Then
                         fvartrow5.PARTIJ_FACTUURTEKSTEN_Id = fvartrow5.PARTIJ_FACTUURTEKSTEN_Id
                         MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.AddPARTIJ_FACTUURTEKSTENRow(fvartrow5)
-                        writeRowFactuurtekst = False
+                        factuurtekstEmpty = False
                     End If
 
-                    If writefactuurtekst = False = True Then
+                    If factuurtekstExtraEmpty = False = True Then
                         Dim parentrow As Integer = MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.Rows.Count - 1
                         If parentrow <> -1 Then
                             fvartrow6.PARTIJ_FACTUURTEKSTEN_Id = CInt(MainForm.dsKING_PARTIJEN.PARTIJ_FACTUURTEKSTEN.Rows(parentrow).Item("PARTIJ_FACTUURTEKSTEN_Id"))
