@@ -74,7 +74,7 @@ Public Class KingVerzendgegevens
             End If
 
             '-----------------ORDER-----------------
-            Dim OrderTabAanwezig As Boolean = True
+            Dim OrderTabEmpty As Boolean = True
             Try
                 For Each ctl As Control In MainForm.comboboxTabControl.TabPages("VERZ_Order").Controls
 
@@ -85,7 +85,7 @@ Public Class KingVerzendgegevens
                             Try
 
                                 verzendOrderOrderInfoRij.Item(LabelDropDown.Name) = MainForm.cleanUpData(currentRow.Item(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_VERZENDGEGEVENS.ORDER.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_VERZENDGEGEVENS.ORDER.Columns(LabelDropDown.Name).MaxLength)
-                                OrderTabAanwezig = False
+                                OrderTabEmpty = False
                             Catch ex As InvalidCastException
                                 MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", recordCounter, ex.Message))
                             Catch ex As ArgumentException
@@ -103,15 +103,14 @@ Public Class KingVerzendgegevens
                     Exit Sub
                 End If
             End Try
-            ' OrderTabAanwezig is False once any order field was filled, so False means the order
-            ' has data. ORDERS is only added when both the slip and the order have data.
-            If OrderTabAanwezig = False And recordEmpty = False Then
+            ' ORDERS is only added when both the slip and the order have data.
+            If OrderTabEmpty = False And recordEmpty = False Then
                 ' ORDERS takes the packing slip's Id as its own key. The ORDER row copied the old
                 ' value earlier and is relinked below.
                 verzendOrderVerzendgegevensrij.ORDERS_Id = verzendOrderVerzendgegevensrij.PAKBON_Id
                 MainForm.dsKING_VERZENDGEGEVENS.ORDERS.AddORDERSRow(verzendOrderVerzendgegevensrij)
             End If
-            If OrderTabAanwezig = False Then
+            If OrderTabEmpty = False Then
                 ' The order hangs under the most recently added ORDERS row. That is this Excel
                 ' row's only if one was added above; otherwise it is an earlier row's. With an
                 ' empty table, the Id linked at the top stays.
@@ -123,8 +122,8 @@ Public Class KingVerzendgegevens
             End If
 
             '---------------ORDERCOLLI--------------------------------------------------------
-            Dim OrdercolliTabAanwezig As Boolean
-            OrdercolliTabAanwezig = True
+            Dim OrdercolliTabEmpty As Boolean
+            OrdercolliTabEmpty = True
             Try
                 For Each ctl As Control In MainForm.comboboxTabControl.TabPages("VERZ_Ordercollo").Controls
                     If ctl.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -134,7 +133,7 @@ Public Class KingVerzendgegevens
                                 Try
 
                                     verzendOrdercolloOrderColloRij.Item(LabelDropDown.Name) = MainForm.cleanUpData(currentRow.Item(LabelDropDown.ComboSelected), LabelDropDown.Name, MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLO.Columns(LabelDropDown.Name).DataType.ToString, MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLO.Columns(LabelDropDown.Name).MaxLength)
-                                    OrdercolliTabAanwezig = False
+                                    OrdercolliTabEmpty = False
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", recordCounter, ex.Message))
                                 Catch ex As ArgumentException
@@ -156,14 +155,13 @@ Public Class KingVerzendgegevens
                 End If
             End Try
 
-            ' OrdercolliTabAanwezig is False once any collo field was filled. A colli row is
-            ' created only when both collo and order data exist.
-            If OrdercolliTabAanwezig = False And OrderTabAanwezig = False Then
+            ' A colli row is created only when both collo and order data exist.
+            If OrdercolliTabEmpty = False And OrderTabEmpty = False Then
                 verzendOrdercolliOrderColliRij.ORDER_Id = verzendOrderOrderInfoRij.ORDER_Id
                 MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.AddORDERCOLLIRow(verzendOrdercolliOrderColliRij)
             End If
 
-            If OrdercolliTabAanwezig = False Then
+            If OrdercolliTabEmpty = False Then
                 ' Count - 1 is -1 on an empty table. The collo then keeps the colli Id linked at
                 ' the top.
                 Dim ROWCOUNT As Integer = MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.Rows.Count - 1
@@ -173,7 +171,7 @@ Public Class KingVerzendgegevens
                 MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLO.AddORDERCOLLORow(verzendOrdercolloOrderColloRij)
             End If
 
-            Dim OrdercolliExtratabraad As Boolean = False
+            Dim OrderExtraAdded As Boolean = False
             ' Tabs are handled in TabPages order. A "verz_ordercolloextra" tab attaches to the
             ' order built by the nearest "verz_orderextra" tab before it, so changing tab order
             ' changes the parent links.
@@ -226,10 +224,10 @@ Public Class KingVerzendgegevens
                         End If
                     End Try
 
-                    If OrderTabAanwezig = True And OrderrecordEmpty = False And recordEmpty = False Then
+                    If OrderTabEmpty = True And OrderrecordEmpty = False And recordEmpty = False Then
                         verzendOrderOrderInfoRij.ORDERS_Id = verzendOrderOrderInfoRij.ORDERS_Id
                         MainForm.dsKING_VERZENDGEGEVENS.ORDERS.AddORDERSRow(verzendOrderVerzendgegevensrij)
-                        OrderTabAanwezig = False
+                        OrderTabEmpty = False
                     End If
                     ' The extra order hangs under the last ORDERS row added, the same as the main
                     ' order.
@@ -241,17 +239,17 @@ Public Class KingVerzendgegevens
                         MainForm.dsKING_VERZENDGEGEVENS.ORDER.AddORDERRow(verzendOrderOrderInfoRij)
                         ' Tells the next collo-extra tab to open a new ORDERCOLLI under this extra
                         ' order.
-                        OrdercolliExtratabraad = True
+                        OrderExtraAdded = True
                     End If
                 ElseIf itemTabpag.Name.Contains("verz_ordercolloextra") Then
                     ' Only the first collo-extra tab after an extra order opens a new colli. Later
                     ' ones reuse it until another extra order resets the flag.
-                    If OrdercolliExtratabraad = True Then
+                    If OrderExtraAdded = True Then
                         verzendOrdercolliOrderColliRij = MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.NewORDERCOLLIRow
                         verzendOrdercolliOrderColliRij.ORDER_Id = verzendOrderOrderInfoRij.ORDER_Id
                         MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.AddORDERCOLLIRow(verzendOrdercolliOrderColliRij)
-                        OrdercolliExtratabraad = False
-                        OrdercolliTabAanwezig = False
+                        OrderExtraAdded = False
+                        OrdercolliTabEmpty = False
                     End If
 
                     Dim OrdercolloRecordEmpty As Boolean
@@ -294,10 +292,10 @@ Public Class KingVerzendgegevens
                     ' When the main collo tab had no data and this row added an order, the first
                     ' extra collo creates the colli itself. Clearing the flag keeps this to once
                     ' per Excel row.
-                    If OrdercolliTabAanwezig = True And OrdercolloRecordEmpty = False And OrderTabAanwezig = False Then
+                    If OrdercolliTabEmpty = True And OrdercolloRecordEmpty = False And OrderTabEmpty = False Then
                         verzendOrdercolliOrderColliRij.ORDER_Id = verzendOrderOrderInfoRij.ORDER_Id
                         MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.AddORDERCOLLIRow(verzendOrdercolliOrderColliRij)
-                        OrdercolliTabAanwezig = False
+                        OrdercolliTabEmpty = False
                     End If
 
 
