@@ -11,14 +11,14 @@ Public Class KingPrijsafspraken
             Dim fvartrow4 As KING_PRIJSAFSPRAKEN.PRIJSAFSPRAAKRow = MainForm.dsKING_PRIJSAFSPRAKEN.PRIJSAFSPRAAK.NewPRIJSAFSPRAAKRow
             fvartrow4.PRIJSAFSPRAKEN_Id = fvartrow3.PRIJSAFSPRAKEN_Id
 
-            Dim wwritevalue As Boolean = True
+            Dim wRowEmpty As Boolean = True
             ' Every control on this page is cast to LabelDropDown, and its name must equal a
             ' PRIJSAFSPRAAK column name.
             For Each wControl As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("PRIJS_Afspraken").Controls
                 If wControl.ComboSelected <> "" AndAlso wDatarow.Item(wControl.ComboSelected) IsNot DBNull.Value AndAlso wDatarow.Item(wControl.ComboSelected).ToString <> "" Then
                     Try
                         fvartrow4.Item(wControl.Name) = MainForm.cleanUpData(wDatarow.Item(wControl.ComboSelected), wControl.Name, MainForm.dsKING_PRIJSAFSPRAKEN.PRIJSAFSPRAAK.Columns(wControl.Name).DataType.ToString, MainForm.dsKING_PRIJSAFSPRAKEN.PRIJSAFSPRAAK.Columns(wControl.Name).MaxLength)
-                        wwritevalue = False
+                        wRowEmpty = False
                     Catch ex As InvalidCastException
                         MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", wRowCounter, ex.Message))
                     Catch ex As ArgumentException
@@ -30,7 +30,7 @@ Public Class KingPrijsafspraken
                 End If
             Next
 
-            If wwritevalue = False Then
+            If wRowEmpty = False Then
                 MainForm.dsKING_PRIJSAFSPRAKEN.PRIJSAFSPRAAK.AddPRIJSAFSPRAAKRow(fvartrow4)
             End If
 
