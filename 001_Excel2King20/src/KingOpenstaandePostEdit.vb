@@ -18,7 +18,7 @@ Public Class KingOpenstaandePostEdit
             vrOSP.OPENSTAANDE_POSTEN_ID = vrOSPR.OPENSTAANDE_POSTEN_ID
             ' Stays True until some field receives a value; rows with no mapped, non-empty cell
             ' are not added.
-            Dim add As Boolean = True
+            Dim rowEmpty As Boolean = True
 
             For Each pnl As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("OSP_Post").Controls()
                 If pnl.ComboSelected <> "" AndAlso (rw(pnl.ComboSelected) IsNot DBNull.Value And rw(pnl.ComboSelected).ToString <> "") Then
@@ -27,7 +27,7 @@ Public Class KingOpenstaandePostEdit
                         ' Each dropdown's Name must equal an OPENSTAANDE_POST column name.
                         vrOSP.Item(pnl.Name) = MainForm.cleanUpData(rw(pnl.ComboSelected), pnl.Name, MainForm.dsKING_OPENSTAANDE_POSTEN_EDIT.OPENSTAANDE_POST.Columns(pnl.Name).DataType.ToString, MainForm.dsKING_OPENSTAANDE_POSTEN_EDIT.OPENSTAANDE_POST.Columns(pnl.Name).MaxLength)
 
-                        add = False
+                        rowEmpty = False
                     Catch eCast As InvalidCastException
                         MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", i, eCast.Message))
                     Catch ex As ArgumentException
@@ -40,7 +40,7 @@ Public Class KingOpenstaandePostEdit
                 End If
             Next
 
-            If add = False Then
+            If rowEmpty = False Then
                 MainForm.dsKING_OPENSTAANDE_POSTEN_EDIT.OPENSTAANDE_POST.AddOPENSTAANDE_POSTRow(vrOSP)
             End If
 
