@@ -22,7 +22,7 @@ Public Class KingProjectMutaties
     MainForm.ProgressBar1.Maximum -= 1
     ' True only while the first spreadsheet row is processed. It gates the single PROJECTMUTATIE
     ' and PROJECTMUTATIEREGELS rows below.
-    Dim bCustomerIsEmpty As Boolean = True
+    Dim bIsFirstRow As Boolean = True
     For Each dr As DataRow In MainForm.excelDataSet.Tables(0).Rows
 
       drprojectmutatie = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIE.NewPROJECTMUTATIERow
@@ -62,7 +62,7 @@ Public Class KingProjectMutaties
         End If
       Next
       ' The PROJECTMUTATIE row is added only for the first spreadsheet row.
-      If bCustomerIsEmpty Then MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIE.AddPROJECTMUTATIERow(drprojectmutatie)
+      If bIsFirstRow Then MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIE.AddPROJECTMUTATIERow(drprojectmutatie)
       ' The kop row is added only if at least one mapped cell had a value.
       If Not bprojectmutatiekopIsEmpty Then MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEKOP.AddPROJECTMUTATIEKOPRow(drprojectmutatiekop)
       'cycleer door mutatie tab. hier hebben we maar 1 row in PROJECTMUTATIEREGELS
@@ -89,12 +89,12 @@ Public Class KingProjectMutaties
       Catch FormatException As FormatException
         If Not MainForm.displayDutcherror(rowNo, FormatException.Message.ToString) Then Exit Sub
       End Try
-      If bCustomerIsEmpty Then
+      If bIsFirstRow Then
         If Not bprojectmutatieIsEmpty Then
           drprojectmutatieregels.PROJECTMUTATIE_Id = drprojectmutatie.PROJECTMUTATIE_Id
           MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.AddPROJECTMUTATIEREGELSRow(drprojectmutatieregels)
         End If
-        bCustomerIsEmpty = False 'only do this once (do it up here cause we don't want to do it in the regels, regel part)
+        bIsFirstRow = False 'only do this once (do it up here cause we don't want to do it in the regels, regel part)
       End If
         'assign the latest created row from the table PROJECTMUTATIEREGELS to the 1-1 relation/table PROJECTMUTATIEREGEL:
 
@@ -152,12 +152,12 @@ Public Class KingProjectMutaties
 
       '=====================
       'easy cycle through all additional children
-      Dim bIsEmptyMutatieextaBool As Boolean = False
+      Dim bMutatieextraAdded As Boolean = False
       ' Tabs are handled in TabPages order. A serieextra tab attaches its serials to the most
       ' recent mutatieextra line before it, so moving tabs changes which line owns which serials.
       For Each tp As TabPage In MainForm.comboboxTabControl.TabPages
         If tp.Name.Contains("projectmut_mutatieextra") Then
-          Dim isEmptyMutatieextaBool As Boolean = True
+          Dim bmutatieextraIsEmpty As Boolean = True
 
           drprojectmutatieregel = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGEL.NewPROJECTMUTATIEREGELRow
           ' This is a provisional link. It is replaced below by the last PROJECTMUTATIEREGELS row
@@ -181,7 +181,7 @@ Public Class KingProjectMutaties
                       ' that, so such a tab fills nothing.
                       drprojectmutatieregel.Item(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_mutatieextra", ""), "")) = MainForm.cleanUpData(dr.Item(ldroplabel.ComboSelected), ldroplabel.Name, _
                       MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGEL.Columns(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_mutatieextra", ""), "")).DataType.ToString, MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGEL.Columns(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_mutatieextra", ""), "")).MaxLength)
-                      isEmptyMutatieextaBool = False
+                      bmutatieextraIsEmpty = False
 
                     Catch InvalidCastException As InvalidCastException
                       If Not MainForm.displayDutcherror(rowNo, InvalidCastException.Message.ToString, ldroplabel.Name) Then Exit Sub
@@ -198,36 +198,36 @@ Public Class KingProjectMutaties
 
           ' When the main mutation tab was empty for this row, the extra line still needs a regels
           ' row to hang under, added only on the row that added the PROJECTMUTATIE (the first).
-          If bprojectmutatieIsEmpty And isEmptyMutatieextaBool = False And drprojectmutatie.RowState <> DataRowState.Detached Then
+          If bprojectmutatieIsEmpty And bmutatieextraIsEmpty = False And drprojectmutatie.RowState <> DataRowState.Detached Then
             drprojectmutatieregels.PROJECTMUTATIE_Id = drprojectmutatie.PROJECTMUTATIE_Id
             MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.AddPROJECTMUTATIEREGELSRow(drprojectmutatieregels)
             bprojectmutatieIsEmpty = False
           End If
 
-          If Not isEmptyMutatieextaBool Then
+          If Not bmutatieextraIsEmpty Then
             Dim rowidx = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.Rows.Count - 1
             If Not rowidx = -1 Then
               drprojectmutatieregel.PROJECTMUTATIEREGELS_Id = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.Rows(rowidx).Item("PROJECTMUTATIEREGELS_Id")
             End If
             MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGEL.AddPROJECTMUTATIEREGELRow(drprojectmutatieregel)
-            bIsEmptyMutatieextaBool = True
+            bMutatieextraAdded = True
           End If
 
 
         ElseIf tp.Name.Contains("projectmut_serieextra") Then
 
           ' drprojectmutatieregel is now the extra line added by the preceding mutatieextra tab.
-          If bIsEmptyMutatieextaBool Then
+          If bMutatieextraAdded Then
             drprojectmutatieseriennr = MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMERS.NewPMR_SERIENUMMERSRow
             drprojectmutatieseriennr.PROJECTMUTATIEREGEL_Id = drprojectmutatieregel.PROJECTMUTATIEREGEL_Id
             MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMERS.AddPMR_SERIENUMMERSRow(drprojectmutatieseriennr)
-            bIsEmptyMutatieextaBool = False
+            bMutatieextraAdded = False
             ' The header is added now, so the check below must not add it a second time.
             bprojectmutatieserieIsEmpty = False
           End If
 
 
-          Dim itemIsEmptyBool As Boolean = True
+          Dim bserieextraIsEmpty As Boolean = True
           drprojectmutatieserie = MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMER.NewPMR_SERIENUMMERRow
           ' This is a provisional link, replaced below by the last PMR_SERIENUMMERS row if the
           ' serial has data.
@@ -241,7 +241,7 @@ Public Class KingProjectMutaties
                     Try
                       drprojectmutatieserie.Item(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_serieextra", ""), "")) = MainForm.cleanUpData(dr.Item(ldroplabel.ComboSelected), ldroplabel.Name, _
                       MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMER.Columns(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_serieextra", ""), "")).DataType.ToString, MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMER.Columns(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_serieextra", ""), "")).MaxLength)
-                      itemIsEmptyBool = False
+                      bserieextraIsEmpty = False
 
                     Catch InvalidCastException As InvalidCastException
                       If Not MainForm.displayDutcherror(rowNo, InvalidCastException.Message.ToString, ldroplabel.Name) Then Exit Sub
@@ -256,13 +256,13 @@ Public Class KingProjectMutaties
             If Not MainForm.displayDutcherror(rowNo, FormatException.Message.ToString) Then Exit Sub
           End Try
 
-          If bprojectmutatieserieIsEmpty And itemIsEmptyBool = False Then
+          If bprojectmutatieserieIsEmpty And bserieextraIsEmpty = False Then
             drprojectmutatieseriennr.PMR_SERIENUMMERS_Id = drprojectmutatieseriennr.PMR_SERIENUMMERS_Id
             MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMERS.AddPMR_SERIENUMMERSRow(drprojectmutatieseriennr)
             bprojectmutatieserieIsEmpty = False
           End If
 
-          If Not itemIsEmptyBool Then
+          If Not bserieextraIsEmpty Then
             Dim rowidx = MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMERS.Rows.Count - 1
             If Not rowidx = -1 Then
               drprojectmutatieserie.PMR_SERIENUMMERS_Id = MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMERS.Rows(rowidx).Item("PMR_SERIENUMMERS_Id")
