@@ -119,9 +119,9 @@ Public Class KingDirecteLeveringen
                 ' row's. If row 1 has header and line fields and row 2 has only line fields, row
                 ' 2's line joins row 1's group, so a row without header data continues the
                 ' previous delivery.
-                Dim verwerkStorage As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.Rows.Count - 1
-                If verwerkStorage <> -1 Then
-                    _drgDirecteLeveringRegel.DIRECTELEVERINGREGELS_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.Rows(verwerkStorage)("DIRECTELEVERINGREGELS_Id")
+                Dim laatsteIndex As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.Rows.Count - 1
+                If laatsteIndex <> -1 Then
+                    _drgDirecteLeveringRegel.DIRECTELEVERINGREGELS_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.Rows(laatsteIndex)("DIRECTELEVERINGREGELS_Id")
                 End If
                 MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGEL.AddDIRECTELEVERINGREGELRow(_drgDirecteLeveringRegel)
 
@@ -129,7 +129,7 @@ Public Class KingDirecteLeveringen
             End If
 
             'regels details
-            Dim regelsDetialLeeg As Boolean = True
+            Dim regelsDetailLeeg As Boolean = True
             Try
                 For Each _Cont2 As Control In MainForm.comboboxTabControl.TabPages.Item("DRL_Regeldetail").Controls
                     If _Cont2.GetType Is GetType(LabelDropDown.LabelDropDown) Then
@@ -140,7 +140,7 @@ Public Class KingDirecteLeveringen
                                 Try
 
                                     _drgDirecteLeveringRegelDetail.Item(_Cont.Name) = MainForm.cleanUpData(_dataRow.Item(_Cont.ComboSelected), _Cont.Name, MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAIL.Columns(_Cont.Name).DataType.ToString, MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAIL.Columns(_Cont.Name).MaxLength)
-                                    regelsDetialLeeg = False
+                                    regelsDetailLeeg = False
 
                                 Catch ex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", intlijn, ex.Message))
@@ -161,24 +161,24 @@ Public Class KingDirecteLeveringen
 
             ' Needs line data as well, so the details group links to the line added above for this
             ' row.
-            If Not regelsDetialLeeg And Not regelsLeeg Then
+            If Not regelsDetailLeeg And Not regelsLeeg Then
 
 
-                Dim verwerkStorage As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGEL.Rows.Count - 1
-                If verwerkStorage <> -1 Then
-                    _drgDirecteLeveringRegelDetails.DIRECTELEVERINGREGEL_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGEL.Rows(verwerkStorage)("DIRECTELEVERINGREGEL_Id")
+                Dim laatsteIndex As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGEL.Rows.Count - 1
+                If laatsteIndex <> -1 Then
+                    _drgDirecteLeveringRegelDetails.DIRECTELEVERINGREGEL_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGEL.Rows(laatsteIndex)("DIRECTELEVERINGREGEL_Id")
                 Else
                     _drgDirecteLeveringRegelDetails.DIRECTELEVERINGREGEL_Id = 0
                 End If
                 MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.AddDIRECTELEVERINGREGELDETAILSRow(_drgDirecteLeveringRegelDetails)
             End If
 
-            If Not regelsDetialLeeg Then
+            If Not regelsDetailLeeg Then
                 ' A detail attaches to the newest details group in the table, so a row with detail
                 ' fields but no line fields extends the previous row's line.
-                Dim verwerkStorage As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.Rows.Count - 1
-                If verwerkStorage <> -1 Then
-                    _drgDirecteLeveringRegelDetail.DIRECTELEVERINGREGELDETAILS_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.Rows(verwerkStorage)("DIRECTELEVERINGREGELDETAILS_Id")
+                Dim laatsteIndex As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.Rows.Count - 1
+                If laatsteIndex <> -1 Then
+                    _drgDirecteLeveringRegelDetail.DIRECTELEVERINGREGELDETAILS_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.Rows(laatsteIndex)("DIRECTELEVERINGREGELDETAILS_Id")
                 Else
                     _drgDirecteLeveringRegelDetail.DIRECTELEVERINGREGELDETAILS_Id = 0
                 End If
@@ -186,8 +186,8 @@ Public Class KingDirecteLeveringen
                 MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAIL.AddDIRECTELEVERINGREGELDETAILRow(_drgDirecteLeveringRegelDetail)
             End If
 
-            'VoorraadStorage
-            Dim voorraadStorage As Boolean = False
+            'regelExtraToegevoegd
+            Dim regelExtraToegevoegd As Boolean = False
             ' Extra pages are handled in tab order. A "regeldetailextra" page attaches to the line
             ' made by the nearest "regelextra" page before it, so reordering tabs changes which
             ' line a detail belongs to.
@@ -243,15 +243,15 @@ Public Class KingDirecteLeveringen
                     End If
 
                     If Not blnRegelLeeg Then
-                        Dim verwerkStorage As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.Rows.Count - 1
-                        If verwerkStorage <> -1 Then
-                            _drgDirecteLeveringRegel.DIRECTELEVERINGREGELS_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.Rows(verwerkStorage)("DIRECTELEVERINGREGELS_Id")
+                        Dim laatsteIndex As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.Rows.Count - 1
+                        If laatsteIndex <> -1 Then
+                            _drgDirecteLeveringRegel.DIRECTELEVERINGREGELS_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.Rows(laatsteIndex)("DIRECTELEVERINGREGELS_Id")
                         End If
 
                         MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGEL.AddDIRECTELEVERINGREGELRow(_drgDirecteLeveringRegel)
                         ' Tells the next detail-extra page that a new extra line exists and needs
                         ' its own details group.
-                        voorraadStorage = True
+                        regelExtraToegevoegd = True
                     End If
 
 
@@ -260,16 +260,16 @@ Public Class KingDirecteLeveringen
 
                     ' Each extra line gets its own details group. It is added as soon as the next
                     ' detail-extra page is reached, even if that page maps no values.
-                    If voorraadStorage Then
+                    If regelExtraToegevoegd Then
                         _drgDirecteLeveringRegelDetails = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.NewDIRECTELEVERINGREGELDETAILSRow
                         ' Here the row variable holds the extra line added above, not the main
                         ' line.
                         _drgDirecteLeveringRegelDetails.DIRECTELEVERINGREGEL_Id = _drgDirecteLeveringRegel.DIRECTELEVERINGREGEL_Id
                         MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.AddDIRECTELEVERINGREGELDETAILSRow(_drgDirecteLeveringRegelDetails)
-                        voorraadStorage = False
+                        regelExtraToegevoegd = False
                     End If
 
-                    Dim blnRegelLeeg As Boolean = True
+                    Dim blnRegelDetailLeeg As Boolean = True
                     _drgDirecteLeveringRegelDetail = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAIL.NewDIRECTELEVERINGREGELDETAILRow
                     _drgDirecteLeveringRegelDetail.DIRECTELEVERINGREGELDETAILS_Id = _drgDirecteLeveringRegelDetails.DIRECTELEVERINGREGELDETAILS_Id
                     Try
@@ -281,7 +281,7 @@ Public Class KingDirecteLeveringen
                                         If _dataRow.Item(_Cont.ComboSelected) IsNot DBNull.Value And _dataRow.Item(_Cont.ComboSelected).ToString <> "" Then
                                             Try
                                                 _drgDirecteLeveringRegelDetail.Item(_Cont.Name.Replace(_Page.Name.Replace("drl_leveringsregeldetailextra", ""), "")) = MainForm.cleanUpData(_dataRow.Item(_Cont.ComboSelected), _Cont.Name, MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAIL.Columns(_Cont.Name.Replace(_Page.Name.Replace("drl_leveringsregeldetailextra", ""), "")).DataType.ToString, MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAIL.Columns(_Cont.Name.Replace(_Page.Name.Replace("drl_leveringsregeldetailextra", ""), "")).MaxLength)
-                                                blnRegelLeeg = False
+                                                blnRegelDetailLeeg = False
                                             Catch ex As InvalidCastException
                                                 If MainForm.displayDutcherror(intlijn, ex.Message.ToString, _Cont.Name) = False Then Exit Sub
                                             End Try
@@ -300,17 +300,17 @@ Public Class KingDirecteLeveringen
                         If MainForm.displayDutcherror(intlijn, ex.Message.ToString) = False Then Exit Sub
                     End Try
 
-                    If Not kopLeeg And regelsLeeg And Not blnRegelLeeg Then
+                    If Not kopLeeg And regelsLeeg And Not blnRegelDetailLeeg Then
                         _drgDirecteLeveringRegels.DIRECTELEVERING_Id = _drgDirecteLevering.DIRECTELEVERING_Id
                         MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELS.AddDIRECTELEVERINGREGELSRow(_drgDirecteLeveringRegels)
                         regelsLeeg = False
                     End If
 
-                    If Not blnRegelLeeg Then
-                        Dim verwerkStorage As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.Rows.Count - 1
+                    If Not blnRegelDetailLeeg Then
+                        Dim laatsteIndex As Integer = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.Rows.Count - 1
 
-                        If verwerkStorage <> -1 Then
-                            _drgDirecteLeveringRegelDetail.DIRECTELEVERINGREGELDETAILS_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.Rows(verwerkStorage)("DIRECTELEVERINGREGELDETAILS_Id")
+                        If laatsteIndex <> -1 Then
+                            _drgDirecteLeveringRegelDetail.DIRECTELEVERINGREGELDETAILS_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.Rows(laatsteIndex)("DIRECTELEVERINGREGELDETAILS_Id")
 
                         End If
 
