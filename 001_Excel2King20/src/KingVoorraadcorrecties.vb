@@ -40,7 +40,7 @@ Public Class KingVoorraadcorrecties
             VOORRAADCORRECTIESERIENUMMERrow.VOORRAADCORRECTIESERIENUMMERS_Id = VOORRAADCORRECTIESERIENUMMERSrow.VOORRAADCORRECTIESERIENUMMERS_Id
 
             ' genereer de VOORRAADCORRECTIE rijen
-            Dim _tabError As Boolean = True
+            Dim _tabKopLeeg As Boolean = True
             'VOORRAADCORRECTIE
             For Each lddc As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("VRD_Kop").Controls
                 ' The loop casts every control on VRD_Kop directly, so this tab may hold only
@@ -53,7 +53,7 @@ Public Class KingVoorraadcorrecties
                     If Not excelrow(lddc.ComboSelected) Is DBNull.Value And excelrow(lddc.ComboSelected).ToString <> "" Then
                         Try
                             VOORRAADCORRECTIE_KOProw.Item(lddc.Name) = MainForm.cleanUpData(excelrow(lddc.ComboSelected), lddc.Name, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_KOP.Columns(lddc.Name).DataType.ToString, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_KOP.Columns(lddc.Name).MaxLength)
-                            _tabError = False
+                            _tabKopLeeg = False
                         Catch iex As InvalidCastException
                             ' A cast failure shows the row and message and then moves on to the
                             ' next column.
@@ -70,16 +70,15 @@ Public Class KingVoorraadcorrecties
 
             Next
 
-            ' _tabError is True while nothing was written, so a header row is added only when at
-            ' least one header field has a value.
-            If Not _tabError Then
+            ' A header row is added only when at least one header field has a value.
+            If Not _tabKopLeeg Then
                 MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE.AddVOORRAADCORRECTIERow(VOORRAADCORRECTIErow)
                 MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_KOP.AddVOORRAADCORRECTIE_KOPRow(VOORRAADCORRECTIE_KOProw)
 
             End If
 
             'GESPLITSTE VRDCORRECTIENEGEL
-            Dim _tabRegelError As Boolean = True
+            Dim _tabRegelLeeg As Boolean = True
             ' Any InvalidCastException that escapes the per-column handling ends the scan of this
             ' tab silently. Values already written are kept.
             Try
@@ -91,7 +90,7 @@ Public Class KingVoorraadcorrecties
                             If Not excelrow(ldd.ComboSelected) Is DBNull.Value And excelrow(ldd.ComboSelected).ToString <> "" Then
                                 Try
                                     VOORRAADCORRECTIEREGELrow.Item(ldd.Name) = MainForm.cleanUpData(excelrow(ldd.ComboSelected), ldd.Name, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIEREGEL.Columns(ldd.Name).DataType.ToString, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIEREGEL.Columns(ldd.Name).MaxLength)
-                                    _tabRegelError = False
+                                    _tabRegelLeeg = False
                                 Catch iex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", row, iex.Message))
                                 Catch dx As ArgumentException
@@ -113,14 +112,14 @@ Public Class KingVoorraadcorrecties
             End Try
 
             ' Even checken als de kopPartRow niet helemaal leeg is , dan moet de regelPartRows ook worden toegevoegd
-            If Not _tabError And Not _tabRegelError Then
+            If Not _tabKopLeeg And Not _tabRegelLeeg Then
                 ' The REGELS container is added only when this Excel row has both header and line
                 ' data.
                 VOORRAADCORRECTIE_REGELSrow.VOORRAADCORRECTIE_Id = VOORRAADCORRECTIErow.VOORRAADCORRECTIE_Id
                 MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_REGELS.AddVOORRAADCORRECTIE_REGELSRow(VOORRAADCORRECTIE_REGELSrow)
             End If
 
-            If Not _tabRegelError Then
+            If Not _tabRegelLeeg Then
                 ' The line attaches to the last REGELS row in the table, not necessarily this
                 ' row's. Example: Excel row 1 fills header and line, which adds REGELS row A.
                 ' Excel row 2 fills only line fields, so its line is added under A as a second
@@ -134,7 +133,7 @@ Public Class KingVoorraadcorrecties
             End If
 
             'SERIENUMMERS
-            Dim _tabSerieError As Boolean = True
+            Dim _tabSerieLeeg As Boolean = True
             Try
                 For Each lddc As Control In MainForm.comboboxTabControl.TabPages("VRD_serie").Controls
                     If lddc.GetType() Is GetType(LabelDropDown.LabelDropDown) Then
@@ -144,7 +143,7 @@ Public Class KingVoorraadcorrecties
                             If Not excelrow(ldd.ComboSelected) Is DBNull.Value And excelrow(ldd.ComboSelected).ToString <> "" Then
                                 Try
                                     VOORRAADCORRECTIESERIENUMMERrow.Item(ldd.Name) = MainForm.cleanUpData(excelrow(ldd.ComboSelected), ldd.Name, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMER.Columns(ldd.Name).DataType.ToString, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMER.Columns(ldd.Name).MaxLength)
-                                    _tabSerieError = False
+                                    _tabSerieLeeg = False
                                 Catch iex As InvalidCastException
                                     MessageBox.Show(String.Format("Fout op regel {0} voor kolom: '{1}'", row, iex.Message))
                                 Catch dx As ArgumentException
@@ -166,7 +165,7 @@ Public Class KingVoorraadcorrecties
             End Try
 
             ' Even checken als de regelPartRow niet helemaal leeg is , dan moet de serieRows ook worden toegevoegd
-            If Not _tabSerieError And Not _tabRegelError Then
+            If Not _tabSerieLeeg And Not _tabRegelLeeg Then
                 ' A SERIENUMMERS container is created only when the Excel row has both line and
                 ' serial data.
                 VOORRAADCORRECTIESERIENUMMERSrow.VOORRAADCORRECTIEREGEL_Id = VOORRAADCORRECTIEREGELrow.VOORRAADCORRECTIEREGEL_Id
@@ -174,7 +173,7 @@ Public Class KingVoorraadcorrecties
 
             End If
 
-            If Not _tabSerieError Then
+            If Not _tabSerieLeeg Then
                 ' As with lines, a serial number without its own container joins the last
                 ' SERIENUMMERS row in the table.
                 Dim index As Integer = MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMERS.Rows.Count - 1
@@ -197,7 +196,7 @@ Public Class KingVoorraadcorrecties
                 If tb.Name.Contains("vrdcorrectieregelextra") Then
 
 
-                    Dim _tabExtraRegelError As Boolean = True
+                    Dim _tabExtraRegelLeeg As Boolean = True
                     'GESPLITSTE VRDCORRECTIENEGEL
                     VOORRAADCORRECTIEREGELrow = MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIEREGEL.NewVOORRAADCORRECTIEREGELRow
 
@@ -220,7 +219,7 @@ Public Class KingVoorraadcorrecties
                                                 ' hier moeten we dus de "NN">> in de Comtrol en checken op de NN  in de kolomnaam.
                                                 'vb. Controlnaam = burgerlijkestaat_nn_2 >> De kolomnaam= burgerlijkestaat_nn
                                                 VOORRAADCORRECTIEREGELrow.Item(ldd.Name.Replace(tb.Name.Replace("vrdcorrectieregelextra", ""), "")) = MainForm.cleanUpData(excelrow(ldd.ComboSelected), ldd.Name, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIEREGEL.Columns(ldd.Name.Replace(tb.Name.Replace("vrdcorrectieregelextra", ""), "")).DataType.ToString, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIEREGEL.Columns(ldd.Name.Replace(tb.Name.Replace("vrdcorrectieregelextra", ""), "")).MaxLength)
-                                                _tabExtraRegelError = False
+                                                _tabExtraRegelLeeg = False
                                             Catch iex As InvalidCastException
                                                 ' Here displayDutcherror also receives the control
                                                 ' name, so the message identifies which extra field
@@ -246,13 +245,13 @@ Public Class KingVoorraadcorrecties
                     End Try
 
                     ' Even checken als de kopPartRow niet helemaal leeg is , dan moet de regelPartRows ook worden toegevoegd
-                    If Not _tabError And _tabRegelError And Not _tabExtraRegelError Then
+                    If Not _tabKopLeeg And _tabRegelLeeg And Not _tabExtraRegelLeeg Then
                         VOORRAADCORRECTIE_REGELSrow.VOORRAADCORRECTIE_Id = VOORRAADCORRECTIErow.VOORRAADCORRECTIE_Id
                         MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_REGELS.AddVOORRAADCORRECTIE_REGELSRow(VOORRAADCORRECTIE_REGELSrow)
-                        _tabRegelError = False
+                        _tabRegelLeeg = False
                     End If
 
-                    If Not _tabExtraRegelError Then
+                    If Not _tabExtraRegelLeeg Then
                         Dim index As Integer = MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_REGELS.Rows.Count - 1
                         If index <> -1 Then
                             VOORRAADCORRECTIEREGELrow.VOORRAADCORRECTIE_REGELS_Id = CType(MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIE_REGELS.Rows(index).Item("VOORRAADCORRECTIE_REGELS_Id"), Integer)
@@ -280,13 +279,13 @@ Public Class KingVoorraadcorrecties
                         ' The flags are cleared so that later serial tabs for the same extra line
                         ' reuse this container and it is not added again below.
                         moet_schaduw_sernum = False
-                        _tabSerieError = False
+                        _tabSerieLeeg = False
                     End If
 
 
                     ' Each extra serial tab builds a fresh serial row. It only reaches the table
                     ' when one of its mapped cells holds a value.
-                    Dim _tabSernumExtraError As Boolean = True
+                    Dim _tabSernumExtraLeeg As Boolean = True
                     'SERIENUMMERS
                     VOORRAADCORRECTIESERIENUMMERrow = MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMER.NewVOORRAADCORRECTIESERIENUMMERRow
 
@@ -305,7 +304,7 @@ Public Class KingVoorraadcorrecties
                                                 ' hier moeten we dus de "NN">> in de Comtrol en checken op de NN  in de kolomnaam.
                                                 'vb. Controlnaam = burgerlijkestaat_nn_2 >> De kolomnaam= burgerlijkestaat_nn
                                                 VOORRAADCORRECTIESERIENUMMERrow.Item(ldd.Name.Replace(tb.Name.Replace("vrdserienummerextra", ""), "")) = MainForm.cleanUpData(excelrow(ldd.ComboSelected), ldd.Name, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMER.Columns(ldd.Name.Replace(tb.Name.Replace("vrdserienummerextra", ""), "")).DataType.ToString, MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMER.Columns(ldd.Name.Replace(tb.Name.Replace("vrdserienummerextra", ""), "")).MaxLength)
-                                                _tabSernumExtraError = False
+                                                _tabSernumExtraLeeg = False
                                             Catch iex As InvalidCastException
                                                 If Not MainForm.displayDutcherror(row, iex.Message.ToString, ldd.Name) Then
                                                     Exit Sub
@@ -328,15 +327,15 @@ Public Class KingVoorraadcorrecties
                     End Try
 
                     ' Even checken als de regelPartRow niet helemaal leeg is , dan moet de serieRows ook worden toegevoegd
-                    If Not _tabRegelError And _tabSerieError And Not _tabSernumExtraError Then
+                    If Not _tabRegelLeeg And _tabSerieLeeg And Not _tabSernumExtraLeeg Then
                         VOORRAADCORRECTIESERIENUMMERSrow.VOORRAADCORRECTIEREGEL_Id = VOORRAADCORRECTIEREGELrow.VOORRAADCORRECTIEREGEL_Id
                         MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMERS.AddVOORRAADCORRECTIESERIENUMMERSRow(VOORRAADCORRECTIESERIENUMMERSrow)
-                        ' Clearing _tabSerieError stops later extra serial tabs in this Excel row
+                        ' Clearing _tabSerieLeeg stops later extra serial tabs in this Excel row
                         ' from adding this container again.
-                        _tabSerieError = False
+                        _tabSerieLeeg = False
                     End If
 
-                    If Not _tabSernumExtraError Then
+                    If Not _tabSernumExtraLeeg Then
                         Dim index As Integer = MainForm.dsKING_VOORRAADCORRECTIES.VOORRAADCORRECTIESERIENUMMERS.Rows.Count - 1
                         If index <> -1 Then
                             ' The serial number joins the most recent SERIENUMMERS row, which is
