@@ -256,7 +256,7 @@ Public Class KingOrders
             End If
             ' This flag tracks the ORD_Verzendadres page and decides whether ORK_VERZENDADRES is
             ' added.
-            Dim orderkopEindbestemmingAdresEmpty As Boolean = True
+            Dim orderkopVerzendadresEmpty As Boolean = True
             For Each c As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("ORD_Verzendadres").Controls
                 If c.ComboSelected <> "" Then
                     If ROW(c.ComboSelected) IsNot DBNull.Value _
@@ -269,7 +269,7 @@ Public Class KingOrders
                             tempfieldname = c.Name.Replace("ORK_VERZ_", "")
                             ork_verzendadres(tempfieldname) = MainForm.cleanUpData(ROW(c.ComboSelected), tempfieldname, MainForm.dsKING_ORDERS.ORK_VERZENDADRES.Columns(tempfieldname).DataType.ToString, MainForm.dsKING_ORDERS.ORK_VERZENDADRES.Columns(tempfieldname).MaxLength)
 
-                            orderkopEindbestemmingAdresEmpty = False
+                            orderkopVerzendadresEmpty = False
                         Catch ex As InvalidCastException
                             MessageBox.Show("Fout op regel " & currentrowNumber & " voor kolom: '" & ex.Message & "'")
                         Catch ex As ArgumentException
@@ -283,12 +283,12 @@ Public Class KingOrders
 
             ' Added whenever the page mapped a value, independent of orderkopEmpty, under the
             ' ORDERKOP_Id copied when the rows were created.
-            If orderkopEindbestemmingAdresEmpty = False Then
+            If orderkopVerzendadresEmpty = False Then
                 MainForm.dsKING_ORDERS.ORK_VERZENDADRES.AddORK_VERZENDADRESRow(ork_verzendadres)
             End If
             ' This flag tracks the ORD_Eindbestemmingadres page and decides whether
             ' ORK_EINDBESTEMMINGADRES is added.
-            Dim orderkopAfleveradresEmpty As Boolean = True
+            Dim orderkopEindbestemmingadresEmpty As Boolean = True
             For Each c As LabelDropDown.LabelDropDown In MainForm.comboboxTabControl.TabPages("ORD_Eindbestemmingadres").Controls
                 If c.ComboSelected <> "" Then
                     If ROW(c.ComboSelected) IsNot DBNull.Value _
@@ -300,7 +300,7 @@ Public Class KingOrders
                             tempfieldname = c.Name.Replace("ORK_EIN_", "")
                             ork_eindbestemmingadres(tempfieldname) = MainForm.cleanUpData(ROW(c.ComboSelected), tempfieldname, MainForm.dsKING_ORDERS.ORK_EINDBESTEMMINGADRES.Columns(tempfieldname).DataType.ToString, MainForm.dsKING_ORDERS.ORK_EINDBESTEMMINGADRES.Columns(tempfieldname).MaxLength)
 
-                            orderkopAfleveradresEmpty = False
+                            orderkopEindbestemmingadresEmpty = False
                         Catch ex As InvalidCastException
                             MessageBox.Show("Fout op regel " & currentrowNumber & " voor kolom: '" & ex.Message & "'")
                         Catch ex As ArgumentException
@@ -312,7 +312,7 @@ Public Class KingOrders
                 End If
             Next
 
-            If orderkopAfleveradresEmpty = False Then
+            If orderkopEindbestemmingadresEmpty = False Then
                 MainForm.dsKING_ORDERS.ORK_EINDBESTEMMINGADRES.AddORK_EINDBESTEMMINGADRESRow(ork_eindbestemmingadres)
             End If
             Dim orderregelsEmpty As Boolean = True
