@@ -811,11 +811,11 @@ Public Class KingCrediteuren
             Dim needNewADR_VRIJERUBRIEKEN As Boolean = False
             Dim needNewCP_VRIJERUBRIEKEN As Boolean = False
             ' Tabs are visited in TabPages order, and that order carries state between them. A
-            ' naw_cpextra tab sets needNewCP_FUNCTIES, needNewCP_SELECTIES and needNewCP_VRIJERUBRIEKEN. A
-            ' naw_besteladrextra tab sets needNewADR_VRIJERUBRIEKEN, and a naw_documentextra tab sets
-            ' needNewDOC_REGELS. The next matching child tab reads its flag and opens a new container
-            ' under the parent row that was just added. A child tab placed before its parent tab
-            ' therefore joins the container of the fixed tabs instead.
+            ' naw_cpextra tab sets needNewCP_FUNCTIES, needNewCP_SELECTIES and
+            ' needNewCP_VRIJERUBRIEKEN. A naw_besteladrextra tab sets needNewADR_VRIJERUBRIEKEN,
+            ' and a naw_documentextra tab sets needNewDOC_REGELS. The next matching child tab reads
+            ' its flag and opens a new container under the parent row that was just added. A child
+            ' tab placed before its parent tab therefore joins the container of the fixed tabs instead.
             For Each t As TabPage In MainForm.comboboxTabControl.TabPages
                 ' Each branch matches by case-sensitive Contains on the tab name. A tab name must
                 ' contain one of these markers to be read at all. If a name held two markers, the
@@ -1068,9 +1068,9 @@ Public Class KingCrediteuren
                         needNewCP_VRIJERUBRIEKEN = False
                     End If
                     If iscustomnaw_empty = False Then
-                        ' This consumes needNewCP_VRIJERUBRIEKEN, set by a preceding naw_cpextra tab. It opens a
-                        ' CP_VRIJERUBRIEKEN container under the newest contact person, then clears
-                        ' the flag so later free-field tabs for that person reuse it.
+                        ' This consumes needNewCP_VRIJERUBRIEKEN, set by a preceding naw_cpextra tab.
+                        ' It opens a CP_VRIJERUBRIEKEN container under the newest contact person, then
+                        ' clears the flag so later free-field tabs for that person reuse it.
                         If needNewCP_VRIJERUBRIEKEN Then
                             newCP_VRIJERUBRIEKEN = MainForm.dskING_CREDITEUREN.CP_VRIJERUBRIEKEN.NewCP_VRIJERUBRIEKENRow
                             newCP_VRIJERUBRIEKEN.NAW_CONTACTPERSOON_Id = newNAW_CONTACTPERSOON.NAW_CONTACTPERSOON_Id
