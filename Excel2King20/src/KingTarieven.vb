@@ -91,9 +91,13 @@ Public Class KingTarieven
             Next
 
             ' A tariff with no usable cells is not added. Its Id may still have been copied into
-            ' the child rows above.
+            ' the child rows above. Such a row continues the last tariff added: the blocks below
+            ' hang its data under that tariff. Before any tariff was added, the row keeps its own
+            ' tariff, which is never added.
             If Not EmptyRow Then
                 MainForm.dsKING_TARIEVEN.TARIEF.AddTARIEFRow(newTARIEF)
+            ElseIf MainForm.dsKING_TARIEVEN.TARIEF.Rows.Count > 0 Then
+                newTARIEF = MainForm.dsKING_TARIEVEN.TARIEF.Rows(MainForm.dsKING_TARIEVEN.TARIEF.Rows.Count - 1)
             End If
 
             '--- TAR_Taal tab -----
@@ -128,7 +132,8 @@ Public Class KingTarieven
                 If Not MainForm.displayDutcherror(ExcelRow, ex.Message.ToString) Then Exit Sub
             End Try
 
-            If Not EmptyRow And Not EmptyTaal Then
+            ' The group is added once per tariff, by the first Excel row with a description for it.
+            If Not EmptyTaal And newTARIEF.RowState <> DataRowState.Detached AndAlso newTARIEF.GetChildRows("TARIEF_TAR_TAALOMSCHRIJVINGEN").Length = 0 Then
                 ' Link ID tussen tabel King_tarieven en kingtarievenomschrijving
                 newTAR_TAALOMSCHRIJVINGEN.TARIEF_Id = newTARIEF.TARIEF_Id
                 MainForm.dsKING_TARIEVEN.TAR_TAALOMSCHRIJVINGEN.AddTAR_TAALOMSCHRIJVINGENRow(newTAR_TAALOMSCHRIJVINGEN)
@@ -139,10 +144,10 @@ Public Class KingTarieven
                 Dim maxIndex As Integer = MainForm.dsKING_TARIEVEN.TAR_TAALOMSCHRIJVINGEN.Rows.Count - 1
                 If maxIndex <> -1 Then
                     ' The parent Id is taken from the last row in TAR_TAALOMSCHRIJVINGEN, not from
-                    ' this Excel row's own parent. When that parent was just added, the two are
-                    ' the same. When the tariff was empty and no parent was added, the description
-                    ' attaches to the group added for an earlier Excel row. If the table is still
-                    ' empty, the Id copied at the top of the loop is kept.
+                    ' this Excel row's own parent. That is the group of the tariff this row
+                    ' belongs to (its own or the one it continues), added above or for an earlier
+                    ' Excel row. If the table is still empty, the Id copied at the top of the loop
+                    ' is kept.
                     newTAR_TAALOMSCHRIJVING.TAR_TAALOMSCHRIJVINGEN_Id = MainForm.dsKING_TARIEVEN.TAR_TAALOMSCHRIJVINGEN.Rows(maxIndex).Item("TAR_TAALOMSCHRIJVINGEN_Id")
                 End If
                 MainForm.dsKING_TARIEVEN.TAR_TAALOMSCHRIJVING.AddTAR_TAALOMSCHRIJVINGRow(newTAR_TAALOMSCHRIJVING)
@@ -177,8 +182,8 @@ Public Class KingTarieven
                 If Not MainForm.displayDutcherror(ExcelRow, ex.Message.ToString) Then Exit Sub
             End Try
 
-            ' Unlike the language and webshop blocks, project data is added whenever it is
-            ' present, even when the tariff row itself was not added.
+            ' Project data is added whenever it is present, under this row's tariff or the one it
+            ' continues.
             If Not EmptyProject Then
                 Dim maxIndex As Integer = MainForm.dsKING_TARIEVEN.TAR_PROJECT_GEGEVENS.Rows.Count - 1
                 newTAR_PROJECT_GEGEVENS.TARIEF_Id = newTARIEF.TARIEF_Id
@@ -217,7 +222,8 @@ Public Class KingTarieven
                 If Not MainForm.displayDutcherror(ExcelRow, ex.Message.ToString) Then Exit Sub
             End Try
 
-            If Not EmptyRow And Not EmptyWebwinkel Then
+            ' The group is added once per tariff, by the first Excel row with a webshop for it.
+            If Not EmptyWebwinkel And newTARIEF.RowState <> DataRowState.Detached AndAlso newTARIEF.GetChildRows("TARIEF_TAR_WEBWINKELS").Length = 0 Then
                 ' Link ID tussen tabel King_tarieven en King_tarieven_Webwinkel
                 newTAR_WEBWINKELS.TARIEF_Id = newTARIEF.TARIEF_Id
                 If MainForm.VERWIJDERTARWEBWINKEL.ComboSelected <> "" Then
@@ -246,8 +252,7 @@ Public Class KingTarieven
                 Dim maxIndex As Integer = MainForm.dsKING_TARIEVEN.TAR_WEBWINKELS.Rows.Count - 1
                 If maxIndex <> -1 Then
                     ' Same rule as for the language descriptions: the entry hangs under the last
-                    ' TAR_WEBWINKELS row. That is this row's parent only if it was added just
-                    ' above; otherwise it is an earlier Excel row's parent.
+                    ' TAR_WEBWINKELS row, the group of the tariff this row belongs to.
                     newTAR_WEBWINKEL.TAR_WEBWINKELS_Id = MainForm.dsKING_TARIEVEN.TAR_WEBWINKELS.Rows(maxIndex).Item("TAR_WEBWINKELS_Id")
                 End If
                 MainForm.dsKING_TARIEVEN.TAR_WEBWINKEL.AddTAR_WEBWINKELRow(newTAR_WEBWINKEL)
@@ -308,8 +313,8 @@ Public Class KingTarieven
 
 
                     ' If the main language tab had no data, the first extra tab with data adds the
-                    ' parent group, when the tariff row was added (as on the main tab).
-                    If Not EmptyRow And EmptyTaal And Not EmptyTaalExtra Then
+                    ' parent group, when the tariff has none yet (as on the main tab).
+                    If EmptyTaal And Not EmptyTaalExtra And newTARIEF.RowState <> DataRowState.Detached AndAlso newTARIEF.GetChildRows("TARIEF_TAR_TAALOMSCHRIJVINGEN").Length = 0 Then
                         ' Link ID tussen tabel King_tarieven en kingtarievenomschrijving
                         newTAR_TAALOMSCHRIJVINGEN.TARIEF_Id = newTARIEF.TARIEF_Id
                         MainForm.dsKING_TARIEVEN.TAR_TAALOMSCHRIJVINGEN.AddTAR_TAALOMSCHRIJVINGENRow(newTAR_TAALOMSCHRIJVINGEN)
@@ -361,9 +366,9 @@ Public Class KingTarieven
                     End Try
 
                     ' If the main webshop tab had no data, the first extra webshop tab with data
-                    ' adds the parent and applies the deletion flag, when the tariff row was added
+                    ' adds the parent and applies the deletion flag, when the tariff has none yet
                     ' (as on the main tab).
-                    If Not EmptyRow And EmptyWebwinkel And Not EmptyWebwinkelExtra Then
+                    If EmptyWebwinkel And Not EmptyWebwinkelExtra And newTARIEF.RowState <> DataRowState.Detached AndAlso newTARIEF.GetChildRows("TARIEF_TAR_WEBWINKELS").Length = 0 Then
                         ' Link ID tussen tabel King_tarieven en King_tarieven_webwinkel
                         newTAR_WEBWINKELS.TARIEF_Id = newTARIEF.TARIEF_Id
                         If MainForm.VERWIJDERTARWEBWINKEL.ComboSelected <> "" Then

@@ -94,15 +94,23 @@ Public Class TarievenJournaalTests
         Assert.Equal({"WS1", "WS2"}, Waarden(tarief, "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
     End Sub
 
+    ' Vóór de reparatie brak de export af (ForeignKeyConstraint) op projectgegevens in een rij zonder tarief, en op
+    ' taal of webwinkel in zo'n rij na een tarief zonder; anders kwamen die onder een eerder tarief.
     <Fact>
     Public Sub Regels_zonder_gevulde_kop_komen_onder_de_vorige_kop()
-        Dim tarieven = Begin("Tarieven", {"Nr", "Prijs", "Taal", "Winkel"}, {"T1", 1, "EN", "WS1"}, {Nothing, Nothing, "DE", "WS2"})
-        KoppelAlle(tarieven, "TAR_NUMMER", "Nr", "TAR_VERKOOPPRIJSINCLBTW", "Prijs", "TAR_TAALOMSCHRIJVING_TAAL", "Taal", "TAR_WEBWINKEL_WEBWINKEL", "Winkel")
+        Dim tarieven = Begin("Tarieven", {"Nr", "Prijs", "Taal", "Winkel", "Eenheid"}, {"T1", 1, "EN", "WS1", Nothing}, {Nothing, Nothing, "DE", "WS2", "uur"},
+                             {"T2", 2, Nothing, Nothing, Nothing}, {Nothing, Nothing, "FR", "WS3", "dag"})
+        KoppelAlle(tarieven, "TAR_NUMMER", "Nr", "TAR_VERKOOPPRIJSINCLBTW", "Prijs", "TAR_TAALOMSCHRIJVING_TAAL", "Taal", "TAR_WEBWINKEL_WEBWINKEL", "Winkel",
+                   "TAR_PROJECT_EENHEID", "Eenheid")
 
-        Dim tarief = ExporteerXml(tarieven).Descendants("TARIEF").Single()
+        Dim tarief = ExporteerXml(tarieven).Descendants("TARIEF").ToList()
 
-        Assert.Equal({"EN", "DE"}, Waarden(tarief, "TAR_TAALOMSCHRIJVINGEN/TAR_TAALOMSCHRIJVING", "TAR_TAALOMSCHRIJVING_TAAL"))
-        Assert.Equal({"WS1", "WS2"}, Waarden(tarief, "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
+        Assert.Equal({"EN", "DE"}, Waarden(tarief(0), "TAR_TAALOMSCHRIJVINGEN/TAR_TAALOMSCHRIJVING", "TAR_TAALOMSCHRIJVING_TAAL"))
+        Assert.Equal({"WS1", "WS2"}, Waarden(tarief(0), "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
+        Assert.Equal({"uur"}, Waarden(tarief(0), "TAR_PROJECT_GEGEVENS", "TAR_PROJECT_EENHEID"))
+        Assert.Equal({"FR"}, Waarden(tarief(1), "TAR_TAALOMSCHRIJVINGEN/TAR_TAALOMSCHRIJVING", "TAR_TAALOMSCHRIJVING_TAAL"))
+        Assert.Equal({"WS3"}, Waarden(tarief(1), "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
+        Assert.Equal({"dag"}, Waarden(tarief(1), "TAR_PROJECT_GEGEVENS", "TAR_PROJECT_EENHEID"))
 
         ' Journaal: een regel zonder post valt onder de vorige post, een post zonder boekingsgang onder de vorige boekingsgang.
         Dim journaal = Begin("Journaalposten", {"BG", "Dagboek", "Rek", "Zijde", "Bedrag", "Val"},
