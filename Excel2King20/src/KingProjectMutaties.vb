@@ -21,11 +21,12 @@ Public Class KingProjectMutaties
     ' above Maximum throws ArgumentOutOfRangeException.
     MainForm.ProgressBar1.Maximum -= 1
     ' True only while the first spreadsheet row is processed. It gates the single PROJECTMUTATIE
-    ' and PROJECTMUTATIEREGELS rows below.
+    ' below; the single PROJECTMUTATIEREGELS row is added by the first row that has a line.
     Dim bIsFirstRow As Boolean = True
     For Each dr As DataRow In MainForm.excelDataSet.Tables(0).Rows
 
-      drprojectmutatie = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIE.NewPROJECTMUTATIERow
+      ' Later rows keep the PROJECTMUTATIE of the first row, so their kop and regels rows hang under it.
+      If bIsFirstRow Then drprojectmutatie = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIE.NewPROJECTMUTATIERow
       drprojectmutatiekop = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEKOP.NewPROJECTMUTATIEKOPRow
       drprojectmutatieregels = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.NewPROJECTMUTATIEREGELSRow
       drprojectmutatieregel = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGEL.NewPROJECTMUTATIEREGELRow
@@ -33,7 +34,7 @@ Public Class KingProjectMutaties
       drprojectmutatieserie = MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMER.NewPMR_SERIENUMMERRow
 
       ' Children are linked before any of these rows is added, so the Ids must already be filled
-      ' in when NewRow creates the row.
+      ' in when NewRow creates the row (or, for the PROJECTMUTATIE after the first row, when it was added).
       drprojectmutatie.PROJECTMUTATIES_Id = drprojectmutaties.PROJECTMUTATIES_Id
       drprojectmutatiekop.PROJECTMUTATIE_Id = drprojectmutatie.PROJECTMUTATIE_Id
       drprojectmutatieregels.PROJECTMUTATIE_Id = drprojectmutatie.PROJECTMUTATIE_Id
@@ -89,19 +90,18 @@ Public Class KingProjectMutaties
       Catch FormatException As FormatException
         If Not MainForm.displayDutcherror(rowNo, FormatException.Message.ToString) Then Exit Sub
       End Try
-      If bIsFirstRow Then
+      If MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.Rows.Count = 0 Then
         If Not bprojectmutatieIsEmpty Then
           drprojectmutatieregels.PROJECTMUTATIE_Id = drprojectmutatie.PROJECTMUTATIE_Id
           MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.AddPROJECTMUTATIEREGELSRow(drprojectmutatieregels)
         End If
-        bIsFirstRow = False 'only do this once (do it up here cause we don't want to do it in the regels, regel part)
+        bIsFirstRow = False 'cleared on the first row, which always gets here (do it up here cause we don't want to do it in the regels, regel part)
       End If
         'assign the latest created row from the table PROJECTMUTATIEREGELS to the 1-1 relation/table PROJECTMUTATIEREGEL:
 
       If Not bprojectmutatieIsEmpty Then
-        ' PROJECTMUTATIEREGELS only gets a row on the first spreadsheet row, so after that rowidx
-        ' stays 0 and every later line attaches to that single row. If no row was ever added, the
-        ' Id set from the unadded regels row is kept.
+        ' PROJECTMUTATIEREGELS gets its single row from the first line (the block above adds it when
+        ' there is none), so rowidx stays 0 and every later line attaches to that single row.
         Dim rowidx = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.Rows.Count - 1
         If Not rowidx = -1 Then
           drprojectmutatieregel.PROJECTMUTATIEREGELS_Id = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.Rows(rowidx).Item("Projectmutatieregels_id")
@@ -197,8 +197,8 @@ Public Class KingProjectMutaties
           End Try
 
           ' When the main mutation tab was empty for this row, the extra line still needs a regels
-          ' row to hang under, added only on the row that added the PROJECTMUTATIE (the first).
-          If bprojectmutatieIsEmpty And bmutatieextraIsEmpty = False And drprojectmutatie.RowState <> DataRowState.Detached Then
+          ' row to hang under, added only while there is none yet.
+          If bprojectmutatieIsEmpty And bmutatieextraIsEmpty = False And MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.Rows.Count = 0 Then
             drprojectmutatieregels.PROJECTMUTATIE_Id = drprojectmutatie.PROJECTMUTATIE_Id
             MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGELS.AddPROJECTMUTATIEREGELSRow(drprojectmutatieregels)
             bprojectmutatieIsEmpty = False

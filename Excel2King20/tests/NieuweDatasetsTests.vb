@@ -80,4 +80,21 @@ Public Class NieuweDatasetsTests
         Assert.Equal({"T1", "", "S2", "T2"}, regels.Select(Function(r) String.Concat(r.Elements("PMR_SERIENUMMERS").Elements("PMR_SERIENUMMER").Select(Function(s) s.Value))))
     End Sub
 
+    ' Eén PROJECTMUTATIE voor het hele blad: de kop van een latere blad-rij hangt eronder, en het REGELS-blok komt
+    ' van de eerste rij met een regel, ook als dat niet de eerste blad-rij is (regel op het hoofd- of extra tabblad).
+    <Theory>
+    <InlineData("PMR_ARTIKEL")>
+    <InlineData("PMR_ARTIKEL1")>
+    Public Sub Projectmutaties_latere_koppen_en_regels_hangen_onder_de_ene_projectmutatie(ByVal regelveld As String)
+        Dim scherm = Begin("Projectmutaties", {"Project", "Art"}, {"P1", Nothing}, {"P2", "A2"}, {Nothing, "A3"})
+        scherm.VoegExtraTabToe("projectmut_mutatieextra")
+        Koppel(scherm, "PMK_PROJECTNUMMER", "Project")
+        Koppel(scherm, regelveld, "Art")
+
+        Dim mutatie = ExporteerXml(scherm).Root.Element("PROJECTMUTATIES").Elements("PROJECTMUTATIE").Single()
+
+        Assert.Equal({"P1", "P2"}, mutatie.Elements("PROJECTMUTATIEKOP").Select(Function(k) k.Element("PMK_PROJECTNUMMER").Value))
+        Assert.Equal({"A2", "A3"}, mutatie.Elements("PROJECTMUTATIEREGELS").Single().Elements("PROJECTMUTATIEREGEL").Select(Function(r) r.Element("PMR_ARTIKEL").Value))
+    End Sub
+
 End Class
