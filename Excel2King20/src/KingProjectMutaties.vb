@@ -158,6 +158,8 @@ Public Class KingProjectMutaties
       For Each tp As TabPage In MainForm.comboboxTabControl.TabPages
         If tp.Name.Contains("projectmut_mutatieextra") Then
           Dim bmutatieextraIsEmpty As Boolean = True
+          ' A serieextra tab belongs to this line from here on, so an earlier added line no longer counts.
+          bMutatieextraAdded = False
 
           drprojectmutatieregel = MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGEL.NewPROJECTMUTATIEREGELRow
           ' This is a provisional link. It is replaced below by the last PROJECTMUTATIEREGELS row
@@ -257,7 +259,7 @@ Public Class KingProjectMutaties
           End Try
 
           If bprojectmutatieserieIsEmpty And bserieextraIsEmpty = False Then
-            drprojectmutatieseriennr.PMR_SERIENUMMERS_Id = drprojectmutatieseriennr.PMR_SERIENUMMERS_Id
+            drprojectmutatieseriennr.PROJECTMUTATIEREGEL_Id = drprojectmutatieregel.PROJECTMUTATIEREGEL_Id
             MainForm.dsKING_PROJECTMUTATIES.PMR_SERIENUMMERS.AddPMR_SERIENUMMERSRow(drprojectmutatieseriennr)
             bprojectmutatieserieIsEmpty = False
           End If

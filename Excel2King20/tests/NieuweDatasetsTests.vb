@@ -97,4 +97,27 @@ Public Class NieuweDatasetsTests
         Assert.Equal({"A2", "A3"}, mutatie.Elements("PROJECTMUTATIEREGELS").Single().Elements("PROJECTMUTATIEREGEL").Select(Function(r) r.Element("PMR_ARTIKEL").Value))
     End Sub
 
+    ' Een serietabblad vóór de extra regels hoort bij de hoofdregel (ook zonder serienummer op het hoofdtabblad); een
+    ' serietabblad na een lege extra regel hoort bij die lege regel en voegt niets toe.
+    <Fact>
+    Public Sub Projectmutaties_serienummers_van_extra_tabbladen_hangen_onder_hun_eigen_regel()
+        Dim scherm = Begin("Projectmutaties", {"Art", "Serie", "Art2", "Art3"}, {"A1", "T1", "B1", Nothing})
+        scherm.VoegExtraTabToe("projectmut_serieextra")
+        scherm.VoegExtraTabToe("projectmut_mutatieextra")
+        scherm.VoegExtraTabToe("projectmut_mutatieextra")
+        scherm.VoegExtraTabToe("projectmut_serieextra")
+        Koppel(scherm, "PMR_ARTIKEL", "Art")
+        Koppel(scherm, "PMRS_SERIENUMMER1", "Serie")
+        Koppel(scherm, "PMR_ARTIKEL1", "Art2")
+        Koppel(scherm, "PMR_ARTIKEL2", "Art3")
+
+        Dim xml = ExporteerXml(scherm)
+
+        Dim regels = xml.Descendants("PROJECTMUTATIEREGEL").ToList()
+        Assert.Equal({"A1", "B1"}, regels.Select(Function(r) r.Element("PMR_ARTIKEL").Value))
+        Assert.Equal({"T1"}, regels(0).Elements("PMR_SERIENUMMERS").Elements("PMR_SERIENUMMER").Select(Function(s) s.Element("PMRS_SERIENUMMER").Value))
+        Assert.Empty(regels(1).Elements("PMR_SERIENUMMERS"))
+        Assert.Null(xml.Root.Element("PMR_SERIENUMMERS"))
+    End Sub
+
 End Class
