@@ -167,8 +167,7 @@ Public Class KingProjectMutaties
           drprojectmutatieregel.PROJECTMUTATIEREGELS_Id = drprojectmutatieregels.PROJECTMUTATIEREGELS_Id
           Try
             For Each ldropDown As Control In MainForm.comboboxTabControl.TabPages(tp.Name).Controls
-              ' This catch swallows every other error per control, so only cast errors from
-              ' cleanUpData reach the user.
+              ' Every other error per control is shown as well, with the control's name.
               Try
                 If ldropDown.GetType Is GetType(LabelDropDown.LabelDropDown) Then
                   Dim ldroplabel As LabelDropDown.LabelDropDown = ldropDown
@@ -179,8 +178,8 @@ Public Class KingProjectMutaties
                       ' "Aantal2" maps to "Aantal". Replace strips every occurrence of the suffix,
                       ' so a column name that itself contains the suffix text is altered. A tab
                       ' named exactly "projectmut_mutatieextra" has an empty suffix, and
-                      ' String.Replace throws on an empty search string; the catch below swallows
-                      ' that, so such a tab fills nothing.
+                      ' String.Replace throws on an empty search string; the catch below shows
+                      ' that for each mapped control, so such a tab fills nothing.
                       drprojectmutatieregel.Item(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_mutatieextra", ""), "")) = MainForm.cleanUpData(dr.Item(ldroplabel.ComboSelected), ldroplabel.Name, _
                       MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGEL.Columns(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_mutatieextra", ""), "")).DataType.ToString, MainForm.dsKING_PROJECTMUTATIES.PROJECTMUTATIEREGEL.Columns(ldroplabel.Name.Replace(tp.Name.Replace("projectmut_mutatieextra", ""), "")).MaxLength)
                       bmutatieextraIsEmpty = False
@@ -191,6 +190,7 @@ Public Class KingProjectMutaties
                   End If
                 End If
               Catch ex As Exception
+                If Not MainForm.displayDutcherror(rowNo, ex.Message.ToString, ldropDown.Name) Then Exit Sub
               End Try
             Next
           Catch InvalidCastException As InvalidCastException
@@ -251,6 +251,7 @@ Public Class KingProjectMutaties
                   End If
                 End If
               Catch ex As Exception
+                If Not MainForm.displayDutcherror(rowNo, ex.Message.ToString, ldropDown.Name) Then Exit Sub
               End Try
             Next
           Catch InvalidCastException As InvalidCastException
