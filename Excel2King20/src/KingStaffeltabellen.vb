@@ -32,7 +32,9 @@ Public Class KingStaffeltabellen
 
 
             ' kopLeeg stays True until a header value converts; without one, neither the table row
-            ' nor its header row is added.
+            ' nor its header row is added, and the Excel row continues the last table added (its
+            ' rules go under that table). Before any table was added, it keeps its own table,
+            ' which is never added.
             Dim kopLeeg As Boolean = True
             ' The For Each casts every control on this page, so the page must hold only
             ' LabelDropDown controls; the rule pages below skip other types.
@@ -65,6 +67,8 @@ Public Class KingStaffeltabellen
             If kopLeeg = False Then
                 MainForm.dsKING_STAFFELTABELLEN.STAFFELTABEL.AddSTAFFELTABELRow(newSTAFFELTABELRow)
                 MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELKOP.AddSTAFFELTABELKOPRow(newSTAFFELTABELKOPRow)
+            ElseIf MainForm.dsKING_STAFFELTABELLEN.STAFFELTABEL.Rows.Count > 0 Then
+                newSTAFFELTABELRow = MainForm.dsKING_STAFFELTABELLEN.STAFFELTABEL.Rows(MainForm.dsKING_STAFFELTABELLEN.STAFFELTABEL.Rows.Count - 1)
             End If
 
             Dim regelLeeg As Boolean = True
@@ -89,8 +93,9 @@ Public Class KingStaffeltabellen
                 End If
 
             Next
-            ' A rule set is added only when both the header and the rule tab gave a value.
-            If kopLeeg = False And regelLeeg = False Then
+            ' A rule set is added once per table, by the first Excel row whose rule tab gave a
+            ' value for it.
+            If regelLeeg = False And newSTAFFELTABELRow.RowState <> DataRowState.Detached AndAlso newSTAFFELTABELRow.GetChildRows("STAFFELTABEL_STAFFELTABELREGELS").Length = 0 Then
                 newSTAFFELTABELREGELSRow.STAFFELTABEL_Id = newSTAFFELTABELRow.STAFFELTABEL_Id
                 MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGELS.AddSTAFFELTABELREGELSRow(newSTAFFELTABELREGELSRow)
 
@@ -98,8 +103,8 @@ Public Class KingStaffeltabellen
             If regelLeeg = False Then
 
                 ' A rule row is added whenever the rule tab gave a value, even without a header.
-                ' It then points at the last rule set in the table, which is this Excel row's set
-                ' only if the block above added it.
+                ' It then points at the last rule set in the table: the set of this row's table
+                ' or of the table it continues.
                 Dim BASTABELREGELSLastIndex As Integer = MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGELS.Rows.Count - 1
 
                 ' With no rule set in the table yet, the link made when the row was created is
@@ -170,10 +175,10 @@ Public Class KingStaffeltabellen
                     End Try
 
 
-                    ' When this row added a table but the rule tab gave nothing, the rule set is added
-                    ' here so the extra rule row still has a parent; clearing regelLeeg keeps later extra
-                    ' tabs from adding it again. Without a table the rule goes to the last rule set.
-                    If kopLeeg = False And regelLeeg = True And extraRegelLeeg = False Then
+                    ' When the rule tab gave nothing and this row's table (or the one it continues) has
+                    ' no rule set yet, the rule set is added here so the extra rule row still has a
+                    ' parent; clearing regelLeeg keeps later extra tabs from adding it again.
+                    If regelLeeg = True And extraRegelLeeg = False And newSTAFFELTABELRow.RowState <> DataRowState.Detached AndAlso newSTAFFELTABELRow.GetChildRows("STAFFELTABEL_STAFFELTABELREGELS").Length = 0 Then
                         newSTAFFELTABELREGELSRow.STAFFELTABEL_Id = newSTAFFELTABELRow.STAFFELTABEL_Id
 
                         MainForm.dsKING_STAFFELTABELLEN.STAFFELTABELREGELS.AddSTAFFELTABELREGELSRow(newSTAFFELTABELREGELSRow)

@@ -95,7 +95,7 @@ Public Class TarievenJournaalTests
     End Sub
 
     ' Vóór de reparatie brak de export af (ForeignKeyConstraint) op projectgegevens in een rij zonder tarief, en op
-    ' taal of webwinkel in zo'n rij na een tarief zonder; anders kwamen die onder een eerder tarief.
+    ' taal, webwinkel of staffelregel in zo'n rij na een tarief/staffeltabel zonder; anders kwamen die onder een eerdere kop.
     <Fact>
     Public Sub Regels_zonder_gevulde_kop_komen_onder_de_vorige_kop()
         Dim tarieven = Begin("Tarieven", {"Nr", "Prijs", "Taal", "Winkel", "Eenheid"}, {"T1", 1, "EN", "WS1", Nothing}, {Nothing, Nothing, "DE", "WS2", "uur"},
@@ -111,6 +111,15 @@ Public Class TarievenJournaalTests
         Assert.Equal({"FR"}, Waarden(tarief(1), "TAR_TAALOMSCHRIJVINGEN/TAR_TAALOMSCHRIJVING", "TAR_TAALOMSCHRIJVING_TAAL"))
         Assert.Equal({"WS3"}, Waarden(tarief(1), "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
         Assert.Equal({"dag"}, Waarden(tarief(1), "TAR_PROJECT_GEGEVENS", "TAR_PROJECT_EENHEID"))
+
+        ' Staffeltabellen: een regel zonder kop valt onder de vorige tabel, ook als die nog geen regels had.
+        Dim staffels = Begin("Staffeltabellen", {"Code", "Soort", "Vanaf", "Korting"}, {"ST1", "B", 10, 0}, {"ST2", "B", Nothing, Nothing}, {Nothing, Nothing, 50, 0})
+        KoppelAlle(staffels, "STK_CODE", "Code", "STK_KORTINGSOORT", "Soort", "STR_VANAFAANTAL", "Vanaf", "STR_KORTINGSBEDRAG", "Korting", "STR_KORTINGSPERCENTAGE", "Korting")
+
+        Dim tabellen = ExporteerXml(staffels).Descendants("STAFFELTABEL").ToList()
+
+        Assert.Equal({"10"}, Waarden(tabellen(0), "STAFFELTABELREGELS/STAFFELTABELREGEL", "STR_VANAFAANTAL"))
+        Assert.Equal({"50"}, Waarden(tabellen(1), "STAFFELTABELREGELS/STAFFELTABELREGEL", "STR_VANAFAANTAL"))
 
         ' Journaal: een regel zonder post valt onder de vorige post, een post zonder boekingsgang onder de vorige boekingsgang.
         Dim journaal = Begin("Journaalposten", {"BG", "Dagboek", "Rek", "Zijde", "Bedrag", "Val"},
