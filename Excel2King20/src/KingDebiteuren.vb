@@ -812,7 +812,7 @@ Public Class KingDebiteuren
             ' The webshop container needs debtor data and webshop data. The marker below is read
             ' only in this branch.
             If DDdebiteurLeeg = False And DDNAWWebwinkelLeeg = False Then
-                NAW_WEBWINKELS.NAW_WEBWINKELS_Id = dsKING_Debiteur.DEBITEUR_Id
+                NAW_WEBWINKELS.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 If MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected <> "" Then
                     If rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected) IsNot DBNull.Value And rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected).ToString <> "" Then
                         Try
