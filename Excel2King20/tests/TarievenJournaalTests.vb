@@ -94,8 +94,8 @@ Public Class TarievenJournaalTests
         Assert.Equal({"WS1", "WS2"}, Waarden(tarief, "TAR_WEBWINKELS/TAR_WEBWINKEL", "TAR_WEBWINKEL_WEBWINKEL"))
     End Sub
 
-    ' Vóór de reparatie brak de export af (ForeignKeyConstraint) op projectgegevens in een rij zonder tarief, en op
-    ' taal, webwinkel of staffelregel in zo'n rij na een tarief/staffeltabel zonder; anders kwamen die onder een eerdere kop.
+    ' Projectgegevens, taal, webwinkel en staffelregel in een rij zonder kop komen onder de laatst toegevoegde kop, ook
+    ' als die er zelf nog geen had.
     <Fact>
     Public Sub Regels_zonder_gevulde_kop_komen_onder_de_vorige_kop()
         Dim tarieven = Begin("Tarieven", {"Nr", "Prijs", "Taal", "Winkel", "Eenheid"}, {"T1", 1, "EN", "WS1", Nothing}, {Nothing, Nothing, "DE", "WS2", "uur"},
