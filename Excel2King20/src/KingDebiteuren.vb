@@ -149,8 +149,13 @@ Public Class KingDebiteuren
             Next
             ' A spreadsheet row whose mapped debtor cells are all empty adds no DEBITEUR row. The
             ' sections below still run for it, and some of them add rows on their own flag alone.
+            ' Such a row continues the last debtor added: the container sections below hang its
+            ' data under that debtor. Before any debtor was added, the row keeps its own debtor,
+            ' which is never added.
             If DDdebiteurLeeg = False Then
                 MainForm.dsKING_DEBITEUREN.DEBITEUR.AddDEBITEURRow(dsKING_Debiteur)
+            ElseIf MainForm.dsKING_DEBITEUREN.DEBITEUR.Rows.Count > 0 Then
+                dsKING_Debiteur = MainForm.dsKING_DEBITEUREN.DEBITEUR.Rows(MainForm.dsKING_DEBITEUREN.DEBITEUR.Rows.Count - 1)
             End If
 
             Dim DDvestigingLeeg As Boolean = True
@@ -229,9 +234,9 @@ Public Class KingDebiteuren
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
 
-            ' The NAW_CONTACTPERSONEN container is added only when the debtor and the contact both
-            ' have data. This section adds at most one per spreadsheet row.
-            If DDdebiteurLeeg = False And DDcontactpersoonLeeg = False Then
+            ' The NAW_CONTACTPERSONEN container is added once per debtor, by the first spreadsheet
+            ' row with contact data for it (its own row or a row that continues it).
+            If dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_CONTACTPERSONEN").Length = 0 And DDcontactpersoonLeeg = False Then
                 NAW_CONTACTPERSONEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(NAW_CONTACTPERSONEN)
             End If
@@ -240,10 +245,9 @@ Public Class KingDebiteuren
             If DDcontactpersoonLeeg = False Then
                 ' Rows.Count - 1 is the index of the last container row, or -1 when the table is
                 ' empty. With three NAW_CONTACTPERSONEN rows it reads index 2. The contact is
-                ' attached to that last row. That is the container added just above when the
-                ' debtor also had data. When no container was added this time, the contact joins
-                ' the last container of an earlier spreadsheet row. On an empty table it keeps the
-                ' id copied before the section started.
+                ' attached to that last row: the container of this row's debtor or of the debtor
+                ' it continues, added just above or for an earlier spreadsheet row. On an empty
+                ' table it keeps the id copied before the section started.
                 Dim currentmaxId As Integer = MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSONEN.Rows.Count - 1
                 If currentmaxId <> -1 Then
                     dsKING_Contactpersoon.NAW_CONTACTPERSONEN_Id = MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSONEN.Rows(currentmaxId)("NAW_CONTACTPERSONEN_Id")
@@ -435,9 +439,9 @@ Public Class KingDebiteuren
             Catch LEx As FormatException
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
-            ' The shipping-address container needs debtor data as well. The address itself is
-            ' added below on its own flag.
-            If DDverzendadressenLeeg = False And DDdebiteurLeeg = False Then
+            ' The shipping-address container is added once per debtor, by the first row with an
+            ' address for it. The address itself is added below on its own flag.
+            If DDverzendadressenLeeg = False And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_VERZENDADRESSEN").Length = 0 Then
                 NAW_VERZENDADRESSEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(NAW_VERZENDADRESSEN)
             End If
@@ -527,7 +531,7 @@ Public Class KingDebiteuren
             Catch LEx As FormatException
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
-            If ddSelectieLeeg = False And DDdebiteurLeeg = False Then
+            If ddSelectieLeeg = False And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_SELECTIES").Length = 0 Then
                 NAW_SELECTIES.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 If MainForm.VERWIJDERSELECTIECODE.ComboSelected <> "" Then
                     If rwExcel(MainForm.VERWIJDERSELECTIECODE.ComboSelected) IsNot DBNull.Value AndAlso rwExcel(MainForm.VERWIJDERSELECTIECODE.ComboSelected).ToString <> "" Then
@@ -578,8 +582,9 @@ Public Class KingDebiteuren
             Catch LEx As FormatException
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
-            ' The bank-account container needs debtor data and bank data.
-            If DDBankrekeningLeeg = False And DDdebiteurLeeg = False Then
+            ' The bank-account container is added once per debtor, by the first row with bank data
+            ' for it.
+            If DDBankrekeningLeeg = False And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_BANKREKENINGEN").Length = 0 Then
                 NAW_BANKREKENINGEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(NAW_BANKREKENINGEN)
             End If
@@ -687,8 +692,9 @@ Public Class KingDebiteuren
             Catch LEx As FormatException
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
-            ' The document container needs debtor data and document-setting data.
-            If DDDocumentinstellingLeeg = False And DDdebiteurLeeg = False Then
+            ' The document container is added once per debtor, by the first row with
+            ' document-setting data for it.
+            If DDDocumentinstellingLeeg = False And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_DOCUMENTEN").Length = 0 Then
                 NAW_DOCUMENTEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(NAW_DOCUMENTEN)
             End If
@@ -772,7 +778,7 @@ Public Class KingDebiteuren
             Catch LEx As FormatException
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
-            If DDVrijerubriekLeeg = False And DDdebiteurLeeg = False Then
+            If DDVrijerubriekLeeg = False And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_VRIJERUBRIEKEN").Length = 0 Then
                 NAW_VRIJERUBRIEKEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(NAW_VRIJERUBRIEKEN)
             End If
@@ -809,9 +815,9 @@ Public Class KingDebiteuren
             Catch LEx As FormatException
                 If MainForm.displayDutcherror(linecounter, LEx.Message.ToString) = False Then Exit Sub
             End Try
-            ' The webshop container needs debtor data and webshop data. The marker below is read
-            ' only in this branch.
-            If DDdebiteurLeeg = False And DDNAWWebwinkelLeeg = False Then
+            ' The webshop container is added once per debtor, by the first row with webshop data
+            ' for it. The marker below is read only in this branch.
+            If dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_WEBWINKELS").Length = 0 And DDNAWWebwinkelLeeg = False Then
                 NAW_WEBWINKELS.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 If MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected <> "" Then
                     If rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected) IsNot DBNull.Value And rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected).ToString <> "" Then
@@ -935,10 +941,10 @@ Public Class KingDebiteuren
                     ' When the base free-field tab had no data, the container is added here
                     ' instead. DDVrijerubriekLeeg is then cleared, so a second extra tab in the
                     ' same spreadsheet row reuses it rather than adding another. As in the base
-                    ' section, it needs debtor data in this row; without it the free field joins
-                    ' the last container.
+                    ' section, it is added only when the debtor (this row's own or the one it
+                    ' continues) has none yet; otherwise the free field joins the last container.
                     If DD_NEW_vrLeeg = False Then
-                        If DDVrijerubriekLeeg = True And DDdebiteurLeeg = False Then
+                        If DDVrijerubriekLeeg = True And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_VRIJERUBRIEKEN").Length = 0 Then
                             NAW_VRIJERUBRIEKEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(NAW_VRIJERUBRIEKEN)
                             DDVrijerubriekLeeg = False
@@ -1087,8 +1093,8 @@ Public Class KingDebiteuren
 
                     If DD_NEW_cpLeeg = False Then
                         ' When the base contact tab had no data, the container is added here
-                        ' once per spreadsheet row, if the row has debtor data.
-                        If DDcontactpersoonLeeg = True And DDdebiteurLeeg = False Then
+                        ' when the debtor (this row's own or the one it continues) has none yet.
+                        If DDcontactpersoonLeeg = True And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_CONTACTPERSONEN").Length = 0 Then
                             NAW_CONTACTPERSONEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(NAW_CONTACTPERSONEN)
                             DDcontactpersoonLeeg = False
@@ -1253,9 +1259,9 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_verzendadresLeeg = False Then
-                        ' The container is added here once per spreadsheet row when the base
-                        ' address tab had none and the row has debtor data.
-                        If DDverzendadressenLeeg = True And DDdebiteurLeeg = False Then
+                        ' The container is added here when the base address tab had none and
+                        ' the debtor (this row's own or the one it continues) has none yet.
+                        If DDverzendadressenLeeg = True And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_VERZENDADRESSEN").Length = 0 Then
                             NAW_VERZENDADRESSEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(NAW_VERZENDADRESSEN)
                             DDverzendadressenLeeg = False
@@ -1504,9 +1510,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_selectieLeeg = False Then
-                        ' The container is added once per spreadsheet row with debtor data,
-                        ' without reading the delete marker, which only the base section looks at.
-                        If ddSelectieLeeg = True And DDdebiteurLeeg = False Then
+                        ' The container is added when the debtor (this row's own or the one it
+                        ' continues) has none yet, without reading the delete marker, which only
+                        ' the base section looks at.
+                        If ddSelectieLeeg = True And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_SELECTIES").Length = 0 Then
                             NAW_SELECTIES.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_SELECTIES.AddNAW_SELECTIESRow(NAW_SELECTIES)
                             ddSelectieLeeg = False
@@ -1552,9 +1559,9 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_bankLeeg = False Then
-                        ' The container is added here once per spreadsheet row when the base bank
-                        ' tab had none and the row has debtor data.
-                        If DDBankrekeningLeeg = True And DDdebiteurLeeg = False Then
+                        ' The container is added here when the base bank tab had none and the
+                        ' debtor (this row's own or the one it continues) has none yet.
+                        If DDBankrekeningLeeg = True And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_BANKREKENINGEN").Length = 0 Then
                             NAW_BANKREKENINGEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(NAW_BANKREKENINGEN)
                             DDBankrekeningLeeg = False
@@ -1599,9 +1606,9 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_documentinstellingLeeg = False Then
-                        ' The container is added once per spreadsheet row when the base document
-                        ' tab had none and the row has debtor data.
-                        If DDDocumentinstellingLeeg = True And DDdebiteurLeeg = False Then
+                        ' The container is added here when the base document tab had none and
+                        ' the debtor (this row's own or the one it continues) has none yet.
+                        If DDDocumentinstellingLeeg = True And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_DOCUMENTEN").Length = 0 Then
                             NAW_DOCUMENTEN.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             MainForm.dsKING_DEBITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(NAW_DOCUMENTEN)
                             DDDocumentinstellingLeeg = False
@@ -1703,10 +1710,10 @@ Public Class KingDebiteuren
                     End Try
 
                     If DD_NEW_NAWwebwinkelLeeg = False Then
-                        ' When the base webshop tab had no data and the row has debtor data, the
-                        ' container is added here and the delete marker is read the same way, with
-                        ' only "1" counting.
-                        If DDNAWWebwinkelLeeg = True And DDdebiteurLeeg = False Then
+                        ' When the base webshop tab had no data and the debtor (this row's own or
+                        ' the one it continues) has none yet, the container is added here and the
+                        ' delete marker is read the same way, with only "1" counting.
+                        If DDNAWWebwinkelLeeg = True And dsKING_Debiteur.RowState <> DataRowState.Detached AndAlso dsKING_Debiteur.GetChildRows("DEBITEUR_NAW_WEBWINKELS").Length = 0 Then
                             NAW_WEBWINKELS.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                             If MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected <> "" Then
                                 If rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected) IsNot DBNull.Value And rwExcel(MainForm.VERWIJDERNAWWEBWINKEL.ComboSelected).ToString <> "" Then

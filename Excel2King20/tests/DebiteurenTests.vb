@@ -197,4 +197,28 @@ Public Class DebiteurenTests
         Assert.Equal({"3", "4"}, contacten(0).Descendants("CP_FUNCTIENUMMER").Select(Function(f) f.Value))
     End Sub
 
+    ' Vóór de reparatie brak de export af (ForeignKeyConstraint) op een webwinkel of extra contact in een rij zonder
+    ' debiteur na een debiteur zonder; een selectie of extra webwinkel in zo'n rij kwam onder een eerdere debiteur.
+    <Fact>
+    Public Sub Rij_zonder_debiteur_krijgt_de_container_van_de_laatste_debiteur()
+        Dim scherm = Start({"Nummer", "Web", "Sel", "Web2", "Cp2"},
+                           {1, Nothing, "S1", Nothing, Nothing}, {Nothing, "W1", Nothing, Nothing, Nothing},
+                           {2, Nothing, Nothing, Nothing, Nothing}, {Nothing, Nothing, "S2", "W2", 21})
+        Koppel(scherm, "DEB_NAW_NUMMER", "Nummer")
+        Koppel(scherm, "NAW_WEBWINKEL_ID", "Web")
+        Koppel(scherm, "NAW_SELECTIECODE", "Sel")
+        scherm.VoegExtraTabToe("naw_webwinkelextra")
+        scherm.VoegExtraTabToe("naw_cpextra")
+        Koppel(scherm, "NAW_WEBWINKEL_ID1", "Web2")
+        Koppel(scherm, "CP_NUMMER1", "Cp2")
+
+        Dim deb = Debiteuren(ExporteerXml(scherm))
+
+        Assert.Equal({"1", "2"}, deb.Select(Function(d) d.Element("NAW_NUMMER").Value))
+        Assert.Equal({"W1", "W2"}, deb.Select(Function(d) d.Element("NAW_WEBWINKELS").Element("NAW_WEBWINKEL").Element("NAW_WEBWINKEL_ID").Value))
+        Assert.Equal({"S1", "S2"}, deb.Select(Function(d) d.Element("NAW_SELECTIES").Element("NAW_SELECTIE").Element("NAW_SELECTIECODE").Value))
+        Assert.Equal({"21"}, deb(1).Descendants("CP_NUMMER").Select(Function(c) c.Value))
+        Assert.Empty(deb(0).Descendants("NAW_CONTACTPERSONEN"))
+    End Sub
+
 End Class
