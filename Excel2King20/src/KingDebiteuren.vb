@@ -175,9 +175,10 @@ Public Class KingDebiteuren
                     End If
                 End If
             Next
-            ' The branch address is added on its own flag without looking at DDdebiteurLeeg. It
-            ' keeps the DEBITEUR_Id set at the top in either case.
+            ' The branch address is added on its own flag without looking at DDdebiteurLeeg,
+            ' under this row's debtor or the one it continues.
             If DDvestigingLeeg = False Then
+                dsKING_Vestigingsadres.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_VESTIGINGADRES.AddNAW_VESTIGINGADRESRow(dsKING_Vestigingsadres)
             End If
 
@@ -200,6 +201,7 @@ Public Class KingDebiteuren
             Next
             ' Like the branch address, this is added on its own flag only.
             If DDcorrespondentieLeeg = False Then
+                dsKING_Correspondentieadres.DEBITEUR_Id = dsKING_Debiteur.DEBITEUR_Id
                 MainForm.dsKING_DEBITEUREN.NAW_CORRESPONDENTIEADRES.AddNAW_CORRESPONDENTIEADRESRow(dsKING_Correspondentieadres)
             End If
 

@@ -197,14 +197,16 @@ Public Class DebiteurenTests
         Assert.Equal({"3", "4"}, contacten(0).Descendants("CP_FUNCTIENUMMER").Select(Function(f) f.Value))
     End Sub
 
-    ' Vóór de reparatie brak de export af (ForeignKeyConstraint) op een webwinkel of extra contact in een rij zonder
-    ' debiteur na een debiteur zonder; een selectie of extra webwinkel in zo'n rij kwam onder een eerdere debiteur.
+    ' Een rij zonder debiteur hoort bij de laatst toegevoegde debiteur: webwinkel, selectie, extra contact en adressen
+    ' komen onder die debiteur, die zo nodig zijn eigen container krijgt.
     <Fact>
     Public Sub Rij_zonder_debiteur_krijgt_de_container_van_de_laatste_debiteur()
-        Dim scherm = Start({"Nummer", "Web", "Sel", "Web2", "Cp2"},
-                           {1, Nothing, "S1", Nothing, Nothing}, {Nothing, "W1", Nothing, Nothing, Nothing},
-                           {2, Nothing, Nothing, Nothing, Nothing}, {Nothing, Nothing, "S2", "W2", 21})
+        Dim scherm = Start({"Nummer", "Web", "Sel", "Web2", "Cp2", "Straat", "Plaats"},
+                           {1, Nothing, "S1", Nothing, Nothing, Nothing, Nothing}, {Nothing, "W1", Nothing, Nothing, Nothing, "Kade 1", Nothing},
+                           {2, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing}, {Nothing, Nothing, "S2", "W2", 21, Nothing, "Ede"})
         Koppel(scherm, "DEB_NAW_NUMMER", "Nummer")
+        Koppel(scherm, "VEST_ADR_STRAAT", "Straat")
+        Koppel(scherm, "CORR_ADR_WOONPLAATS", "Plaats")
         Koppel(scherm, "NAW_WEBWINKEL_ID", "Web")
         Koppel(scherm, "NAW_SELECTIECODE", "Sel")
         scherm.VoegExtraTabToe("naw_webwinkelextra")
@@ -219,6 +221,8 @@ Public Class DebiteurenTests
         Assert.Equal({"S1", "S2"}, deb.Select(Function(d) d.Element("NAW_SELECTIES").Element("NAW_SELECTIE").Element("NAW_SELECTIECODE").Value))
         Assert.Equal({"21"}, deb(1).Descendants("CP_NUMMER").Select(Function(c) c.Value))
         Assert.Empty(deb(0).Descendants("NAW_CONTACTPERSONEN"))
+        Assert.Equal("Kade 1", deb(0).Element("NAW_VESTIGINGADRES").Element("ADR_STRAAT").Value)
+        Assert.Equal("Ede", deb(1).Element("NAW_CORRESPONDENTIEADRES").Element("ADR_WOONPLAATS").Value)
     End Sub
 
 End Class
