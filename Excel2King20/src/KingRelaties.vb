@@ -36,8 +36,9 @@ Public Class KingRelaties
         MainForm.dsKING_RELATIES.RELATIES.AddRELATIESRow(relatieRow)
         'Go through each datarow...
         Dim lineCount As Integer = 1
-        ' Each DataRow yields at most one RELATIE plus child rows. Rows are only linked across
-        ' spreadsheet lines where a child joins the newest container of an earlier line.
+        ' Each DataRow yields at most one RELATIE plus child rows. A DataRow without relation data
+        ' continues the last RELATIE added, and a child joins the newest container, which may come
+        ' from an earlier line.
         For Each row As DataRow In MainForm.excelDataSet.Tables(0).Rows
 
             ' The rows below are only created here, not added. A row whose tab yields no data is
@@ -130,8 +131,8 @@ Public Class KingRelaties
             naw_vrijerubriek.NAW_VRIJERUBRIEKEN_Id = naw_vrijerubrieken.NAW_VRIJERUBRIEKEN_Id
 
             ' This flag stays True until one mapped cell converts. The containers for contacts,
-            ' shipping addresses, selection codes, bank accounts, documents and free fields on the
-            ' main tabs are added only when it is False.
+            ' shipping addresses, selection codes, bank accounts, documents and free fields are
+            ' added once per relation, by the first line with data for them.
             Dim emptyRelatieRecord As Boolean = True
 
             ' For Each with a LabelDropDown loop variable casts every control on the tab, so this
@@ -166,8 +167,13 @@ Public Class KingRelaties
                 End If
             Next
 
+            ' A line without relation data continues the last relation added: the container blocks
+            ' below hang its data under that relation. Before any relation was added, the line keeps
+            ' its own relation, which is never added.
             If Not emptyRelatieRecord Then 'als er geen velddata is gevonden voor de betreffende relatie, dan dit record niet toevoegen
                 MainForm.dsKING_RELATIES.RELATIE.AddRELATIERow(relatie)
+            ElseIf MainForm.dsKING_RELATIES.RELATIE.Rows.Count > 0 Then
+                relatie = MainForm.dsKING_RELATIES.RELATIE.Rows(MainForm.dsKING_RELATIES.RELATIE.Rows.Count - 1)
             End If
 
             Dim emptyVestigingRecord As Boolean = True
@@ -263,9 +269,9 @@ Public Class KingRelaties
                 If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
             End Try
 
-            ' The NAW_CONTACTPERSONEN container needs both relation data and contact data on this
-            ' line.
-            If Not emptyRelatieRecord And Not emptyContactPersoonRecord Then
+            ' The NAW_CONTACTPERSONEN container is added once per relation, by the first line with
+            ' contact data for it.
+            If Not emptyContactPersoonRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_CONTACTPERSONEN").Length = 0 Then
                 contactpersonen.RELATIE_Id = relatie.RELATIE_Id
                 MainForm.dsKING_RELATIES.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(contactpersonen)
             End If
@@ -273,8 +279,8 @@ Public Class KingRelaties
             If Not emptyContactPersoonRecord Then
                 ' Rows.Count - 1 is the index of the newest container; 3 rows give index 2. If the
                 ' container above was added, that index points to this line's container. If it was
-                ' not, because the relation had no data on this line, the contact joins the newest
-                ' container of an earlier spreadsheet line. With an empty table the index is -1,
+                ' not, because the relation already has one, the contact joins that container, added
+                ' for an earlier spreadsheet line. With an empty table the index is -1,
                 ' and the link copied before the fields were read stays.
                 Dim aantalRows As Integer = MainForm.dsKING_RELATIES.NAW_CONTACTPERSONEN.Rows.Count - 1
                 If aantalRows <> -1 Then
@@ -499,8 +505,9 @@ Public Class KingRelaties
                 If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
             End Try
 
-            ' The shipping-address container needs relation data and address data on this line.
-            If Not emptyRelatieRecord And Not emptyVerzendadresRecord Then '07042016
+            ' The shipping-address container is added once per relation, by the first line with
+            ' address data for it.
+            If Not emptyVerzendadresRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_VERZENDADRESSEN").Length = 0 Then '07042016
                 verzadressen.RELATIE_Id = relatie.RELATIE_Id
                 MainForm.dsKING_RELATIES.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(verzadressen)
             End If
@@ -605,8 +612,9 @@ Public Class KingRelaties
                 If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
             End Try
 
-            ' The selection-code container needs relation data and selection data on this line.
-            If Not emptyRelatieRecord AndAlso Not emptySelectieRecord Then
+            ' The selection-code container is added once per relation, by the first line with
+            ' selection data for it.
+            If Not emptySelectieRecord AndAlso relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_SELECTIES").Length = 0 Then
                 naw_selecties.RELATIE_Id = relatie.RELATIE_Id
 
                 If Not MainForm.VERWIJDERSELECTIECODE.ComboSelected = "" Then
@@ -668,8 +676,9 @@ Public Class KingRelaties
             Catch ex2 As FormatException
                 If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
             End Try
-            ' The bank container needs relation data and bank data on this line.
-            If Not emptyRelatieRecord And Not emptyNaw_bankrekeningRecord Then '07042016
+            ' The bank container is added once per relation, by the first line with bank data for
+            ' it.
+            If Not emptyNaw_bankrekeningRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_BANKREKENINGEN").Length = 0 Then '07042016
                 naw_bankrekeningen.RELATIE_Id = relatie.RELATIE_Id
                 MainForm.dsKING_RELATIES.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(naw_bankrekeningen)
             End If
@@ -709,8 +718,9 @@ Public Class KingRelaties
             Catch ex2 As FormatException
                 If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
             End Try
-            ' The documents container needs relation data and document-setting data on this line.
-            If Not emptyRelatieRecord And Not emptyDocumentinstellingRecord Then '07042016
+            ' The documents container is added once per relation, by the first line with
+            ' document-setting data for it.
+            If Not emptyDocumentinstellingRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_DOCUMENTEN").Length = 0 Then '07042016
                 naw_documenten.RELATIE_Id = relatie.RELATIE_Id
                 MainForm.dsKING_RELATIES.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(naw_documenten)
             End If
@@ -809,8 +819,9 @@ Public Class KingRelaties
             Catch ex2 As FormatException
                 If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
             End Try
-            ' The free-field container needs relation data and free-field data on this line.
-            If Not emptyRelatieRecord And Not emptyNaw_vrijerubrieksRecord Then '07042016
+            ' The free-field container is added once per relation, by the first line with
+            ' free-field data for it.
+            If Not emptyNaw_vrijerubrieksRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_VRIJERUBRIEKEN").Length = 0 Then '07042016
                 naw_vrijerubrieken.RELATIE_Id = relatie.RELATIE_Id
                 MainForm.dsKING_RELATIES.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(naw_vrijerubrieken)
             End If
@@ -916,9 +927,9 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container is added here only when the main free-field tab found nothing on
-                    ' this line and, as on the main tab, the line has relation data. Clearing the
+                    ' this line and, as on the main tab, the relation has none yet. Clearing the
                     ' flag makes later extra tabs reuse this container.
-                    If emptyNaw_vrijerubrieksRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then
+                    If emptyNaw_vrijerubrieksRecord And Not emptyExtraRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_VRIJERUBRIEKEN").Length = 0 Then
                         naw_vrijerubrieken.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(naw_vrijerubrieken)
                         emptyNaw_vrijerubrieksRecord = False
@@ -1166,8 +1177,8 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A contacts container is added here only when the main contact tab found
-                    ' nothing. As on the main tab, this needs relation data on this line.
-                    If emptyContactPersoonRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
+                    ' nothing. As on the main tab, the relation must have none yet.
+                    If emptyContactPersoonRecord And Not emptyExtraRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_CONTACTPERSONEN").Length = 0 Then '07042016
                         contactpersonen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(contactpersonen)
                         emptyContactPersoonRecord = False
@@ -1336,8 +1347,8 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container is added only when the main shipping-address tab found nothing
-                    ' and, as on the main tab, the line has relation data.
-                    If emptyVerzendadresRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
+                    ' and, as on the main tab, the relation has none yet.
+                    If emptyVerzendadresRecord And Not emptyExtraRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_VERZENDADRESSEN").Length = 0 Then '07042016
                         verzadressen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(verzadressen)
                         emptyVerzendadresRecord = False
@@ -1385,8 +1396,8 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container is added only when the main selection-code tab found nothing on
-                    ' this line and the line has relation data.
-                    If emptySelectieRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
+                    ' this line and the relation has none yet.
+                    If emptySelectieRecord And Not emptyExtraRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_SELECTIES").Length = 0 Then '07042016
                         naw_selecties.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_SELECTIES.AddNAW_SELECTIESRow(naw_selecties)
                         emptySelectieRecord = False
@@ -1430,8 +1441,8 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container is added only when the main bank tab found nothing on this line
-                    ' and, as on the main tab, the line has relation data.
-                    If emptyNaw_bankrekeningRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
+                    ' and, as on the main tab, the relation has none yet.
+                    If emptyNaw_bankrekeningRecord And Not emptyExtraRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_BANKREKENINGEN").Length = 0 Then '07042016
                         naw_bankrekeningen.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(naw_bankrekeningen)
                         emptyNaw_bankrekeningRecord = False
@@ -1476,8 +1487,8 @@ Public Class KingRelaties
                         If Not MainForm.displayDutcherror(lineCount, ex2.Message.ToString) Then Exit Sub
                     End Try
                     ' A container is added only when the main document-setting tab found nothing
-                    ' on this line and the line has relation data.
-                    If emptyDocumentinstellingRecord And Not emptyExtraRecord And Not emptyRelatieRecord Then '07042016
+                    ' on this line and the relation has none yet.
+                    If emptyDocumentinstellingRecord And Not emptyExtraRecord And relatie.RowState <> DataRowState.Detached AndAlso relatie.GetChildRows("RELATIE_NAW_DOCUMENTEN").Length = 0 Then '07042016
                         naw_documenten.RELATIE_Id = relatie.RELATIE_Id
                         MainForm.dsKING_RELATIES.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(naw_documenten)
                         emptyDocumentinstellingRecord = False

@@ -194,6 +194,26 @@ Public Class CrediteurenRelatiesTests
         Assert.Equal({"3", "4"}, contacten(0).Descendants("CP_FUNCTIENUMMER").Select(Function(f) f.Value))
     End Sub
 
+    ' A row without relation data continues the last relation added, also when that relation has no bank
+    ' account or selection code yet: the base-tab bank account and the extra-tab selection codes go under
+    ' it, in one container each (the bank account went under an earlier relation, the selection code
+    ' stopped the export with an InvalidConstraintException).
+    <Fact>
+    Public Sub Regel_zonder_relatie_na_een_relatie_zonder_container_hangt_onder_die_relatie()
+        Dim scherm = Begin("NAWRelaties", {"Nr", "Iban", "Sel"}, {5, "NL01", Nothing}, {6, Nothing, Nothing}, {Nothing, "NL02", "S1"}, {Nothing, Nothing, "S2"})
+        Koppel(scherm, "REL_NAW_NUMMER", "Nr")
+        Koppel(scherm, "BANK_REKENINGNUMMER", "Iban")
+        scherm.VoegExtraTabToe("naw_selectieextra")
+        Koppel(scherm, "NAW_SELECTIECODE1", "Sel")
+
+        Dim relatie = ExporteerRelaties(scherm, "1").Descendants("RELATIE").ToList()
+
+        Assert.Equal({"NL01"}, relatie(0).Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
+        Assert.Empty(relatie(0).Elements("NAW_SELECTIES"))
+        Assert.Equal({"NL02"}, relatie(1).Elements("NAW_BANKREKENINGEN").Single().Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
+        Assert.Equal({"S1", "S2"}, relatie(1).Elements("NAW_SELECTIES").Single().Descendants("NAW_SELECTIECODE").Select(Function(c) c.Value))
+    End Sub
+
     Private Shared Function ExporteerRelaties(scherm As MainForm, nummer As String) As XDocument
         Using BeantwoordVensters(Sub(f)
                                      CType(f, UserQuestion).Answer.Text = nummer
