@@ -23,7 +23,8 @@ Public Class KingCrediteuren
         Dim rijnummer As Integer = 1
 
         ' Only the first table of the loaded sheet is read. Each row is converted independently,
-        ' apart from containers it may share with earlier rows through the last-row lookups.
+        ' apart from the supplier and containers it may share with earlier rows through the
+        ' last-row lookups.
         For Each currentRij In MainForm.excelDataSet.Tables(0).Rows
 
             ' A full set of new rows is created for every spreadsheet row. Each row is added to
@@ -151,9 +152,13 @@ Public Class KingCrediteuren
             Next
             ' A supplier with no converted field is never added. Its Id is still copied into the
             ' child rows above, and the two address blocks below are added without checking this
-            ' flag.
+            ' flag. Such a row continues the last supplier added: the container blocks below hang
+            ' its data under that supplier, which gets each container from the first row that needs
+            ' it. Before any supplier was added, the row keeps its own supplier, which is never added.
             If isCreditEmpty = False Then
                 MainForm.dskING_CREDITEUREN.CREDITEUR.AddCREDITEURRow(newCrediteur)
+            ElseIf MainForm.dskING_CREDITEUREN.CREDITEUR.Rows.Count > 0 Then
+                newCrediteur = MainForm.dskING_CREDITEUREN.CREDITEUR.Rows(MainForm.dskING_CREDITEUREN.CREDITEUR.Rows.Count - 1)
             End If
 
             '---- check of alle NAW_VESTIGINGADRES velden zijn gekoppelds
@@ -243,17 +248,17 @@ Public Class KingCrediteuren
                 End If
             End Try
             'commit alleen nieuwe rij rij als er al een Creditadres is 
-            If isCreditEmpty = False And isCpEmpty = False Then
+            If isCpEmpty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_CONTACTPERSONEN").Length = 0 Then
                 newNAW_CONTACTPERSONEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 MainForm.dskING_CREDITEUREN.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(newNAW_CONTACTPERSONEN)
             End If
             If isCpEmpty = False Then
                 'maak marker voor het toeveogen van rijen in andere tabellen met verwijzing naar nieuwe primarykey van de geimporteerde rij
                 Dim AddedRowcount As Integer = MainForm.dskING_CREDITEUREN.NAW_CONTACTPERSONEN.Rows.Count - 1
-                ' Rows.Count - 1 is the newest container in the table. It is this spreadsheet
-                ' row's container only when the block above added one; otherwise it belongs to an
-                ' earlier row. With 4 containers in the table the index is 3. On an empty table
-                ' the index is -1, and the Id copied at the top of the loop stays.
+                ' Rows.Count - 1 is the newest container in the table: the one the block above
+                ' added, or else the one an earlier row added for the supplier this row continues.
+                ' With 4 containers in the table the index is 3. On an empty table the index is -1,
+                ' and the Id copied at the top of the loop stays.
                 If AddedRowcount <> -1 Then newNAW_CONTACTPERSOON.NAW_CONTACTPERSONEN_Id = MainForm.dskING_CREDITEUREN.NAW_CONTACTPERSONEN.Rows(AddedRowcount)("NAW_CONTACTPERSONEN_Id")
                 MainForm.dskING_CREDITEUREN.NAW_CONTACTPERSOON.AddNAW_CONTACTPERSOONRow(newNAW_CONTACTPERSOON)
             End If
@@ -461,7 +466,7 @@ Public Class KingCrediteuren
                 End If
             End Try
             'commit alleen nieuwe rij rij als er al een Creditadres is 
-            If isCreditEmpty = False And isNAW_VERZENDADRESEmpty = False Then
+            If isNAW_VERZENDADRESEmpty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_VERZENDADRESSEN").Length = 0 Then
                 newNAW_VERZENDADRESSEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 MainForm.dskING_CREDITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(newNAW_VERZENDADRESSEN)
             End If
@@ -560,7 +565,7 @@ Public Class KingCrediteuren
                 End If
             End Try
             'commit alleen nieuwe rij rij als er al een Creditadres is 
-            If isCreditEmpty = False AndAlso isNAW_SELECTIEEmpty = False Then
+            If isNAW_SELECTIEEmpty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_SELECTIES").Length = 0 Then
                 newNAW_SELECTIES.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 If MainForm.VERWIJDERSELECTIECODE.ComboSelected <> "" Then
                     If currentRij(MainForm.VERWIJDERSELECTIECODE.ComboSelected) IsNot DBNull.Value AndAlso currentRij(MainForm.VERWIJDERSELECTIECODE.ComboSelected).ToString <> "" Then
@@ -618,7 +623,7 @@ Public Class KingCrediteuren
                 End If
             End Try
             'commit alleen nieuwe rij rij als er al een Creditadres is 
-            If isCreditEmpty = False And isNAW_BANKREKENINGEmpty = False Then
+            If isNAW_BANKREKENINGEmpty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_BANKREKENINGEN").Length = 0 Then
                 newNAW_BANKREKENINGEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 MainForm.dskING_CREDITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(newNAW_BANKREKENINGEN)
             End If
@@ -658,7 +663,7 @@ Public Class KingCrediteuren
                 End If
             End Try
             'commit alleen nieuwe rij rij als er al een Creditadres is 
-            If isCreditEmpty = False And isNAW_DOCUMENT_INSTELLINGEmpty = False Then
+            If isNAW_DOCUMENT_INSTELLINGEmpty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_DOCUMENTEN").Length = 0 Then
                 newNAW_DOCUMENTEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 MainForm.dskING_CREDITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(newNAW_DOCUMENTEN)
             End If
@@ -738,7 +743,7 @@ Public Class KingCrediteuren
                 End If
             End Try
             'commit alleen nieuwe rij rij als er al een Creditadres is 
-            If isCreditEmpty = False And isAFLEVERDAGENEmpty = False Then
+            If isAFLEVERDAGENEmpty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_AFLEVERDAGEN").Length = 0 Then
                 newNAW_AFLEVERDAGEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAGEN.AddNAW_AFLEVERDAGENRow(newNAW_AFLEVERDAGEN)
             End If
@@ -791,7 +796,7 @@ Public Class KingCrediteuren
                 End If
             End Try
             'voeg rij toe aan NAW vrijerubrieken
-            If isCreditEmpty = False And isNAW_RECORDVREmpty = False Then
+            If isNAW_RECORDVREmpty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_VRIJERUBRIEKEN").Length = 0 Then
                 newNAW_VRIJERUBRIEKEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 MainForm.dskING_CREDITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(newNAW_VRIJERUBRIEKEN)
             End If
@@ -897,7 +902,7 @@ Public Class KingCrediteuren
                         End If
                     End Try
                     'insert row if data is available
-                    If isNAW_RECORDVREmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
+                    If isNAW_RECORDVREmpty = True And iscustomnaw_empty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_VRIJERUBRIEKEN").Length = 0 Then
                         newNAW_VRIJERUBRIEKEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_VRIJERUBRIEKEN.AddNAW_VRIJERUBRIEKENRow(newNAW_VRIJERUBRIEKEN)
                         isNAW_RECORDVREmpty = False
@@ -1132,7 +1137,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isCpEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
+                    If isCpEmpty = True And iscustomnaw_empty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_CONTACTPERSONEN").Length = 0 Then
                         newNAW_CONTACTPERSONEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_CONTACTPERSONEN.AddNAW_CONTACTPERSONENRow(newNAW_CONTACTPERSONEN)
                         isCpEmpty = False
@@ -1293,7 +1298,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_VERZENDADRESEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
+                    If isNAW_VERZENDADRESEmpty = True And iscustomnaw_empty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_VERZENDADRESSEN").Length = 0 Then
                         newNAW_VERZENDADRESSEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_VERZENDADRESSEN.AddNAW_VERZENDADRESSENRow(newNAW_VERZENDADRESSEN)
                         isNAW_VERZENDADRESEmpty = False
@@ -1341,7 +1346,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_SELECTIEEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
+                    If isNAW_SELECTIEEmpty = True And iscustomnaw_empty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_SELECTIES").Length = 0 Then
                         newNAW_SELECTIES.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_SELECTIES.AddNAW_SELECTIESRow(newNAW_SELECTIES)
                         isNAW_SELECTIEEmpty = False
@@ -1386,7 +1391,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_BANKREKENINGEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
+                    If isNAW_BANKREKENINGEmpty = True And iscustomnaw_empty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_BANKREKENINGEN").Length = 0 Then
                         newNAW_BANKREKENINGEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_BANKREKENINGEN.AddNAW_BANKREKENINGENRow(newNAW_BANKREKENINGEN)
                         isNAW_BANKREKENINGEmpty = False
@@ -1431,7 +1436,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isNAW_DOCUMENT_INSTELLINGEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
+                    If isNAW_DOCUMENT_INSTELLINGEmpty = True And iscustomnaw_empty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_DOCUMENTEN").Length = 0 Then
                         newNAW_DOCUMENTEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_DOCUMENTEN.AddNAW_DOCUMENTENRow(newNAW_DOCUMENTEN)
                         isNAW_DOCUMENT_INSTELLINGEmpty = False
@@ -1533,7 +1538,7 @@ Public Class KingCrediteuren
                     End Try
 
                     'voeg de bovenliggende rij alleen toe als die nog niet is toegevoegd
-                    If isAFLEVERDAGENEmpty = True And iscustomnaw_empty = False And isCreditEmpty = False Then
+                    If isAFLEVERDAGENEmpty = True And iscustomnaw_empty = False And newCrediteur.RowState <> DataRowState.Detached AndAlso newCrediteur.GetChildRows("CREDITEUR_NAW_AFLEVERDAGEN").Length = 0 Then
                         newNAW_AFLEVERDAGEN.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                         MainForm.dskING_CREDITEUREN.NAW_AFLEVERDAGEN.AddNAW_AFLEVERDAGENRow(newNAW_AFLEVERDAGEN)
                         isAFLEVERDAGENEmpty = False

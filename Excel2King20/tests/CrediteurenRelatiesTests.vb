@@ -146,6 +146,26 @@ Public Class CrediteurenRelatiesTests
         Assert.Equal({"NL01", "NL02"}, crediteur.Descendants("NAW_BANKREKENINGEN").Single().Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
     End Sub
 
+    ' Vóór de reparatie brak de export af (InvalidConstraintException) op een bank in een regel zonder crediteur
+    ' na een crediteur zonder bank; anders kwam een extra bank onder de bank van een eerdere crediteur.
+    <Fact>
+    Public Sub Regel_zonder_crediteur_krijgt_zijn_container_onder_de_vorige_crediteur()
+        Dim scherm = Begin("NAWCrediteuren", {"Nr", "Iban", "Sel", "Iban2"},
+                           {1, Nothing, Nothing, Nothing}, {Nothing, "NL01", Nothing, Nothing}, {2, Nothing, "S2", Nothing}, {Nothing, Nothing, "S4", "NL04"})
+        Koppel(scherm, "CRED_NAW_NUMMER", "Nr")
+        Koppel(scherm, "BANK_REKENINGNUMMER", "Iban")
+        Koppel(scherm, "NAW_SELECTIECODE", "Sel")
+        scherm.VoegExtraTabToe("naw_bankextra")
+        Koppel(scherm, "BANK_REKENINGNUMMER1", "Iban2")
+
+        Dim crediteuren = ExporteerXml(scherm).Descendants("CREDITEUR").ToList()
+
+        Assert.Equal({"NL01"}, crediteuren(0).Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
+        Assert.Null(crediteuren(0).Element("NAW_SELECTIES"))
+        Assert.Equal({"S2", "S4"}, crediteuren(1).Elements("NAW_SELECTIES").Single().Descendants("NAW_SELECTIECODE").Select(Function(s) s.Value))
+        Assert.Equal({"NL04"}, crediteuren(1).Elements("NAW_BANKREKENINGEN").Single().Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
+    End Sub
+
     <Fact>
     Public Sub Geen_datum_in_de_vrije_rubriek_DATUM_geeft_de_foutmelding_en_Ja_gaat_door()
         Dim scherm = Begin("NAWRelaties", {"Nr", "NAW_VRIJERUBRIEK_Datum"}, {5, "morgen"}, {6, "2024-03-04"})
