@@ -182,8 +182,9 @@ Public Class KingCrediteuren
                 End If
             Next
             ' The establishment address is added whenever one of its fields was filled, regardless
-            ' of isCreditEmpty.
+            ' of isCreditEmpty, under this row's creditor or the one it continues.
             If isNAW_VESTIGINGSADRESEmpty = False Then
+                newNAW_VESTIGINGADRES.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 MainForm.dskING_CREDITEUREN.NAW_VESTIGINGADRES.AddNAW_VESTIGINGADRESRow(newNAW_VESTIGINGADRES)
             End If
 
@@ -209,6 +210,7 @@ Public Class KingCrediteuren
             Next
             ' The correspondence address is likewise added without checking isCreditEmpty.
             If isNAW_CORRESPONDENTIEADRESEmpty = False Then
+                newNAW_CORRESPONDENTIEADRES.CREDITEUR_Id = newCrediteur.CREDITEUR_Id
                 MainForm.dskING_CREDITEUREN.NAW_CORRESPONDENTIEADRES.AddNAW_CORRESPONDENTIEADRESRow(newNAW_CORRESPONDENTIEADRES)
             End If
 

@@ -196,8 +196,9 @@ Public Class KingRelaties
             Next
 
             ' The establishment address is added whenever it has data, whether or not the relation
-            ' itself was added on this line.
+            ' itself was added on this line, under this line's relation or the one it continues.
             If Not emptyVestigingRecord Then
+                vestiging.RELATIE_Id = relatie.RELATIE_Id
                 MainForm.dsKING_RELATIES.NAW_VESTIGINGADRES.AddNAW_VESTIGINGADRESRow(vestiging)
             End If
 
@@ -226,6 +227,7 @@ Public Class KingRelaties
             ' The correspondence address is added whenever it has data, independent of the
             ' relation flag.
             If Not emptyCorrRecord Then
+                corr.RELATIE_Id = relatie.RELATIE_Id
                 MainForm.dsKING_RELATIES.NAW_CORRESPONDENTIEADRES.AddNAW_CORRESPONDENTIEADRESRow(corr)
             End If
 

@@ -150,9 +150,10 @@ Public Class CrediteurenRelatiesTests
     ' na een crediteur zonder bank; anders kwam een extra bank onder de bank van een eerdere crediteur.
     <Fact>
     Public Sub Regel_zonder_crediteur_krijgt_zijn_container_onder_de_vorige_crediteur()
-        Dim scherm = Begin("NAWCrediteuren", {"Nr", "Iban", "Sel", "Iban2"},
-                           {1, Nothing, Nothing, Nothing}, {Nothing, "NL01", Nothing, Nothing}, {2, Nothing, "S2", Nothing}, {Nothing, Nothing, "S4", "NL04"})
+        Dim scherm = Begin("NAWCrediteuren", {"Nr", "Iban", "Sel", "Iban2", "Straat"},
+                           {1, Nothing, Nothing, Nothing, Nothing}, {Nothing, "NL01", Nothing, Nothing, "Dorp 1"}, {2, Nothing, "S2", Nothing, Nothing}, {Nothing, Nothing, "S4", "NL04", Nothing})
         Koppel(scherm, "CRED_NAW_NUMMER", "Nr")
+        Koppel(scherm, "VEST_ADR_STRAAT", "Straat")
         Koppel(scherm, "BANK_REKENINGNUMMER", "Iban")
         Koppel(scherm, "NAW_SELECTIECODE", "Sel")
         scherm.VoegExtraTabToe("naw_bankextra")
@@ -164,6 +165,7 @@ Public Class CrediteurenRelatiesTests
         Assert.Null(crediteuren(0).Element("NAW_SELECTIES"))
         Assert.Equal({"S2", "S4"}, crediteuren(1).Elements("NAW_SELECTIES").Single().Descendants("NAW_SELECTIECODE").Select(Function(s) s.Value))
         Assert.Equal({"NL04"}, crediteuren(1).Elements("NAW_BANKREKENINGEN").Single().Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
+        Assert.Equal("Dorp 1", crediteuren(0).Element("NAW_VESTIGINGADRES").Element("ADR_STRAAT").Value)
     End Sub
 
     <Fact>
@@ -220,8 +222,9 @@ Public Class CrediteurenRelatiesTests
     ' stopped the export with an InvalidConstraintException).
     <Fact>
     Public Sub Regel_zonder_relatie_na_een_relatie_zonder_container_hangt_onder_die_relatie()
-        Dim scherm = Begin("NAWRelaties", {"Nr", "Iban", "Sel"}, {5, "NL01", Nothing}, {6, Nothing, Nothing}, {Nothing, "NL02", "S1"}, {Nothing, Nothing, "S2"})
+        Dim scherm = Begin("NAWRelaties", {"Nr", "Iban", "Sel", "Plaats"}, {5, "NL01", Nothing, Nothing}, {6, Nothing, Nothing, Nothing}, {Nothing, "NL02", "S1", Nothing}, {Nothing, Nothing, "S2", "Ede"})
         Koppel(scherm, "REL_NAW_NUMMER", "Nr")
+        Koppel(scherm, "CORR_ADR_WOONPLAATS", "Plaats")
         Koppel(scherm, "BANK_REKENINGNUMMER", "Iban")
         scherm.VoegExtraTabToe("naw_selectieextra")
         Koppel(scherm, "NAW_SELECTIECODE1", "Sel")
@@ -232,6 +235,7 @@ Public Class CrediteurenRelatiesTests
         Assert.Empty(relatie(0).Elements("NAW_SELECTIES"))
         Assert.Equal({"NL02"}, relatie(1).Elements("NAW_BANKREKENINGEN").Single().Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
         Assert.Equal({"S1", "S2"}, relatie(1).Elements("NAW_SELECTIES").Single().Descendants("NAW_SELECTIECODE").Select(Function(c) c.Value))
+        Assert.Equal("Ede", relatie(1).Element("NAW_CORRESPONDENTIEADRES").Element("ADR_WOONPLAATS").Value)
     End Sub
 
     Private Shared Function ExporteerRelaties(scherm As MainForm, nummer As String) As XDocument
