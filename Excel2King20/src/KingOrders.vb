@@ -771,7 +771,9 @@ Public Class KingOrders
                         ' row. The lookup below then returns this same just-added wrapper.
                         If overrideOrderRegelWithExtra = True Then
                             orderregeldetails = MainForm.dsKING_ORDERS.ORDERREGELDETAILS.NewORDERREGELDETAILSRow
-                            orderregeldetails.ORDERREGEL_Id = orderregel.ORDERREGEL_Id
+                            ' Under the newest ORDERREGEL, the one added with the flag: orderregel
+                            ' may since hold the never-added row of a later pair left empty.
+                            orderregeldetails.ORDERREGEL_Id = MainForm.dsKING_ORDERS.ORDERREGEL.Rows(MainForm.dsKING_ORDERS.ORDERREGEL.Rows.Count - 1).Item("ORDERREGEL_Id")
                             MainForm.dsKING_ORDERS.ORDERREGELDETAILS.AddORDERREGELDETAILSRow(orderregeldetails)
                             orderregeldetail.ORDERREGELDETAILS_Id = orderregeldetails.ORDERREGELDETAILS_Id
                             overrideOrderRegelWithExtra = False

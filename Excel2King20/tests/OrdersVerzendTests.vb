@@ -88,20 +88,26 @@ Public Class OrdersVerzendTests
         Assert.Null(orders(1).Element("ORDERREGELS"))
     End Sub
 
+    ' Het extra detail na twee regelparen hoort bij de laatste extra regel die de rij vulde, ook als het
+    ' tweede paar leeg bleef.
     <Fact>
-    Public Sub Orders_extra_regelparen_schrijven_alleen_gevulde_regels()
-        Dim scherm = Begin("Orders", {"Ordernr", "Art", "Art2", "Art3"}, {1001, "A1", "A2", Nothing}, {1002, "B1", Nothing, "B3"})
+    Public Sub Orders_extra_regelparen_schrijven_alleen_gevulde_regels_en_extra_detail_komt_bij_de_laatste()
+        Dim scherm = Begin("Orders", {"Ordernr", "Art", "Art2", "Art3", "Serie"}, {1001, "A1", "A2", Nothing, "S2"}, {1002, "B1", Nothing, "B3", "S3"})
         Koppel(scherm, "ORK_ORDERNUMMER", "Ordernr")
         Koppel(scherm, "ORR_ARTIKELNUMMER", "Art")
         scherm.VoegExtraTabToe("order_orderregelsextra")
         scherm.VoegExtraTabToe("order_orderregelsextra")
+        scherm.VoegExtraTabToe("order_orderregeldetailsextra")
         Koppel(scherm, "ORR_ARTIKELNUMMER1", "Art2")
         Koppel(scherm, "ORR_ARTIKELNUMMER2", "Art3")
+        Koppel(scherm, "ORRD_SERIENUMMER1", "Serie")
 
         Dim orders = OrdersVerzendTests.Orders(ExporteerXml(scherm))
 
         Assert.Equal({"A1", "A2"}, Regels(orders(0)))
         Assert.Equal({"B1", "B3"}, Regels(orders(1)))
+        Dim series = orders.SelectMany(Function(o) o.Descendants("ORDERREGEL")).Select(Function(r) r.Descendants("ORRD_SERIENUMMER").SingleOrDefault()?.Value)
+        Assert.Equal({Nothing, "S2", Nothing, "S3"}, series)
     End Sub
 
     <Fact>
