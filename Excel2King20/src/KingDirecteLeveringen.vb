@@ -189,8 +189,8 @@ Public Class KingDirecteLeveringen
             'regelExtraToegevoegd
             Dim regelExtraToegevoegd As Boolean = False
             ' Extra pages are handled in tab order. A "regeldetailextra" page attaches to the line
-            ' made by the nearest "regelextra" page before it, so reordering tabs changes which
-            ' line a detail belongs to.
+            ' made by the nearest "regelextra" page before it that had data for this row, so
+            ' reordering tabs changes which line a detail belongs to.
             For Each _Page As TabPage In MainForm.comboboxTabControl.TabPages
                 If _Page.Name.Contains("drl_leveringsregelextra") Then
                     Dim blnRegelLeeg As Boolean = True
@@ -262,9 +262,9 @@ Public Class KingDirecteLeveringen
                     ' detail-extra page is reached, even if that page maps no values.
                     If regelExtraToegevoegd Then
                         _drgDirecteLeveringRegelDetails = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.NewDIRECTELEVERINGREGELDETAILSRow
-                        ' Here the row variable holds the extra line added above, not the main
-                        ' line.
-                        _drgDirecteLeveringRegelDetails.DIRECTELEVERINGREGEL_Id = _drgDirecteLeveringRegel.DIRECTELEVERINGREGEL_Id
+                        ' The newest line is the extra line added above, not the main line; the
+                        ' row variable may since hold the never-added line of a later empty page.
+                        _drgDirecteLeveringRegelDetails.DIRECTELEVERINGREGEL_Id = MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGEL.Rows(MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGEL.Rows.Count - 1)("DIRECTELEVERINGREGEL_Id")
                         MainForm.dsKING_DIRECTELEVERINGEN.DIRECTELEVERINGREGELDETAILS.AddDIRECTELEVERINGREGELDETAILSRow(_drgDirecteLeveringRegelDetails)
                         regelExtraToegevoegd = False
                     End If

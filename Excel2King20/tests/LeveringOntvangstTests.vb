@@ -58,26 +58,32 @@ Public Class LeveringOntvangstTests
         Assert.Null(leveringen(2).Descendants("DIRECTELEVERINGREGELDETAILS").FirstOrDefault())
     End Sub
 
-    ''' <summary>Een extra detailtabblad hoort bij de extra regel van het extra regeltabblad ervoor.</summary>
+    ''' <summary>
+    ''' Een extra detailtabblad hoort bij de extra regel van het laatste extra regeltabblad ervoor dat de rij
+    ''' vulde: in L1 blijft het tweede extra regeltabblad leeg.
+    ''' </summary>
     <Fact>
     Public Sub DirecteLeveringen_extra_detail_hoort_bij_de_extra_regel_ervoor()
-        Dim scherm = Begin("DirecteLeveringen", {"Kop", "Artikel", "Serie", "ExtraArtikel", "ExtraSerie"},
-                           {"L1", "A1", "S1", "X1", "XS1"}, {"L2", "A2", Nothing, "X2", "XS2"})
+        Dim scherm = Begin("DirecteLeveringen", {"Kop", "Artikel", "Serie", "ExtraArtikel", "ExtraArtikel2", "ExtraSerie"},
+                           {"L1", "A1", "S1", "X1", Nothing, "XS1"}, {"L2", "A2", Nothing, "X2", "Y2", "XS2"})
+        scherm.VoegExtraTabToe("drl_leveringsregelextra")
         scherm.VoegExtraTabToe("drl_leveringsregelextra")
         scherm.VoegExtraTabToe("drl_leveringsregeldetailextra")
         Koppel(scherm, "DLK_OMSCHRIJVING", "Kop")
         Koppel(scherm, "DLR_ARTIKELNUMMER", "Artikel")
         Koppel(scherm, "DLRD_SERIENUMMER", "Serie")
         Koppel(scherm, "DLR_ARTIKELNUMMER1", "ExtraArtikel")
+        Koppel(scherm, "DLR_ARTIKELNUMMER2", "ExtraArtikel2")
         Koppel(scherm, "DLRD_SERIENUMMER1", "ExtraSerie")
 
         Dim regels = ExporteerXml(scherm).Descendants("DIRECTELEVERINGREGEL").ToList()
 
-        Assert.Equal({"A1", "X1", "A2", "X2"}, Waarden(regels, "DLR_ARTIKELNUMMER"))
+        Assert.Equal({"A1", "X1", "A2", "X2", "Y2"}, Waarden(regels, "DLR_ARTIKELNUMMER"))
         Assert.Equal({"S1"}, regels(0).Descendants("DLRD_SERIENUMMER").Select(Function(e) e.Value))
         Assert.Equal({"XS1"}, regels(1).Descendants("DLRD_SERIENUMMER").Select(Function(e) e.Value))
         Assert.Empty(regels(2).Descendants("DLRD_SERIENUMMER"))
-        Assert.Equal({"XS2"}, regels(3).Descendants("DLRD_SERIENUMMER").Select(Function(e) e.Value))
+        Assert.Empty(regels(3).Descendants("DLRD_SERIENUMMER"))
+        Assert.Equal({"XS2"}, regels(4).Descendants("DLRD_SERIENUMMER").Select(Function(e) e.Value))
     End Sub
 
     ''' <summary>
