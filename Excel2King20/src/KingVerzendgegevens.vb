@@ -173,8 +173,8 @@ Public Class KingVerzendgegevens
 
             Dim OrderExtraAdded As Boolean = False
             ' Tabs are handled in TabPages order. A "verz_ordercolloextra" tab attaches to the
-            ' order built by the nearest "verz_orderextra" tab before it, so changing tab order
-            ' changes the parent links.
+            ' order built by the nearest "verz_orderextra" tab before it that had data for this
+            ' row, so changing tab order changes the parent links.
             For Each itemTabpag As TabPage In MainForm.comboboxTabControl.TabPages
                 If itemTabpag.Name.Contains("verz_orderextra") Then
 
@@ -246,7 +246,9 @@ Public Class KingVerzendgegevens
                     ' ones reuse it until another extra order resets the flag.
                     If OrderExtraAdded = True Then
                         verzendOrdercolliOrderColliRij = MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.NewORDERCOLLIRow
-                        verzendOrdercolliOrderColliRij.ORDER_Id = verzendOrderOrderInfoRij.ORDER_Id
+                        ' Under the newest ORDER, the one added with the flag: the order row
+                        ' variable may since hold the never-added row of a later empty tab.
+                        verzendOrdercolliOrderColliRij.ORDER_Id = MainForm.dsKING_VERZENDGEGEVENS.ORDER.Rows(MainForm.dsKING_VERZENDGEGEVENS.ORDER.Rows.Count - 1).Item("ORDER_Id")
                         MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.AddORDERCOLLIRow(verzendOrdercolliOrderColliRij)
                         OrderExtraAdded = False
                         OrdercolliTabEmpty = False
@@ -290,10 +292,10 @@ Public Class KingVerzendgegevens
                     End Try
 
                     ' When the main collo tab had no data and this row added an order, the first
-                    ' extra collo creates the colli itself. Clearing the flag keeps this to once
-                    ' per Excel row.
+                    ' extra collo creates the colli itself, under the newest ORDER (that order).
+                    ' Clearing the flag keeps this to once per Excel row.
                     If OrdercolliTabEmpty = True And OrdercolloRecordEmpty = False And OrderTabEmpty = False Then
-                        verzendOrdercolliOrderColliRij.ORDER_Id = verzendOrderOrderInfoRij.ORDER_Id
+                        verzendOrdercolliOrderColliRij.ORDER_Id = MainForm.dsKING_VERZENDGEGEVENS.ORDER.Rows(MainForm.dsKING_VERZENDGEGEVENS.ORDER.Rows.Count - 1).Item("ORDER_Id")
                         MainForm.dsKING_VERZENDGEGEVENS.ORDERCOLLI.AddORDERCOLLIRow(verzendOrdercolliOrderColliRij)
                         OrdercolliTabEmpty = False
                     End If

@@ -159,18 +159,23 @@ Public Class OrdersVerzendTests
         Assert.Equal("3", order2.Element("ORDERCOLLI").Element("ORDERCOLLO").Element("COLLO_GEWICHT").Value)
     End Sub
 
+    ' Het tweede extra ordertabblad (Ordernr3) blijft overal leeg: de extra collo komt bij de laatste
+    ' order die de rij wel toevoegde (503: de hoofdorder).
     <Fact>
     Public Sub Verzendgegevens_extra_order_en_collo_zonder_hoofdorder_komen_eenmaal_onder_hun_pakbon_of_de_vorige()
-        Dim scherm = Begin("Verzendgegevens", {"Uitlev", "Ordernr", "Gewicht", "Ordernr2", "Gewicht2"},
-                           {501, Nothing, Nothing, 1003, 1.25},
-                           {502, 1002, 3, Nothing, Nothing},
-                           {Nothing, Nothing, Nothing, 1004, 0.5})
+        Dim scherm = Begin("Verzendgegevens", {"Uitlev", "Ordernr", "Gewicht", "Ordernr2", "Gewicht2", "Ordernr3"},
+                           {501, Nothing, Nothing, 1003, 1.25, Nothing},
+                           {502, 1002, 3, Nothing, Nothing, Nothing},
+                           {Nothing, Nothing, Nothing, 1004, 0.5, Nothing},
+                           {503, 1005, Nothing, Nothing, 0.75, Nothing})
         Koppel(scherm, "UITLEVERNUMMER", "Uitlev")
         Koppel(scherm, "ORDERNUMMER", "Ordernr")
         Koppel(scherm, "COLLO_GEWICHT", "Gewicht")
         scherm.VoegExtraTabToe("verz_orderextra")
+        scherm.VoegExtraTabToe("verz_orderextra")
         scherm.VoegExtraTabToe("verz_ordercolloextra")
         Koppel(scherm, "ORDERNUMMER1", "Ordernr2")
+        Koppel(scherm, "ORDERNUMMER2", "Ordernr3")
         Koppel(scherm, "COLLO_GEWICHT1", "Gewicht2")
 
         Dim pakbonnen = ExporteerXml(scherm).Root.Element("PAKBONNEN").Elements("PAKBON").ToList()
@@ -179,9 +184,12 @@ Public Class OrdersVerzendTests
         Assert.Equal("1003", order1.Element("ORDERNUMMER").Value)
         Assert.Equal("1.25", order1.Elements("ORDERCOLLI").Single().Elements("ORDERCOLLO").Single().Element("COLLO_GEWICHT").Value)
         Dim orders2 = pakbonnen(1).Element("ORDERS").Elements("ORDER").ToList()
-        Assert.Equal(2, pakbonnen.Count)
+        Assert.Equal(3, pakbonnen.Count)
         Assert.Equal({"1002", "1004"}, orders2.Select(Function(o) o.Element("ORDERNUMMER").Value))
         Assert.Equal({"3", "0.5"}, orders2.Select(Function(o) o.Element("ORDERCOLLI").Element("ORDERCOLLO").Element("COLLO_GEWICHT").Value))
+        Dim order3 = pakbonnen(2).Element("ORDERS").Elements("ORDER").Single()
+        Assert.Equal("1005", order3.Element("ORDERNUMMER").Value)
+        Assert.Equal("0.75", order3.Elements("ORDERCOLLI").Single().Elements("ORDERCOLLO").Single().Element("COLLO_GEWICHT").Value)
     End Sub
 
     ' Een rij zonder kop met alleen extra tabbladen vult de vorige order (en de vorige order van de pakbon) aan.
