@@ -146,8 +146,9 @@ Public Class CrediteurenRelatiesTests
         Assert.Equal({"NL01", "NL02"}, crediteur.Descendants("NAW_BANKREKENINGEN").Single().Descendants("BANK_REKENINGNUMMER").Select(Function(b) b.Value))
     End Sub
 
-    ' Vóór de reparatie brak de export af (InvalidConstraintException) op een bank in een regel zonder crediteur
-    ' na een crediteur zonder bank; anders kwam een extra bank onder de bank van een eerdere crediteur.
+    ' A row without creditor data continues the last creditor added, also when that creditor has no bank
+    ' account yet: its bank account and establishment address go under it, and an extra-tab bank account
+    ' in a later such row goes under the second creditor, not under the first one's container.
     <Fact>
     Public Sub Regel_zonder_crediteur_krijgt_zijn_container_onder_de_vorige_crediteur()
         Dim scherm = Begin("NAWCrediteuren", {"Nr", "Iban", "Sel", "Iban2", "Straat"},
